@@ -1,0 +1,4 @@
+Partial Class frmAVCViewer
+    Inherits System.Windows.Forms.Form
+
+End Class

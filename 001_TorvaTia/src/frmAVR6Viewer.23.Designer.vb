@@ -1,0 +1,4 @@
+Partial Public Class frmAVR6Viewer
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmAVR6Viewer
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmGARVIDEXPrint
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmGARVIDEXViewer
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Module Mod5_CommStructures
+
+    Public KeyIsValid As Boolean
+
+End Module

@@ -1,0 +1,52 @@
+Partial Class frmAVC_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents WaveformPlot2 As NationalInstruments.UI.WaveformPlot
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ControllerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ControllerIdentificationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VolumeControlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnalogOutputToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnalogInputToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AirflowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents CloseValvePositionGauge As System.Windows.Forms.PictureBox
+    Friend WithEvents CloseAirflowOutputGauge As System.Windows.Forms.PictureBox
+    Friend WithEvents RecalGauges As System.Windows.Forms.PictureBox
+    Friend WithEvents ClosedGaugeSelection As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tmrUpdateStripChart As System.Windows.Forms.Timer
+    Friend WithEvents CFMCalibrationAdjustToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents cmdAirflowSetpointSource As System.Windows.Forms.Button
+    Friend WithEvents cmdAirflowOutputConfig As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents lblStripChartSeconds As System.Windows.Forms.Label
+    Friend WithEvents lblYaxisScaleMax As System.Windows.Forms.Label
+    Friend WithEvents lblYaxisScaleMin As System.Windows.Forms.Label
+    Friend WithEvents chkAutoYaxisScale As System.Windows.Forms.CheckBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents rbStripChartRun As System.Windows.Forms.RadioButton
+    Friend WithEvents rbStripChartStop As System.Windows.Forms.RadioButton
+    Friend WithEvents lblSetpointSource As System.Windows.Forms.Label
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeepOnPollToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GaugesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetGaugePositionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommunicatonsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupressMessagesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectFormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkUseCfmAvg As System.Windows.Forms.CheckBox
+    Friend WithEvents lblCfmAvgNotActive As System.Windows.Forms.Label
+    Friend WithEvents CalibrationAdjustToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AirflowToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtPidD As System.Windows.Forms.TextBox
+    Friend WithEvents lblDebugModeActive As System.Windows.Forms.Label
+    Friend WithEvents AurflowUnitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BACnetCommunicationsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmAVC_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblPriorityLevelRelinquished As System.Windows.Forms.Label
+    Friend WithEvents btnDisplayDtune As System.Windows.Forms.Button
+    Friend WithEvents AddressSwitchSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lblDtuneActive As System.Windows.Forms.Label
+    Friend WithEvents lblDtuneActiveP As System.Windows.Forms.Label
+    Friend WithEvents lblDtuneActiveI As System.Windows.Forms.Label
+    Friend WithEvents cmdConfigAlarms As System.Windows.Forms.Button
+    Friend WithEvents pbDevLEDblack As System.Windows.Forms.PictureBox
+    Friend WithEvents pbDevLEDgreen As System.Windows.Forms.PictureBox
+    Friend WithEvents pbDevLEDred As System.Windows.Forms.PictureBox
+    Friend WithEvents lblDevAlarmStatus As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmsMainGaugeColors As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CFMAlarmBandColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointDeviationAlarmBandColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointMarkerColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DefaultBandColorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CFMAlarmBandColorSelect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CFMAlarmBandColorDefault As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointDeviationBandColorSelect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointDeviationBandColorDefault As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointMarkerBandColorSelect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointMarkerBandColorDefault As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlFvSashPos As System.Windows.Forms.Panel
+    Friend WithEvents lblMeasuredSashPos As System.Windows.Forms.Label
+    Friend WithEvents lblMeasuredFv As System.Windows.Forms.Label
+    Friend WithEvents PanelAnalogOut1 As System.Windows.Forms.Panel
+    Friend WithEvents cmdAnalogOutput1Config As System.Windows.Forms.Button
+    Friend WithEvents lblAnalogOutput1Mode As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents lblAnalogOut1Value As System.Windows.Forms.Label
+    Friend WithEvents GaugeAnalogOut1 As NationalInstruments.UI.WindowsForms.Gauge
+    Friend WithEvents PanelAnalogOut2 As System.Windows.Forms.Panel
+    Friend WithEvents cmdAnalogOutput2Config As System.Windows.Forms.Button
+    Friend WithEvents lblAnalogOutput2Mode As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents lblAnalogOut2Value As System.Windows.Forms.Label
+    Friend WithEvents GaugeAnalogOut2 As NationalInstruments.UI.WindowsForms.Gauge
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents DisplayValueFiltersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DigitalInputConfigurationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents PanelAirVelocity As System.Windows.Forms.Panel
+    Friend WithEvents GaugeAirVelocity As NationalInstruments.UI.WindowsForms.Meter
+    Friend WithEvents lblDisplayFVSetpoint As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents VelocityMeasurementAdjToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsVelocityGauge As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ConfigureFumehoodTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalibrateSashInputToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmCommunications
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnConnect As System.Windows.Forms.Button
+    Friend WithEvents cmboComBaud As System.Windows.Forms.ComboBox
+    Friend WithEvents cmboComPort As System.Windows.Forms.ComboBox
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents btnDisconnect As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents HELPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSoftKey5 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKey2 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftkey3 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKey4 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKey1 As System.Windows.Forms.Button
+    Friend WithEvents tmrPush As System.Windows.Forms.Timer
+    Friend WithEvents txtTmrPullInt As System.Windows.Forms.TextBox
+    Friend WithEvents chkPull As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents gbSoftKeys As System.Windows.Forms.GroupBox
+    Friend WithEvents cmsCommandButtons As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents SetAsSoftKey1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetAsSoftKey2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetAsSoftKey3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetAsSoftKey4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ss1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ss1PgmRevLevel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents QuickHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cb5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cb4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cb3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cb2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cb1 As System.Windows.Forms.CheckBox
+    Friend WithEvents gbGARVIDEXCalls As System.Windows.Forms.GroupBox
+    Friend WithEvents gbGARVIDEXCommands As System.Windows.Forms.GroupBox
+    Friend WithEvents VIEWToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllParametersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtPassword As System.Windows.Forms.TextBox
+    Friend WithEvents lblShowPassword As System.Windows.Forms.Label
+    Friend WithEvents MainDisplayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblReceivedError As System.Windows.Forms.Label
+    Friend WithEvents chkLogTxRequests As System.Windows.Forms.CheckBox
+    Friend WithEvents chkLogRxErrors As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRemoveFileEncryption As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFactoryMode As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowAllComm As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDebugMode As System.Windows.Forms.CheckBox
+    Friend WithEvents tmr500a As System.Windows.Forms.Timer
+    Friend WithEvents btnDemoMode As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,65 @@
+Partial Class frmCommunications
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkCalibrationMode As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDebugModeV As System.Windows.Forms.CheckBox
+    Friend WithEvents txtMainPollTimerInterval As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents chkLogRx As System.Windows.Forms.CheckBox
+    Friend WithEvents btnLocateDevice As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents ValveCommands As System.Windows.Forms.TabPage
+    Friend WithEvents AimCommands As System.Windows.Forms.TabPage
+    Friend WithEvents gbAIMCalls As System.Windows.Forms.GroupBox
+    Friend WithEvents btnAimFlshRest As System.Windows.Forms.Button
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents btnAimFlshWrite As System.Windows.Forms.Button
+    Friend WithEvents Button40 As System.Windows.Forms.Button
+    Friend WithEvents Button41 As System.Windows.Forms.Button
+    Friend WithEvents btnAimFlshDflt As System.Windows.Forms.Button
+    Friend WithEvents Button43 As System.Windows.Forms.Button
+    Friend WithEvents gbAIMCommands As System.Windows.Forms.GroupBox
+    Friend WithEvents btnAimTotalizerList As System.Windows.Forms.Button
+    Friend WithEvents btnAimSum As System.Windows.Forms.Button
+    Friend WithEvents btnAimTotalizer As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents btnAimNodeMap As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents btnAimProbe As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents btnAimName As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents btnAimCpuType As System.Windows.Forms.Button
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents btnAimAccunetId As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents btnAimFlshCnt As System.Windows.Forms.Button
+    Friend WithEvents btnAimFlDirty As System.Windows.Forms.Button
+    Friend WithEvents btnAimRequestAll As System.Windows.Forms.Button
+    Friend WithEvents btnAimVarOut As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents btnAimCpuId As System.Windows.Forms.Button
+    Friend WithEvents btnAimHostEsn As System.Windows.Forms.Button
+    Friend WithEvents btnAimVersion As System.Windows.Forms.Button
+    Friend WithEvents btnAimEsn As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents AccuNetListingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSetUserLevel As System.Windows.Forms.Button
+    Friend WithEvents AVC6000Commands As System.Windows.Forms.TabPage
+    Friend WithEvents gbAVC6Commands As System.Windows.Forms.GroupBox
+    Friend WithEvents btnAVC5_avSet As System.Windows.Forms.Button
+    Friend WithEvents btn_AVC5actCh As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,67 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TransmitterIdentificationToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer500 As System.Windows.Forms.Timer
+    Friend WithEvents RestoreFactoryDefaultsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lblValve2FollowerHz As System.Windows.Forms.Label
+    Friend WithEvents lblValve2DriverHz As System.Windows.Forms.Label
+    Friend WithEvents lblValve1DriverHz As System.Windows.Forms.Label
+    Friend WithEvents lblValve1FollowerHz As System.Windows.Forms.Label
+    Friend WithEvents gbSystemStatus As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDisplayConnected As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblAccuNetBoardInstalled As System.Windows.Forms.Label
+    Friend WithEvents lblUsbPowerSelected As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents pnlledUSBPowerSelected As System.Windows.Forms.Panel
+    Friend WithEvents ledUSBPowerSelectedBlack As System.Windows.Forms.PictureBox
+    Friend WithEvents ledUSBPowerSelectedRed As System.Windows.Forms.PictureBox
+    Friend WithEvents ledUSBPowerSelectedGreen As System.Windows.Forms.PictureBox
+    Friend WithEvents ledAcPowerAttachedBlack As System.Windows.Forms.PictureBox
+    Friend WithEvents ledAcPowerAttachedGreen As System.Windows.Forms.PictureBox
+    Friend WithEvents ledAcPowerAttachedRed As System.Windows.Forms.PictureBox
+    Friend WithEvents ledAccuNetBoardInstalledBlack As System.Windows.Forms.PictureBox
+    Friend WithEvents ledAccuNetBoardInstalledGreen As System.Windows.Forms.PictureBox
+    Friend WithEvents ledAccuNetBoardInstalledRed As System.Windows.Forms.PictureBox
+    Friend WithEvents ledBACnetBoardAttachedBlack As System.Windows.Forms.PictureBox
+    Friend WithEvents ledDisplayConnectedBlack As System.Windows.Forms.PictureBox
+    Friend WithEvents ledDisplayConnectedGreen As System.Windows.Forms.PictureBox
+    Friend WithEvents ledBACnetBoardAttachedGreen As System.Windows.Forms.PictureBox
+    Friend WithEvents ledDisplayConnectedRed As System.Windows.Forms.PictureBox
+    Friend WithEvents ledBACnetBoardAttachedRed As System.Windows.Forms.PictureBox
+    Friend WithEvents lblModelNumber As System.Windows.Forms.Label
+    Friend WithEvents pnlGARVIDEX1 As System.Windows.Forms.Panel
+    Friend WithEvents pnlGARVIDEX2 As System.Windows.Forms.Panel
+    Friend WithEvents tmrCommFlash As System.Windows.Forms.Timer
+    Friend WithEvents pnlAnalogOutputConfiguration As System.Windows.Forms.Panel
+    Friend WithEvents lblAnalogOutputSignalSource As System.Windows.Forms.Label
+    Friend WithEvents lblAnalogOutputValue As System.Windows.Forms.Label
+    Friend WithEvents gaugeOutputAccuNetAirflow As NationalInstruments.UI.WindowsForms.Gauge
+    Friend WithEvents gaugeOutputValveAirflow As NationalInstruments.UI.WindowsForms.Gauge
+    Friend WithEvents pnlAccuNetAirflowArrow As System.Windows.Forms.Panel
+    Friend WithEvents pnlValveAirflowArrow As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblValveAirflow As System.Windows.Forms.Label
+    Friend WithEvents lblAccuNetAirflow As System.Windows.Forms.Label
+    Friend WithEvents lblAnalogOutputSignalType As System.Windows.Forms.Label
+    Friend WithEvents lblDeviceFullScale As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents tmrUpdateDisplayData As System.Windows.Forms.Timer
+    Friend WithEvents lblDebugModeV As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents tmrMicAmpAssyTest As System.Windows.Forms.Timer
+
+    Friend WithEvents ACCUNETToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExistingNetworkConfigurationFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GenerateNewNetworkConfigurationFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetDeviceConfigurationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblValveTag As System.Windows.Forms.Label
+    Friend WithEvents lblAccuNetTag As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmTotalizerConfiguration
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtAccunetId1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId10 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId11 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId12 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId13 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId14 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId15 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId16 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId17 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId18 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId19 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetId20 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue20 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue19 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue18 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue17 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue16 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue15 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue14 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue13 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue12 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue11 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue10 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccunetDefaultValue1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents lblOfflineValues As System.Windows.Forms.Label
+    Friend WithEvents btnAccunetId1Config As System.Windows.Forms.Button
+    Friend WithEvents btnAccunetId2Config As System.Windows.Forms.Button
+    Friend WithEvents btnAccunetId4Config As System.Windows.Forms.Button
+    Friend WithEvents btnAccunetId3Config As System.Windows.Forms.Button
+    Friend WithEvents btnAccunetId8Config As System.Windows.Forms.Button
+    Friend WithEvents btnAccunetId7Config As System.Windows.Forms.Button
+    Friend WithEvents btnAccunetId6Config As System.Windows.Forms.Button
+End Class

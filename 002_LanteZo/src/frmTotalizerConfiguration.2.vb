@@ -1,0 +1,4 @@
+Partial Class frmTotalizerConfiguration
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmViewAll
+    Inherits System.Windows.Forms.Form
+
+End Class

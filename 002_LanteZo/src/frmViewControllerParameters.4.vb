@@ -1,0 +1,4 @@
+Partial Public Class frmViewControllerParameters
+    Inherits System.Windows.Forms.Form
+
+End Class
