@@ -1,0 +1,113 @@
+' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm: PowerPacks is not served here.
+' It draws the form (Control.DrawToBitmap) into a PrintDocument and, as PrintAction says, shows it in a
+' print preview window, sends it to the printer, or writes it to PrintFileName.
+Imports System
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.Windows.Forms
+
+Namespace Microsoft.VisualBasic.PowerPacks.Printing
+
+    Public Class PrintForm
+        Inherits Component
+
+        Public Enum PrintOption
+            FullWindow = 1
+            ClientAreaOnly = 2
+            Scrollable = 4
+        End Enum
+
+        Private settings As New PrinterSettings()
+
+        Public Property Form As Form
+        Public Property DocumentName As String = "document"
+        Public Property PrintFileName As String
+        Public Property PrintAction As PrintAction = PrintAction.PrintToPrinter
+
+        ''' <summary>The printer settings; setting Nothing (a form resource that is absent) keeps the defaults.</summary>
+        Public Property PrinterSettings As PrinterSettings
+            Get
+                Return settings
+            End Get
+            Set(value As PrinterSettings)
+                If value IsNot Nothing Then settings = value
+            End Set
+        End Property
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        Public Sub Print()
+            Print(Form, PrintOption.FullWindow)
+        End Sub
+
+        Public Sub Print(printForm As Form, printFormOption As PrintOption)
+            Dim image As Bitmap = Capture(printForm, printFormOption)
+            Using document As New PrintDocument()
+                document.DocumentName = DocumentName
+                document.PrinterSettings = settings
+                document.DefaultPageSettings.Margins = settings.DefaultPageSettings.Margins
+                AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs) DrawPage(image, e)
+                Select Case PrintAction
+                    Case PrintAction.PrintToPreview
+                        Using preview As New PrintPreviewDialog()
+                            preview.Document = document
+                            preview.ShowDialog()
+                        End Using
+                    Case PrintAction.PrintToFile
+                        settings.PrintToFile = True
+                        settings.PrintFileName = PrintFileName
+                        document.Print()
+                    Case Else
+                        document.Print()
+                End Select
+            End Using
+            image.Dispose()
+        End Sub
+
+        ''' <summary>The picture of the form that is printed.</summary>
+        Public Shared Function Capture(printForm As Form, printFormOption As PrintOption) As Bitmap
+            If printFormOption = PrintOption.FullWindow Then
+                Dim whole As New Bitmap(Math.Max(1, printForm.Width), Math.Max(1, printForm.Height))
+                printForm.DrawToBitmap(whole, New Rectangle(0, 0, whole.Width, whole.Height))
+                Return whole
+            End If
+            Dim area As Size = printForm.ClientSize
+            Dim offset As Point = Point.Empty
+            If printFormOption = PrintOption.Scrollable Then
+                area = New Size(Math.Max(area.Width, printForm.DisplayRectangle.Width), Math.Max(area.Height, printForm.DisplayRectangle.Height))
+                offset = printForm.AutoScrollPosition
+            End If
+            Dim picture As New Bitmap(Math.Max(1, area.Width), Math.Max(1, area.Height))
+            Using g As Graphics = Graphics.FromImage(picture)
+                g.Clear(printForm.BackColor)
+            End Using
+            For i As Integer = printForm.Controls.Count - 1 To 0 Step -1
+                Dim child As Control = printForm.Controls(i)
+                If Not child.Visible OrElse child.Width <= 0 OrElse child.Height <= 0 Then Continue For
+                Dim bounds As New Rectangle(child.Left - offset.X, child.Top - offset.Y, child.Width, child.Height)
+                Using part As New Bitmap(child.Width, child.Height)
+                    child.DrawToBitmap(part, New Rectangle(0, 0, child.Width, child.Height))
+                    Using g As Graphics = Graphics.FromImage(picture)
+                        g.DrawImage(part, bounds)
+                    End Using
+                End Using
+            Next
+            Return picture
+        End Function
+
+        Private Shared Sub DrawPage(image As Bitmap, e As PrintPageEventArgs)
+            Dim box As Rectangle = e.MarginBounds
+            Dim scale As Double = Math.Min(1.0, Math.Min(box.Width / image.Width, box.Height / image.Height))
+            e.Graphics.DrawImage(image, box.Left, box.Top, CInt(image.Width * scale), CInt(image.Height * scale))
+            e.HasMorePages = False
+        End Sub
+
+    End Class
+
+End Namespace
