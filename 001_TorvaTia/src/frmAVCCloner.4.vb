@@ -2,38 +2,6 @@ Imports TorvaTia.frmAVCViewer
 Partial Public Class frmAVCCloner
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' The VAV output variables are laid out as four groups (0 to 3), each with six outputs (1 to
-    ''' 6), and they are passed to updateOutputList by group.
-    ''' </summary>
-    Dim vavCfg0Out1
-    Dim vavCfg0Out2
-    Dim vavCfg0Out3
-    Dim vavCfg0Out4
-    Dim vavCfg0Out5
-    Dim vavCfg0Out6
-    Dim vavCfg1Out1
-    Dim vavCfg1Out2
-    Dim vavCfg1Out3
-    Dim vavCfg1Out4
-    Dim vavCfg1Out5
-    Dim vavCfg1Out6
-    Dim vavCfg2Out1
-    Dim vavCfg2Out2
-    Dim vavCfg2Out3
-    Dim vavCfg2Out4
-    Dim vavCfg2Out5
-    Dim vavCfg2Out6
-    Dim vavCfg3Out1
-    Dim vavCfg3Out2
-    Dim vavCfg3Out3
-    Dim vavCfg3Out4
-    Dim vavCfg3Out5
-    Dim vavCfg3Out6
-
-    Dim actLimitOut
-    Dim sashDefOut
-
     Private Sub cbSelectAll_CheckedChanged(sender As Object, e As EventArgs) Handles cbSelectAll.CheckedChanged
         If cbSelectAll.Checked = True Then
             ' Select None is cleared before the loop. Otherwise the loop's first tick would make

@@ -1,12 +1,6 @@
 Partial Public Class frmAVCCloner
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' These values are passed to updateOutputList, which takes a String, so each one is converted
-    ''' when the call is made.
-    ''' </summary>
-    Private di0cfgOut, di1cfgOut, aiScale1Out, aiScale2Out, aiScale3Out, aiScale4Out, aoCfg1Out, aoCfg2Out, aoCfg3Out, aoCfg4Out, aoScale1Out, aoScale2Out, aoScale3Out, aoScale4Out, cavSetOut, cavSetName0Out, cavSetName1Out, cavSetName2Out, cavSetName3Out, cfmBiasSetOut, bacNetOutDefaultBACnetStpt, bacNetOutBACnetFHStpt, flUnitsOut, devAlrmOut, filterOut, purgeOut, doSet As Object
-
     Private Sub cbVavCfg0_MouseEnter(sender As Object, e As EventArgs) Handles cbVavCfg0.MouseEnter
         ' The values are read from the viewer's text boxes on every hover, so the tip shows
         ' whatever the viewer holds at that moment. The order of the list matches the order of the

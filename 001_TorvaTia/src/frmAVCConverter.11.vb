@@ -10,10 +10,10 @@ Partial Public Class frmAVCConverter
     Friend WithEvents tpAVC5_vavCfg2 As System.Windows.Forms.TabPage
 
 #Region "Variable, Array, and Tooltip Definitions"
-    Dim tip As ToolTip
+    Dim tip As New ToolTip
 
     'Tool Tip for tcAVC6_aiScale
-    Dim aiScaleToolTipText
+    Dim aiScaleToolTipText = "Analog Input Types:" & Chr(13) & Chr(10) & " 1: Voltage" & Chr(13) & Chr(10) & " 2: Amperage" & Chr(13) & Chr(10) & " 3: Low Resistive" & Chr(13) & Chr(10) & " 4: Thermistor" & Chr(13) & Chr(10) & " 5: Raw" & Chr(13) & Chr(10) & " 6: High Resistive"
 #End Region
 
 #Region "Form Loading"
@@ -38,11 +38,11 @@ Partial Public Class frmAVCConverter
 #End Region
 
 #Region "TabControl Link"
-    Private Sub tpAVC5_ID_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tpAVC5_ID_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tpAVC5_ID.Click
         tpAVC6_ID.Show()
     End Sub
 
-    Private Sub tcAVC5_Click(sender As Object, e As EventArgs)
+    Private Sub tcAVC5_Click(sender As Object, e As EventArgs) Handles tcAVC5.Click
         'Sync tabs together if sync button is enabled
         If My.Settings.SyncPages = CheckState.Checked Then
             ' Both tab controls must list their pages in the same order and count, because the
@@ -130,19 +130,19 @@ Partial Public Class frmAVCConverter
         End If
     End Sub
 
-    Private Sub tcAVC5_aiScale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tcAVC5_aiScale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcAVC5_aiScale.Click
         If My.Settings.SyncPages = CheckState.Checked Then
             tcAVC6_aiScale.SelectedTab = tcAVC6_aiScale.TabPages.Item(tcAVC5_aiScale.SelectedIndex)
         End If
     End Sub
 
-    Private Sub tcAVC5_Alarms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tcAVC5_Alarms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcAVC5_Alarms.Click
         If My.Settings.SyncPages = CheckState.Checked Then
             tcAVC6_Alarms.SelectedTab = tcAVC6_Alarms.TabPages.Item(tcAVC5_Alarms.SelectedIndex)
         End If
     End Sub
 
-    Private Sub tcAVC5_AnalogOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tcAVC5_AnalogOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcAVC5_AnalogOut.Click
         If My.Settings.SyncPages = CheckState.Checked Then
             tcAVC6_AnalogOut.SelectedTab = tcAVC6_AnalogOut.TabPages.Item(tcAVC5_AnalogOut.SelectedIndex)
         End If
@@ -215,7 +215,7 @@ Partial Public Class frmAVCConverter
         End If
     End Sub
 
-    Private Sub tpAVC5_vavCfg2_Scroll(sender As Object, e As ScrollEventArgs)
+    Private Sub tpAVC5_vavCfg2_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC5_vavCfg2.Scroll
         If My.Settings.SyncPages = CheckState.Checked Then
             tpAVC6_vavCfg2.AutoScrollPosition = New Point(tpAVC6_vavCfg2.AutoScrollPosition.X, e.NewValue)
         End If

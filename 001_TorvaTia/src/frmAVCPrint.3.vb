@@ -74,7 +74,7 @@ Partial Public Class frmAVCPrint
     ''' fails if there is no owner. If the owner's name matches none of the four screens, no values
     ''' are loaded.
     ''' </summary>
-    Private Sub frmAVCPrint_Load(sender As System.Windows.Forms.Form, e As System.EventArgs)
+    Private Sub frmAVCPrint_Load(sender As System.Windows.Forms.Form, e As System.EventArgs) Handles MyBase.Load
         If Me.Owner.Name = "frmAVCConverter" Or Me.Owner.Name = "frmAVCUserInfo" Then
             ' Mirrors the converter screen's fields, even when the opener is frmAVCUserInfo. The
             ' fields here are hidden only when both fields there are hidden. If just one of them

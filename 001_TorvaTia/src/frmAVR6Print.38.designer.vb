@@ -1,4 +1,4 @@
-Partial Class frmAVR6Print
+Partial Class frmAVCPrint
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents lblSPAmpthr2 As System.Windows.Forms.Label

@@ -1,4 +1,4 @@
-Partial Class frmAVR6Print
+Partial Class frmAVCPrint
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label95 As System.Windows.Forms.Label
@@ -77,7 +77,6 @@ Partial Class frmAVR6Print
     Friend WithEvents Label156 As System.Windows.Forms.Label
     Friend WithEvents Label155 As System.Windows.Forms.Label
     Friend WithEvents Label154 As System.Windows.Forms.Label
-    Friend WithEvents gbConfigSummaryFH As System.Windows.Forms.GroupBox
     Friend WithEvents Panel11 As System.Windows.Forms.Panel
     Friend WithEvents Panel21 As System.Windows.Forms.Panel
     Friend WithEvents Label259 As System.Windows.Forms.Label

@@ -1,4 +1,4 @@
-Partial Class frmAVR6Print
+Partial Class frmAVCPrint
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents lblFHAo1FaceVelocityFilter As System.Windows.Forms.Label
