@@ -270,7 +270,7 @@ Public Class frmConverter
                 frmAVCConverter.cbEncryptOutputFile.Enabled = False
 
                 If My.Settings.UserAccessLevel <> -1 Then
-                    For Each cntrl As Control In frmGARVIDEXUserInfo.GroupBox1.Controls
+                    For Each cntrl As Control In frmAVCUserInfo.GroupBox1.Controls
                         If cntrl.GetType Is GetType(ComboBox) Then
                             cntrl.Enabled = True
                         End If

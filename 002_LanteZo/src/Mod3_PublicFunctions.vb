@@ -28,6 +28,11 @@ Partial Module Mod3_PublicFunctions
 
     End Sub
 
+    ''' <summary>Waits the given number of seconds, keeping the screen painting.</summary>
+    Public Sub Pause(ByVal Seconds As Double)
+        WaitTicker(Seconds * 1000)
+    End Sub
+
 #End Region
 
 #Region "Measured Flow Rate Averaging"

@@ -583,7 +583,7 @@ Partial Module Mod3_PublicFunctions
                     ' last line, after every setting, and the file ends without a line break. This
                     ' message appears only if nothing threw, and before the files are closed
                     ' below.
-                    openMessageForm("Clone file generated successfully!", vbNullString, "")
+                    openMessageForm("Clone file generated successfully!", Nothing, "")
 
                 Catch ex As Exception
                     ' The progress form is closed here so it does not stay on screen after a

@@ -35,7 +35,7 @@ Partial Module Mod8_AVCPublicFunctions
             ' The match is on these exact labels, which are not always the name of the form that
             ' opens: "frmFirstRun" opens frmEULA, "FrmRevisions" opens frmRevisions,
             ' "frmAVC_DecHex" opens frmAVC_DecBin and "frmAVC_ConfigForm_8x111" opens
-            ' frmAVC_ConfigForm_8x11. Callers must pass the label, not the form name.
+            ' frmViewControllerParameters. Callers must pass the label, not the form name.
             Select Case UiWindow
                 Case "frmFirstRun"
                     frmEULA.ShowDialog()
@@ -62,9 +62,9 @@ Partial Module Mod8_AVCPublicFunctions
                     PollForData = True
                     Return 0
                 Case "frmAVC_AiConfig"
-                    frmAVC_AiConfig.ShowDialog()
-                    frmAVC_AiConfig.WindowState = FormWindowState.Normal
-                    frmAVC_AiConfig.Select()
+                    frmAVC_SelectSetpointInput.ShowDialog()
+                    frmAVC_SelectSetpointInput.WindowState = FormWindowState.Normal
+                    frmAVC_SelectSetpointInput.Select()
                     WaitTicker(10)
                     PollForData = True
                     Return 0
@@ -204,9 +204,9 @@ Partial Module Mod8_AVCPublicFunctions
                     Return 0
 
                 Case "frmAVC_Controls"
-                    frmAVC_Controls.ShowDialog()
-                    frmAVC_Controls.WindowState = FormWindowState.Normal
-                    frmAVC_Controls.Select()
+                    frmAVC_PIDControlInput.ShowDialog()
+                    frmAVC_PIDControlInput.WindowState = FormWindowState.Normal
+                    frmAVC_PIDControlInput.Select()
                     WaitTicker(10)
                     PollForData = True
                     Return 0
@@ -262,9 +262,9 @@ Partial Module Mod8_AVCPublicFunctions
                     PollForData = True
                     Return 0
                 Case "frmAVC_Setpoints"
-                    frmAVC_Setpoints.ShowDialog()
-                    frmAVC_Setpoints.WindowState = FormWindowState.Normal
-                    frmAVC_Setpoints.Select()
+                    frmAVC_SelectSetpointInput.ShowDialog()
+                    frmAVC_SelectSetpointInput.WindowState = FormWindowState.Normal
+                    frmAVC_SelectSetpointInput.Select()
                     WaitTicker(10)
                     PollForData = True
                     Return 0
@@ -356,19 +356,19 @@ Partial Module Mod8_AVCPublicFunctions
                     Return 0
 
                 Case "frmAVC_ConfigForm_8x111"
-                    frmAVC_ConfigForm_8x11.ShowDialog()
-                    frmAVC_ConfigForm_8x11.Location = New Point(150, 150)
-                    frmAVC_ConfigForm_8x11.WindowState = FormWindowState.Normal
-                    frmAVC_ConfigForm_8x11.BringToFront()
+                    frmViewControllerParameters.ShowDialog()
+                    frmViewControllerParameters.Location = New Point(150, 150)
+                    frmViewControllerParameters.WindowState = FormWindowState.Normal
+                    frmViewControllerParameters.BringToFront()
                     WaitTicker(10)
                     PollForData = True
                     Return 0
 
                 Case "frmAVC_ConfigFormPg1_8x11"
-                    frmAVC_ConfigFormPg1_8x11.ShowDialog()
-                    frmAVC_ConfigFormPg1_8x11.Location = New Point(100, 100)
-                    frmAVC_ConfigFormPg1_8x11.WindowState = FormWindowState.Normal
-                    frmAVC_ConfigFormPg1_8x11.BringToFront()
+                    frmViewControllerParameters.ShowDialog()
+                    frmViewControllerParameters.Location = New Point(100, 100)
+                    frmViewControllerParameters.WindowState = FormWindowState.Normal
+                    frmViewControllerParameters.BringToFront()
                     WaitTicker(10)
                     PollForData = True
                     Return 0

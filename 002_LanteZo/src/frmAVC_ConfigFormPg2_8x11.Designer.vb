@@ -135,6 +135,8 @@ Partial Class frmAVC_ConfigFormPg2_8x11
     Friend WithEvents lblFaceVelocityFilterMurtha As System.Windows.Forms.Label
     Friend WithEvents Label193 As System.Windows.Forms.Label
     Friend WithEvents lblAirflowVolumeFilterMurtha As System.Windows.Forms.Label
+    Friend WithEvents lblFaceVelocityFilterNorverix As System.Windows.Forms.Label
+    Friend WithEvents lblAirflowVolumeFilterNorverix As System.Windows.Forms.Label
     Friend WithEvents Label195 As System.Windows.Forms.Label
     Friend WithEvents lblMaxOutputClamp3 As System.Windows.Forms.Label
     Friend WithEvents lblMinOutputClamp3 As System.Windows.Forms.Label

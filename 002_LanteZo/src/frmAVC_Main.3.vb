@@ -1389,4 +1389,113 @@ Partial Public Class frmAVC_Main
 
     End Sub
 
+    ''' <summary>
+    ''' Keeps the last 12 polled cfm readings and averages them without the highest and the lowest,
+    ''' as CalcAverageVelocity does for the face velocity.
+    ''' </summary>
+    Private Sub CalcCfmAvg()
+        Dim ScanCount As Integer
+        CfmAvgPtHigh = 0
+        CfmAvgPtLow = 100000
+        CfmAvgPtTotal = 0
+
+        For ScanCount = 12 To 2 Step -1
+            CfmAvgPt(ScanCount) = CfmAvgPt(ScanCount - 1)
+        Next
+        CfmAvgPt(1) = Val(AVC5_pidFflowCfm)
+
+        For ScanCount = 1 To 12
+            If CfmAvgPt(ScanCount) > CfmAvgPtHigh Then CfmAvgPtHigh = CfmAvgPt(ScanCount)
+            If CfmAvgPt(ScanCount) < CfmAvgPtLow Then CfmAvgPtLow = CfmAvgPt(ScanCount)
+            CfmAvgPtTotal = CfmAvgPtTotal + CfmAvgPt(ScanCount)
+        Next ScanCount
+
+        CfmAvg = CInt((CfmAvgPtTotal - (CfmAvgPtHigh + CfmAvgPtLow)) / 10)
+    End Sub
+
+    ''' <summary>
+    ''' The velocity gauge spans 0 to twice the active face velocity setpoint, so the setpoint sits
+    ''' mid-scale; 0 to 200 fpm until a setpoint is known.
+    ''' </summary>
+    Private Sub GaugeAirVelocityCode()
+        GFEmin = 0
+        If ActiveFaceVelocitySetpoint > 0 Then
+            GFEmax = ConvertFpmToUiVelUnits(2 * ActiveFaceVelocitySetpoint)
+        Else
+            GFEmax = ConvertFpmToUiVelUnits(200)
+        End If
+        If GFEmax <= GFEmin Then GFEmax = GFEmin + 1
+        GaugeAirVelocity.Range = New NationalInstruments.UI.Range(GFEmin, GFEmax)
+    End Sub
+
+    Private Sub AnalogOutput1GaugeCode()
+        If Val(AVC5_aoScale1FullScaleOutput) < 1 Then
+            AVC5_aoScale1FullScaleOutput = "1"
+        End If
+        ShowAnalogOutput(AVC5_AoCfg1Mode, AVC5_AoCfg1UserSetting, AVC5_aoScale1FullScaleOutput, AVC5_AoCfg1Units, GAO1min, GAO1max,
+                         GaugeAnalogOut1, txtAnalogOut1Source, Label22, lblAnalogOut1Value, lblAO1ActiveOutput)
+    End Sub
+
+    Private Sub AnalogOutput2GaugeCode()
+        If Val(AVC5_aoScale2FullScaleOutput) < 1 Then
+            AVC5_aoScale2FullScaleOutput = "1"
+        End If
+        ShowAnalogOutput(AVC5_AoCfg2Mode, AVC5_AoCfg2UserSetting, AVC5_aoScale2FullScaleOutput, AVC5_AoCfg2Units, GAO2min, GAO2max,
+                         GaugeAnalogOut2, txtAnalogOut2Source, Label23, lblAnalogOut2Value, lblAO2ActiveOutput)
+    End Sub
+
+    ''' <summary>
+    ''' Shows one analog output on its panel: the source its mode selects (0 manual setting,
+    ''' 1 measured volume, 2 face velocity, 3 sash % open, 4 valve % open, 5 AccuNet total), the
+    ''' gauge from 0 to the output full scale in the source's units, the value, and the signal
+    ''' the output drives for it.
+    ''' </summary>
+    Private Sub ShowAnalogOutput(ByVal Mode As String, ByVal UserSetting As String, ByVal FullScale As String, ByVal SignalType As String,
+                                 ByRef GaugeMin As Double, ByRef GaugeMax As Double, ByVal Gauge As NationalInstruments.UI.WindowsForms.Gauge,
+                                 ByVal SourceLabel As Label, ByVal UnitsLabel As Label, ByVal ValueLabel As Label, ByVal ActiveOutputLabel As Label)
+        Dim outputValue As Double
+        Select Case Val(Mode)
+            Case 1
+                SourceLabel.Text = "MEASURED AIRFLOW"
+                UnitsLabel.Text = UiUnitsText
+                outputValue = ConvertCfmToUiUnits(Val(AVC5_flowValue))
+                GaugeMax = ConvertCfmToUiUnits(Val(FullScale))
+            Case 2
+                SourceLabel.Text = "FACE VELOCITY"
+                UnitsLabel.Text = UiVelUnitsText
+                outputValue = ConvertFpmToUiVelUnits(Val(AVC5_pidFlowFv2))
+                GaugeMax = ConvertFpmToUiVelUnits(Val(FullScale))
+            Case 3
+                SourceLabel.Text = "SASH % OPEN"
+                UnitsLabel.Text = "%"
+                outputValue = Val(AVC5_pidFlowSahaOpenPercent)
+                GaugeMax = Val(FullScale)
+            Case 4
+                SourceLabel.Text = "VALVE % OPEN"
+                UnitsLabel.Text = "%"
+                outputValue = Val(AVC5AiPoll4_Scaled)
+                GaugeMax = Val(FullScale)
+            Case 5
+                SourceLabel.Text = "ACCUNET"
+                UnitsLabel.Text = UiUnitsText
+                outputValue = ConvertCfmToUiUnits(AccuNetTotalFlowCfm)
+                GaugeMax = ConvertCfmToUiUnits(Val(FullScale))
+            Case Else
+                SourceLabel.Text = "MANUAL"
+                UnitsLabel.Text = UiUnitsText
+                outputValue = ConvertCfmToUiUnits(Val(UserSetting))
+                GaugeMax = ConvertCfmToUiUnits(Val(FullScale))
+        End Select
+        GaugeMin = 0
+        If GaugeMax <= GaugeMin Then GaugeMax = GaugeMin + 1
+        Gauge.Range = New NationalInstruments.UI.Range(GaugeMin, GaugeMax)
+        If outputValue > GaugeMax Then
+            Gauge.Value = GaugeMax
+        Else
+            Gauge.Value = outputValue
+        End If
+        ValueLabel.Text = Format(outputValue, "0")
+        ActiveOutputLabel.Text = CalcActiveOutput(outputValue, GaugeMax, SignalType)
+    End Sub
+
 End Class

@@ -87,7 +87,6 @@ Partial Class frmAVC_Main
     ''' comments: 32768 = &amp;H8000 and 32772 = &amp;H8004.
     ''' </summary>
     Const DBT_DEVICEARRIVAL As Integer = 32768 ' = &H8000
-    Const DBT_DEVICEREMOVECOMPLETE As Integer = 32772 ' = &H8004
     ''' <summary>
     ''' A class-level Const with no modifier is Private too, so this Private changes nothing. All
     ''' four constants have the same reach.

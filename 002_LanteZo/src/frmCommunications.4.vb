@@ -373,6 +373,25 @@ Partial Public Class frmCommunications
         ' Enter sends the current text, passing the key event on as the click's event arguments.
         If e.KeyCode = Keys.Enter Then btnSend_Click(sender, e)
     End Sub
+    ''' <summary>
+    ''' Sends the typed command and waits for the reply that carries its key, the text before "=".
+    ''' The reply shows in txtReceived.
+    ''' </summary>
+    Private Sub btnSend_Click(sender As System.Object, e As System.EventArgs) Handles btnSend.Click
+        If btnSend.Enabled = False Then Exit Sub
+        btnSend.Enabled = False
+        txtReceived.Text = ""
+        Response = PollData(Split(txtSend.Text, "=")(0), txtSend.Text)
+        btnSend.Enabled = True
+        If InStr(Response, "Unknown Command/Key") Then
+            MsgBox(Response, MsgBoxStyle.Critical, Response)
+            Response = ""
+            If LogRxErrors = True Then
+                PrintLine(2, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
+            End If
+            CommunicationsColor = CommunicationsErrorColor
+        End If
+    End Sub
     Private Sub cmboComPort_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmboComPort.KeyPress
         ' Swallowing every key press means the port can only be picked from the list, never typed.
         e.Handled = True

@@ -548,6 +548,37 @@ Partial Public Class frmCommunications
         cmboComBT.Enabled = True
     End Sub
 
+    Private Delegate Sub CrossThreadInvoke()
+
+    Private Sub UpdateNumberOfDiscoveredDevices()
+        lblNumberOfUnitsFound.Text = "( " & NumberOfDiscoveredDevices & " )"
+    End Sub
+
+    ''' <summary>
+    ''' The bound list selects its first unit when one is added; the selection is cleared so that
+    ''' a unit is connected only when the user picks it.
+    ''' </summary>
+    Private Sub UpdateComboBox()
+        cmboComBT.SelectedIndex = -1
+        cmboComBT.Text = "        Select BT Device"
+    End Sub
+
+    ''' <summary>
+    ''' Starts taking the connected unit's messages and status changes, and the ping timer that
+    ''' keeps the link open. False when no unit is paired.
+    ''' </summary>
+    Private Function ReadKeystream() As Boolean
+        If connectedDevice Is Nothing Then Return False
+        BLEHelper.ConnectedDevice = connectedDevice
+        RemoveHandler connectedDevice.ConnectionStatusChanged, AddressOf StatusChanged
+        RemoveHandler connectedDevice.MessageReceived, AddressOf MessageReceived
+        AddHandler connectedDevice.ConnectionStatusChanged, AddressOf StatusChanged
+        AddHandler connectedDevice.MessageReceived, AddressOf MessageReceived
+        BTstopwatch.Restart()
+        tmrBluetoothConnectionTimer.Start()
+        Return connectedDevice.Mode = BLEConnectionMode.Paired
+    End Function
+
     ''' <summary>
     ''' Restarting a scan stops any scan in progress, drops the current connection, empties the
     ''' list, and then scans again.

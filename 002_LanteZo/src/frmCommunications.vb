@@ -127,7 +127,6 @@ Partial Public Class frmCommunications
     ''' </summary>
     Private NumberOfDiscoveredDevices As Integer
 
-    Public USBUserStatus As Boolean
     ''' <summary>
     ''' SSID and ProfileName start as Nothing. The VB = operator treats Nothing and "" as equal, but
     ''' calling a method such as Trim or Length on either before assignment throws.

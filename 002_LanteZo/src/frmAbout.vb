@@ -1,0 +1,28 @@
+Public Class frmAbout
+    Public DisplayProductKeyInfo As Boolean = False
+
+    Private Sub frmAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        lblProductName.Text = Application.ProductName
+        lblVersion.Text = "Version " & Application.ProductVersion
+        cmdUserLevels.Visible = DisplayHelpFromCommunications
+    End Sub
+
+    Private Sub cmdProductKeyInfo_Click(sender As Object, e As EventArgs) Handles cmdProductKeyInfo.Click
+        DisplayProductKeyInfo = True
+        ForceRegistrationForm = True
+        frmSoftwareRegistrationForm1.ShowDialog()
+        DisplayProductKeyInfo = False
+    End Sub
+
+    Private Sub cmdRevisions_Click(sender As Object, e As EventArgs) Handles cmdRevisions.Click
+        frmRevisions.ShowDialog()
+    End Sub
+
+    Private Sub cmdUserLevels_Click(sender As Object, e As EventArgs) Handles cmdUserLevels.Click
+        frmUserLevelDescriptions.ShowDialog()
+    End Sub
+
+    Private Sub cmdOK_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
+        Close()
+    End Sub
+End Class

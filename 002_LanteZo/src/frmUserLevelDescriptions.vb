@@ -1,0 +1,2 @@
+Public Class frmUserLevelDescriptions
+End Class
