@@ -34,7 +34,7 @@ Partial Module Mod8_AVCPublicFunctions
     Public LastCheckForUpdate As String
     Public LastCheckForUpdateNumOFDays As Object
 
-    Public PollForDataCompleted As Boolean
+    Public PollForDataCompleted As Boolean = True
 
     Public VersionCount As String = "001"
 
