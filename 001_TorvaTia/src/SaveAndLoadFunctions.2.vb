@@ -2,7 +2,7 @@ Partial Module SaveAndLoadFunctions
 
     ''' <summary>
     ''' Reads UserFilePath on file number 1 into the GARVIDEX3 fields and User_ globals, then parses the
-    ''' AVC6000_Default resource into the GARVIDEX6 fields and Factory_ globals. The user pass must
+    ''' chosen factory file (FactoryFilePath) or else the GARVIDEX6000_Default resource into the GARVIDEX6 fields and Factory_ globals. The user pass must
     ''' finish first, because the default pass copies most GARVIDEX6 text from the GARVIDEX3 fields.
     ''' </summary>
     Friend Sub GARVIDEXLoadFile() ' Load an existing config file for editing
@@ -256,7 +256,12 @@ Partial Module SaveAndLoadFunctions
         ' The split is on CR alone. If the text uses CR LF endings, every following line starts
         ' with an LF. Matching uses Contains, so that leading character does not stop a key from
         ' matching.
-        lines = My.Resources.AVC6000_Default.Split(New Char() {Chr(13)})
+        If frmConverter.lboFactoryFile.Items.Count > 0 Then
+            FileOpen(2, FactoryFilePath, OpenMode.Input)
+            lines = InputString(2, LOF(2)).Split(New Char() {Chr(13)})
+        Else
+            lines = My.Resources.GARVIDEX6000_Default.Split(New Char() {Chr(13)})
+        End If
 
         ' The defaults get their own scramble check, and the user file's mode does not carry over.
         unscrambled = False

@@ -205,7 +205,7 @@ Partial Module SaveAndLoadFunctions
                                 AVC5_aiScale1_TypeP4 = ReadFile(12)
 
                                 .tbAVC5_aiScale1_SecondaryCal1x.Text = ReadFile(13)
-                                AVC6_aiScale1_SecondaryCal1x = ReadFile(13)
+                                AVC5_aiScale1_SecondaryCal1x = ReadFile(13)
 
                                 .tbAVC5_aiScale1_SecondaryCal1y.Text = ReadFile(14)
                                 AVC5_aiScale1_SecondaryCal1y = ReadFile(14)
@@ -260,7 +260,7 @@ Partial Module SaveAndLoadFunctions
                                 AVC5_aiScale2_TypeP4 = ReadFile(12)
 
                                 .tbAVC5_aiScale2_SecondaryCal1x.Text = ReadFile(13)
-                                AVC6_aiScale2_SecondaryCal1x = ReadFile(13)
+                                AVC5_aiScale2_SecondaryCal1x = ReadFile(13)
 
                                 .tbAVC5_aiScale2_SecondaryCal1y.Text = ReadFile(14)
                                 AVC5_aiScale2_SecondaryCal1y = ReadFile(14)
@@ -314,7 +314,7 @@ Partial Module SaveAndLoadFunctions
                                 AVC5_aiScale3_TypeP4 = ReadFile(12)
 
                                 .tbAVC5_aiScale3_SecondaryCal1x.Text = ReadFile(13)
-                                AVC6_aiScale3_SecondaryCal1x = ReadFile(13)
+                                AVC5_aiScale3_SecondaryCal1x = ReadFile(13)
 
                                 .tbAVC5_aiScale3_SecondaryCal1y.Text = ReadFile(14)
                                 AVC5_aiScale3_SecondaryCal1y = ReadFile(14)
@@ -368,7 +368,7 @@ Partial Module SaveAndLoadFunctions
                                 AVC5_aiScale4_TypeP4 = ReadFile(12)
 
                                 .tbAVC5_aiScale4_SecondaryCal1x.Text = ReadFile(13)
-                                AVC6_aiScale4_SecondaryCal1x = ReadFile(13)
+                                AVC5_aiScale4_SecondaryCal1x = ReadFile(13)
 
                                 .tbAVC5_aiScale4_SecondaryCal1y.Text = ReadFile(14)
                                 AVC5_aiScale4_SecondaryCal1y = ReadFile(14)
@@ -1093,7 +1093,7 @@ Partial Module SaveAndLoadFunctions
 #Region "avc6000 only alarm"
                     ElseIf ReadFile(0).Contains("EnrgConsAlrm") Then
                         .tbAVC5_EnrgConsAlrmState.Text = ReadFile(1)
-                        AVC5_EnrgConsAlrmEnabled = ReadFile(1)
+                        AVC5_EnrgConsAlrmState = ReadFile(1)
 
                         .tbAVC5_EnrgConsAlrmEnabled.Text = ReadFile(2)
                         AVC5_EnrgConsAlrmEnabled = ReadFile(2)
@@ -1495,18 +1495,24 @@ Partial Module SaveAndLoadFunctions
             End With
 
         End While
-        ' Closes the user file before the factory pass, which reads from a compiled-in resource
-        ' and needs no file handle. From here on, the older-model text boxes are final, and the
+        ' Closes the user file before the factory pass, which reads the chosen factory file on
+        ' file number 2 or else a compiled-in resource. From here on, the older-model text boxes are final, and the
         ' factory pass reads them as the user's values.
         FileClose(1)
 
 
 #Region "Import Factory Values"
         Dim ReadFactoryFile(0) As String
-        ' The factory defaults come from the AVC6000_Default resource and are split into items
+        ' The factory defaults come from FactoryFilePath when a factory file is listed, otherwise from the
+        ' AVC6000_Default resource, and are split into items
         ' here rather than read with LineInput. Items may therefore carry stray whitespace, which
         ' the Trim calls on index fields below absorb before the exact-text Case comparisons.
-        ReadFactoryFile = My.Resources.Resources.AVC6000_Default.Split(vbNewLine)
+        If frmConverter.lboFactoryFile.Items.Count > 0 Then
+            FileOpen(2, FactoryFilePath, OpenMode.Input)
+            ReadFactoryFile = InputString(2, LOF(2)).Split(vbNewLine)
+        Else
+            ReadFactoryFile = My.Resources.Resources.AVC6000_Default.Split(vbNewLine)
+        End If
         ' Reset so the factory text gets its own scrambled-or-plain decision from its own first
         ' item, independent of how the user file was stored.
         interruptLoad = False
@@ -2525,7 +2531,7 @@ Partial Module SaveAndLoadFunctions
                     ElseIf ReadFactoryString(0).Contains("EnrgConsAlrm") Then
                         ' Seven fields in 1 to 7, each box taken from the user's matching box.
                         .tbAVC6_EnrgConsAlrmState.Text = .tbAVC5_EnrgConsAlrmState.Text
-                        AVC6_EnrgConsAlrmEnabled = ReadFactoryString(1)
+                        AVC6_EnrgConsAlrmState = ReadFactoryString(1)
 
                         .tbAVC6_EnrgConsAlrmEnabled.Text = .tbAVC5_EnrgConsAlrmEnabled.Text
                         AVC6_EnrgConsAlrmEnabled = ReadFactoryString(2)

@@ -135,6 +135,13 @@ Public Class frmConverter
         ' original file also stops the mismatch warning.
         If (lboUserFile.Items.Count > 0) Then
             btnUpdateFile.Enabled = True
+            If lboFactoryFile.Items.Count > 0 Then
+                compareFileNames()
+            Else
+                matchedFiles = True
+                tmrFileNotMatchFlasher.Stop()
+                lblFileNotMatch.Visible = False
+            End If
         Else
             btnUpdateFile.Enabled = False
             lblFileNotMatch.Visible = False
@@ -160,16 +167,17 @@ Public Class frmConverter
     Private Sub btnUpdateFile_Click(sender As System.Object, e As System.EventArgs) Handles btnUpdateFile.Click
         'Loads the selected configuration file and opens the matching converter form
         Application.DoEvents()
+        interruptLoad = False
 
         ' Items(0) exists here because Update is only enabled while the user list holds an item.
         ' The list shows only the file name, so testing its ending is the same as testing the
         ' path's extension.
-        If (lboUserFile.Items(0).ToString.EndsWith(".garvidex")) Then
+        If (lboUserFile.Items(0).ToString.EndsWith(".garvidex")) And matchedFiles Then
             Me.Cursor = Cursors.WaitCursor
             GARVIDEXLoadFile()
             ' If the load flagged an interruption, this form stays open and no converter screen is
             ' shown.
-            If interruptLoad = True Then Exit Sub
+            If interruptLoad = True Then Me.Cursor = Cursors.Default : Exit Sub
             ' Levels above 0 get the full editor. Any other level gets the same form locked down
             ' before it is shown.
             If (My.Settings.UserAccessLevel > 0) Then
@@ -230,10 +238,10 @@ Public Class frmConverter
             ' converterClosing.
             OpenNewForm = True
             Me.Close()
-        ElseIf (lboUserFile.Items(0).ToString.EndsWith(".avc")) Then
+        ElseIf (lboUserFile.Items(0).ToString.EndsWith(".avc")) And matchedFiles Then
             Me.Cursor = Cursors.WaitCursor
             AVCLoadFile()
-            If interruptLoad = True Then Exit Sub
+            If interruptLoad = True Then Me.Cursor = Cursors.Default : Exit Sub
 
             If (My.Settings.UserAccessLevel > 0) Then
                 frmAVCConverter.Show()

@@ -129,7 +129,7 @@ Partial Public Class frmAVC_Airflow
 
     End Sub
 
-    Private Sub cmdUpdateControllerView_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdUpdateControllerView_Click(sender As System.Object, e As System.EventArgs) Handles cmdUpdateControllerView.Click
 
         ' Both values are compared in UI units. Val turns an empty or non-numeric box into 0, so
         ' an empty full scale always fails this check.
@@ -289,38 +289,38 @@ Partial Public Class frmAVC_Airflow
 
     End Sub
 
-    Private Sub txtSensorPair1LfecPercent_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensorPair1LfecPercent_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensorPair1LfecPercent.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensorPair2LfecPercent_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensorPair2LfecPercent_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensorPair2LfecPercent.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensorPair1CfmAdjust_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensorPair1CfmAdjust_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensorPair1CfmAdjust.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensorPair2CfmAdjust_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensorPair2CfmAdjust_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensorPair2CfmAdjust.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub ControllerInformationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ControllerInformationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ControllerInformationToolStripMenuItem.Click
         frmAVC_SelectFormToDisplay.Show()
     End Sub
 
-    Private Sub cmdUpdateScreen_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdUpdateScreen_Click(sender As System.Object, e As System.EventArgs) Handles cmdUpdateScreen.Click
         RefreshScreenData()
         ' The reload replaces any typed edits, so neither update action applies any more.
         cmdUpdateScreen.Visible = False
         cmdUpdateControllerView.Visible = False
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
-    Private Sub tmrUpdateData_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub tmrUpdateData_Tick(sender As System.Object, e As System.EventArgs) Handles tmrUpdateData.Tick
 
         ' Skip out if auto-fill not enabled
         If AutopollEnable = False Then
@@ -354,103 +354,103 @@ Partial Public Class frmAVC_Airflow
     End Sub
 
 
-    Private Sub txtNumberOfActiveSensors_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtNumberOfActiveSensors_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtNumberOfActiveSensors.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtFlowFactor_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtFlowFactor_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtFlowFactor.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtFlowUnits_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtFlowUnits_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtFlowUnits.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtCh1LowCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCh1LowCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCh1LowCfm.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtCh1LowHz_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCh1LowHz_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCh1LowHz.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtCh1HighCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCh1HighCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCh1HighCfm.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtCh1HighHz_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCh1HighHz_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCh1HighHz.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtCh2LowCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCh2LowCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCh2LowCfm.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtCh2LowHz_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCh2LowHz_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCh2LowHz.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtCh2HighCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCh2HighCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCh2HighCfm.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtCh2HighHz_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtCh2HighHz_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCh2HighHz.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor1AmplitudeThreshold_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor1AmplitudeThreshold_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor1AmplitudeThreshold.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor1LfecOnAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor1LfecOnAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor1LfecOnAt.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor1LfecOffAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor1LfecOffAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor1LfecOffAt.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor2AmplitudeThreshold_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor2AmplitudeThreshold_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor2AmplitudeThreshold.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor2LfecOnAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor2LfecOnAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor2LfecOnAt.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor2LfecOffAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor2LfecOffAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor2LfecOffAt.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor3AmplitudeThreshold_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor3AmplitudeThreshold_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor3AmplitudeThreshold.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor3LfecOnAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor3LfecOnAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor3LfecOnAt.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor3LfecOffAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor3LfecOffAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor3LfecOffAt.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor4AmplitudeThreshold_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor4AmplitudeThreshold_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor4AmplitudeThreshold.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor4LfecOnAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor4LfecOnAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor4LfecOnAt.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor4LfecOffAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor4LfecOffAt_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor4LfecOffAt.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensorPair1FullScaleCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensorPair1FullScaleCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensorPair1FullScaleCfm.KeyDown
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensorPair2FullScaleCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensorPair2FullScaleCfm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensorPair2FullScaleCfm.KeyDown
         ShowUpdate(sender)
     End Sub
 
@@ -493,7 +493,7 @@ Partial Public Class frmAVC_Airflow
 
     End Sub
 
-    Private Sub csmConfigLFECLowThresholdValues_Click(sender As Object, e As EventArgs)
+    Private Sub csmConfigLFECLowThresholdValues_Click(sender As Object, e As EventArgs) Handles csmConfigLFECLowThresholdValues.Click
 
         ' Launch new form
         frmLFECLowThresholdConfig.Show()

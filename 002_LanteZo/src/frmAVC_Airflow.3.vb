@@ -52,16 +52,16 @@ Partial Public Class frmAVC_Airflow
         End If
     End Sub
 
-    Private Sub cmdUpdateControllerView_VisibleChanged(sender As Object, e As EventArgs)
+    Private Sub cmdUpdateControllerView_VisibleChanged(sender As Object, e As EventArgs) Handles cmdUpdateControllerView.VisibleChanged
         ' Keeps the menu item in step with the button, so both appear and hide together.
         UpdateController.Visible = cmdUpdateControllerView.Visible
     End Sub
 
-    Private Sub UpdateController_Click(sender As Object, e As EventArgs)
+    Private Sub UpdateController_Click(sender As Object, e As EventArgs) Handles UpdateController.Click
         UpdateControllerAirflow()
     End Sub
 
-    Private Sub RefreshScreen_Click(sender As Object, e As EventArgs)
+    Private Sub RefreshScreen_Click(sender As Object, e As EventArgs) Handles RefreshScreen.Click
         RefreshScreenData()
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public Class frmAVC_Airflow
         ShowUpdate(sender)
     End Sub
 
-    Private Sub txtSensor1AmplitudeThreshold_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor1AmplitudeThreshold_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor1AmplitudeThreshold.KeyUp
         ' Val of an empty box is 0, so clearing the field puts "1" back at once. Text with a
         ' number in front, such as "12x", reads as 12 and is left as typed.
         If Val(txtSensor1AmplitudeThreshold.Text) < 1 Then txtSensor1AmplitudeThreshold.Text = "1"
@@ -84,28 +84,28 @@ Partial Public Class frmAVC_Airflow
         If Val(txtSensor1AmplitudeThreshold.Text) > 255 Then txtSensor1AmplitudeThreshold.Text = "255"
     End Sub
 
-    Private Sub txtSensor2AmplitudeThreshold_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor2AmplitudeThreshold_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor2AmplitudeThreshold.KeyUp
         If Val(txtSensor2AmplitudeThreshold.Text) < 1 Then txtSensor2AmplitudeThreshold.Text = "1"
         If Val(txtSensor2AmplitudeThreshold.Text) > 255 Then txtSensor2AmplitudeThreshold.Text = "255"
     End Sub
 
-    Private Sub txtSensor3AmplitudeThreshold_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor3AmplitudeThreshold_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor3AmplitudeThreshold.KeyUp
         If Val(txtSensor3AmplitudeThreshold.Text) < 1 Then txtSensor3AmplitudeThreshold.Text = "1"
         If Val(txtSensor3AmplitudeThreshold.Text) > 255 Then txtSensor3AmplitudeThreshold.Text = "255"
     End Sub
 
-    Private Sub txtSensor4AmplitudeThreshold_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensor4AmplitudeThreshold_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensor4AmplitudeThreshold.KeyUp
         If Val(txtSensor4AmplitudeThreshold.Text) < 1 Then txtSensor4AmplitudeThreshold.Text = "1"
         If Val(txtSensor4AmplitudeThreshold.Text) > 255 Then txtSensor4AmplitudeThreshold.Text = "255"
     End Sub
 
-    Private Sub txtSensorPair1CfmAdjust_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensorPair1CfmAdjust_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensorPair1CfmAdjust.KeyUp
         ' Unlike the thresholds, an empty box reads as 0, which is in range, so it is left empty.
         If Val(txtSensorPair1CfmAdjust.Text) < -20 Then txtSensorPair1CfmAdjust.Text = "-20"
         If Val(txtSensorPair1CfmAdjust.Text) > 20 Then txtSensorPair1CfmAdjust.Text = "20"
     End Sub
 
-    Private Sub txtSensorPair2CfmAdjust_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtSensorPair2CfmAdjust_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSensorPair2CfmAdjust.KeyUp
         If Val(txtSensorPair2CfmAdjust.Text) < -20 Then txtSensorPair2CfmAdjust.Text = "-20"
         If Val(txtSensorPair2CfmAdjust.Text) > 20 Then txtSensorPair2CfmAdjust.Text = "20"
     End Sub
@@ -120,14 +120,14 @@ Partial Public Class frmAVC_Airflow
         End If
     End Sub
 
-    Private Sub txtNumberOfActiveSensors_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txtNumberOfActiveSensors_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtNumberOfActiveSensors.TextChanged
     End Sub
 
     ''' <summary>
     ''' Any other text, including blank or "02", is replaced rather than rejected, because e.Cancel
     ''' is never set and focus moves on.
     ''' </summary>
-    Private Sub txtNumberOfActiveSensors_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtNumberOfActiveSensors_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles txtNumberOfActiveSensors.Validating
         'Valid entries for SN when using device type AVC4000 may only be 2.
         If DeviceType = "AVC4000" And txtNumberOfActiveSensors.Text <> "2" Then
             txtNumberOfActiveSensors.Text = "2"

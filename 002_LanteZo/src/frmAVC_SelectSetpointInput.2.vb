@@ -3,7 +3,7 @@ Imports NationalInstruments.UI
 Partial Public Class frmAVC_SelectSetpointInput
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmboValveSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmboValveSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmboValveSize.SelectedIndexChanged
         Dim ValveSettingsINIFile As String = GetIniFileName()
         ' An index outside 0 to 8, such as -1 with nothing selected, matches no case. The boxes
         ' are then filled from whatever text is left in ValveDefaultSettings from the last parse.
@@ -73,12 +73,12 @@ Partial Public Class frmAVC_SelectSetpointInput
             End If
         End Try
     End Sub
-    Private Sub txtMuLow_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtMuLow_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMuLow.KeyDown
 
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtMuLow_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtMuLow_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMuLow.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
@@ -86,58 +86,58 @@ Partial Public Class frmAVC_SelectSetpointInput
     ''' Sensitivity is recomputed when any of the four boxes loses focus, so the label follows
     ''' manual edits.
     ''' </summary>
-    Private Sub txtMuLow_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtMuLow_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMuLow.LostFocus
         Calculate_Sensitivity()
     End Sub
 
-    Private Sub txtMuHigh_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtMuHigh_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMuHigh.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtMuHigh_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtMuHigh_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMuHigh.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
-    Private Sub txtMuHigh_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtMuHigh_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMuHigh.LostFocus
         Calculate_Sensitivity()
     End Sub
 
-    Private Sub txtEuLow_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtEuLow_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtEuLow.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtEuLow_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEuLow_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEuLow.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
-    Private Sub txtEuLow_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEuLow_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEuLow.LostFocus
         Calculate_Sensitivity()
     End Sub
 
-    Private Sub txtEuHigh_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtEuHigh_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtEuHigh.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtEuHigh_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtEuHigh_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEuHigh.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
-    Private Sub txtEuHigh_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtEuHigh_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEuHigh.LostFocus
         Calculate_Sensitivity()
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
-    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
         RefreshScreenData()
     End Sub
 
-    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
 
-    Private Sub ControllerInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ControllerInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControllerInformationToolStripMenuItem.Click
     End Sub
 End Class

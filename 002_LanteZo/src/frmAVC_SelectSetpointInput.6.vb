@@ -9,32 +9,32 @@ Partial Public Class frmAVC_SelectSetpointInput
     ''' Each of these KeyDown handlers passes its own text box to TestForSerialPort1Open, which
     ''' marks the field yellow as edited.
     ''' </summary>
-    Private Sub txtBypassSlotHeight_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtBypassSlotHeight_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBypassSlotHeight.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtAirfoilSlotHeight_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtAirfoilSlotHeight_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAirfoilSlotHeight.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav0_cfg_setpoint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav0_cfg_setpoint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav0_cfg_setpoint.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav0_Cfg_cfmMinVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav0_Cfg_cfmMinVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav0_Cfg_cfmMinVol.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav0_Cfg_cfmMaxVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav0_Cfg_cfmMaxVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav0_Cfg_cfmMaxVol.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav0_Cfg_fvAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav0_Cfg_fvAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav0_Cfg_fvAlarm_lower_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
 
-    Private Sub txt_vav0_Cfg_fvAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav0_Cfg_fvAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav0_Cfg_fvAlarm_upper_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -42,11 +42,11 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav0_Cfg_cfmAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav0_Cfg_cfmAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav0_Cfg_cfmAlarm_lower_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav0_Cfg_cfmAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav0_Cfg_cfmAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav0_Cfg_cfmAlarm_upper_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -58,7 +58,7 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav1_cfg_setpoint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav1_cfg_setpoint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav1_cfg_setpoint.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -70,19 +70,19 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav1_Cfg_fvAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav1_Cfg_fvAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav1_Cfg_fvAlarm_upper_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav1_Cfg_fvAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav1_Cfg_fvAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav1_Cfg_fvAlarm_lower_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav1_Cfg_cfmMinVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav1_Cfg_cfmMinVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav1_Cfg_cfmMinVol.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav1_Cfg_cfmMaxVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav1_Cfg_cfmMaxVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav1_Cfg_cfmMaxVol.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -90,19 +90,19 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav1_Cfg_cfmAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav1_Cfg_cfmAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav1_Cfg_cfmAlarm_upper_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav1_Cfg_cfmAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav1_Cfg_cfmAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav1_Cfg_cfmAlarm_lower_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav2_Cfg_cfmAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav2_Cfg_cfmAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav2_Cfg_cfmAlarm_lower_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav2_Cfg_cfmAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav2_Cfg_cfmAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav2_Cfg_cfmAlarm_upper_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -110,19 +110,19 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav2_Cfg_cfmMaxVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav2_Cfg_cfmMaxVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav2_Cfg_cfmMaxVol.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav2_Cfg_cfmMinVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav2_Cfg_cfmMinVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav2_Cfg_cfmMinVol.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav2_Cfg_fvAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav2_Cfg_fvAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav2_Cfg_fvAlarm_lower_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav2_Cfg_fvAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav2_Cfg_fvAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav2_Cfg_fvAlarm_upper_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -130,15 +130,15 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav2_cfg_setpoint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav2_cfg_setpoint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav2_cfg_setpoint.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav3_Cfg_cfmAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav3_Cfg_cfmAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav3_Cfg_cfmAlarm_lower_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav3_Cfg_cfmAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav3_Cfg_cfmAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav3_Cfg_cfmAlarm_upper_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -146,19 +146,19 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav3_Cfg_cfmMaxVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav3_Cfg_cfmMaxVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav3_Cfg_cfmMaxVol.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav3_Cfg_cfmMinVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav3_Cfg_cfmMinVol_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav3_Cfg_cfmMinVol.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav3_Cfg_fvAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav3_Cfg_fvAlarm_lower_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav3_Cfg_fvAlarm_lower_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav3_Cfg_fvAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav3_Cfg_fvAlarm_upper_limit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav3_Cfg_fvAlarm_upper_limit.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -166,7 +166,7 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txt_vav3_cfg_setpoint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_vav3_cfg_setpoint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_vav3_cfg_setpoint.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -174,31 +174,31 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_cfmAlarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_cfmAlarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_cfmAlarm_enable.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_cfmAlarm_indelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_cfmAlarm_indelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_cfmAlarm_indelay.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_cfmAlarm_outdelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_cfmAlarm_outdelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_cfmAlarm_outdelay.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_cfmDevalarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_cfmDevalarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_cfmDevalarm_enable.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_cfmDevalarm_indelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_cfmDevalarm_indelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_cfmDevalarm_indelay.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_cfmDevalarm_outdelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_cfmDevalarm_outdelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_cfmDevalarm_outdelay.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_fvAlarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_fvAlarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_fvAlarm_enable.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
@@ -206,27 +206,27 @@ Partial Public Class frmAVC_SelectSetpointInput
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_fvdevAlarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_fvdevAlarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_fvdevAlarm_enable.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_fvdevAlarm_indelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_fvdevAlarm_indelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_fvdevAlarm_indelay.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_fvdevAlarm_outdelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_fvdevAlarm_outdelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_fvdevAlarm_outdelay.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_sashpositionalarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_sashpositionalarm_enable_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_sashpositionalarm_enable.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_sashpositionalarm_indelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_sashpositionalarm_indelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_sashpositionalarm_indelay.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 
-    Private Sub txtvav0123_Cfg_sashpositionalarm_outdelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvav0123_Cfg_sashpositionalarm_outdelay_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvav0123_Cfg_sashpositionalarm_outdelay.KeyDown
         TestForSerialPort1Open(sender)
     End Sub
 

@@ -32,7 +32,7 @@ Partial Public Class frmAVC_SelectSetpointInput
 
     End Sub
 
-    Private Sub txtBACnetDefaultSetpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtBACnetDefaultSetpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtBACnetDefaultSetpoint.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
@@ -83,7 +83,7 @@ Partial Public Class frmAVC_SelectSetpointInput
         End If
     End Sub
 
-    Private Sub txtDi00Setpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtDi00Setpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtDi00Setpoint.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
@@ -98,19 +98,19 @@ Partial Public Class frmAVC_SelectSetpointInput
         End If
     End Sub
 
-    Private Sub txtDi10Setpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtDi10Setpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtDi10Setpoint.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
-    Private Sub txtDi01Setpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtDi01Setpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtDi01Setpoint.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
-    Private Sub txtDi11Setpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtDi11Setpoint_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtDi11Setpoint.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
-    Private Sub txtReinitDevice_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtReinitDevice_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtReinitDevice.KeyPress
         KeyPressService(sender, e, AllowedCharactersFloat)
     End Sub
 
@@ -143,7 +143,7 @@ Partial Public Class frmAVC_SelectSetpointInput
         lblbacDevId.Text = txtbacDevId.Text
     End Sub
 
-    Private Sub txtBACnetDefaultSetpoint_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub txtBACnetDefaultSetpoint_TextChanged(sender As Object, e As System.EventArgs) Handles txtBACnetDefaultSetpoint.TextChanged
         Me.lblBACnetDefaultSetpoint.Text = txtBACnetDefaultSetpoint.Text
     End Sub
 
@@ -154,11 +154,11 @@ Partial Public Class frmAVC_SelectSetpointInput
         lblBACnetUnits.Text = CmboUnits.SelectedItem
     End Sub
 
-    Private Sub txtReinitDevice_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub txtReinitDevice_TextChanged(sender As Object, e As System.EventArgs) Handles txtReinitDevice.TextChanged
         Me.lblReinitDevice.Text = txtReinitDevice.Text
     End Sub
 
-    Private Sub txtvav0123_Cfg_cfmAlarm_enable_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub txtvav0123_Cfg_cfmAlarm_enable_TextChanged(sender As Object, e As System.EventArgs) Handles txtvav0123_Cfg_cfmAlarm_enable.TextChanged
 
     End Sub
 
