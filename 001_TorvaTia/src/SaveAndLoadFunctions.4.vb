@@ -892,4 +892,99 @@ Partial Module SaveAndLoadFunctions
         ' leave the method before this point.
         FileClose(2)
     End Sub
+
+    ''' <summary>
+    ''' Writes the records that AVRLoadViewer reads, from frmAVR6Viewer's text boxes, to the file
+    ''' named in its SaveFileDialog1. Fields the form has no box for are left empty in place.
+    ''' </summary>
+    Friend Sub AVRCreateViewerConfigFile()
+
+        FileSystem.FileOpen(1, frmAVR6Viewer.SaveFileDialog1.FileName, OpenMode.Output)
+
+        Try
+            With frmAVR6Viewer
+                Dim records As String() = {
+                    "version= " & .tbAVC6_TransmitterVersion.Text & "," & .tbAVC6_CompileDate.Text & "," & .tbAVC6_DisplayVersion.Text,
+                    "cpuId=" & .tbAVC6_CpuIdNumber.Text,
+                    "cpuType=" & .tbAVC6_CpuType.Text,
+                    "bleConfig1=" & .tbAVC6_BTTagNumber.Text & "," & .tbAVC6_bleEnabled.Text & "," & .tbAVC6_bleConfigured.Text & "," & .tbAVC6_bleRequestsTimeout.Text & "," & .tbAVC6_resetBluetoothTimeout.Text,
+                    "macAddr=" & .tbAVC6_macAddress.Text,
+                    "vavCfg= 0,set," & .tbAVC6_vavCfg0Setpoint.Text & "," & .tbAVC6_vavCfg0CfmMinVol.Text & "," & .tbAVC6_vavCfg0CfmMaxVol.Text,
+                    "vavCfg= 0,cfmalrm," & .tbAVC6_vavCfg0CfmAlarmInDelay.Text & "," & .tbAVC6_vavCfg0CfmAlarmOutDelay.Text & "," & .tbAVC6_vavCfg0CfmAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg0CfmAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg0CfmAlarmEnable.Text,
+                    "vavCfg= 0,cfmdev," & .tbAVC6_vavCfg0CfmDevAlarmInDelay.Text & "," & .tbAVC6_vavCfg0CfmDevAlarmOutDelay.Text & "," & .tbAVC6_vavCfg0CfmDevAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg0CfmDevAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg0CfmDevAlarmEnable.Text,
+                    "vavCfg= 0,fvalrm," & .tbAVC6_vavCfg0FvAlarmInDelay.Text & "," & .tbAVC6_vavCfg0FvAlarmOutDelay.Text & "," & .tbAVC6_vavCfg0FvAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg0FvAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg0FvAlarmEnable.Text,
+                    "vavCfg= 0,fvdev," & .tbAVC6_vavCfg0FvDevAlarmInDelay.Text & "," & .tbAVC6_vavCfg0FvDevAlarmOutDelay.Text & "," & .tbAVC6_vavCfg0FvDevAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg0FvDevAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg0FvDevAlarmEnable.Text,
+                    "vavCfg= 0,sashalrm," & .tbAVC6_vavCfg0SashPositionAlarmInDelay.Text & "," & .tbAVC6_vavCfg0SashPositionAlarmOutDelay.Text & "," & .tbAVC6_vavCfg0SashPositionAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg0SashPositionAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg0SashPositionAlarmEnable.Text & "," & .tbAVC6_vavCfg0RelayInverted.Text,
+                    "vavCfg= 1,set," & .tbAVC6_vavCfg1Setpoint.Text & "," & .tbAVC6_vavCfg1CfmMinVol.Text & "," & .tbAVC6_vavCfg1CfmMaxVol.Text,
+                    "vavCfg= 1,cfmalrm," & .tbAVC6_vavCfg1CfmAlarmInDelay.Text & "," & .tbAVC6_vavCfg1CfmAlarmOutDelay.Text & "," & .tbAVC6_vavCfg1CfmAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg1CfmAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg1CfmAlarmEnable.Text,
+                    "vavCfg= 1,cfmdev," & .tbAVC6_vavCfg1CfmDevAlarmInDelay.Text & "," & .tbAVC6_vavCfg1CfmDevAlarmOutDelay.Text & "," & .tbAVC6_vavCfg1CfmDevAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg1CfmDevAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg1CfmDevAlarmEnable.Text,
+                    "vavCfg= 1,fvalrm," & .tbAVC6_vavCfg1FvAlarmInDelay.Text & "," & .tbAVC6_vavCfg1FvAlarmOutDelay.Text & "," & .tbAVC6_vavCfg1FvAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg1FvAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg1FvAlarmEnable.Text,
+                    "vavCfg= 1,fvdev," & .tbAVC6_vavCfg1FvDevAlarmInDelay.Text & "," & .tbAVC6_vavCfg1FvDevAlarmOutDelay.Text & "," & .tbAVC6_vavCfg1FvDevAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg1FvDevAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg1FvDevAlarmEnable.Text,
+                    "vavCfg= 1,sashalrm," & .tbAVC6_vavCfg1SashPositionAlarmInDelay.Text & "," & .tbAVC6_vavCfg1SashPositionAlarmOutDelay.Text & "," & .tbAVC6_vavCfg1SashPositionAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg1SashPositionAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg1SashPositionAlarmEnable.Text & "," & .tbAVC6_vavCfg1RelayInverted.Text,
+                    "vavCfg= 2,set," & .tbAVC6_vavCfg2Setpoint.Text & "," & .tbAVC6_vavCfg2CfmMinVol.Text & "," & .tbAVC6_vavCfg2CfmMaxVol.Text,
+                    "vavCfg= 2,cfmalrm," & .tbAVC6_vavCfg2CfmAlarmInDelay.Text & "," & .tbAVC6_vavCfg2CfmAlarmOutDelay.Text & "," & .tbAVC6_vavCfg2CfmAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg2CfmAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg2CfmAlarmEnable.Text,
+                    "vavCfg= 2,cfmdev," & .tbAVC6_vavCfg2CfmDevAlarmInDelay.Text & "," & .tbAVC6_vavCfg2CfmDevAlarmOutDelay.Text & "," & .tbAVC6_vavCfg2CfmDevAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg2CfmDevAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg2CfmDevAlarmEnable.Text,
+                    "vavCfg= 2,fvalrm," & .tbAVC6_vavCfg2FvAlarmInDelay.Text & "," & .tbAVC6_vavCfg2FvAlarmOutDelay.Text & "," & .tbAVC6_vavCfg2FvAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg2FvAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg2FvAlarmEnable.Text,
+                    "vavCfg= 2,fvdev," & .tbAVC6_vavCfg2FvDevAlarmInDelay.Text & "," & .tbAVC6_vavCfg2FvDevAlarmOutDelay.Text & "," & .tbAVC6_vavCfg2FvDevAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg2FvDevAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg2FvDevAlarmEnable.Text,
+                    "vavCfg= 2,sashalrm," & .tbAVC6_vavCfg2SashPositionAlarmInDelay.Text & "," & .tbAVC6_vavCfg2SashPositionAlarmOutDelay.Text & "," & .tbAVC6_vavCfg2SashPositionAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg2SashPositionAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg2SashPositionAlarmEnable.Text & "," & .tbAVC6_vavCfg2RelayInverted.Text,
+                    "vavCfg= 3,set," & .tbAVC6_vavCfg3Setpoint.Text & "," & .tbAVC6_vavCfg3CfmMinVol.Text & "," & .tbAVC6_vavCfg3CfmMaxVol.Text,
+                    "vavCfg= 3,cfmalrm," & .tbAVC6_vavCfg3CfmAlarmInDelay.Text & "," & .tbAVC6_vavCfg3CfmAlarmOutDelay.Text & "," & .tbAVC6_vavCfg3CfmAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg3CfmAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg3CfmAlarmEnable.Text,
+                    "vavCfg= 3,cfmdev," & .tbAVC6_vavCfg3CfmDevAlarmInDelay.Text & "," & .tbAVC6_vavCfg3CfmDevAlarmOutDelay.Text & "," & .tbAVC6_vavCfg3CfmDevAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg3CfmDevAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg3CfmDevAlarmEnable.Text,
+                    "vavCfg= 3,fvalrm," & .tbAVC6_vavCfg3FvAlarmInDelay.Text & "," & .tbAVC6_vavCfg3FvAlarmOutDelay.Text & "," & .tbAVC6_vavCfg3FvAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg3FvAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg3FvAlarmEnable.Text,
+                    "vavCfg= 3,fvdev," & .tbAVC6_vavCfg3FvDevAlarmInDelay.Text & "," & .tbAVC6_vavCfg3FvDevAlarmOutDelay.Text & "," & .tbAVC6_vavCfg3FvDevAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg3FvDevAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg3FvDevAlarmEnable.Text,
+                    "vavCfg= 3,sashalrm," & .tbAVC6_vavCfg3SashPositionAlarmInDelay.Text & "," & .tbAVC6_vavCfg3SashPositionAlarmOutDelay.Text & "," & .tbAVC6_vavCfg3SashPositionAlarmLowerLimit.Text & "," & .tbAVC6_vavCfg3SashPositionAlarmUpperLimit.Text & "," & .tbAVC6_vavCfg3SashPositionAlarmEnable.Text & "," & .tbAVC6_vavCfg3RelayInverted.Text,
+                    "aoCfg=1," & .tbAVC6_AoCfg1Units.Text & "," & .tbAVC6_AoCfg1Mode.Text & "," & .tbAVC6_AoCfg1UserSetting.Text,
+                    "aoCfg=2," & .tbAVC6_AoCfg2Units.Text & "," & .tbAVC6_AoCfg2Mode.Text & "," & .tbAVC6_AoCfg2UserSetting.Text,
+                    "aoCfg=3," & .tbAVC6_AoCfg3Units.Text & "," & .tbAVC6_AoCfg3Mode.Text & "," & .tbAVC6_AoCfg3UserSetting.Text,
+                    "cfmCal=0," & .tbAVC6_CfmCal0Ch1_2LowHz.Text & "," & .tbAVC6_CfmCal0Ch1_2LowCfm.Text & "," & .tbAVC6_CfmCal0Ch1_2HighHz.Text & "," & .tbAVC6_CfmCal0Ch1_2HighCfm.Text,
+                    "cfmCal=1," & .tbAVC6_CfmCal1Ch3_4LowHz.Text & "," & .tbAVC6_CfmCal1Ch3_4LowCfm.Text & "," & .tbAVC6_CfmCal1Ch3_4HighHz.Text & "," & .tbAVC6_CfmCal1Ch3_4HighCfm.Text,
+                    "actCh=" & .tbAVC6_ActiveChannels.Text,
+                    "fCut=" & .tbAVC6_Hi_LoCutoffRatio1_2.Text & "," & .tbAVC6_Hi_LoCutoffRatio3_4.Text & "," & .tbAVC6_MinFreq1_2.Text & "," & .tbAVC6_MinFreq3_4.Text,
+                    "fArea=" & .tbAVC6_DuctArea.Text,
+                    "flFact=" & .tbAVC6_flFactor.Text,
+                    "flUnits=" & .tbAVC6_BacNetVolUnits.Text & ",," & .tbAVC6_DisplayVolUnits.Text,
+                    "flPid=" & .tbAVC6_flPid_P.Text & "," & .tbAVC6_flPid_I.Text & "," & .tbAVC6_flPid_D.Text & "," & .tbAVC6_flPid_Action.Text & "," & .tbAVC6_flPid_DeadBand.Text & ",," & .tbAVC6_flPid_MinFlow.Text,
+                    "lfecOn=" & .tbAVC6_lfecOn1.Text & "," & .tbAVC6_lfecOn2.Text & "," & .tbAVC6_lfecOn3.Text & "," & .tbAVC6_lfecOn4.Text,
+                    "lfecOff=" & .tbAVC6_lfecOff1.Text & "," & .tbAVC6_lfecOff2.Text & "," & .tbAVC6_lfecOff3.Text & "," & .tbAVC6_lfecOff4.Text,
+                    "adjCfm=" & .tbAVC6_adjCfm0.Text & "," & .tbAVC6_adjCfm1.Text,
+                    "avSet=" & .tbAVC6_avSet1_Mode.Text,
+                    "aiScale=1," & .tbAVC6_aiScale1_FullScaleInput.Text & "," & .tbAVC6_aiScale1_Vref.Text & "," & .tbAVC6_aiScale1_PrimaryCal1x.Text & "," & .tbAVC6_aiScale1_PrimaryCal1y.Text & "," & .tbAVC6_aiScale1_PrimaryCal2x.Text & "," & .tbAVC6_aiScale1_PrimaryCal2y.Text & "," & .tbAVC6_aiScale1_Type.Text & "," & .tbAVC6_aiScale1_TypeP1.Text & "," & .tbAVC6_aiScale1_TypeP2.Text & "," & .tbAVC6_aiScale1_TypeP3.Text & "," & .tbAVC6_aiScale1_TypeP4.Text & "," & .tbAVC6_aiScale1_SecondaryCal1x.Text & "," & .tbAVC6_aiScale1_SecondaryCal1y.Text & "," & .tbAVC6_aiScale1_SecondaryCal2x.Text & "," & .tbAVC6_aiScale1_SecondaryCal2y.Text & "," & .tbAVC6_aiScale1_MinInput.Text & "," & .tbAVC6_aiScale1_MaxInput.Text,
+                    "aiScale=2," & .tbAVC6_aiScale2_FullScaleInput.Text & "," & .tbAVC6_aiScale2_Vref.Text & "," & .tbAVC6_aiScale2_PrimaryCal1x.Text & "," & .tbAVC6_aiScale2_PrimaryCal1y.Text & "," & .tbAVC6_aiScale2_PrimaryCal2x.Text & "," & .tbAVC6_aiScale2_PrimaryCal2y.Text & "," & .tbAVC6_aiScale2_Type.Text & "," & .tbAVC6_aiScale2_TypeP1.Text & "," & .tbAVC6_aiScale2_TypeP2.Text & "," & .tbAVC6_aiScale2_TypeP3.Text & "," & .tbAVC6_aiScale2_TypeP4.Text & "," & .tbAVC6_aiScale2_SecondaryCal1x.Text & "," & .tbAVC6_aiScale2_SecondaryCal1y.Text & "," & .tbAVC6_aiScale2_SecondaryCal2x.Text & "," & .tbAVC6_aiScale2_SecondaryCal2y.Text & "," & .tbAVC6_aiScale2_MinInput.Text & "," & .tbAVC6_aiScale2_MaxInput.Text,
+                    "aiScale=3," & .tbAVC6_aiScale3_FullScaleInput.Text & "," & .tbAVC6_aiScale3_Vref.Text & "," & .tbAVC6_aiScale3_PrimaryCal1x.Text & "," & .tbAVC6_aiScale3_PrimaryCal1y.Text & "," & .tbAVC6_aiScale3_PrimaryCal2x.Text & "," & .tbAVC6_aiScale3_PrimaryCal2y.Text & "," & .tbAVC6_aiScale3_Type.Text & "," & .tbAVC6_aiScale3_TypeP1.Text & "," & .tbAVC6_aiScale3_TypeP2.Text & "," & .tbAVC6_aiScale3_TypeP3.Text & "," & .tbAVC6_aiScale3_TypeP4.Text & "," & .tbAVC6_aiScale3_SecondaryCal1x.Text & "," & .tbAVC6_aiScale3_SecondaryCal1y.Text & "," & .tbAVC6_aiScale3_SecondaryCal2x.Text & "," & .tbAVC6_aiScale3_SecondaryCal2y.Text & "," & .tbAVC6_aiScale3_MinInput.Text & "," & .tbAVC6_aiScale3_MaxInput.Text,
+                    "aiScale=4," & .tbAVC6_aiScale4_FullScaleInput.Text & "," & .tbAVC6_aiScale4_Vref.Text & "," & .tbAVC6_aiScale4_PrimaryCal1x.Text & "," & .tbAVC6_aiScale4_PrimaryCal1y.Text & "," & .tbAVC6_aiScale4_PrimaryCal2x.Text & "," & .tbAVC6_aiScale4_PrimaryCal2y.Text & "," & .tbAVC6_aiScale4_Type.Text & "," & .tbAVC6_aiScale4_TypeP1.Text & "," & .tbAVC6_aiScale4_TypeP2.Text & "," & .tbAVC6_aiScale4_TypeP3.Text & "," & .tbAVC6_aiScale4_TypeP4.Text & "," & .tbAVC6_aiScale4_SecondaryCal1x.Text & "," & .tbAVC6_aiScale4_SecondaryCal1y.Text & "," & .tbAVC6_aiScale4_SecondaryCal2x.Text & "," & .tbAVC6_aiScale4_SecondaryCal2y.Text & "," & .tbAVC6_aiScale4_MinInput.Text & "," & .tbAVC6_aiScale4_MaxInput.Text,
+                    "aoScale=1," & .tbAVC6_aoScale1FullScaleOutput.Text & "," & .tbAVC6_aoScale1Cal1x.Text & "," & .tbAVC6_aoScale1Cal1y.Text & "," & .tbAVC6_aoScale1Cal2x.Text & "," & .tbAVC6_aoScale1Cal2y.Text & "," & .tbAVC6_aoScale1MinOutput.Text & "," & .tbAVC6_aoScale1MaxOutput.Text,
+                    "aoScale=2," & .tbAVC6_aoScale2FullScaleOutput.Text & "," & .tbAVC6_aoScale2Cal1x.Text & "," & .tbAVC6_aoScale2Cal1y.Text & "," & .tbAVC6_aoScale2Cal2x.Text & "," & .tbAVC6_aoScale2Cal2y.Text & "," & .tbAVC6_aoScale2MinOutput.Text & "," & .tbAVC6_aoScale2MaxOutput.Text,
+                    "aoScale=3," & .tbAVC6_aoScale3FullScaleOutput.Text & "," & .tbAVC6_aoScale3Cal1x.Text & "," & .tbAVC6_aoScale3Cal1y.Text & "," & .tbAVC6_aoScale3Cal2x.Text & "," & .tbAVC6_aoScale3Cal2y.Text & "," & .tbAVC6_aoScale3MinOutput.Text & "," & .tbAVC6_aoScale3MaxOutput.Text,
+                    "maxCfm=" & .tbAVC6_maxCfm1_2.Text & "," & .tbAVC6_maxCfm3_4.Text,
+                    "actLimit=" & .tbAVC6_actLimit_lo.Text & "," & .tbAVC6_actLimit_hi.Text & "," & .tbAVC6_actLimit_ActuatorDeviationFaultPercent.Text & "," & .tbAVC6_actLimit_ActuatorFaultInDelay.Text,
+                    "actOvr=" & .tbAVC6_actOvr_Enabled.Text & "," & .tbAVC6_actOvr_Position.Text,
+                    "cfmAlrm=" & .tbAVC6_cfmAlrmOutDelay.Text & "," & .tbAVC6_cfmAlrmInDelay.Text & "," & .tbAVC6_cfmAlrmLowerThreshold.Text & "," & .tbAVC6_cfmAlrmUpperThreshold.Text & "," & .tbAVC6_cfmAlrmPolarity.Text & "," & .tbAVC6_cfmAlrmEnabled.Text & "," & .tbAVC6_cfmAlrmStatus.Text,
+                    "devAlrm=" & .tbAVC6_devAlrmOutDelay.Text & "," & .tbAVC6_devAlrmInDelay.Text & "," & .tbAVC6_devAlrmLowerThreshold.Text & "," & .tbAVC6_devAlrmUpperThreshold.Text & "," & .tbAVC6_devAlrmPolarity.Text & "," & .tbAVC6_devAlrmEnabled.Text & "," & .tbAVC6_devAlrmStatus.Text,
+                    "vlvId= 1," & .tbAVC6_vlvId1.Text,
+                    "vlvId= 2," & .tbAVC6_vlvId2.Text,
+                    "tagString=" & .tbAVC6_DevTagString.Text,
+                    "modelString=" & .tbAVC6_DevModelString.Text,
+                    "mfrDate=" & .tbAVC6_DevMfrDate.Text,
+                    "lfecCut=" & .tbAVC6_LFECCutDisable_1_2.Text & "," & .tbAVC6_LFECCutEnable_1_2.Text & "," & .tbAVC6_LFECCutDisable_3_4.Text & "," & .tbAVC6_LFECCutEnable_3_4.Text & "," & .tbAVC6_HzToDisableLFEC1SideFlow.Text & "," & .tbAVC6_ValvePercentToDisableLFEC1SideFlow.Text,
+                    "ftune=" & .tbAVC6_FtuneFilterMax.Text & "," & .tbAVC6_FtunefAtFilterMax.Text,
+                    "bacBaud=" & .tbAVC6_BACnetSpeed.Text & "," & .tbAVC6_BACnetDeviceObjectName.Text & "," & .tbAVC6_BACnetDeviceObjectDescription.Text,
+                    "bacDevId=" & .tbAVC6_BACnetDeviceId.Text,
+                    "diCfg=0," & .tbAVC6_diCfg0ActiveInactiveDelay.Text & "," & .tbAVC6_diCfg0InactiveActiveDelay.Text & "," & .tbAVC6_diCfg0Enable.Text,
+                    "diCfg=1," & .tbAVC6_diCfg1ActiveInactiveDelay.Text & "," & .tbAVC6_diCfg1InactiveActiveDelay.Text & "," & .tbAVC6_diCfg1Enable.Text,
+                    "filtc=" & .tbAVC6_DisplayedCfmFilter.Text & "," & .tbAVC6_AoCfmFilter.Text & ",,," & .tbAVC6_DisplayedFaceOpenAreaFilter.Text & "," & .tbAVC6_AoFaceOpenAreaFilter.Text,
+                    "doSet=" & .tbAVC6_doSetValue.Text & "," & .tbAVC6_doSetMinVolHighFvDevPercent.Text & "," & .tbAVC6_doSetMinVolHighFvTimeout.Text & "," & .tbAVC6_doSetReBeepIntervalMins.Text & "," & .tbAVC6_doSetReBeepExpMins.Text & "," & .tbAVC6_doSetSashClosedLedColor.Text,
+                    "flshCnt=" & .tbAVC6_FlashCount.Text,
+                    "eSn=" & .tbAVC6_ElecSerialNumber.Text}
+
+                For Each record As String In records
+                    PrintSaveLine(1, record.Replace(vbCr, "").Replace(vbLf, ""))
+                Next
+
+                PrintSaveLine(1, "flshWrite=1")
+            End With
+        Finally
+            FileSystem.FileClose(1)
+        End Try
+
+    End Sub
 End Module

@@ -490,9 +490,9 @@ Partial Module SaveAndLoadFunctions
                 ' max/min open readings for vertical then horizontal follow, and the vertical
                 ' sensor count comes last.
                 If My.Settings.EncryptOutputFile = CheckState.Checked Then
-                    temp55 = "sashDef=" & .tbAVC6_sashDefMaxVertWidthFt.Text & "," & .tbAVC6_sashDefMaxVertHeightFt.Text _
-                            & "," & .tbAVC6_sashDefAirFoilSlotHeightFt.Text & "," & .tbAVC6_sashDefBypassSlotHeightFt.Text _
-                            & "," & .tbAVC6_sashDefMaxHorzWidthFt.Text & "," & .tbAVC6_sashDefMaxHorzHeightFt.Text _
+                    temp55 = "sashDef=" & ConvertToLinearDeviceUnits(.tbAVC6_sashDefMaxVertWidthFt.Text) & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefMaxVertHeightFt.Text) _
+                            & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefAirFoilSlotHeightFt.Text) & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefBypassSlotHeightFt.Text) _
+                            & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefMaxHorzWidthFt.Text) & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefMaxHorzHeightFt.Text) _
                             & "," & .tbAVC6_sashDefSashMode.Text & "," & .tbAVC6_sashDefFvOpenAreaAdjust.Text _
                             & "," & .tbAVC6_sashDefSashSensorFaultEnable.Text _
                             & "," & .tbAVC6_sashDefMaxVertOpenRaw.Text _
@@ -501,9 +501,9 @@ Partial Module SaveAndLoadFunctions
                             & "," & .tbAVC6_sashDefMinHorzOpenRaw.Text _
                             & "," & .tbAVC6_sashDefVertSashSensors.Text
                 Else
-                    temp55 = "sashDef=" & .tbAVC6_sashDefMaxVertWidthFt.Text & "," & .tbAVC6_sashDefMaxVertHeightFt.Text _
-                        & "," & .tbAVC6_sashDefAirFoilSlotHeightFt.Text & "," & .tbAVC6_sashDefBypassSlotHeightFt.Text _
-                        & "," & .tbAVC6_sashDefMaxHorzWidthFt.Text & "," & .tbAVC6_sashDefMaxHorzHeightFt.Text _
+                    temp55 = "sashDef=" & ConvertToLinearDeviceUnits(.tbAVC6_sashDefMaxVertWidthFt.Text) & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefMaxVertHeightFt.Text) _
+                        & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefAirFoilSlotHeightFt.Text) & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefBypassSlotHeightFt.Text) _
+                        & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefMaxHorzWidthFt.Text) & "," & ConvertToLinearDeviceUnits(.tbAVC6_sashDefMaxHorzHeightFt.Text) _
                         & "," & .tbAVC6_sashDefSashMode.Text & "," & .tbAVC6_sashDefFvOpenAreaAdjust.Text _
                         & "," & .tbAVC6_sashDefSashSensorFaultEnable.Text _
                         & "," & .tbAVC6_sashDefMaxVertOpenRaw.Text _

@@ -3,9 +3,9 @@ Partial Public Class frmAVCPrint
 
     ''' <summary>
     ''' Every settings panel is moved to this one point, so whichever panel is chosen prints at the
-    ''' same spot. The two summary panels use their own fixed point of (10, 10) instead.
+    ''' same spot, the same point the two summary panels use.
     ''' </summary>
-    Private BOX_POINT As Point
+    Private BOX_POINT As New Point(10, 10)
 
     Friend WithEvents gbConfigSummaryFH As GroupBox
 

@@ -53,7 +53,7 @@ Partial Public Class frmAVR6Viewer
     Friend Sub btnCreateOutputFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateOutputFile.Click
         ' The folder is relative to the executable's folder, not the current directory.
         SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Custom Configuration Files"
-        SaveFileDialog1.Filter = "(*.avc6)|*.avc6"
+        SaveFileDialog1.Filter = "(*.avr6)|*.avr6"
         ' Drops the last four characters of UserFilePath to suggest a name without its extension;
         ' for example "Lab2.avc" becomes "Lab2". A path shorter than four characters throws here,
         ' outside the Try below.
@@ -62,7 +62,7 @@ Partial Public Class frmAVR6Viewer
         Try
             ' Only the file creation is guarded. Any exception shows the error and returns before
             ' the success message.
-            AVCCreateViewerConfigFile()
+            AVRCreateViewerConfigFile()
         Catch ex As Exception
             MsgBox("An error occurred while saving the file. Please try again.", MsgBoxStyle.Critical, "ERROR")
             Exit Sub

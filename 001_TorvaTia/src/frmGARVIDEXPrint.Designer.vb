@@ -292,6 +292,6 @@ Partial Class frmGARVIDEXPrint
     Friend WithEvents lblCommishfpmCalHighFpm As System.Windows.Forms.Label
     Friend WithEvents lblCommishfpmCalhighHz As System.Windows.Forms.Label
     Friend WithEvents lblCommishfpmCalLoFpm As System.Windows.Forms.Label
-    Dim BOX_POINT As Point
+    Dim BOX_POINT As New Point(10, 10)
 
 End Class

@@ -1,7 +1,7 @@
 Partial Public Class frmGARVIDEXPrint               'Used to print the output of the User Info and Converter pages. The output is a read-only version of those pages. Cannot be edited.
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmGARVIDEXPrint_Load(sender As Object, e As EventArgs)
+    Private Sub frmGARVIDEXPrint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Owner must be set before Load runs, because Owner.Name is read without a check and a
         ' form shown with no owner fails here. An owner name that matches none of the four listed
         ' loads no values, and the boxes show their design-time contents.

@@ -13,6 +13,8 @@ Public Class frmHelp
         If Help_Text.HelpText.ContainsKey(sender.Owner.Name & My.Settings.UserAccessLevel) Then
             Me.Label1.Text = Help_Text.HelpText.Item(sender.Owner.Name & My.Settings.UserAccessLevel)
         End If
+        llAVCFactoryConfig.Links(0).LinkData = Application.StartupPath & "\Factory Configuration Files"
+        llGARVIDEXFactoryConfig.Links(0).LinkData = Application.StartupPath & "\Factory Configuration Files"
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llGARVIDEXFactoryConfig.LinkClicked

@@ -133,4 +133,28 @@ Partial Public Class frmAVC_Airflow
             txtNumberOfActiveSensors.Text = "2"
         End If
     End Sub
+    Private Sub frmAirflow_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        RefreshScreenData()
+        tmrUpdateData.Enabled = True
+    End Sub
+
+    Private Sub frmAirflow_Click(sender As Object, e As EventArgs) Handles Me.Click
+        RefreshScreenData()
+    End Sub
+
+    Private Sub frmAirflow_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
+        tmrUpdateData.Enabled = False
+    End Sub
+
+    Private Sub frmAirflow_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick
+        RefreshScreenData()
+    End Sub
+
+    Private Sub RefreshToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RefreshToolStripMenuItem.Click
+        RefreshScreenData()
+    End Sub
+
+    Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CloseToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class

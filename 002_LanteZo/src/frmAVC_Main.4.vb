@@ -337,55 +337,55 @@ Partial Public Class frmAVC_Main
 
     End Sub
 
-    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click, AboutToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAbout", 0, 0)
     End Sub
 
-    Private Sub AirflowCalibrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowCalibrationToolStripMenuItem.Click
+    Private Sub AirflowCalibrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowCalibrationToolStripMenuItem.Click, AirflowToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_Airflow", 0, 0)
         frmAVC_Airflow.BringToFront()
 
     End Sub
 
-    Private Sub AirflowVolumeControlToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowVolumeControlToolStripMenuItem.Click
+    Private Sub AirflowVolumeControlToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowVolumeControlToolStripMenuItem.Click, VolumeControlToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_Controls", 0, 0)
     End Sub
 
-    Private Sub AnalogInputToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnalogInputToolStripMenuItem1.Click
+    Private Sub AnalogInputToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnalogInputToolStripMenuItem1.Click, AnalogInputToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_AiConfig", 0, 0)
     End Sub
 
-    Private Sub AnalogOutputToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnalogOutputToolStripMenuItem1.Click
+    Private Sub AnalogOutputToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnalogOutputToolStripMenuItem1.Click, AnalogOutputToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_AoConfig", 0, 0)
     End Sub
 
-    Private Sub CFMCalibrationAdjustToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CFMCalibrationAdjustToolStripMenuItem1.Click
+    Private Sub CFMCalibrationAdjustToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CFMCalibrationAdjustToolStripMenuItem1.Click, CFMCalibrationAdjustToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_CfmAdjust", 0, 0)
 
     End Sub
 
-    Private Sub ControllerIdentificationToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControllerIdentificationToolStripMenuItem1.Click
+    Private Sub ControllerIdentificationToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControllerIdentificationToolStripMenuItem1.Click, ControllerIdentificationToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_Identification", 0, 0)
     End Sub
 
-    Private Sub SelectWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectWindowToolStripMenuItem.Click
+    Private Sub SelectWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectWindowToolStripMenuItem.Click, SelectFormToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_SelectFormToDisplay", 0, 0)
     End Sub
 
-    Private Sub SystemUtilitiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemUtilitiesToolStripMenuItem.Click
+    Private Sub SystemUtilitiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemUtilitiesToolStripMenuItem.Click, ControllerToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_System", 1, 0)
     End Sub
 
-    Private Sub BeepOnPollToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeepOnPollToolStripMenuItem1.Click
+    Private Sub BeepOnPollToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeepOnPollToolStripMenuItem1.Click, BeepOnPollToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub CommunicationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommunicationsToolStripMenuItem.Click
+    Private Sub CommunicationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommunicationsToolStripMenuItem.Click, CommunicatonsToolStripMenuItem.Click
 
         windowReturn = ShowUiWindow("frmCommunications", 0, 0)
     End Sub
 
-    Private Sub ResetGaugesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetGaugesToolStripMenuItem.Click
+    Private Sub ResetGaugesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetGaugesToolStripMenuItem.Click, ResetGaugePositionsToolStripMenuItem.Click
         ' Restores the fixed default size and positions. All eight panels are made visible here,
         ' whatever the device type.
         Me.Height = 741
@@ -421,32 +421,32 @@ Partial Public Class frmAVC_Main
         DebugModeFlag = ShowConflictsToolStripMenuItem.CheckState
     End Sub
 
-    Private Sub AirflowMeasurementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowMeasurementToolStripMenuItem.Click
+    Private Sub AirflowMeasurementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowMeasurementToolStripMenuItem.Click, AirflowToolStripMenuItem1.Click
         windowReturn = ShowUiWindow("frmAVC_Airflow", AVC_AirflowFormIndex, 0) 'Variable AVC_AirflowFormIndex pre-set in this module to select airflow setpoint index instead of flow measurement index.
     End Sub
 
-    Private Sub AirflowUnitsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowUnitsToolStripMenuItem.Click
+    Private Sub AirflowUnitsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowUnitsToolStripMenuItem.Click, AurflowUnitsToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_UnitsSelect", 0, 0)
     End Sub
 
-    Private Sub BACnetCommunicationsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BACnetCommunicationsToolStripMenuItem1.Click
+    Private Sub BACnetCommunicationsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BACnetCommunicationsToolStripMenuItem1.Click, BACnetCommunicationsToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_BACnetCommunicationsTools", 0, 0)
     End Sub
 
-    Private Sub AddressSwitchSettingCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddressSwitchSettingCalculatorToolStripMenuItem.Click
+    Private Sub AddressSwitchSettingCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddressSwitchSettingCalculatorToolStripMenuItem.Click, AddressSwitchSettingsToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_DecHex", 0, 0)
     End Sub
 
-    Private Sub VolumeMeasurementAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeMeasurementAdjustToolStripMenuItem.Click
+    Private Sub VolumeMeasurementAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeMeasurementAdjustToolStripMenuItem.Click, CalibrationAdjustToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_CfmAdjust", 0, 0)
     End Sub
 
 
-    Private Sub FaceVelocityMeasurementAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaceVelocityMeasurementAdjustToolStripMenuItem.Click
+    Private Sub FaceVelocityMeasurementAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaceVelocityMeasurementAdjustToolStripMenuItem.Click, VelocityMeasurementAdjToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_VelAdjust", 0, 0)
     End Sub
 
-    Private Sub ActuatorFeedbackCalibrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActuatorFeedbackCalibrationToolStripMenuItem.Click
+    Private Sub ActuatorFeedbackCalibrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActuatorFeedbackCalibrationToolStripMenuItem.Click, ActuatorToolStripMenuItem.Click
         ' Any answer other than OK, including closing the message, returns to the dashboard
         ' without opening the feedback adjust window.
         Dim tmpMessageResponse = openMessageForm("Please complete the Actuator Adaption Routine Now:" + vbCrLf + vbCrLf +
@@ -472,11 +472,11 @@ Partial Public Class frmAVC_Main
 
     End Sub
 
-    Private Sub AdjustOutputFiltersToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisplayValueFiltersToolStripMenuItem2.Click
+    Private Sub AdjustOutputFiltersToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisplayValueFiltersToolStripMenuItem2.Click, DisplayValueFiltersToolStripMenuItem.Click, AdjustOutputFiltersToolStripMenuItem.Click, AdjustOutputFiltersToolStripMenuItem1.Click
         windowReturn = ShowUiWindow("frmAVC_DisplayAndIoFilters", 0, 0)
     End Sub
 
-    Private Sub DigitalInputConfigurationToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DigitalInputConfigurationToolStripMenuItem1.Click
+    Private Sub DigitalInputConfigurationToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DigitalInputConfigurationToolStripMenuItem1.Click, DigitalInputConfigurationToolStripMenuItem.Click, ConfigureDigitalInputsToolStripMenuItem.Click
         windowReturn = ShowUiWindow("frmAVC_DiConfig", 0, 0)
     End Sub
 

@@ -312,7 +312,7 @@ Partial Public Class frmAVC_Main
     End Sub
 
     Private Sub FaceVelocityAdjustToolStripMenuItem1_Click(sender As Object, e As EventArgs) _
-        Handles FaceVelocityAdjustToolStripMenuItem1.Click
+        Handles FaceVelocityAdjustToolStripMenuItem1.Click, FaceVelocityAdjustToolStripMenuItem.Click
 
         windowReturn = Mod8_AVCPublicFunctions.ShowUiWindow("frmAVC_VelAdjust", 0, 0)
     End Sub

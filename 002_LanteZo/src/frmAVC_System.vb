@@ -208,6 +208,9 @@ Public Class frmAVC_System
             cmdReFlashController.Visible = False
         End If
     End Sub
+    Private Sub RefreshScreen_Click(sender As Object, e As EventArgs) Handles RefreshScreen.Click
+        frmSystem_Activated(sender, e)
+    End Sub
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         frmAbout.ShowDialog()
     End Sub

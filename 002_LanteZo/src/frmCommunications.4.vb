@@ -61,6 +61,7 @@ Partial Public Class frmCommunications
                 End If
                 ' Without DoEvents the form's message queue would stall for the whole wait,
                 ' freezing the window until the timeout.
+                ReadSerialInput()
                 Application.DoEvents()
             Loop
 

@@ -234,7 +234,7 @@ Partial Public Class frmCommunications
         End If
     End Sub
 
-    Private Sub lbBTDevices_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lbBTDevices_DoubleClick(sender As Object, e As EventArgs) Handles lbBTDevices.DoubleClick
         BLEHelper.Instance.StopScan()
         pbBluetoothScanProgress.Visible = False
         pbBluetoothScanProgress.Value = 0
@@ -276,7 +276,7 @@ Partial Public Class frmCommunications
         DeviceAvailable = True
     End Sub
 
-    Private Sub lbUSBDevices_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lbUSBDevices_DoubleClick(sender As Object, e As EventArgs) Handles lbUSBDevices.DoubleClick
         If lbUSBDevices.Text = "" Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         ' The flags are set before the BLE teardown so the port timer will not repopulate the list
@@ -291,17 +291,17 @@ Partial Public Class frmCommunications
 
     End Sub
 
-    Private Sub lbUSBDevices_GotFocus(sender As Object, e As EventArgs)
+    Private Sub lbUSBDevices_GotFocus(sender As Object, e As EventArgs) Handles lbUSBDevices.GotFocus
         ' Stops a pending refresh while the list has focus, so the list is not cleared under the
         ' user's selection.
         tmrUpdateCommPorts.Stop()
     End Sub
 
-    Private Sub lbUSBDevices_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub lbUSBDevices_KeyDown(sender As Object, e As KeyEventArgs) Handles lbUSBDevices.KeyDown
         e.Handled = True
     End Sub
 
-    Private Sub tmrUpdateCommPorts_Tick(sender As Object, e As EventArgs)
+    Private Sub tmrUpdateCommPorts_Tick(sender As Object, e As EventArgs) Handles tmrUpdateCommPorts.Tick
 
         ' While a BLE or USB session is active, the list is left as it is and the panel stays
         ' disabled.
@@ -350,6 +350,11 @@ Partial Public Class frmCommunications
                     lbUSBDevices.Items.Add("COM" & desc.Key)
                 End If
             Next
+            ' Without WMI (Mono) the USB serial bridges are taken from the port names, where
+            ' Linux lists them as /dev/ttyUSBn.
+            For Each PortName As String In SerialPort.GetPortNames()
+                If InStr(PortName, "ttyUSB") And Not lbUSBDevices.Items.Contains(PortName) Then lbUSBDevices.Items.Add(PortName)
+            Next
             Me.Cursor = Cursors.Default
             cmboComBaud.SelectedItem = "115200"
             ' One refresh per start. Only a device-change message starts the timer again.
@@ -361,10 +366,10 @@ Partial Public Class frmCommunications
         lblNumberOfUSBDevicesFound.Text = "( " & lbUSBDevices.Items.Count & " found )"
     End Sub
 
-    Private Sub lbUSBDevices_LostFocus(sender As Object, e As EventArgs)
+    Private Sub lbUSBDevices_LostFocus(sender As Object, e As EventArgs) Handles lbUSBDevices.LostFocus
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown1.ValueChanged
         ' Levels 1 to 5 set the minimum RSSI to the lower edge of each bar band: level 1 gives
         ' -100, level 2 gives -78, level 3 gives -72, level 4 gives -63, and level 5 gives -43.
         Select Case NumericUpDown1.Value
@@ -384,20 +389,20 @@ Partial Public Class frmCommunications
 
     End Sub
 
-    Private Sub btnGARVIDEX_bleConfig1_Click(sender As Object, e As EventArgs)
+    Private Sub btnGARVIDEX_bleConfig1_Click(sender As Object, e As EventArgs) Handles btnGARVIDEX_bleConfig1.Click
         ' The buttons are disabled while the command runs so it cannot be sent twice at once.
         gbCommandButtons.Enabled = False
         CallAVC5ButtomCommand("AVC5bleConfig1")
         gbCommandButtons.Enabled = True
     End Sub
 
-    Private Sub btnGARVIDEX_restBluetooth_Click(sender As Object, e As EventArgs)
+    Private Sub btnGARVIDEX_restBluetooth_Click(sender As Object, e As EventArgs) Handles btnGARVIDEX_restBluetooth.Click
         gbCommandButtons.Enabled = False
         CallAVC5ButtomCommand("AVC5resetBluetooth")
         gbCommandButtons.Enabled = True
     End Sub
 
-    Private Sub Label9_Click(sender As Object, e As EventArgs)
+    Private Sub Label9_Click(sender As Object, e As EventArgs) Handles lblShowBTPassword.Click
         ' Green means the password is shown and red means it is masked.
         If txtBTPassword.UseSystemPasswordChar = True Then
             lblShowBTPassword.ForeColor = Drawing.Color.Green
@@ -422,7 +427,7 @@ Partial Public Class frmCommunications
         MyBase.WndProc(m)
     End Sub
 
-    Private Sub FILECONVERTERToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FILECONVERTERToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FILECONVERTERToolStripMenuItem.Click
         Try
             openConfigUtility(Me, False, False)
         Catch ex As Exception
@@ -524,7 +529,7 @@ Partial Public Class frmCommunications
 
     End Sub
 
-    Private Sub ComboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs)
+    Private Sub ComboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
         ' Near, Mid and Far select levels 5, 3 and 1, which set minimum RSSI to -43, -72 and -100.
         Select Case ComboBox1.SelectedItem
             Case "Near"
@@ -536,7 +541,7 @@ Partial Public Class frmCommunications
         End Select
     End Sub
 
-    Private Sub btnScanForBTDevicesLevel0_Click(sender As Object, e As EventArgs)
+    Private Sub btnScanForBTDevicesLevel0_Click(sender As Object, e As EventArgs) Handles btnScanForBTDevicesLevel0.Click
 
         btnStartScanningForDevices_Click(sender, e)
     End Sub
@@ -549,7 +554,7 @@ Partial Public Class frmCommunications
         End If
     End Sub
 
-    Private Sub chkWaveformCounters_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkWaveformCounters_CheckedChanged(sender As Object, e As EventArgs) Handles chkWaveformCounters.CheckedChanged
         My.Settings.ViewWaveformCounters = chkWaveformCounters.Checked
     End Sub
 
@@ -605,11 +610,11 @@ Partial Public Class frmCommunications
         End Select
     End Sub
 
-    Private Sub lbUSBDevices_MouseWheel(sender As Object, e As MouseEventArgs)
+    Private Sub lbUSBDevices_MouseWheel(sender As Object, e As MouseEventArgs) Handles lbUSBDevices.MouseWheel
 
     End Sub
 
-    Private Sub lbUSBDevices_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lbUSBDevices_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbUSBDevices.SelectedIndexChanged
 
     End Sub
 End Class

@@ -76,15 +76,15 @@ Partial Public Class frmMain
         PollForData = True
     End Sub
 
-    Private Sub lblUpdateFlash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblUpdateFlash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblUpdateFlash.Click
         SaveToFlash()
     End Sub
 
-    Private Sub EXITToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EXITToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EXITToolStripMenuItem.Click
         Close()
     End Sub
 
-    Private Sub FromControllerFlashMemoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FromControllerFlashMemoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FromControllerFlashMemoryToolStripMenuItem.Click
         LoadFromFlash()
     End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class frmMain
     '*               the main screen. Menu item writes the current
     '*               configuration to the local computer hard drive.
     '**************************************************************
-    Private Sub ToComputerDiskFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToComputerDiskFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToComputerDiskFileToolStripMenuItem.Click
 
 
         TotalSeconds = 0
@@ -265,7 +265,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub FromComputerDiskFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FromComputerDiskFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FromComputerDiskFileToolStripMenuItem.Click
         InitiateLoadFromDisk()
     End Sub
 
@@ -362,7 +362,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         ' All three timers are stopped before the modal dialog opens. ShowDialog keeps pumping
         ' messages, so without this the poll, display and flash ticks would keep running behind
         ' the dialog. They are turned back on only after it closes.
@@ -402,7 +402,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub HexDecBinCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HexDecBinCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HexDecBinCalculatorToolStripMenuItem.Click
 
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False
@@ -419,7 +419,7 @@ Partial Public Class frmMain
         tmrCommFlash.Enabled = True
     End Sub
 
-    Private Sub DownloadCurrentVTG3FirmwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DownloadCurrentVTG3FirmwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadCurrentVTG3FirmwareToolStripMenuItem.Click
     End Sub
 
     '***************************************************************
@@ -641,7 +641,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub FiltersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FiltersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiltersToolStripMenuItem.Click
         ' Only PollForData is cleared here. The three timers keep ticking while the filters dialog
         ' is open.
         PollForData = False
@@ -651,7 +651,7 @@ Partial Public Class frmMain
         PollForData = True
     End Sub
 
-    Private Sub AirflowMeasurementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AirflowMeasurementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirflowMeasurementToolStripMenuItem.Click
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False
         tmrCommFlash.Enabled = False
@@ -665,7 +665,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub CommunicationsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CommunicationsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommunicationsToolStripMenuItem1.Click
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False
         tmrCommFlash.Enabled = False
@@ -682,7 +682,7 @@ Partial Public Class frmMain
         WaitTicker(10)
     End Sub
 
-    Private Sub SystemInfoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SystemInfoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemInfoToolStripMenuItem1.Click
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False
         tmrCommFlash.Enabled = False
@@ -720,7 +720,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub AllParametersToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AllParametersToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllParametersToolStripMenuItem2.Click
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False
         tmrCommFlash.Enabled = False

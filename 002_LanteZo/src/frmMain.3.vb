@@ -354,7 +354,7 @@ Partial Public Class frmMain
         Call RestoreFactoryDefaults()
     End Sub
 
-    Private Sub AllParametersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AllParametersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AllParametersToolStripMenuItem.Click
         Cursor = Cursors.WaitCursor
         ViewParameterSettings = "Tab All"
         ' The timers stop and DoEvents lets pending ticks run before the parameter queries start.
@@ -380,7 +380,7 @@ Partial Public Class frmMain
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub BalancerReportToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BalancerReportToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BalancerReportToolStripMenuItem.Click
         ViewParameterSettings = "Tab Commissioning Page"
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False

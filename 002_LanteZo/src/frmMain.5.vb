@@ -79,7 +79,7 @@ Partial Public Class frmMain
         tmrUpdateDisplayData.Enabled = True
         tmrCommFlash.Enabled = True
     End Sub
-    Private Sub AirflowUnitsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AirflowUnitsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AirflowUnitsToolStripMenuItem.Click
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False
         tmrCommFlash.Enabled = False
@@ -293,7 +293,7 @@ Partial Public Class frmMain
         saveGenericAVTandAVC6000FilesToDesktop()
 
     End Sub
-    Private Sub FILEToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FILEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FILEToolStripMenuItem.Click
     End Sub
     Private Sub frmMain_Move(sender As Object, e As EventArgs) Handles Me.Move
         ' Updated on every move so ParentLocation always holds the current position of this form.

@@ -110,7 +110,7 @@ Partial Public Class frmMain
         WaitTicker(10)
     End Sub
 
-    Private Sub tmrPollForActiveData_Tick(ByVal sender As Object, e As EventArgs)
+    Private Sub tmrPollForActiveData_Tick(ByVal sender As Object, e As EventArgs) Handles tmrPollForActiveData.Tick
         Try
             If Not PollForData Then
                 ' The flag must be set before leaving. Otherwise the next active tick would see an
@@ -216,7 +216,7 @@ Partial Public Class frmMain
         PollForDataCompleted = True
     End Sub
 
-    Private Sub AirflowAdjustToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AirflowAdjustToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AirflowAdjustToolStripMenuItem.Click
         'stop the polling and data refreshing 9
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False
@@ -246,7 +246,7 @@ Partial Public Class frmMain
         tmrCommFlash.Enabled = True
     End Sub
 
-    Private Sub BACnetConfigurationToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub BACnetConfigurationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BACnetConfigurationToolStripMenuItem.Click
         'stop the polling and data refreshing 9
         tmrPollForActiveData.Enabled = False
         tmrUpdateDisplayData.Enabled = False
@@ -261,7 +261,7 @@ Partial Public Class frmMain
         tmrCommFlash.Enabled = True
     End Sub
 
-    Private Sub AnalogOutputToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AnalogOutputToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AnalogOutputToolStripMenuItem.Click
         Try
 
             'stop the polling and data refreshing 9
@@ -300,7 +300,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub ToControllerFlashMemoryToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ToControllerFlashMemoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToControllerFlashMemoryToolStripMenuItem.Click
         SaveToFlash()
     End Sub
 

@@ -213,7 +213,7 @@ Public Class frmUnitsSelect
         btnCancel.Visible = True
     End Sub
 
-    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click, cmdUpdateScreen.Click
         RefreshScreenData()
     End Sub
 

@@ -533,6 +533,45 @@ Namespace NationalInstruments.UI.WindowsForms
         Public ReadOnly Property XAxes As New ItemList(Of XAxis)(Me)
         Public ReadOnly Property YAxes As New ItemList(Of YAxis)(Me)
 
+        ' Appends one column of yData per row to the plot of that index, keeping each plot's
+        ' HistoryCapacity; a Y axis that is not Fixed is scaled to the points on screen.
+        Public Sub PlotYAppendMultiple(yData As Double(,))
+            For i As Integer = 0 To Math.Min(yData.GetLength(0), Plots.Count) - 1
+                Dim h As List(Of Double) = Plots(i).History
+                For j As Integer = 0 To yData.GetLength(1) - 1
+                    h.Add(yData(i, j))
+                Next
+                If h.Count > Plots(i).HistoryCapacity Then h.RemoveRange(0, h.Count - Plots(i).HistoryCapacity)
+            Next
+            If YAxes.Count > 0 AndAlso YAxes(0).Mode <> AxisMode.Fixed Then
+                Dim lo As Double = Double.MaxValue, hi As Double = Double.MinValue
+                For Each pl As WaveformPlot In Plots
+                    For Each v As Double In VisiblePoints(pl)
+                        lo = Math.Min(lo, v)
+                        hi = Math.Max(hi, v)
+                    Next
+                Next
+                If lo <= hi Then
+                    Dim pad As Double = Math.Max((hi - lo) * 0.1, 1)
+                    YAxes(0).Range = New Range(lo - pad, hi + pad)
+                End If
+            End If
+            Invalidate()
+        End Sub
+
+        Public Sub ClearData()
+            For Each pl As WaveformPlot In Plots
+                pl.History.Clear()
+            Next
+            Invalidate()
+        End Sub
+
+        Private Function VisiblePoints(pl As WaveformPlot) As List(Of Double)
+            Dim n As Integer = pl.History.Count
+            If XAxes.Count > 0 Then n = Math.Min(n, CInt(Math.Max(1, XAxes(0).Range.Maximum - XAxes(0).Range.Minimum)) + 1)
+            Return pl.History.GetRange(pl.History.Count - n, n)
+        End Function
+
         Public Class ItemList(Of T)
             Inherits List(Of T)
 
@@ -561,6 +600,26 @@ Namespace NationalInstruments.UI.WindowsForms
             Using p As New Pen(ForeColor)
                 g.DrawRectangle(p, plotArea)
             End Using
+            If XAxes.Count > 0 AndAlso YAxes.Count > 0 Then
+                Dim xr As Range = XAxes(0).Range, yr As Range = YAxes(0).Range
+                Dim xs As Double = xr.Maximum - xr.Minimum, ys As Double = yr.Maximum - yr.Minimum
+                If xs > 0 AndAlso ys > 0 Then
+                    g.SetClip(plotArea)
+                    For Each pl As WaveformPlot In Plots
+                        Dim pts As List(Of Double) = VisiblePoints(pl)
+                        If pts.Count < 2 Then Continue For
+                        Dim line(pts.Count - 1) As PointF
+                        For k As Integer = 0 To pts.Count - 1
+                            Dim xv As Double = xr.Maximum - (pts.Count - 1 - k)
+                            line(k) = New PointF(CSng(plotArea.X + plotArea.Width * (xv - xr.Minimum) / xs), CSng(plotArea.Bottom - plotArea.Height * (pts(k) - yr.Minimum) / ys))
+                        Next
+                        Using lp As New Pen(pl.LineColor, 2)
+                            g.DrawLines(lp, line)
+                        End Using
+                    Next
+                    g.ResetClip()
+                End If
+            End If
             Dim x As Integer = plotArea.X + 4
             For Each pl As WaveformPlot In Plots
                 Using b As New SolidBrush(pl.LineColor)

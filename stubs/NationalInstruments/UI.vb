@@ -63,6 +63,7 @@ Namespace NationalInstruments.UI
 
     Public Enum AxisMode
         Fixed
+        AutoScaleLoose
     End Enum
 
     Public Enum ScaleInteractionMode
@@ -263,6 +264,18 @@ Namespace NationalInstruments.UI
         Public Property Tag As Object
         Public Property XAxis As XAxis
         Public Property YAxis As YAxis
+
+        Friend ReadOnly History As New List(Of Double)
+
+        Public ReadOnly Property HistoryCount As Integer
+            Get
+                Return History.Count
+            End Get
+        End Property
+
+        Public Function GetYData() As Double()
+            Return History.ToArray()
+        End Function
     End Class
 
     Public Class AfterChangeNumericValueEventArgs

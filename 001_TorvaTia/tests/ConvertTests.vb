@@ -1,0 +1,231 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports App = TorvaTia.My
+Imports Xunit
+
+Public Class ConvertTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "convert-tests-" & Guid.NewGuid().ToString("N"))
+
+    Private Const AvcInput As String =
+        "version= v5.2.0,Mar 03 2012,5.2" & vbCrLf &
+        "cpuId=1234" & vbCrLf &
+        "cpuType=7" & vbCrLf &
+        "baPoll=55" & vbCrLf &
+        "tagString=Lab 12" & vbCrLf &
+        "modelString=AVC5/1A001A001-001-400" & vbCrLf &
+        "mfrDate=1330000000" & vbCrLf &
+        "bacDevId=4321" & vbCrLf &
+        "actCh=2" & vbCrLf &
+        "aiScale=1,10,5,0.1,0.2,9.8,9.9,1,0,0,0,0,0.7,0.3,9.5,9.6,0,10" & vbCrLf &
+        "EnrgConsAlrm=1,2,3,4,5,6,7" & vbCrLf &
+        "sashDef=5,6,0.5,0.25,3,2.5,1,0,1,100,10,200,20" & vbCrLf &
+        "maxCfm=800,900" & vbCrLf &
+        "fArea=1.5" & vbCrLf &
+        "bacBaud=76800,Hood 3,Fume hood" & vbCrLf &
+        "vlvId= 1,Supply" & vbCrLf &
+        "cavSetName=0,Occupied" & vbCrLf &
+        "flshCnt=12" & vbCrLf &
+        "eSn=9876" & vbCrLf
+
+    Private Const GarvidexInput As String =
+        "version= v8.0.3,Feb 02 2011,8.0" & vbCrLf &
+        "cpuId=77" & vbCrLf &
+        "cpuType=3" & vbCrLf &
+        "macAddr=42" & vbCrLf &
+        "tagString=Duct 7" & vbCrLf &
+        "modelString=Duct sensor 7" & vbCrLf &
+        "mfrDate=1300000000" & vbCrLf &
+        "bacDevId=1234" & vbCrLf &
+        "actCh=4" & vbCrLf &
+        "aoScale=1,10,0.1,0.2,9.8,9.9,0,10" & vbCrLf &
+        "aoCfg=1,2,3,4" & vbCrLf &
+        "lfecCut=1,2,3,4,5,6" & vbCrLf &
+        "lfecOn=1,2,3,4" & vbCrLf &
+        "lfecOff=5,6,7,8" & vbCrLf &
+        "adjCfm=1.5,2.5" & vbCrLf &
+        "cfmCal=0,10,100,50,500" & vbCrLf &
+        "cfmCal=1,11,110,55,550" & vbCrLf &
+        "maxCfm=1500,1600" & vbCrLf &
+        "fArea=2.25" & vbCrLf &
+        "fCut=0.4,0.6,12,14" & vbCrLf &
+        "filtc=3,4" & vbCrLf &
+        "flUnits=1,2" & vbCrLf &
+        "ftune=7,8" & vbCrLf &
+        "bacBaud=19200,Trans 1,Duct transmitter" & vbCrLf &
+        "flshCnt=9" & vbCrLf &
+        "eSn=5555" & vbCrLf
+
+    Public Sub New()
+        Directory.CreateDirectory(dir)
+        Modal.Reset()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Modal.Answers.Enqueue(DialogResult.No)   ' "examine another file?" when a converter window closes
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+        Modal.Pump()
+        App.MyProject.Forms.frmAVCConverter = Nothing
+        App.MyProject.Forms.frmGARVIDEXConverter = Nothing
+        App.MyProject.Forms.frmAVCUserInfo = Nothing
+        App.MyProject.Forms.frmGARVIDEXUserInfo = Nothing
+        App.MyProject.Forms.frmConverter = Nothing
+        Directory.Delete(dir, True)
+    End Sub
+
+    Private Function MakeFile(name As String, text As String) As String
+        Dim p As String = Path.Combine(dir, name)
+        File.WriteAllText(p, text)
+        Return p
+    End Function
+
+    ' Opens frmConverter, picks the user file (and the factory file) with the browse buttons, and clicks Update.
+    Private Function UpdateFile(userFile As String, Optional factoryFile As String = Nothing) As frmConverter
+        Dim conv = App.MyProject.Forms.frmConverter
+        conv.Show()
+        Modal.Answers.Enqueue(userFile)
+        conv.btnBrowseUser.PerformClick()
+        If factoryFile IsNot Nothing Then
+            Modal.Answers.Enqueue(factoryFile)
+            conv.btnBrowseFactory.PerformClick()
+        End If
+        conv.btnUpdateFile.PerformClick()
+        Modal.Pump()
+        Return conv
+    End Function
+
+    Private Shared Function ReadOutput(p As String) As List(Of String)
+        Dim lines As New List(Of String)
+        Dim n As Integer = FreeFile()
+        FileOpen(n, p, OpenMode.Input)
+        Dim scrambled As Boolean = False
+        While Not EOF(n)
+            Dim line As String = LineInput(n)
+            If lines.Count = 0 AndAlso Not line.Contains("version") Then scrambled = True
+            lines.Add(If(scrambled, TorvaTia.SaveAndLoadFunctions.Unscramble(line), line))
+        End While
+        FileClose(n)
+        Return lines
+    End Function
+
+    ' T2: a level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter.
+    <Fact>
+    Public Sub AvcFileBecomesAvc6File()
+        App.MySettings.Default.UserAccessLevel = 1
+        Dim conv = UpdateFile(MakeFile("lab.avc", AvcInput))
+        Assert.True(conv.IsDisposed)
+        Dim avc = App.MyProject.Forms.frmAVCConverter
+        Assert.True(avc.Visible)
+        avc.cbEncryptOutputFile.Checked = False
+        Dim output As String = Path.Combine(dir, "lab.avc6")
+        Modal.Answers.Enqueue(output)
+        avc.btnCreateOutputFile.PerformClick()
+        Assert.Contains("Configuration file updated successfully.", Modal.Messages)
+
+        Dim lines = ReadOutput(output)
+        Assert.StartsWith("version= v9.0", lines(0))
+        Assert.Equal("flshWrite=1", lines.Last())
+        For Each expected In {"cpuType=7", "macAddr=55", "tagString=Lab 12", "bacDevId=4321", "actCh=2", "maxCfm=800,900",
+                              "fArea=1.5", "bacBaud=76800,Hood 3,Fume hood", "vlvId= 1,Supply", "cavSetName=0,Occupied",
+                              "flshCnt=12", "eSn=-1", "modelString=AVC6101-0A-400",
+                              "aiScale=1,10,5,0.1,0.2,9.8,9.9,1,0,0,0,0,0.7,0.3,9.5,9.6,0,10"}
+            Assert.Contains(expected, lines)
+        Next
+        Assert.Contains(lines, Function(l) l.StartsWith("sashDef=5,6,0.5,0.25,3,2.5,1,0,1,100,10,200,20,"))
+        Assert.Contains(lines, Function(l) l.StartsWith("EnrgConsAlrm=1,2,3,"))
+    End Sub
+
+    ' T3: a level-0 user updates a .garvidex file through frmGARVIDEXUserInfo, changing the tag; the output is scrambled.
+    <Fact>
+    Public Sub GarvidexFileBecomesGarvidex6FileAtLevelZero()
+        App.MySettings.Default.UserAccessLevel = 0
+        UpdateFile(MakeFile("duct.garvidex", GarvidexInput))
+        Dim info = App.MyProject.Forms.frmGARVIDEXUserInfo
+        Assert.True(info.Visible)
+        Assert.False(App.MyProject.Forms.frmGARVIDEXConverter.Visible)
+        Assert.Equal("Duct 7", info.cbGARVIDEX6_DevTagString.Text)
+        info.cbGARVIDEX6_DevTagString.Text = "Duct 7B"
+        Dim output As String = Path.Combine(dir, "duct.garvidex6")
+        Modal.Answers.Enqueue(output)
+        info.btnCreateOutputFile.PerformClick()
+        Assert.Contains("Configuration file updated successfully.", Modal.Messages)
+
+        Assert.DoesNotContain("version", File.ReadAllLines(output)(0))
+        Dim lines = ReadOutput(output)
+        Assert.StartsWith("version= v8.1", lines(0))
+        For Each expected In {"tagString=Duct 7B", "macAddr=42", "bacDevId=1234", "actCh=4", "aoScale=1,10,0.1,0.2,9.8,9.9,0,10",
+                              "aoCfg=1,2,3,4", "lfecCut=1,2,3,4,5,6", "lfecOn=1,2,3,4", "lfecOff=5,6,7,8", "adjCfm=1.5,2.5",
+                              "cfmCal=0,10,100,50,500", "cfmCal=1,11,110,55,550", "maxCfm=1500,1600", "fArea=2.25",
+                              "fCut=0.4,0.6,12,14", "filtc=3,4", "flUnits=1,2", "ftune=7,8",
+                              "bacBaud=19200,Trans 1,Duct transmitter", "flshCnt=9", "eSn=-1", "flshWrite=1"}
+            Assert.Contains(expected, lines)
+        Next
+    End Sub
+
+    ' Load rules: a wrong extension or a wrong version gets the code's message, and the same form then takes the next file.
+    <Fact>
+    Public Sub WrongInputIsRefusedAndTheNextFileLoads()
+        App.MySettings.Default.UserAccessLevel = 1
+        Dim conv = App.MyProject.Forms.frmConverter
+        conv.Show()
+        Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {MakeFile("notes.txt", "x")}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(conv.lboUserFile, {drop})
+        Assert.Contains(Modal.Messages, Function(m) m.Contains("can only have a .avc or .garvidex extension"))
+        Assert.Equal(0, conv.lboUserFile.Items.Count)
+
+        UpdateFile(MakeFile("old.avc", AvcInput.Replace("v5.2.0", "v4.1.0")))
+        Assert.Contains(Modal.Messages, Function(m) m.StartsWith("File format does not match file extension!"))
+        Assert.False(conv.IsDisposed)
+        Assert.Equal(Cursors.Default, conv.Cursor)
+
+        UpdateFile(MakeFile("old.garvidex", GarvidexInput.Replace("v8.0.3", "v7.9")))
+        Assert.Equal(2, Modal.Messages.Where(Function(m) m.StartsWith("File format does not match")).Count())
+        Assert.False(conv.IsDisposed)
+
+        UpdateFile(MakeFile("good.avc", AvcInput))
+        Assert.True(conv.IsDisposed)
+        Assert.True(App.MyProject.Forms.frmAVCConverter.Visible)
+    End Sub
+
+    ' Load rules: the chosen factory file gives the new side's defaults; a factory file of the other series is refused.
+    <Fact>
+    Public Sub FactoryFileIsReadAndMustMatchTheSeries()
+        App.MySettings.Default.UserAccessLevel = 1
+        Dim factory As String = MakeFile("factory.garvidex6", "version= v8.2.5,May 05 2020,8.2" & vbCrLf & "demoMode=1" & vbCrLf & "AimAccunetId=17" & vbCrLf & "flshWrite=1" & vbCrLf)
+        Dim conv = App.MyProject.Forms.frmConverter
+        conv.Show()
+        Modal.Answers.Enqueue(factory)
+        conv.btnBrowseFactory.PerformClick()
+        UpdateFile(MakeFile("lab.avc", AvcInput))
+        Assert.False(conv.IsDisposed)
+        Assert.True(conv.lblFileNotMatch.Visible OrElse conv.tmrFileNotMatchFlasher.Enabled)
+        Assert.Contains(Modal.Messages, Function(m) m.StartsWith("You must have an AVC6 factory file"))
+
+        conv.btnClearFactory.PerformClick()
+        Assert.False(conv.tmrFileNotMatchFlasher.Enabled)
+        UpdateFile(MakeFile("duct.garvidex", GarvidexInput), factory)
+        Assert.True(conv.IsDisposed)
+        Dim garvidex = App.MyProject.Forms.frmGARVIDEXConverter
+        Assert.Equal("v8.2.5", garvidex.tbGARVIDEX6_TransmitterVersion.Text.Trim())
+        Assert.Equal("1", garvidex.tbGARVIDEX6_demoMode.Text)
+        Assert.Equal("17", garvidex.tbGARVIDEX6_AccuNetId.Text)
+        Assert.Equal("Duct 7", garvidex.tbGARVIDEX6_DevTagString.Text)
+    End Sub
+
+    ' Load rules: the old model's values stay under the old model's names.
+    <Fact>
+    Public Sub AvcLoadKeepsOldModelValuesUnderOldNames()
+        App.MyProject.Forms.frmConverter.lboFactoryFile.Items.Clear()
+        TorvaTia.Globals.UserFilePath = MakeFile("lab.avc", AvcInput)
+        TorvaTia.SaveAndLoadFunctions.AVCLoadFile()
+        Assert.Equal("0.7", TorvaTia.AVCVariables.AVC5_aiScale1_SecondaryCal1x)
+        Assert.Equal("0", TorvaTia.AVCVariables.AVC6_aiScale1_SecondaryCal1x)
+        Assert.Equal("1", TorvaTia.AVCVariables.AVC5_EnrgConsAlrmState)
+        Assert.Equal("2", TorvaTia.AVCVariables.AVC5_EnrgConsAlrmEnabled)
+        Assert.Equal("0", TorvaTia.AVCVariables.AVC6_EnrgConsAlrmState)
+        Assert.Equal("60.0", App.MyProject.Forms.frmAVCConverter.tbAVC6_sashDefMaxVertWidthFt.Text)
+    End Sub
+End Class

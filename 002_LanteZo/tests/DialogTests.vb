@@ -1,0 +1,114 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports App = LanteZo.My
+Imports LanteZo
+Imports Xunit
+
+Public Class DialogTests
+    Const PortName As String = "/dev/ttyUSB23"
+
+    ' L5: dialogs opened from the controller dashboard show the device's values, write a change back
+    ' that shows again after a refresh, and give the program's own message for a value it checks.
+    <Fact>
+    Public Sub ControllerDialogsReadWriteAndCheckValues()
+        Using d As New Device("controller.avc6", PortName)
+            Dim main = Connect(d)
+            App.MySettings.Default.CloseWindowAfterUpdate = False
+
+            Dialog(Of frmAVC_Airflow)(Sub() main.AirflowCalibrationToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Assert.Equal(1000, Val(f.txtCh1HighCfm.Text))
+                    Assert.Equal(1500, Val(f.txtSensorPair1FullScaleCfm.Text))
+                    Type(f.txtCh1HighCfm, "1100")
+                    Assert.Equal(Drawing.Color.Yellow, f.txtCh1HighCfm.BackColor)
+                    f.cmdUpdateControllerView.PerformClick()
+                    Assert.Equal(1100, Val(f.txtCh1HighCfm.Text))
+                    Assert.Contains(",1100", CStr(App.MyProject.Forms.frmCommunications.PollData("cfmCal=0", "cfmCal=0")))
+                    Type(f.txtSensorPair1FullScaleCfm, "")
+                    f.cmdUpdateControllerView.PerformClick()
+                    Assert.Contains("AVC Full Scale must be greater than the High CFM Calibration Point", Questions)
+                End Sub)
+
+            Dialog(Of frmAVC_SelectSetpointInput)(Sub() main.AnalogInputToolStripMenuItem1.PerformClick(),
+                Sub(f)
+                    Assert.True(f.rbDryContactInput.Checked)
+                    Assert.True(f.pnlDigitalInputs.Visible)
+                    f.rbAnalogInput.Checked = True
+                    Assert.True(f.pnlAnalogInput.Visible)
+                    Assert.False(f.pnlDigitalInputs.Visible)
+                    f.txtEuLow.Text = "900"
+                    f.txtEuHigh.Text = "100"
+                    f.UpdateController.PerformClick()
+                    Assert.Contains("The Airflow Volume Min Airflow setting must be less than Airflow Volume Max Airflow setting", Questions)
+                End Sub)
+        End Using
+    End Sub
+
+    ' --- helpers: connect as the communications form does, drive a modal dialog, answer question boxes ---
+
+    Shared ReadOnly Questions As New List(Of String)
+    Shared WithEvents Answerer As Timer
+
+    Private Shared Function Connect(d As Device) As frmAVC_Main
+        Modal.Reset()
+        Questions.Clear()
+        If Answerer Is Nothing Then Answerer = New Timer With {.Interval = 100}
+        Answerer.Start()
+        Dim comm = App.MyProject.Forms.frmCommunications
+        comm.Show()
+        Modal.Pump()
+        comm.lbUSBDevices.Items.Add(d.Port)
+        comm.lbUSBDevices.SelectedItem = d.Port
+        comm.cmboComBaud.SelectedItem = "115200"
+        comm.ConnectToDevice()
+        Modal.Pump(1000)
+        Dim main = App.MyProject.Forms.frmAVC_Main
+        Assert.True(main.Visible)
+        Return main
+    End Function
+
+    Private Shared Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each q In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
+            If Not q.Visible Then Continue For
+            Questions.Add(q.lblQuestionBoxQuestion.Text)
+            q.btn1QuestionBox.PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows, then closes it.</summary>
+    Private Shared Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim ran As Boolean = False
+        Dim tick As New Timer With {.Interval = 200}
+        AddHandler tick.Tick,
+            Sub()
+                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                If f Is Nothing Then Return
+                tick.Stop()
+                Try
+                    Modal.Pump()
+                    body(f)
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    ran = True
+                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                End Try
+            End Sub
+        tick.Start()
+        open()
+        Modal.Pump()
+        tick.Dispose()
+        If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
+        Assert.True(ran, GetType(T).Name & " did not open")
+    End Sub
+
+    ''' <summary>Types text into a box as a user would: the box's KeyDown and KeyUp events follow.</summary>
+    Private Shared Sub Type(box As TextBox, text As String)
+        box.Focus()
+        box.Text = text
+        Dim args As New KeyEventArgs(Keys.D0)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {args})
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {args})
+    End Sub
+End Class

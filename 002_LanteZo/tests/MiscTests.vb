@@ -1,0 +1,159 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports App = LanteZo.My
+Imports LanteZo
+Imports Xunit
+
+Public Class MiscTests
+
+    ' L11: the transmitter's hex/dec/bin calculator shows a typed number in the other bases.
+    <Fact>
+    Public Sub HexDecBinCalculatorShowsANumberInEveryBase()
+        Modal.Reset()
+        Dialog(Of FrmHexDecBinCalculator)(Sub() App.MyProject.Forms.frmMain.HexDecBinCalculatorToolStripMenuItem.PerformClick(),
+            Sub(f)
+                Type(f.txtDec, "133")
+                Assert.Equal("85", f.txtHex.Text)
+                Assert.Equal({True, False, True, False, False, False, False, True}, Bits(f))
+                Type(f.txtHex, "2C")
+                Assert.Equal("44", f.txtDec.Text)
+                f.cb0.Checked = True
+                Click(f.cb0)
+                Assert.Equal("45", f.txtDec.Text)
+                Assert.Equal("2D", f.txtHex.Text)
+                Type(f.txtDec, "abc")
+                Assert.Equal("0", f.txtHex.Text)
+                Assert.DoesNotContain(True, Bits(f))
+            End Sub)
+    End Sub
+
+    ' L11: the controller's address-switch calculator sets the switches for a typed address.
+    <Fact>
+    Public Sub AddressSwitchCalculatorShowsTheSwitchesForAnAddress()
+        Modal.Reset()
+        Dialog(Of frmAVC_DecBin)(Sub() App.MyProject.Forms.frmAVC_Main.AddressSwitchSettingsToolStripMenuItem.PerformClick(),
+            Sub(f)
+                Type(f.txtDec, "300")
+                Assert.Equal("12C", f.txtHex.Text)
+                Assert.Equal({False, False, True, True, False, True, False, False}, Bits(f))
+                f.chkZeroBase.Checked = True
+                Assert.Equal("0", f.cb0.Text)
+                f.cmdClear.PerformClick()
+                Assert.Equal("", f.txtDec.Text)
+                Assert.DoesNotContain(True, Bits(f))
+            End Sub)
+    End Sub
+
+    ' L12: About shows the product and version, and leads to the registration form and back.
+    <Fact>
+    Public Sub AboutShowsTheProductAndLeadsToTheRegistrationForm()
+        Modal.Reset()
+        Dim comm = App.MyProject.Forms.frmCommunications
+        Dialog(Of frmAbout)(Sub() comm.AboutToolStripMenuItem.PerformClick(),
+            Sub(f)
+                Assert.Equal(Application.ProductName, f.lblProductName.Text)
+                Assert.StartsWith("Version ", f.lblVersion.Text)
+                Assert.True(f.cmdUserLevels.Visible)
+                Dialog(Of frmSoftwareRegistrationForm1)(Sub() f.cmdProductKeyInfo.PerformClick(),
+                    Sub(r) Assert.True(Val(r.SerNo.Text) > 0))
+                Assert.False(ForceRegistrationForm)
+                Assert.False(f.DisplayProductKeyInfo)
+                Assert.False(comm.IsDisposed)
+            End Sub)
+    End Sub
+
+    ' L12: About's Revisions button shows the revision history.
+    <Fact>
+    Public Sub RevisionsShowTheRevisionHistory()
+        Modal.Reset()
+        Dialog(Of frmAbout)(Sub() App.MyProject.Forms.frmCommunications.AboutToolStripMenuItem.PerformClick(),
+            Sub(f) Dialog(Of frmRevisions)(Sub() f.cmdRevisions.PerformClick(),
+                Sub(r) Assert.StartsWith("Revision History", r.TextBox1.Text)))
+    End Sub
+
+    ' L12: About's User Levels button describes each user-level bit.
+    <Fact>
+    Public Sub UserLevelDescriptionsListTheLevelBits()
+        Modal.Reset()
+        Dialog(Of frmAbout)(Sub() App.MyProject.Forms.frmCommunications.AboutToolStripMenuItem.PerformClick(),
+            Sub(f) Dialog(Of frmUserLevelDescriptions)(Sub() f.cmdUserLevels.PerformClick(),
+                Sub(u) Assert.Contains("0x10000 65536", u.txtUserLevelDescriptions.Text)))
+    End Sub
+
+    ' L12: Help, check for updates, without a deployment says updates are manual.
+    <Fact>
+    Public Sub CheckForUpdatesSaysUpdatesAreManual()
+        Modal.Reset()
+        App.MyProject.Forms.frmMain.CheckForInsightUpdatesToolStripMenuItem.PerformClick()
+        Modal.Pump()
+        Assert.Contains("Updates to this application must be completed manually", Modal.Messages)
+    End Sub
+
+    ' L12: the quick guide is opened from the program's folder; without the file the opening fails.
+    <Fact>
+    Public Sub QuickGuideFailsWhenTheFileIsAbsent()
+        Assert.False(IO.File.Exists(IO.Path.Combine(App.MyProject.Application.Info.DirectoryPath, "QuickGuide.pdf")))
+        Assert.ThrowsAny(Of Exception)(Sub() App.MyProject.Forms.frmCommunications.QuickHelpToolStripMenuItem.PerformClick())
+    End Sub
+
+    ' L12: a Bluetooth scan runs its course and finds no device.
+    <Fact>
+    Public Sub BluetoothScanFindsNoDevice()
+        Modal.Reset()
+        Dim comm = App.MyProject.Forms.frmCommunications
+        comm.Show()
+        Modal.Pump()
+        comm.btnScanForBTDevicesLevel0.PerformClick()
+        Assert.True(comm.pbBluetoothScanProgress.Visible)
+        Dim until As Date = Now.AddSeconds(30)
+        Do While comm.pbBluetoothScanProgress.Visible AndAlso Now < until
+            Modal.Pump(200)
+        Loop
+        Assert.False(comm.pbBluetoothScanProgress.Visible)
+        Assert.True(comm.lbBTDevices.Enabled)
+        Assert.Equal(0, comm.lbBTDevices.Items.Count)
+        Assert.Equal("( 0 )", comm.lblNumberOfUnitsFound.Text)
+    End Sub
+
+    ' --- helpers: drive a modal dialog the program opens, type and click as a user would ---
+
+    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows, then closes it.</summary>
+    Private Shared Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim ran As Boolean = False
+        Dim tick As New Timer With {.Interval = 200}
+        AddHandler tick.Tick,
+            Sub()
+                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                If f Is Nothing Then Return
+                tick.Stop()
+                Try
+                    body(f)
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    ran = True
+                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                End Try
+            End Sub
+        tick.Start()
+        open()
+        Modal.Pump()
+        tick.Dispose()
+        If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
+        Assert.True(ran, GetType(T).Name & " did not open")
+    End Sub
+
+    Private Shared Sub Type(box As TextBox, text As String)
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.D0)})
+    End Sub
+
+    Private Shared Sub Click(box As Control)
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+    End Sub
+
+    Private Shared Function Bits(f As Form) As Boolean()
+        Return Enumerable.Range(0, 8).Select(Function(i) CType(f.Controls.Find("cb" & i, True)(0), CheckBox).Checked).ToArray()
+    End Function
+End Class
