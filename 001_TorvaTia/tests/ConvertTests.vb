@@ -59,6 +59,8 @@ Public Class ConvertTests
 
     Public Sub New()
         Directory.CreateDirectory(dir)
+        ' Mono's file dialogs fall back to the desktop folder when the program's folder is absent.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Modal.Reset()
     End Sub
 
@@ -126,7 +128,8 @@ Public Class ConvertTests
         Assert.Contains("Configuration file updated successfully.", Modal.Messages)
 
         Dim lines = ReadOutput(output)
-        Assert.StartsWith("version= v9.0", lines(0))
+        Assert.StartsWith("version=", lines(0))
+        Assert.Contains("v9.0.0.014,Jan 01 2019,9.0.14", lines(0))
         Assert.Equal("flshWrite=1", lines.Last())
         For Each expected In {"cpuType=7", "macAddr=55", "tagString=Lab 12", "bacDevId=4321", "actCh=2", "maxCfm=800,900",
                               "fArea=1.5", "bacBaud=76800,Hood 3,Fume hood", "vlvId= 1,Supply", "cavSetName=0,Occupied",
@@ -155,7 +158,8 @@ Public Class ConvertTests
 
         Assert.DoesNotContain("version", File.ReadAllLines(output)(0))
         Dim lines = ReadOutput(output)
-        Assert.StartsWith("version= v8.1", lines(0))
+        Assert.StartsWith("version=", lines(0))
+        Assert.Contains("v8.1.0.000,Jan 01 2019,8.1.0", lines(0))
         For Each expected In {"tagString=Duct 7B", "macAddr=42", "bacDevId=1234", "actCh=4", "aoScale=1,10,0.1,0.2,9.8,9.9,0,10",
                               "aoCfg=1,2,3,4", "lfecCut=1,2,3,4,5,6", "lfecOn=1,2,3,4", "lfecOff=5,6,7,8", "adjCfm=1.5,2.5",
                               "cfmCal=0,10,100,50,500", "cfmCal=1,11,110,55,550", "maxCfm=1500,1600", "fArea=2.25",

@@ -2,6 +2,30 @@ Module Mod7_CheckForUpdates
     '10/2/13 new, manual check for updates
 
     Public Sub CheckForUpdatesManualy()
+        If Not IsNetworkDeployed() Then
+            MessageBox.Show("Updates to this application must be completed manually")
+            Return
+        End If
+        CheckForDeployedUpdate()
+    End Sub
+
+    ''' <summary>
+    ''' False also where System.Deployment holds no ApplicationDeployment (Mono): there the type
+    ''' cannot load, so it is only touched in NetworkDeployed and CheckForDeployedUpdate.
+    ''' </summary>
+    Private Function IsNetworkDeployed() As Boolean
+        Try
+            Return NetworkDeployed()
+        Catch ex As TypeLoadException
+            Return False
+        End Try
+    End Function
+
+    Private Function NetworkDeployed() As Boolean
+        Return System.Deployment.Application.ApplicationDeployment.IsNetworkDeployed
+    End Function
+
+    Private Sub CheckForDeployedUpdate()
         ' info stays Nothing only if the check throws, and both handlers return, so it is set by
         ' the time UpdateAvailable is read.
         Dim info As System.Deployment.Application.UpdateCheckInfo = Nothing

@@ -5,10 +5,6 @@ Partial Public Class frmAVC_Main
 
 #Region "Form Events"
 
-    Private Sub frmAVC_Main_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        CaptureVideo()
-    End Sub
-
     Private Sub frmAVC_Main_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         If ForceCloseFromMainUI = False And WindowClosing = False And FirstLoad = False Then
             tmrPollForActiveData.Enabled = True

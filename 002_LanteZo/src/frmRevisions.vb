@@ -4,8 +4,12 @@ Public Class frmRevisions
 
         Me.Location = GetRelativePosition()
 
-        ' This call fills sMBserial, so it must run before the label reads it.
-        Mod3_PublicFunctions.GetComputerMotherdoardSn()
+        ' This call fills sMBserial, so it must run before the label reads it. Without WMI (not on
+        ' Windows) GetObject("WinMgmts:") throws and the serial stays empty.
+        Try
+            Mod3_PublicFunctions.GetComputerMotherdoardSn()
+        Catch ex As Exception
+        End Try
         lblComputerMicroSerialNumber.Text = sMBserial
 
     End Sub

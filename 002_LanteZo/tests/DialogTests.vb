@@ -15,7 +15,7 @@ Public Class DialogTests
             Dim main = Connect(d)
             App.MySettings.Default.CloseWindowAfterUpdate = False
 
-            Dialog(Of frmAVC_Airflow)(Sub() main.AirflowCalibrationToolStripMenuItem.PerformClick(),
+            Dialog(Of frmAVC_Airflow)(Sub() main.AirflowToolStripMenuItem1.PerformClick(),
                 Sub(f)
                     Assert.Equal(1000, Val(f.txtCh1HighCfm.Text))
                     Assert.Equal(1500, Val(f.txtSensorPair1FullScaleCfm.Text))
@@ -29,7 +29,7 @@ Public Class DialogTests
                     Assert.Contains("AVC Full Scale must be greater than the High CFM Calibration Point", Questions)
                 End Sub)
 
-            Dialog(Of frmAVC_SelectSetpointInput)(Sub() main.AnalogInputToolStripMenuItem1.PerformClick(),
+            Dialog(Of frmAVC_SelectSetpointInput)(Sub() main.cmdAirflowSetpointSource.PerformClick(),
                 Sub(f)
                     Assert.True(f.rbDryContactInput.Checked)
                     Assert.True(f.pnlDigitalInputs.Visible)
@@ -41,6 +41,54 @@ Public Class DialogTests
                     f.UpdateController.PerformClick()
                     Assert.Contains("The Airflow Volume Min Airflow setting must be less than Airflow Volume Max Airflow setting", Questions)
                 End Sub)
+            Dialog(Of frmAVC_Alarms)(Sub() main.cmdConfigAlarms.PerformClick(),
+                Sub(f)
+                    Assert.Equal(1200, Val(f.txtFlowAlarmUpperThreshold.Text))
+                    Type(f.txtFlowAlarmUpperThreshold, "1300")
+                    f.cmdUpdateController.PerformClick()
+                    Assert.Contains(",1300,", CStr(App.MyProject.Forms.frmCommunications.PollData("cfmAlrm", "cfmAlrm=")))
+                    f.RefreshToolStripMenuItem.PerformClick()
+                    Assert.Equal(1300, Val(f.txtFlowAlarmUpperThreshold.Text))
+                End Sub)
+            main.tmrPollForActiveData.Enabled = False
+            PollForData = False
+            GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.MyProject.Forms.frmCommunications.btnDisconnect, {EventArgs.Empty})
+            Modal.Pump()
+            main.Hide()
+        End Using
+    End Sub
+
+    ' Rules: airflow entries are held to their ranges as typed; the setpoint-input radio buttons set
+    ' the input units and which sash dimensions can be entered.
+    <Fact>
+    Public Sub EntriesKeepTheirRangesAndRadioButtonsSwitchTheirParts()
+        Using f As New frmAVC_Airflow()
+            Type(f.txtSensor1AmplitudeThreshold, "300")
+            Assert.Equal("255", f.txtSensor1AmplitudeThreshold.Text)
+            Type(f.txtSensor4AmplitudeThreshold, "")
+            Assert.Equal("1", f.txtSensor4AmplitudeThreshold.Text)
+            Type(f.txtSensorPair1CfmAdjust, "-35")
+            Assert.Equal("-20", f.txtSensorPair1CfmAdjust.Text)
+            Type(f.txtSensorPair2CfmAdjust, "25")
+            Assert.Equal("20", f.txtSensorPair2CfmAdjust.Text)
+            Type(f.txtSensorPair2CfmAdjust, "")
+            Assert.Equal("", f.txtSensorPair2CfmAdjust.Text)
+        End Using
+        Using f As New frmAVC_Alarms()
+            f.txtFlowAlarmInDelay.Text = "700"
+            Assert.Equal("600", f.txtFlowAlarmInDelay.Text)
+        End Using
+        Using f As New frmAVC_SelectSetpointInput()
+            f.rbCurrent.Checked = True
+            Assert.Equal("mA", f.lblMinInputUnits.Text)
+            f.rbResitive.Checked = True
+            Assert.Equal("Ohm", f.lblMaxInputUnits.Text)
+            f.rbHorzSash.Checked = True
+            Assert.True(f.gbSashDimensions.Enabled)
+            Assert.False(f.gbVertDim.Enabled)
+            Assert.True(f.gbHorzDim.Enabled)
+            f.rbNoSashInputs.Checked = True
+            Assert.False(f.gbSashDimensions.Enabled)
         End Using
     End Sub
 
@@ -54,14 +102,15 @@ Public Class DialogTests
         Questions.Clear()
         If Answerer Is Nothing Then Answerer = New Timer With {.Interval = 100}
         Answerer.Start()
+        App.MySettings.Default.AcceptUserAgreement = True
+        App.MySettings.Default.SoftwareProductKeysConfirmed = True
+        ForceCloseFromMainUI = False
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Show()
-        Modal.Pump()
-        comm.lbUSBDevices.Items.Add(d.Port)
+        Modal.Pump(2500)
         comm.lbUSBDevices.SelectedItem = d.Port
-        comm.cmboComBaud.SelectedItem = "115200"
-        comm.ConnectToDevice()
-        Modal.Pump(1000)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
+        Modal.Pump(1500)
         Dim main = App.MyProject.Forms.frmAVC_Main
         Assert.True(main.Visible)
         Return main

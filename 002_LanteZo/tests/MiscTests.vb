@@ -44,18 +44,26 @@ Public Class MiscTests
             End Sub)
     End Sub
 
-    ' L12: About shows the product and version, and leads to the registration form and back.
+    ' L12: About shows the product and version, and leads to the registration form and back, which
+    ' gives it the owner and product key of a registered user.
     <Fact>
     Public Sub AboutShowsTheProductAndLeadsToTheRegistrationForm()
         Modal.Reset()
+        App.MySettings.Default.SoftwareProductKeysConfirmed = True
+        App.MySettings.Default.UserEmail = "owner@example.com"
         Dim comm = App.MyProject.Forms.frmCommunications
         Dialog(Of frmAbout)(Sub() comm.AboutToolStripMenuItem.PerformClick(),
             Sub(f)
-                Assert.Equal(Application.ProductName, f.lblProductName.Text)
+                Assert.Equal(GetType(frmAbout).Assembly.GetCustomAttribute(Of AssemblyProductAttribute)().Product, f.lblProductName.Text)
                 Assert.StartsWith("Version ", f.lblVersion.Text)
                 Assert.True(f.cmdUserLevels.Visible)
                 Dialog(Of frmSoftwareRegistrationForm1)(Sub() f.cmdProductKeyInfo.PerformClick(),
-                    Sub(r) Assert.True(Val(r.SerNo.Text) > 0))
+                    Sub(r)
+                        Assert.True(Val(r.SerNo.Text) > 0)
+                        Assert.True(r.UName.ReadOnly)
+                    End Sub)
+                Assert.Equal("owner@example.com", f.lblOwner.Text)
+                Assert.Equal(App.MySettings.Default.SoftwareProductKeys, f.txtDisplaySoftwareKey.Text)
                 Assert.False(ForceRegistrationForm)
                 Assert.False(f.DisplayProductKeyInfo)
                 Assert.False(comm.IsDisposed)
@@ -100,9 +108,13 @@ Public Class MiscTests
     <Fact>
     Public Sub BluetoothScanFindsNoDevice()
         Modal.Reset()
+        App.MySettings.Default.AcceptUserAgreement = True
+        App.MySettings.Default.SoftwareProductKeysConfirmed = True
+        ForceCloseFromMainUI = False
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Show()
-        Modal.Pump()
+        Modal.Pump(2500)
+        Assert.True(comm.btnScanForBTDevicesLevel0.Visible)
         comm.btnScanForBTDevicesLevel0.PerformClick()
         Assert.True(comm.pbBluetoothScanProgress.Visible)
         Dim until As Date = Now.AddSeconds(30)
