@@ -60,7 +60,7 @@ Public Class ConvertTests
     Public Sub New()
         Directory.CreateDirectory(dir)
         ' Mono's file dialogs fall back to the desktop folder when the program's folder is absent.
-        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
+        Directory.CreateDirectory(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "Desktop"))
         Modal.Reset()
     End Sub
 
@@ -113,7 +113,7 @@ Public Class ConvertTests
         Return lines
     End Function
 
-    ' T2: a level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter.
+    ' T2: a level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter (aiScale primary 2y is the factory value).
     <Fact>
     Public Sub AvcFileBecomesAvc6File()
         App.MySettings.Default.UserAccessLevel = 1
@@ -133,10 +133,10 @@ Public Class ConvertTests
         Assert.Equal("flshWrite=1", lines.Last())
         For Each expected In {"cpuType=7", "macAddr=55", "tagString=Lab 12", "bacDevId=4321", "actCh=2", "maxCfm=800,900",
                               "fArea=1.5", "bacBaud=76800,Hood 3,Fume hood", "vlvId= 1,Supply", "cavSetName=0,Occupied",
-                              "flshCnt=12", "eSn=-1", "modelString=AVC6101-0A-400",
-                              "aiScale=1,10,5,0.1,0.2,9.8,9.9,1,0,0,0,0,0.7,0.3,9.5,9.6,0,10"}
+                              "flshCnt=12", "eSn=-1", "modelString=AVC6101-0A-400"}
             Assert.Contains(expected, lines)
         Next
+        Assert.Equal("aiScale=1,10,5,0.1,0.2,9.8,10,1,0,0,0,0,0.7,0.3,9.5,9.6,0,10", lines.First(Function(l) l.StartsWith("aiScale=1")))
         Assert.Contains(lines, Function(l) l.StartsWith("sashDef=5,6,0.5,0.25,3,2.5,1,0,1,100,10,200,20,"))
         Assert.Contains(lines, Function(l) l.StartsWith("EnrgConsAlrm=1,2,3,"))
     End Sub
@@ -198,7 +198,7 @@ Public Class ConvertTests
     <Fact>
     Public Sub FactoryFileIsReadAndMustMatchTheSeries()
         App.MySettings.Default.UserAccessLevel = 1
-        Dim factory As String = MakeFile("factory.garvidex6", "version= v8.2.5,May 05 2020,8.2" & vbCrLf & "demoMode=1" & vbCrLf & "AimAccunetId=17" & vbCrLf & "flshWrite=1" & vbCrLf)
+        Dim factory As String = MakeFile("factory.garvidex6", App.Resources.GARVIDEX6000_Default.Replace("v8.1.0.000", "v8.2.5").Replace("demoMode=0", "demoMode=1").Replace("AimAccunetId=0", "AimAccunetId=17"))
         Dim conv = App.MyProject.Forms.frmConverter
         conv.Show()
         Modal.Answers.Enqueue(factory)

@@ -38,7 +38,7 @@ Public Module Modal
                 f.DialogResult = If(Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is DialogResult, CType(Answers.Dequeue(), DialogResult), DefaultAnswer)
             ElseIf Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is String Then
                 Dim text As String = CStr(Answers.Dequeue())
-                Dim box As Control = If(kind.Contains("FileDialog"), FileNameBox(f), Find(f, Function(c) TypeOf c Is TextBox AndAlso Not CType(c, TextBox).ReadOnly))
+                Dim box As Control = If(kind.Contains("FileDialog") OrElse kind.Contains("CommonDialog"), FileNameBox(f), Find(f, Function(c) TypeOf c Is TextBox AndAlso Not CType(c, TextBox).ReadOnly))
                 If box IsNot Nothing Then box.Text = text
                 Dim ok As Button = CType(Find(f, Function(c) TypeOf c Is Button AndAlso {"OK", "&OK", "Open", "&Open", "Save", "&Save"}.Contains(c.Text)), Button)
                 If ok IsNot Nothing Then ok.PerformClick() Else f.DialogResult = DialogResult.OK
