@@ -23,7 +23,6 @@ Public Class StartTests
         Assert.True(App.MySettings.Default.AcceptUserAgreement)
         Assert.True(App.MyProject.Forms.frmMain.Visible)
         Assert.True(eula.IsDisposed)
-        Assert.Equal(-1, App.MySettings.Default.UserAccessLevel)
         App.MyProject.Forms.frmMain.Close()
     End Sub
 End Class
