@@ -715,7 +715,7 @@ Partial Module SaveAndLoadFunctions
                         .tbAVC6_devAlrmStatus.Text = parts(7)
                         AVCVariables.AVC6_devAlrmStatus = parts(7)
 
-                    ElseIf parts(0).Contains("avSet") Then
+                    ElseIf parts(0).StartsWith("avSet") Then
                         .tbAVC6_avSet1_Mode.Text = parts(1)
                         AVCVariables.AVC6_avSet1_Mode = parts(1)
                     ElseIf parts(0).Contains("lfecCut") Then

@@ -19,7 +19,7 @@ Partial Public Class frmAVCCloner
                                 ' Each box set here raises the shared CheckedChanged handler, so
                                 ' the counter and colours update once for every box that actually
                                 ' changes.
-                                checkbox.Checked = True
+                                checkbox.CheckState = CheckState.Checked
                             End If
                         End If
                     Next
@@ -40,7 +40,7 @@ Partial Public Class frmAVCCloner
                             ' The sender is always cbSelectNone here, so this skips the Select
                             ' None box itself.
                             If checkbox.Name <> sender.Name Then
-                                checkbox.Checked = False
+                                checkbox.CheckState = CheckState.Unchecked
                             End If
                         End If
                     Next

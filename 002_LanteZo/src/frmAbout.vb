@@ -2,8 +2,9 @@ Public Class frmAbout
     Public DisplayProductKeyInfo As Boolean = False
 
     Private Sub frmAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        lblProductName.Text = Application.ProductName
-        lblVersion.Text = "Version " & Application.ProductVersion
+        Dim Program As Reflection.Assembly = GetType(frmAbout).Assembly
+        lblProductName.Text = CType(Attribute.GetCustomAttribute(Program, GetType(Reflection.AssemblyProductAttribute)), Reflection.AssemblyProductAttribute).Product
+        lblVersion.Text = "Version " & CType(Attribute.GetCustomAttribute(Program, GetType(Reflection.AssemblyInformationalVersionAttribute)), Reflection.AssemblyInformationalVersionAttribute).InformationalVersion
         cmdUserLevels.Visible = DisplayHelpFromCommunications
     End Sub
 
