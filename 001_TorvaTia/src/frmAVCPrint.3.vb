@@ -71,7 +71,7 @@ Partial Public Class frmAVCPrint
     ''' <summary>
     ''' Sets which actuator and model option fields show, based on the screen that opened this one,
     ''' then fills in the values. Me.Owner must be set before loading, because reading its Name
-    ''' fails if there is no owner. If the owner's name matches none of the four screens, no values
+    ''' fails if there is no owner. If the owner's name matches none of the six screens, no values
     ''' are loaded.
     ''' </summary>
     Private Sub frmAVCPrint_Load(sender As System.Windows.Forms.Form, e As System.EventArgs) Handles MyBase.Load
@@ -98,13 +98,13 @@ Partial Public Class frmAVCPrint
             End If
             ' Runs after the visibility is set, so values go into a layout that is already final.
             loadConverterValues()
-        ElseIf Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVCInfoViewer" Then
+        ElseIf Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVCInfoViewer" Or Me.Owner.Name = "frmAVR6Viewer" Or Me.Owner.Name = "frmAVR6InfoViewer" Then
             cbAVC6_actuatorType.Visible = False
             tbAVC6_ModelOptions.Visible = False
             Label1581.Visible = False
             Label1580.Visible = False
             Me.tbAVC6_DevModelString.Size = New Point(165, 20)
-            loadViewerValues()
+            If Me.Owner.Name.StartsWith("frmAVR6") Then loadAVR6ViewerValues(frmAVR6Viewer) Else loadViewerValues()
         End If
     End Sub
 

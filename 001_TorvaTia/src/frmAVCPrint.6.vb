@@ -505,4 +505,20 @@ Partial Public Class frmAVCPrint
         End With
     End Sub
 
+    ''' <summary>
+    ''' Copies frmAVR6Viewer's text boxes onto the boxes of the same name here, and the user info
+    ''' boxes, as loadViewerValues does for frmAVCViewer. The AVR6 screen has only part of those
+    ''' fields, so the copy goes by name.
+    ''' </summary>
+    Private Sub loadAVR6ViewerValues(ByVal parent As Control)
+        For Each source As Control In parent.Controls
+            If TypeOf source Is TextBox AndAlso source.Name.StartsWith("tbAVC6_") Then
+                For Each target As Control In Controls.Find(source.Name, True).Concat(Controls.Find("tbUI_" & source.Name.Substring(2), True))
+                    target.Text = source.Text
+                Next
+            End If
+            loadAVR6ViewerValues(source)
+        Next
+    End Sub
+
 End Class

@@ -26,7 +26,7 @@ Partial Public Class frmAVCPrint
 
             End If
 
-        ElseIf Owner.Name = "frmAVCViewer" Then
+        ElseIf Owner.Name = "frmAVCViewer" Or Owner.Name = "frmAVR6Viewer" Then
             lblSPModelNumber.Text = tbAVC6_DevModelString.Text
         End If
 
@@ -144,10 +144,11 @@ Partial Public Class frmAVCPrint
         End Select
 
         ' The stored filter value is the weight of the new reading, so the printout shows its
-        ' complement. A stored 0.2 prints as (1 - 0.2) * 100 = "80%". The arithmetic converts the
-        ' text implicitly, so blank or non-numeric text throws instead of printing 0.
+        ' complement. A stored 0.2 prints as (1 - 0.2) * 100 = "80%". The airflow filter is
+        ' converted implicitly, so blank text throws; the face velocity filter, which an AVR6
+        ' file does not hold, is read with Val.
         lblSPAo1AirflowVolumeFilter.Text = ((1 - tbAVC6_AoCfmFilter.Text) * 100) & "%"
-        lblSPAo1FaceVelocityFilter.Text = ((1 - tbAVC6_AOFvFilter.Text) * 100) & "%"
+        lblSPAo1FaceVelocityFilter.Text = ((1 - Val(tbAVC6_AOFvFilter.Text)) * 100) & "%"
         lblSPAo1SignalType.Text = outputUnitsConvert(tbAVC6_AoCfg1Units.Text)
         lblSPAo1FSOutput.Text = Format(Val(tbAVC6_aoScale1FullScaleOutput.Text), "0")
 
@@ -168,7 +169,7 @@ Partial Public Class frmAVCPrint
         End Select
 
         lblSPAo2AirflowVolumeFilter.Text = ((1 - tbAVC6_AoCfmFilter.Text) * 100) & "%"
-        lblSPAo2FaceVelocityFilter.Text = ((1 - tbAVC6_AOFvFilter.Text) * 100) & "%"
+        lblSPAo2FaceVelocityFilter.Text = ((1 - Val(tbAVC6_AOFvFilter.Text)) * 100) & "%"
         lblSPAo2SignalType.Text = outputUnitsConvert(tbAVC6_AoCfg2Units.Text)
         lblSPAo2FSOutput.Text = Format(Val(tbAVC6_aoScale2FullScaleOutput.Text), "0")
 

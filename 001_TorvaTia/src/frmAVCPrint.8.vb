@@ -40,7 +40,7 @@ Partial Public Class frmAVCPrint
 
             End If
 
-        ElseIf Owner.Name = "frmAVCViewer" Then
+        ElseIf Owner.Name = "frmAVCViewer" Or Owner.Name = "frmAVR6Viewer" Then
 
             lblFHModelNumber.Text = tbAVC6_DevModelString.Text
 

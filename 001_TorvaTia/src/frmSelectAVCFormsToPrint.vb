@@ -29,7 +29,9 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_ID)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
+            ' frmAVCPrint picks its panel by the page's name alone, so the AVR6 screen takes the
+            ' viewer's pages of the same names.
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbIdentification.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_ID)
@@ -87,7 +89,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aiScale1)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAiScale1.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aiScale1)
@@ -106,7 +108,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aiScale2)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAiScale2.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aiScale2)
@@ -125,7 +127,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aiScale3)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAiScale3.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aiScale3)
@@ -144,7 +146,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aiScale4)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAiScale4.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aiScale4)
@@ -163,7 +165,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aoScale1)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAoScale1.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aoScale1)
@@ -182,7 +184,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aoScale2)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAoScale2.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aoScale2)
@@ -201,7 +203,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aoScale3)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAoScale3.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aoScale3)
@@ -220,7 +222,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aoScale4)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAoScale4.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aoScale4)
@@ -239,7 +241,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aoCfg1)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAoCfg1.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aoCfg1)
@@ -258,7 +260,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aoCfg2)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAoCfg2.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aoCfg2)
@@ -277,7 +279,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aoCfg3)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAoCfg3.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aoCfg3)
@@ -296,7 +298,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_aoCfg4)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAoCfg4.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_aoCfg4)
@@ -315,7 +317,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_DI)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbDigitalInput.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_DI)
@@ -334,7 +336,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_EPI)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbEPI.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_EPI)
@@ -357,7 +359,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_vavCfg0)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbVav0.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_vavCfg0)
@@ -376,7 +378,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_vavCfg1)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbVav1.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_vavCfg1)
@@ -395,7 +397,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_vavCfg2)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbVav2.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_vavCfg2)
@@ -414,7 +416,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_vavCfg3)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbVav3.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_vavCfg3)
@@ -433,7 +435,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_cfmAlrm)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbCfmAlrm.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_cfmAlrm)
@@ -452,7 +454,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_devAlrm)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbDevAlrm.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_devAlrm)
@@ -471,7 +473,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_EnrgConsAlrm)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbEnrg.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_EnrgConsAlrm)
@@ -490,7 +492,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_sashDef)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbSashes.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_sashDef)
@@ -509,7 +511,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_LFEC)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbLFEC.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_LFEC)
@@ -528,7 +530,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_Actuator)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbAct.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_Actuator)
@@ -547,7 +549,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_CFMCh1)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbCfmCh1.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_CFMCh1)
@@ -566,7 +568,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_CFMCh2)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbCfmCh2.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_CFMCh2)
@@ -588,7 +590,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_DisplayUnits)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbFlow.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_DisplayUnits)
@@ -607,7 +609,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_BACnet)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbBacNet.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_BACnet)
@@ -629,7 +631,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_FHPurge)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbHood.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_FHPurge)
@@ -652,7 +654,7 @@ Public Class frmSelectAVCFormsToPrint
             Else
                 Globals.pageList.Remove(frmAVCConv.tpAVC6_ControlSettings)
             End If
-        ElseIf (Me.Owner.Name = "frmAVCViewer") Then
+        ElseIf (Me.Owner.Name = "frmAVCViewer" Or Me.Owner.Name = "frmAVR6Viewer") Then
             Dim frmAVCView As frmAVCViewer = frmAVCViewer
             If (cbControl.CheckState = CheckState.Checked) Then
                 Globals.pageList.Add(frmAVCView.tpAVC6_ControlSettings)

@@ -19,16 +19,23 @@ Public Class PrintHelpLevelTests
     End Sub
 
     Private Shared Sub spy_Tick(sender As Object, e As EventArgs) Handles spy.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso f.Visible AndAlso f.Text = "Print" AndAlso f.GetType().FullName.Contains("CommonDialog") Then
+                Dim ok = CType(Modal.Find(f, Function(c) TypeOf c Is Button AndAlso c.Text = "OK"), Button)
+                ok.PerformClick()
+            End If
+        Next
         If onOpen Is Nothing Then Return
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             onOpen(f)
         Next
     End Sub
 
-    Private Shared Function ViewAvc6(level As Integer) As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), "h11-" & Guid.NewGuid().ToString("N") & ".avc6")
-        IO.File.WriteAllLines(file, {"version=v9.0.0.014,Mar 10 2021,v9.0.14", "eSn=7654321", "tagString=FH-LAB-12",
-                                      "modelString=AVC6000-03-AS", "macAddr=12", "avSet=1,10,300", "flshWrite=1"})
+    Private Shared Function ViewAvc6(level As Integer, Optional extension As String = ".avc6") As String
+        Dim file As String = Path.Combine(Path.GetTempPath(), "h11-" & Guid.NewGuid().ToString("N") & extension)
+        Dim given As String() = {"eSn=7654321", "tagString=FH-LAB-12", "modelString=AVC6000-03-AS", "mfrDate=1615334400", "avSet=1,10,300"}
+        IO.File.WriteAllLines(file, TorvaTia.My.Resources.AVC6000_Default.Split(ChrW(13)).Select(
+            Function(l) If(given.FirstOrDefault(Function(g) l.Trim().StartsWith(g.Split("="c)(0) & "=")), l.Trim())))
         App.MySettings.Default.UserAccessLevel = level
         App.MySettings.Default.CloneFile = False
         Dim viewer = App.MyProject.Forms.frmViewer
@@ -46,6 +53,45 @@ Public Class PrintHelpLevelTests
         f.Close()
         Modal.Pump()
         onOpen = Nothing
+    End Sub
+
+    ' T7: the print choices fill frmAVCPrint from the viewer and show it in a print preview.
+    <Fact>
+    Public Sub PrintChoicesShowTheFilledPageInAPreview()
+        Modal.Reset()
+        Seen.Clear()
+        ViewAvc6(1)
+        Dim view = App.MyProject.Forms.frmAVCViewer
+        Assert.True(view.Visible)
+        WhenOpen(Of TorvaTia.frmAVCPrint)(Sub(p) Seen.Add(p.tbAVC6_ElecSerialNumber.Text & "|" & p.tbAVC6_DevTagString.Text & "|" & p.gbIdentification.Location.ToString()))
+        view.tcAVC6.SelectedTab = view.tpAVC6_ID
+        view.CurrentPageToolStripMenuItem.PerformClick()
+        Modal.Pump()
+        Assert.Contains("7654321|FH-LAB-12|{X=10,Y=10}", Seen)
+        Assert.Contains(Modal.Messages, Function(m) m.Contains("Print") OrElse m.Contains("preview"))
+
+        Seen.Clear()
+        Dim summary As String = Nothing
+        WhenOpen(Of TorvaTia.frmAVCPrint)(Sub(p) summary = p.lblFHEsn.Text & p.lblSPEsn.Text)
+        view.ConfigurationSummaryToolStripMenuItem.PerformClick()
+        Modal.Pump()
+        Assert.Contains("7654321", summary)
+        CloseQuietly(view)
+    End Sub
+
+    ' T7 for .avr6 files: the AVR6 viewer's summary and selected pages fill frmAVCPrint from the AVR6 viewer.
+    <Fact>
+    Public Sub Avr6ViewerPrintsTheSummaryWithItsOwnValues()
+        Modal.Reset()
+        ViewAvc6(1, ".avr6")
+        Dim view = App.MyProject.Forms.frmAVR6Viewer
+        Assert.True(view.Visible)
+        Dim summary As New List(Of String)
+        WhenOpen(Of TorvaTia.frmAVCPrint)(Sub(p) summary.Add(p.lblSPEsn.Text & "|" & p.lblSPModelNumber.Text & "|" & p.lblSPDateOfMfg.Text))
+        view.ConfigurationSummaryToolStripMenuItem.PerformClick()
+        Modal.Pump()
+        Assert.Contains("7654321|AVC6000-03-AS|" & TorvaTia.UnixTimestampToDateTime("1615334400"), summary)
+        CloseQuietly(view)
     End Sub
 
     ' T9: help shows the text for the form and level; about opens the revisions.
@@ -84,4 +130,44 @@ Public Class PrintHelpLevelTests
         main.Close()
     End Sub
 
+    ' T10: at level 1 the User Level menu sets the level, and the viewer then lets the user edit nothing.
+    <Fact>
+    Public Sub UserLevelMenuChangesWhatTheViewerLetsTheUserEdit()
+        Modal.Reset()
+        App.MySettings.Default.UserAccessLevel = 1
+        Dim main = App.MyProject.Forms.frmMain
+        main.Show()
+        Assert.True(main.UserLevelToolStripMenuItem.Visible)
+        Modal.Answers.Enqueue("2")
+        main.UserLevelToolStripMenuItem.PerformClick()
+        Assert.Equal(2, App.MySettings.Default.UserAccessLevel)
+        Assert.False(main.UserLevelToolStripMenuItem.Visible)
+        main.Close()
+
+        ViewAvc6(2)
+        Dim view = App.MyProject.Forms.frmAVCViewer
+        Assert.True(view.tbAVC6_DevTagString.ReadOnly)
+        Assert.False(view.btnCreateOutputFile.Visible)
+        CloseQuietly(view)
+    End Sub
+
+    ' Level rules: level 1 may edit everything; level 0 gets the info viewer and scrambled output.
+    <Fact>
+    Public Sub LevelsDecideEditingAndForceScrambledOutputAtZero()
+        Modal.Reset()
+        ViewAvc6(1)
+        Dim view = App.MyProject.Forms.frmAVCViewer
+        Assert.False(view.tbAVC6_DevTagString.ReadOnly)
+        Assert.True(view.btnCreateOutputFile.Visible)
+        Assert.True(view.cbEncryptOutputFile.Visible AndAlso view.cbEncryptOutputFile.Enabled)
+        CloseQuietly(view)
+
+        App.MySettings.Default.EncryptOutputFile = CheckState.Unchecked
+        ViewAvc6(0)
+        Dim info = App.MyProject.Forms.frmAVCInfoViewer
+        Assert.True(info.Visible)
+        Assert.Equal(CheckState.Checked, App.MySettings.Default.EncryptOutputFile)
+        Assert.False(App.MyProject.Forms.frmAVCViewer.cbEncryptOutputFile.Enabled)
+        CloseQuietly(info)
+    End Sub
 End Class

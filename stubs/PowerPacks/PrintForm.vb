@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm: PowerPacks is not served here.
-' It draws the form (Control.DrawToBitmap) into a PrintDocument and, as PrintAction says, shows it in a
+' It draws the form and its controls (their own paint methods) into a PrintDocument and, as PrintAction says, shows it in a
 ' print preview window, sends it to the printer, or writes it to PrintFileName.
 Imports System
 Imports System.ComponentModel
@@ -56,6 +56,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                 Select Case PrintAction
                     Case PrintAction.PrintToPreview
                         Using preview As New PrintPreviewDialog()
+                            preview.Text = "Print preview"
                             preview.Document = document
                             preview.ShowDialog()
                         End Using
@@ -74,7 +75,13 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Shared Function Capture(printForm As Form, printFormOption As PrintOption) As Bitmap
             If printFormOption = PrintOption.FullWindow Then
                 Dim whole As New Bitmap(Math.Max(1, printForm.Width), Math.Max(1, printForm.Height))
-                printForm.DrawToBitmap(whole, New Rectangle(0, 0, whole.Width, whole.Height))
+                Using g As Graphics = Graphics.FromImage(whole)
+                    g.Clear(printForm.BackColor)
+                    Dim client As Point = printForm.PointToScreen(Point.Empty)
+                    For i As Integer = printForm.Controls.Count - 1 To 0 Step -1
+                        If printForm.Controls(i).Visible Then DrawControl(printForm.Controls(i), g, printForm.Controls(i).Location + New Size(client.X - printForm.Left, client.Y - printForm.Top))
+                    Next
+                End Using
                 Return whole
             End If
             Dim area As Size = printForm.ClientSize
@@ -87,19 +94,33 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Using g As Graphics = Graphics.FromImage(picture)
                 g.Clear(printForm.BackColor)
             End Using
-            For i As Integer = printForm.Controls.Count - 1 To 0 Step -1
-                Dim child As Control = printForm.Controls(i)
-                If Not child.Visible OrElse child.Width <= 0 OrElse child.Height <= 0 Then Continue For
-                Dim bounds As New Rectangle(child.Left - offset.X, child.Top - offset.Y, child.Width, child.Height)
-                Using part As New Bitmap(child.Width, child.Height)
-                    child.DrawToBitmap(part, New Rectangle(0, 0, child.Width, child.Height))
-                    Using g As Graphics = Graphics.FromImage(picture)
-                        g.DrawImage(part, bounds)
-                    End Using
-                End Using
-            Next
+            Using g As Graphics = Graphics.FromImage(picture)
+                For i As Integer = printForm.Controls.Count - 1 To 0 Step -1
+                    Dim child As Control = printForm.Controls(i)
+                    If child.Visible Then DrawControl(child, g, New Point(child.Left - offset.X, child.Top - offset.Y))
+                Next
+            End Using
             Return picture
         End Function
+
+        ''' <summary>Paints a control and, beneath it, its children at the given point (Mono's DrawToBitmap leaves the children out).</summary>
+        Private Shared Sub DrawControl(c As Control, g As Graphics, at As Point)
+            If c.Width <= 0 OrElse c.Height <= 0 Then Return
+            Dim state As Drawing2D.GraphicsState = g.Save()
+            g.TranslateTransform(at.X, at.Y)
+            g.IntersectClip(New Rectangle(0, 0, c.Width, c.Height))
+            Dim args As New PaintEventArgs(g, New Rectangle(0, 0, c.Width, c.Height))
+            For Each name As String In {"OnPaintBackground", "OnPaintBackgroundInternal", "OnPaintInternal", "OnPaint"}
+                Dim paint As System.Reflection.MethodInfo = c.GetType().GetMethod(name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public, Nothing, {GetType(PaintEventArgs)}, Nothing)
+                If paint IsNot Nothing Then paint.Invoke(c, {args})
+            Next
+            Dim border As System.Reflection.PropertyInfo = c.GetType().GetProperty("BorderStyle")
+            If border IsNot Nothing AndAlso CInt(border.GetValue(c, Nothing)) <> 0 Then g.DrawRectangle(SystemPens.ControlDark, 0, 0, c.Width - 1, c.Height - 1)
+            For i As Integer = c.Controls.Count - 1 To 0 Step -1
+                If c.Controls(i).Visible Then DrawControl(c.Controls(i), g, c.Controls(i).Location)
+            Next
+            g.Restore(state)
+        End Sub
 
         Private Shared Sub DrawPage(image As Bitmap, e As PrintPageEventArgs)
             Dim box As Rectangle = e.MarginBounds
