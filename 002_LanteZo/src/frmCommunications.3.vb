@@ -98,6 +98,15 @@ Partial Public Class frmCommunications
         If Not (BleUserStatus Or USBUserStatus Or SerialPort1.IsOpen) Then tmrUpdateCommPorts.Start()
     End Sub
 
+    Private Sub frmCommunications_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
+        tmrUpdateCommPorts.Stop()
+    End Sub
+
+    ''' <summary>The logs opened by the logging check boxes (file numbers 1 and 2) are closed.</summary>
+    Private Sub frmCommunications_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        FileClose(1, 2)
+    End Sub
+
     Private Sub frmCommunications_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         tmrSerialReceive.Enabled = False
         If SerialPort1.IsOpen Then SerialPort1.Close()

@@ -123,7 +123,7 @@ Partial Public Class frmCommunications
             CommunicationsColor = CommunicationsNormalColor
             Return txtReceived.Text
 
-        ElseIf Not (SerialPort1.IsOpen = True And USBUserStatus = True) Or ((connectedDevice.Mode <> BLELibrary.BLEConnectionMode.Paired) And (BleUserStatus = True)) Then
+        ElseIf Not (SerialPort1.IsOpen = True And USBUserStatus = True) OrElse ((connectedDevice.Mode <> BLELibrary.BLEConnectionMode.Paired) And (BleUserStatus = True)) Then
             frmMain.tssl1CommStatus.BackColor = Color.Ivory
             ' Polling is stopped before the port is closed, so no loop writes to a closed port.
             ForceCloseFromMainUI = True 'turn off polling loops 

@@ -352,26 +352,24 @@ Partial Public Class frmCommunications
 
 
             If cb1.Checked = True Then
-                ' Keys 1 to 4 pass the button itself here, but the click handlers pass only its
-                ' Text.
-                CallButtomCommand(btnSoftKey1)
+                CallButtomCommand(btnSoftKey1.Text)
 
             End If
 
             If cb2.Checked = True Then
-                CallButtomCommand(btnSoftKey2)
+                CallButtomCommand(btnSoftKey2.Text)
 
             End If
 
 
             If cb3.Checked = True Then
-                CallButtomCommand(btnSoftkey3)
+                CallButtomCommand(btnSoftkey3.Text)
 
             End If
 
 
             If cb4.Checked = True Then
-                CallButtomCommand(btnSoftKey4)
+                CallButtomCommand(btnSoftKey4.Text)
 
             End If
             ' Key 5 repeats the btnSoftKey5_Click logic inline instead of calling that handler.

@@ -341,7 +341,7 @@ Partial Public Class frmCommunications
             pnlCommForm.Enabled = True
             Exit Sub
         Else
-            openMessageForm("No Device Found On " & cmboComPort.Text, PublicMessageOptions.CRITICAL, InputData)
+            openMessageForm("No Device Found On " & lbUSBDevices.Text, PublicMessageOptions.CRITICAL, InputData)
             cmboComPort.Text = Nothing
             cmboComPort.Text = Nothing
             gbCommandButtons.Enabled = False

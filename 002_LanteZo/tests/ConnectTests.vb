@@ -5,13 +5,14 @@ Imports LanteZo
 Imports Xunit
 
 Public Class ConnectTests
-    Private Const Port As String = "/dev/ttyUSB21"
+    Private Const Port As String = "/dev/ttyUSB31"
 
     Private Shared Function OpenCommunications() As frmCommunications
         App.MySettings.Default.AcceptUserAgreement = True
         App.MySettings.Default.SoftwareProductKeysConfirmed = True
         ForceCloseFromMainUI = False
         Dim comm = App.MyProject.Forms.frmCommunications
+        comm.Hide()
         comm.Show()
         Modal.Pump(2500)
         comm.Activate()
@@ -128,4 +129,91 @@ Public Class ConnectTests
             Disconnect(comm)
         End Using
     End Sub
+
+    ' Rules: no reply to the identification gets "No Device Found" and no dashboard (a pty with nothing answering).
+    <Fact>
+    Public Sub NoReplyIsReportedAsNoDeviceFound()
+        Const Silent As String = "/dev/ttyUSB32"
+        Dim socat As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Silent & " pty,raw,echo=0") With {.UseShellExecute = False})
+        Try
+            For i As Integer = 1 To 50
+                If IO.File.Exists(Silent) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Modal.Reset()
+            App.MyProject.Forms.frmCommunications.USBUserStatus = False
+            Dim comm = OpenCommunications()
+            comm.chkShowAllComm.Checked = False
+            Questions.Clear()
+            QuestionWatch.Start()
+            comm.lbUSBDevices.SelectedItem = Silent
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
+            Modal.Pump(1000)
+            QuestionWatch.Stop()
+            Assert.Contains(Questions, Function(m) m.Contains("No Device Found On " & Silent))
+            Assert.True(comm.Visible)
+            Disconnect(comm)
+        Finally
+            socat.Kill()
+        End Try
+    End Sub
+
+    ' Rules: ticked soft keys are sent again on each tick of the pull timer.
+    <Fact>
+    Public Sub TickedSoftKeysRepeatOnThePullTimer()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Modal.Reset()
+            Dim comm = OpenCommunications()
+            comm.chkShowAllComm.Checked = True
+            comm.USBUserStatus = False
+            DoubleClickPort(comm)
+            comm.btnSoftKey2.Text = "cpuId"
+            comm.cb2.Checked = True
+            PollForData = True
+            comm.chkPull.Checked = True
+            Modal.Pump(300)
+            d.SetValues("cpuId=0000BEEF")
+            Modal.Pump(1500)
+            comm.chkPull.Checked = False
+            comm.cb2.Checked = False
+            Assert.Equal("cpuId=0000BEEF", comm.txtReceived.Text)
+            comm.chkShowAllComm.Checked = False
+            Disconnect(comm)
+        End Using
+    End Sub
+
+    ' Rules: the logging check boxes write the traffic to SendRecieveData.txt and receive errors to SendRecieveErrorLog.txt.
+    <Fact>
+    Public Sub LoggingCheckBoxesWriteTheirFiles()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Modal.Reset()
+            Dim comm = OpenCommunications()
+            comm.chkShowAllComm.Checked = True
+            comm.USBUserStatus = False
+            DoubleClickPort(comm)
+            comm.chkLogTxRequests.Checked = True
+            comm.chkLogRx.Checked = True
+            comm.chkLogRxErrors.Checked = True
+            comm.txtSend.Text = "cpuId="
+            comm.btnSend.PerformClick()
+            comm.txtSend.Text = "noSuchKey="
+            comm.btnSend.PerformClick()
+            Modal.Pump(500)
+            comm.chkLogTxRequests.Checked = False
+            comm.chkLogRx.Checked = False
+            comm.chkLogRxErrors.Checked = False
+            Dim data As String = ReadShared(IO.Path.Combine(Application.UserAppDataPath, "SendRecieveData.txt"))
+            Assert.Contains("_cpuId=" & vbCrLf & "cpuId=5C21A0F7", data)
+            Dim errors As String = ReadShared(IO.Path.Combine(Application.UserAppDataPath, "SendRecieveErrorLog.txt"))
+            Assert.Contains("_Command: noSuchKey=, Response: Unknown Command/Key: noSuchKey=", errors)
+            comm.chkShowAllComm.Checked = False
+            Disconnect(comm)
+        End Using
+    End Sub
+
+    Private Shared Function ReadShared(file As String) As String
+        Using r As New IO.StreamReader(New IO.FileStream(file, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite))
+            Return r.ReadToEnd()
+        End Using
+    End Function
 End Class
