@@ -91,7 +91,7 @@ Module Mod1_PublicVars
     Friend Const AVC6000 As String = "AVC6000"
 
     Public FlashCount As Integer
-    Public MaxFlashWrites As Integer
+    Public MaxFlashWrites As Integer = 9999
     Public TotalWaitSeconds As Integer
     Public SleepX As Integer
     Public OffLineMode As Boolean
@@ -326,7 +326,7 @@ Module Mod1_PublicVars
     ''' <summary>
     ''' Nothing until a List is created and assigned. Adding to it before then throws.
     ''' </summary>
-    Public saveArray As List(Of String)
+    Public saveArray As New List(Of String)
     Public saveString As String
 
     Public GARVIDEXFirmwareLevelTest As String

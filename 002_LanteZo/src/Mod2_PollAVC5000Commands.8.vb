@@ -8,7 +8,7 @@ Imports System.IO.Ports
 Partial Module Mod2_PollAVC5000Commands
     
     ''' <summary>
-    ''' This polls valve identifier 1 and stores the first field of the reply in AVC5_vlvId1.
+    ''' This polls valve identifier 1 and stores the identifier field of the reply in AVC5_vlvId1.
     ''' </summary>
     Public Sub AVC5_vlvId_1()
         Try
@@ -41,10 +41,9 @@ Partial Module Mod2_PollAVC5000Commands
                 ResponseString = Trim(ResponseString(1))
                 Dim sep As Char = ","c
                 ' For a trimmed value of "x,y", ci is {"x","y"}. Without a comma, ci has one
-                ' element, so ci(1) in the sibling routines throws.
+                ' element, so ci(1) throws.
                 Dim ci() As String = ResponseString.Split(sep)
-                ' This routine keeps ci(0), the first field. The other routines keep ci(1).
-                AVC5_vlvId1 = ci(0)
+                AVC5_vlvId1 = ci(1)
             End If
         
         Catch ex As Exception

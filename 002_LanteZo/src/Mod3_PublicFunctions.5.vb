@@ -23,7 +23,7 @@ Partial Module Mod3_PublicFunctions
                 FileClose(1)
             End If
 
-            Dim processToCheck As String = "AccuValve Config Utility"
+            Dim processToCheck As String = "TorvaTia"
             Dim maxTime As Date = Date.Now
             Dim processId As Integer = 0
             ' Records the IDs of instances already running, so the one started below can be told
@@ -84,7 +84,7 @@ Partial Module Mod3_PublicFunctions
             For Each subdirectory In _di.GetDirectories()
                 Call findConfigUtilityFilePath(subdirectory.FullName)
             Next
-            For Each imgs In From f In _di.GetFiles("*", SearchOption.AllDirectories) Where f.Name = "AccuValve Config Utility.exe"
+            For Each imgs In From f In _di.GetFiles("*", SearchOption.AllDirectories) Where f.Name = "TorvaTia.exe"
                 Return imgs.FullName
             Next
         Else

@@ -23,6 +23,10 @@ Public Class frmAVC_AoConfig
         RefreshScreenData()
     End Sub
 
+    Protected Overrides Sub OnLostFocus(e As EventArgs)
+        If Visible Then MyBase.OnLostFocus(e)
+    End Sub
+
     Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CloseToolStripMenuItem.Click
         Close()
     End Sub

@@ -302,24 +302,18 @@ SkipUpdate50:
             ' Checking sash or valve % open writes "100" into the box, and doing this earlier
             ' would let that default overwrite the device value. This block also runs when the Try
             ' above failed.
-            cmboAnalogOutput1Mode.SelectedItem = Val(AVC5_AoCfg1)
             txtAnalogOutput1FullScaleOutput.Text = ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput)
         ElseIf aoDataSource1Temp = 2 Then
 
-            cmboAnalogOutput1Mode.SelectedItem = Val(AVC5_AoCfg1)
             txtAnalogOutput1FullScaleOutput.Text = ConvertFpmToUiVelUnits(AVC5_aoScale1FullScaleOutput)
         Else
-            cmboAnalogOutput1Mode.SelectedItem = Val(AVC5_AoCfg1)
             txtAnalogOutput1FullScaleOutput.Text = AVC5_aoScale1FullScaleOutput
         End If
         If aoDataSource2Temp = 1 Then
-            cmboAnalogOutput2Mode.SelectedItem = Val(AVC5_AoCfg2)
             txtAnalogOutput2FullScaleOutput.Text = ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput)
         ElseIf aoDataSource2Temp = 2 Then
-            cmboAnalogOutput2Mode.SelectedItem = Val(AVC5_AoCfg2)
             txtAnalogOutput2FullScaleOutput.Text = ConvertFpmToUiVelUnits(AVC5_aoScale2FullScaleOutput)
         Else
-            cmboAnalogOutput2Mode.SelectedItem = Val(AVC5_AoCfg2)
             txtAnalogOutput2FullScaleOutput.Text = AVC5_aoScale2FullScaleOutput
         End If
 
@@ -982,34 +976,34 @@ SkipUpdate50:
                     ' Manual mode rereads the configuration to get the current manual value.
                     AVC5_AoCfg_2()
                     Call WaitTicker(10)
-                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_AoCfg2UserSetting), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2Mode.SelectedItem)
+                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_AoCfg2UserSetting), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2ModeInEnglish.SelectedItem)
 
                 Case "1"
                     AVC5_flow()
                     Call WaitTicker(10)
-                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_flowValue), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2Mode.SelectedItem)
+                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_flowValue), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2ModeInEnglish.SelectedItem)
 
                 Case "2"
                     ' Face velocity and sash % open both come from the same PID flow read.
                     AVC5pidFlow()
                     Call WaitTicker(10)
-                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_pidFlowFv2), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2Mode.SelectedItem)
+                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_pidFlowFv2), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2ModeInEnglish.SelectedItem)
 
                 Case "3"
                     AVC5pidFlow()
                     Call WaitTicker(10)
-                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_pidFlowSahaOpenPercent), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2Mode.SelectedItem)
+                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_pidFlowSahaOpenPercent), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2ModeInEnglish.SelectedItem)
 
                 Case "4"
                     AVC5_AiPoll_4()
                     Call WaitTicker(10)
-                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5AiPoll4_Scaled), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2Mode.SelectedItem)
+                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5AiPoll4_Scaled), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2ModeInEnglish.SelectedItem)
 
                 Case "5"
 
                     AimSum()
                     Call WaitTicker(10)
-                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AccuNetTotalFlowCfm), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2Mode.SelectedItem)
+                    lblActiveOutput2.Text = CalcActiveOutput(ConvertCfmToUiUnits(AccuNetTotalFlowCfm), ConvertCfmToUiUnits(AVC5_aoScale2FullScaleOutput), cmboAnalogOutput2ModeInEnglish.SelectedItem)
 
             End Select
         ElseIf gbAnalogOut1.Visible Then
@@ -1018,33 +1012,33 @@ SkipUpdate50:
                 Case "0"
                     AVC5_AoCfg_1()
                     Call WaitTicker(10)
-                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_AoCfg1UserSetting), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1Mode.SelectedItem)
+                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_AoCfg1UserSetting), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1ModeInEnglish.SelectedItem)
 
                 Case "1"
                     AVC5_flow()
                     Call WaitTicker(10)
-                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_flowValue), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1Mode.SelectedItem)
+                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_flowValue), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1ModeInEnglish.SelectedItem)
 
                 Case "2"
                     AVC5pidFlow()
                     Call WaitTicker(10)
-                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_pidFlowFv2), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1Mode.SelectedItem)
+                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_pidFlowFv2), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1ModeInEnglish.SelectedItem)
 
                 Case "3"
                     AVC5pidFlow()
                     Call WaitTicker(10)
-                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_pidFlowSahaOpenPercent), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1Mode.SelectedItem)
+                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5_pidFlowSahaOpenPercent), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1ModeInEnglish.SelectedItem)
 
                 Case "4"
                     AVC5_AiPoll_4()
                     Call WaitTicker(10)
-                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5AiPoll4_Scaled), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1Mode.SelectedItem)
+                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AVC5AiPoll4_Scaled), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1ModeInEnglish.SelectedItem)
 
                 Case "5"
 
                     AimSum()
                     Call WaitTicker(10)
-                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AccuNetTotalFlowCfm), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1Mode.SelectedItem)
+                    lblActiveOutput1.Text = CalcActiveOutput(ConvertCfmToUiUnits(AccuNetTotalFlowCfm), ConvertCfmToUiUnits(AVC5_aoScale1FullScaleOutput), cmboAnalogOutput1ModeInEnglish.SelectedItem)
 
             End Select
         End If

@@ -13,6 +13,7 @@ Public Class frmAVC_ConfigureControlSetpoints
             Borrow(.gbSetpointsAlarms, pnlHost, 4, 4, True)
             Borrow(.cmdUpdateScreen, Me, ClientSize.Width - 320, ClientSize.Height - 58, False)
             Borrow(.cmdUpdateControllerAo, Me, ClientSize.Width - 160, ClientSize.Height - 58, False)
+            If Not .SelectSetpointOpen Then .RefreshScreen.PerformClick()
         End With
     End Sub
 

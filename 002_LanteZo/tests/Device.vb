@@ -11,7 +11,7 @@ Public Class Device
 
     Public Sub New(sample As String, port As String)
         Dim stubs As String = If(Environment.GetEnvironmentVariable("DEVICE_STUB"), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "stubs", "Device"))
-        ConfigFile = Path.Combine(Path.GetTempPath(), Path.GetFileNameWithoutExtension(port) & "-" & sample)
+        ConfigFile = Path.Combine(Path.GetTempPath(), Path.GetFileNameWithoutExtension(port) & "-" & Process.GetCurrentProcess().Id & "-" & sample)
         File.Copy(Path.Combine(stubs, sample), ConfigFile, True)
         Me.Port = port
         Dim start As New ProcessStartInfo("sh", """" & Path.Combine(stubs, "start-device.sh") & """ """ & ConfigFile & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True}

@@ -5,7 +5,7 @@ Imports LanteZo
 Imports Xunit
 
 Public Class DialogTests
-    Const PortName As String = "/dev/ttyUSB23"
+    Const PortName As String = "/dev/ttyUSB35"
 
     ' L5: dialogs opened from the controller dashboard show the device's values, write a change back
     ' that shows again after a refresh, and give the program's own message for a value it checks.
@@ -50,6 +50,58 @@ Public Class DialogTests
                     f.RefreshToolStripMenuItem.PerformClick()
                     Assert.Equal(1300, Val(f.txtFlowAlarmUpperThreshold.Text))
                 End Sub)
+            main.ResetGaugesToolStripMenuItem.PerformClick()
+            Dialog(Of frmAVC_AoConfig)(Sub() main.cmdAirflowOutputConfig.PerformClick(),
+                Sub(f)
+                    Assert.Equal("CFM", f.Label16.Text)
+                    Assert.False(f.PanelAoConfigConfigParms1.Visible)
+                End Sub)
+            Assert.True(PollForData)
+            Dialog(Of frmAVC_AoConfig)(Sub() main.cmdAnalogOutput1Config.PerformClick(),
+                Sub(f)
+                    WaitFor(Function() f.txtAnalogOutput1FullScaleOutput.Text = "1200")
+                    Assert.Equal("4-20mA", f.cmboAnalogOutput1ModeInEnglish.Text)
+                    WaitFor(Function() f.lblActiveOutput1.Text.EndsWith(" mA"))
+                    Assert.Equal("4.00 mA", f.lblActiveOutput1.Text)
+                    Type(f.txtAnalogOutput1FullScaleOutput, "1300")
+                    f.cmdUpdateController.PerformClick()
+                    f.tmrActiveOutput.Stop()
+                    Assert.Contains("aoScale=1,1300,", CStr(App.MyProject.Forms.frmCommunications.PollData("aoScale", "aoScale=1")))
+                    f.RefreshScreenToolStripMenuItem.PerformClick()
+                    Assert.Equal("1300", f.txtAnalogOutput1FullScaleOutput.Text)
+                End Sub)
+            Dialog(Of frmAVC_CfmAdjust)(Sub() main.VolumeMeasurementAdjustToolStripMenuItem1.PerformClick(),
+                Sub(f)
+                    Assert.Equal("5", f.txtCfmAdjust.Text)
+                    Type(f.txtCfmAdjust, "7")
+                    f.cmdUpdateController.PerformClick()
+                    Assert.Contains("adjCfm=.07,.05", CStr(App.MyProject.Forms.frmCommunications.PollData("adjCfm", "adjCfm=")))
+                    Assert.Equal("7", f.txtCfmAdjust.Text)
+                End Sub)
+            Dialog(Of frmAVC_Identification)(Sub() main.ControllerIdentificationToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Assert.Equal("VLV-A101", f.txtValve1Id.Text)
+                    Assert.Equal("FH-101", f.txtTagName.Text)
+                    Type(f.txtValve1Id, "VLV-C101")
+                    f.cmdUpdateController.PerformClick()
+                    Assert.Equal("vlvId=1,VLV-C101", CStr(App.MyProject.Forms.frmCommunications.PollData("vlvId", "vlvId=1")))
+                    f.RefreshToolStripMenuItem.PerformClick()
+                    Assert.Equal("VLV-C101", f.txtValve1Id.Text)
+                End Sub)
+            Dialog(Of frmAVC_System)(Sub() main.SystemUtilitiesToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Questions.Clear()
+                    f.cmdSaveAllParms.PerformClick()
+                    Modal.Pump(500)
+                    Assert.Equal({"Save Controller Memory to Flash", "Controller Memory Saved to Flash"}, Questions)
+                    Assert.Equal("flshCnt=28", CStr(App.MyProject.Forms.frmCommunications.PollData("flshCnt", "flshCnt=")))
+                End Sub)
+            Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    WaitFor(Function() f.chkAcPowerAttached.Checked)
+                    Assert.True(f.chkUSBPowerSelected.Checked)
+                    Assert.True(f.chkAcPowerAttached.Checked)
+                End Sub)
             main.tmrPollForActiveData.Enabled = False
             PollForData = False
             GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.MyProject.Forms.frmCommunications.btnDisconnect, {EventArgs.Empty})
@@ -58,8 +110,8 @@ Public Class DialogTests
         End Using
     End Sub
 
-    ' Rules: airflow entries are held to their ranges as typed; the setpoint-input radio buttons set
-    ' the input units and which sash dimensions can be entered.
+    ' Rules: airflow entries and the PID output limits are held to their ranges as typed; the
+    ' setpoint-input radio buttons set the input units and which sash dimensions can be entered.
     <Fact>
     Public Sub EntriesKeepTheirRangesAndRadioButtonsSwitchTheirParts()
         Using f As New frmAVC_Airflow()
@@ -77,6 +129,19 @@ Public Class DialogTests
         Using f As New frmAVC_Alarms()
             f.txtFlowAlarmInDelay.Text = "700"
             Assert.Equal("600", f.txtFlowAlarmInDelay.Text)
+        End Using
+        Using f As New frmAVC_PIDControlInput()
+            f.txtUpperLimit.Text = "90"
+            f.txtLowerLimit.Text = "95"
+            Validate(f.txtLowerLimit)
+            Assert.Equal("89", f.txtLowerLimit.Text)
+            f.txtUpperLimit.Text = "120"
+            Validate(f.txtUpperLimit)
+            Assert.Equal("100", f.txtUpperLimit.Text)
+            f.txtUpperLimit.Text = "40"
+            f.txtLowerLimit.Text = "50"
+            Validate(f.txtUpperLimit)
+            Assert.Equal("51", f.txtUpperLimit.Text)
         End Using
         Using f As New frmAVC_SelectSetpointInput()
             f.rbCurrent.Checked = True
@@ -124,7 +189,7 @@ Public Class DialogTests
         Next
     End Sub
 
-    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows, then closes it.</summary>
+    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows and no wait of the program is under way (its Load has ended), then closes it.</summary>
     Private Shared Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
         Dim failure As Exception = Nothing
         Dim ran As Boolean = False
@@ -132,7 +197,7 @@ Public Class DialogTests
         AddHandler tick.Tick,
             Sub()
                 Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                If f Is Nothing Then Return
+                If f Is Nothing OrElse New StackTrace().ToString().Contains("WaitTicker") Then Return
                 tick.Stop()
                 Try
                     Modal.Pump()
@@ -150,6 +215,17 @@ Public Class DialogTests
         tick.Dispose()
         If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
         Assert.True(ran, GetType(T).Name & " did not open")
+    End Sub
+
+    Private Shared Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = Now.AddSeconds(10)
+        While Not condition() AndAlso Now < until
+            Modal.Pump(100)
+        End While
+    End Sub
+
+    Private Shared Sub Validate(box As TextBox)
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New System.ComponentModel.CancelEventArgs()})
     End Sub
 
     ''' <summary>Types text into a box as a user would: the box's KeyDown and KeyUp events follow.</summary>
