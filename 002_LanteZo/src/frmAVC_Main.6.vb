@@ -516,44 +516,44 @@ Partial Public Class frmAVC_Main
             rot2 = Nothing
         End If
         If MediaControl1 IsNot Nothing Then
-            Marshal.ReleaseComObject(MediaControl1)
+            If Marshal.IsComObject(MediaControl1) Then Marshal.ReleaseComObject(MediaControl1)
             MediaControl1 = Nothing
         End If
         If MediaEventEx1 IsNot Nothing Then
-            Marshal.ReleaseComObject(MediaEventEx1)
+            If Marshal.IsComObject(MediaEventEx1) Then Marshal.ReleaseComObject(MediaEventEx1)
             MediaEventEx1 = Nothing
         End If
         If VideoWindow1 IsNot Nothing Then
-            Marshal.ReleaseComObject(VideoWindow1)
+            If Marshal.IsComObject(VideoWindow1) Then Marshal.ReleaseComObject(VideoWindow1)
             VideoWindow1 = Nothing
         End If
         If GraphBuilder1 IsNot Nothing Then
-            Marshal.ReleaseComObject(GraphBuilder1)
+            If Marshal.IsComObject(GraphBuilder1) Then Marshal.ReleaseComObject(GraphBuilder1)
             GraphBuilder1 = Nothing
         End If
         If CaptureGraphBuilder1 IsNot Nothing Then
-            Marshal.ReleaseComObject(CaptureGraphBuilder1)
+            If Marshal.IsComObject(CaptureGraphBuilder1) Then Marshal.ReleaseComObject(CaptureGraphBuilder1)
             CaptureGraphBuilder1 = Nothing
         End If
 
         If MediaControl2 IsNot Nothing Then
-            Marshal.ReleaseComObject(MediaControl2)
+            If Marshal.IsComObject(MediaControl2) Then Marshal.ReleaseComObject(MediaControl2)
             MediaControl2 = Nothing
         End If
         If MediaEventEx2 IsNot Nothing Then
-            Marshal.ReleaseComObject(MediaEventEx2)
+            If Marshal.IsComObject(MediaEventEx2) Then Marshal.ReleaseComObject(MediaEventEx2)
             MediaEventEx2 = Nothing
         End If
         If VideoWindow2 IsNot Nothing Then
-            Marshal.ReleaseComObject(VideoWindow2)
+            If Marshal.IsComObject(VideoWindow2) Then Marshal.ReleaseComObject(VideoWindow2)
             VideoWindow2 = Nothing
         End If
         If GraphBuilder1 IsNot Nothing Then
-            Marshal.ReleaseComObject(GraphBuilder2)
+            If Marshal.IsComObject(GraphBuilder2) Then Marshal.ReleaseComObject(GraphBuilder2)
             GraphBuilder2 = Nothing
         End If
         If CaptureGraphBuilder2 IsNot Nothing Then
-            Marshal.ReleaseComObject(CaptureGraphBuilder2)
+            If Marshal.IsComObject(CaptureGraphBuilder2) Then Marshal.ReleaseComObject(CaptureGraphBuilder2)
             CaptureGraphBuilder2 = Nothing
         End If
     End Sub

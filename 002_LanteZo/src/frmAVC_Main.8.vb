@@ -13,6 +13,10 @@ Partial Public Class frmAVC_Main
         End If
     End Sub
 
+    Private Sub frmAVC_Main_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        CaptureVideo()
+    End Sub
+
     Private Sub frmAVC_Main_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
         If My.Settings.UserDashboard = False And DashboardConfigurationChanged Then SaveDashboard()
     End Sub
@@ -414,6 +418,14 @@ Partial Public Class frmAVC_Main
     Private Sub SupressMessagesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SupressMessagesToolStripMenuItem.Click
         frmCommunications.chkDebugMode.CheckState = SupressMessagesToolStripMenuItem.CheckState
         DebugModeFlag = SupressMessagesToolStripMenuItem.CheckState
+    End Sub
+
+    Private Sub tscbCommPortSelect_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tscbCommPortSelect.SelectedIndexChanged
+        frmCommunications.lbUSBDevices.SelectedItem = tscbCommPortSelect.SelectedItem
+    End Sub
+
+    Private Sub tsbConnect_Click(sender As Object, e As EventArgs) Handles tsbConnect.Click
+        OpenCommPort()
     End Sub
 
 #End Region

@@ -1,6 +1,6 @@
-' Stand-in for DirectShowLib (DirectShow is Windows COM only). No video input device is found, and
-' the COM filter graph classes cannot be created here: their constructors fail with "class not
-' registered", as on a system without DirectShow.
+' Stand-in for DirectShowLib (DirectShow is Windows COM only). No video input device is found; the
+' filter graph and capture graph builder can be made and driven, but with no capture filter they
+' show nothing.
 Imports System.Runtime.InteropServices
 Imports System.Runtime.InteropServices.ComTypes
 
@@ -18,16 +18,12 @@ Namespace DirectShowLib
             Select Case hr
                 Case 0
                     Return "No error."
-                Case REGDB_E_CLASSNOTREG
-                    Return "Class not registered: DirectShow is not available on this system."
                 Case Is > 0
                     Return "Success code 0x" & hr.ToString("X8") & "."
                 Case Else
                     Return "Error 0x" & hr.ToString("X8") & "."
             End Select
         End Function
-
-        Friend Const REGDB_E_CLASSNOTREG As Integer = &H80040154
     End Class
 
     Public NotInheritable Class FilterCategory
@@ -119,15 +115,84 @@ Namespace DirectShowLib
     End Interface
 
     Public Class FilterGraph
-        Public Sub New()
-            Throw New COMException(DsError.GetErrorText(DsError.REGDB_E_CLASSNOTREG), DsError.REGDB_E_CLASSNOTREG)
-        End Sub
+        Implements IGraphBuilder, IMediaControl, IMediaEventEx, IVideoWindow
+
+        Private ReadOnly filters As New List(Of IBaseFilter)
+
+        Public Function AddFilter(ByVal filter As IBaseFilter, ByVal name As String) As Integer Implements IFilterGraph.AddFilter
+            If filter Is Nothing Then Return E_POINTER
+            filters.Add(filter)
+            Return 0
+        End Function
+
+        Friend Function HasFilter(ByVal filter As IBaseFilter) As Boolean
+            Return filters.Contains(filter)
+        End Function
+
+        Public Function Run() As Integer Implements IMediaControl.Run
+            Return 0
+        End Function
+
+        Public Function [Stop]() As Integer Implements IMediaControl.Stop
+            Return 0
+        End Function
+
+        Public Function StopWhenReady() As Integer Implements IMediaControl.StopWhenReady
+            Return 0
+        End Function
+
+        Public Function SetNotifyWindow(ByVal hwnd As IntPtr, ByVal msg As Integer, ByVal instanceData As IntPtr) As Integer Implements IMediaEventEx.SetNotifyWindow
+            Return 0
+        End Function
+
+        Public Function GetEvent(ByRef code As EventCode, ByRef param1 As Integer, ByRef param2 As Integer, ByVal timeout As Integer) As Integer Implements IMediaEventEx.GetEvent
+            Return E_ABORT
+        End Function
+
+        Public Function FreeEventParams(ByVal code As EventCode, ByVal param1 As Integer, ByVal param2 As Integer) As Integer Implements IMediaEventEx.FreeEventParams
+            Return 0
+        End Function
+
+        Public Function put_Owner(ByVal owner As IntPtr) As Integer Implements IVideoWindow.put_Owner
+            Return 0
+        End Function
+
+        Public Function put_Visible(ByVal visible As OABool) As Integer Implements IVideoWindow.put_Visible
+            Return 0
+        End Function
+
+        Public Function put_WindowStyle(ByVal style As WindowStyle) As Integer Implements IVideoWindow.put_WindowStyle
+            Return 0
+        End Function
+
+        Public Function SetWindowPosition(ByVal left As Integer, ByVal top As Integer, ByVal width As Integer, ByVal height As Integer) As Integer Implements IVideoWindow.SetWindowPosition
+            Return 0
+        End Function
+
+        Public Function NotifyOwnerMessage(ByVal hwnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer Implements IVideoWindow.NotifyOwnerMessage
+            Return 0
+        End Function
+
+        Friend Const E_POINTER As Integer = &H80004003
+        Friend Const E_ABORT As Integer = &H80004004
     End Class
 
     Public Class CaptureGraphBuilder2
-        Public Sub New()
-            Throw New COMException(DsError.GetErrorText(DsError.REGDB_E_CLASSNOTREG), DsError.REGDB_E_CLASSNOTREG)
-        End Sub
+        Implements ICaptureGraphBuilder2
+
+        Private graph As FilterGraph
+
+        Public Function SetFiltergraph(ByVal graph As IGraphBuilder) As Integer Implements ICaptureGraphBuilder2.SetFiltergraph
+            Me.graph = TryCast(graph, FilterGraph)
+            Return If(Me.graph Is Nothing, FilterGraph.E_POINTER, 0)
+        End Function
+
+        Public Function RenderStream(ByVal category As Guid, ByVal type As Guid, ByVal source As Object, ByVal compressor As IBaseFilter, ByVal renderer As IBaseFilter) As Integer Implements ICaptureGraphBuilder2.RenderStream
+            If graph Is Nothing OrElse Not graph.HasFilter(TryCast(source, IBaseFilter)) Then Return VFW_E_NOT_IN_GRAPH
+            Return 0
+        End Function
+
+        Private Const VFW_E_NOT_IN_GRAPH As Integer = &H8004025F
     End Class
 
     Public NotInheritable Class DsROTEntry
