@@ -56,6 +56,7 @@ Partial Module Mod3_PublicFunctions
                         Exit For
                     End If
                 Next
+                If processId = 0 Then processId = _process.Id
                 Process.GetProcessById(processId).WaitForExit()
             Else
                 sender.Activate()

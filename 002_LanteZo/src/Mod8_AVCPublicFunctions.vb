@@ -193,9 +193,8 @@ tryDD:
             For I = 0 To (saveArr.Length - 1)
                 If Not saveArr(I) Is Nothing Then
                     If frmAVC_System.chkUsePlainText.CheckState = CheckState.Checked Then
-                        Print(1, saveArr(I))
+                        Print(1, saveArr(I) & vbCr)
                     Else
-                        ' Only scrambled lines get a CR appended here.
                         Print(1, Scramble(saveArr(I)) & vbCr)
                     End If
 

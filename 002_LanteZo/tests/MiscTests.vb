@@ -25,6 +25,9 @@ Public Class MiscTests
                 Assert.Equal("0", f.txtHex.Text)
                 Assert.DoesNotContain(True, Bits(f))
             End Sub)
+        ' Nothing is connected: the dashboard that the menu loaded must not poll.
+        App.MyProject.Forms.frmMain.tmrPollForActiveData.Enabled = False
+        PollForData = False
     End Sub
 
     ' L11: the controller's address-switch calculator sets the switches for a typed address.

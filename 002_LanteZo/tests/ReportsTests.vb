@@ -1,0 +1,246 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports App = LanteZo.My
+Imports LanteZo
+Imports Xunit
+
+Public MustInherit Class ReportsTestBase
+    Protected Const PortName As String = "/dev/ttyUSB42"
+
+    Protected Shared ReadOnly Questions As New List(Of String)
+    Private Shared WithEvents Answerer As Timer
+
+    Protected Shared Function Report(f As Form) As String
+        Dim texts As New List(Of String)
+        Dim walk As Action(Of Control) = Nothing
+        walk = Sub(c)
+                   If TypeOf c Is Label Then texts.Add(c.Name & "=" & c.Text)
+                   For Each child As Control In c.Controls
+                       walk(child)
+                   Next
+               End Sub
+        walk(f)
+        Return String.Join(";", texts)
+    End Function
+
+    Protected Shared Function Connect(d As Device, password As String) As Object
+        Modal.Reset()
+        Questions.Clear()
+        If Answerer Is Nothing Then Answerer = New Timer With {.Interval = 100}
+        Answerer.Start()
+        App.MySettings.Default.AcceptUserAgreement = True
+        App.MySettings.Default.SoftwareProductKeysConfirmed = True
+        App.MySettings.Default.CloseWindowAfterUpdate = False
+        ForceCloseFromMainUI = False
+        Dim comm = App.MyProject.Forms.frmCommunications
+        comm.Show()
+        Modal.Pump(2500)
+        comm.txtPassword.Text = password
+        comm.lbUSBDevices.SelectedItem = d.Port
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
+        Modal.Pump(1500)
+        If DeviceType.StartsWith("AVC") Then Return App.MyProject.Forms.frmAVC_Main
+        Return App.MyProject.Forms.frmMain
+    End Function
+
+    Protected Shared Sub Disconnect()
+        Dim avc = App.MyProject.Forms.frmAVC_Main
+        avc.tmrPollForActiveData.Enabled = False
+        avc.tmrUpdateData.Enabled = False
+        avc.tmrUpdateStripChart.Enabled = False
+        avc.Hide()
+        App.MyProject.Forms.frmMain.tmrPollForActiveData.Enabled = False
+        App.MyProject.Forms.frmMain.Hide()
+        PollForData = False
+        Dim comm = App.MyProject.Forms.frmCommunications
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.btnDisconnect, {EventArgs.Empty})
+        Modal.Pump(300)
+    End Sub
+
+    Private Shared Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each q In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
+            If Not q.Visible Then Continue For
+            Questions.Add(q.lblQuestionBoxQuestion.Text)
+            q.btn1QuestionBox.PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows and no wait of the program is under way, then closes it.</summary>
+    Protected Shared Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim ran As Boolean = False
+        Dim tick As New Timer With {.Interval = 200}
+        AddHandler tick.Tick,
+            Sub()
+                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                If f Is Nothing OrElse New StackTrace().ToString().Contains("WaitTicker") Then Return
+                tick.Stop()
+                Try
+                    Modal.Pump()
+                    body(f)
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    ran = True
+                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                End Try
+            End Sub
+        tick.Start()
+        open()
+        Modal.Pump()
+        tick.Dispose()
+        If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
+        Assert.True(ran, GetType(T).Name & " did not open")
+    End Sub
+
+    ''' <summary>Types text into a box as a user would: the box's KeyDown follows.</summary>
+    Protected Shared Sub Type(box As TextBox, text As String)
+        box.Focus()
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.D0)})
+    End Sub
+End Class
+
+Public Class ViewAllTests
+    Inherits ReportsTestBase
+
+    ' L9: View > All Parameters on the transmitter reads every value, clears them, and writes an edited one.
+    <Fact>
+    Public Sub ViewAllReadsClearsAndWritesAValue()
+        Using d As New Device("transmitter.garvidex6", PortName)
+            Dim main As frmMain = Connect(d, "")
+            Assert.True(main.Visible)
+            Dialog(Of frmViewAll)(Sub() main.AllParametersToolStripMenuItem2.PerformClick(),
+                Sub(f)
+                    f.btnGetAll.PerformClick()
+                    Assert.Equal("EX-07", f.txt_DevTagString.Text)
+                    f.btnClearAll.PerformClick()
+                    Assert.Equal("", f.txt_DevTagString.Text)
+                    Type(f.txt_DevTagString, "EX-08")
+                    Assert.True(f.btn_Write_tagString.Enabled)
+                    f.btn_Write_tagString.PerformClick()
+                    Assert.Equal("EX-08", f.txt_DevTagString.Text)
+                    Assert.Equal("tagString=EX-08", CStr(App.MyProject.Forms.frmCommunications.PollData("tagString", "tagString=")))
+                End Sub)
+            Disconnect()
+        End Using
+    End Sub
+End Class
+
+Public Class ControllerReportTests
+    Inherits ReportsTestBase
+
+    ' L9: the controller's parameters report (all pages) and tabbed print show the device's values and print through the PrintForm preview.
+    <Fact>
+    Public Sub ControllerReportsShowTheValuesAndPrint()
+        Using d As New Device("controller.avc6", PortName)
+            Dim main As frmAVC_Main = Connect(d, "PrintAllPages")
+            Dim shown As New List(Of String)
+            Dim watch As New Timer With {.Interval = 200}
+            AddHandler watch.Tick,
+                Sub()
+                    If New StackTrace().ToString().Contains("WaitTicker") Then Return
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        If Not f.Visible OrElse Not f.Modal Then Continue For
+                        If TypeOf f Is frmViewControllerParameters OrElse TypeOf f Is frmAVC_ConfigFormPg2_8x11 Then
+                            watch.Stop()
+                            Modal.Pump()
+                            shown.Add(f.GetType().Name & ":" & Report(f))
+                            f.Close()
+                            watch.Start()
+                        End If
+                    Next
+                End Sub
+            watch.Start()
+            main.ParametersReportToolStripMenuItem.PerformClick()
+            Modal.Pump()
+            watch.Dispose()
+            Assert.Equal(4, shown.Count)
+            Assert.Contains(shown, Function(s) s.StartsWith("frmAVC_ConfigFormPg2_8x11:"))
+
+            Dialog(Of frmViewControllerParameters)(Sub() main.TestPrintToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Assert.Contains("1500", f.lblAdj_maxCfm1_2.Text)
+                    f.PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPreview
+                    Modal.Messages.Clear()
+                    Dim printer As New Timer With {.Interval = 200}
+                    AddHandler printer.Tick,
+                        Sub()
+                            Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso x.GetType().FullName.Contains("CommonDialog"))
+                            If dialog Is Nothing Then Return
+                            printer.Stop()
+                            dialog.DialogResult = DialogResult.OK
+                        End Sub
+                    printer.Start()
+                    f.CurrentTabToolStripMenuItem.PerformClick()
+                    printer.Dispose()
+                    Modal.Pump()
+                    Assert.Contains("Print preview", Modal.Messages)
+                    Assert.True(f.lblDateTimeStamp.Visible)
+                End Sub)
+            Disconnect()
+        End Using
+    End Sub
+End Class
+
+Public Class TotalizerTests
+    Inherits ReportsTestBase
+
+    ' L10: the AccuNet configuration is reset, a new network file is made, node 1 is added, and the node is listed.
+    <Fact>
+    Public Sub AddedTotalizerNodeIsListed()
+        Using d As New Device("controller.avc6", PortName)
+            Dim main As frmAVC_Main = Connect(d, "")
+            main.ResetDeviceConfigurationToolStripMenuItem.PerformClick()
+            Modal.Pump()
+            Assert.Contains("Reset Device AccuNet Configuration Completed", Questions)
+            Assert.Equal("AimAccunetId=127", CStr(App.MyProject.Forms.frmCommunications.PollData("AimAccunetId", "AimAccunetId=")))
+
+            Dim network = Path.Combine(Path.GetTempPath(), "hr-network.anc")
+            File.Delete(network)
+            Modal.Answers.Enqueue(network)
+            Dim count As New Timer With {.Interval = 200}
+            AddHandler count.Tick,
+                Sub()
+                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = "Configure A New AccuNet Network")
+                    If box Is Nothing Then Return
+                    count.Stop()
+                    Modal.Find(box, Function(c) TypeOf c Is TextBox).Text = "2"
+                    box.DialogResult = DialogResult.OK
+                End Sub
+            count.Start()
+            Dialog(Of frmTotalizerConfiguration)(Sub() main.GenerateNewNetworkConfigurationFileToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Assert.Equal("127", f.lblAccuNetId.Text)
+                    f.txtAccunetDefaultValue1.Text = "480"
+                    f.btnAccunetId1Config.PerformClick()
+                    Modal.Pump()
+                    Assert.Contains("Device Configured as Accunet Device ID 1", Questions)
+                End Sub)
+            count.Dispose()
+            Dim rows = File.ReadAllLines(network)
+            Assert.Equal(3, rows.Length)
+            Assert.Equal("0", rows(0).Trim())
+            Assert.Equal("False,1,480,1000123,FH-101", rows(1))
+            Assert.StartsWith("True,2,0,", rows(2))
+            Assert.Equal("AimAccunetId=1", CStr(App.MyProject.Forms.frmCommunications.PollData("AimAccunetId", "AimAccunetId=")))
+
+            Dialog(Of frmAccuNetInfo)(Sub() main.DeviceConfigurationListToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    f.Timer1000.Enabled = False
+                    Assert.Equal(1, f.dgvAccuNetNetwork.Rows.Count)
+                    Assert.Equal("(1) online", f.dgvAccuNetNetwork.Rows(0).Cells(0).Value)
+                    Assert.Equal("480", f.dgvAccuNetNetwork.Rows(0).Cells(3).Value)
+                End Sub)
+            Dim comm = App.MyProject.Forms.frmCommunications
+            Dialog(Of FrmTotalizerListings)(Sub() comm.AccuNetListingToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    f.btnAimTotalizerListRefresh.PerformClick()
+                    Assert.Contains("(1) online", f.rtbTotalizerListing.Text)
+                    Assert.Contains("AimTotalizer= End of List", f.rtbTotalizerListing.Text)
+                End Sub)
+            Disconnect()
+        End Using
+    End Sub
+End Class

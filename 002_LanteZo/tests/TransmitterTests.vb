@@ -1,0 +1,274 @@
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports App = LanteZo.My
+Imports LanteZo
+Imports Xunit
+
+Public Class TransmitterTests
+    Private Const Port As String = "/dev/ttyUSB37"
+
+    Private Shared ReadOnly Questions As New List(Of String)
+    Private Shared ReadOnly QuestionAnswers As New Queue(Of String)
+    Private Shared WithEvents QuestionWatch As New Timer With {.Interval = 100}
+
+    ' Answers the program's own message form (frmQuestionBox) with the next queued button caption (OK when none) and keeps its text.
+    Private Shared Sub QuestionWatch_Tick(sender As Object, e As EventArgs) Handles QuestionWatch.Tick
+        For Each f As frmQuestionBox In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
+            If f.Visible Then
+                Questions.Add(f.lblQuestionBoxQuestion.Text)
+                Dim caption As String = If(QuestionAnswers.Count > 0, QuestionAnswers.Dequeue(), "OK")
+                Dim b = CType(Modal.Find(f, Function(c) TypeOf c Is Button AndAlso c.Text = caption), Button)
+                If b IsNot Nothing Then b.PerformClick() Else f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Shared ReadOnly PrintWindows As New List(Of String)
+    Private Shared WithEvents PrintWatch As New Timer With {.Interval = 100}
+
+    ' Answers Mono's print dialog and the print preview window with OK and keeps their kinds.
+    Private Shared Sub PrintWatch_Tick(sender As Object, e As EventArgs) Handles PrintWatch.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim kind As String = f.GetType().FullName
+            If f.Visible AndAlso f.Modal AndAlso (kind.Contains("CommonDialog") OrElse kind.Contains("PrintPreview")) Then
+                PrintWindows.Add(If(kind.Contains("PrintPreview"), "preview", "dialog"))
+                Dim ok = CType(Modal.Find(f, Function(c) TypeOf c Is Button AndAlso {"OK", "&OK", "Print", "&Print"}.Contains(c.Text)), Button)
+                If ok IsNot Nothing Then ok.PerformClick() Else f.DialogResult = DialogResult.OK
+            End If
+        Next
+    End Sub
+
+    ' Runs work on the program's own instance of dialog T once it has shown (its Load has ended), then closes it.
+    Private Shared Sub OnDialog(Of T As Form)(work As Action(Of T))
+        Dim f = CType(App.MyProject.Forms.GetType().GetProperty(GetType(T).Name).GetValue(App.MyProject.Forms), T)
+        Dim tm As New Timer With {.Interval = 100}
+        Dim shown As EventHandler = Sub()
+                                        RemoveHandler f.Shown, shown
+                                        tm.Start()
+                                    End Sub
+        AddHandler tm.Tick, Sub()
+                                tm.Stop()
+                                Try
+                                    work(f)
+                                Finally
+                                    f.Close()
+                                End Try
+                            End Sub
+        AddHandler f.Shown, shown
+    End Sub
+
+    Private Shared Sub Raise(target As Object, method As String, arg As Object)
+        Dim m = target.GetType().GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.Name = method AndAlso x.GetParameters().Length = 1)
+        m.Invoke(target, {arg})
+    End Sub
+
+    ' Types the text into the box as the user does: a key press per character.
+    Private Shared Sub Type(box As TextBox, text As String)
+        box.Text = ""
+        For Each ch As Char In text
+            Dim e As New KeyPressEventArgs(ch)
+            Raise(box, "OnKeyPress", e)
+            If Not e.Handled Then box.Text &= ch
+        Next
+        Raise(box, "OnKeyDown", New KeyEventArgs(Keys.A))
+    End Sub
+
+    Private Shared Sub Choose(combo As ComboBox, index As Integer)
+        combo.SelectedIndex = index
+        Raise(combo, "OnSelectionChangeCommitted", EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Bac(f As Form) As ComboBox
+        Return CType(Modal.Find(f, Function(c) c.Name = "cmboBacNetUnits"), ComboBox)
+    End Function
+
+    Private Shared Sub Click(c As Control)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Connect(d As Device) As frmMain
+        App.MySettings.Default.AcceptUserAgreement = True
+        App.MySettings.Default.SoftwareProductKeysConfirmed = True
+        App.MySettings.Default.CloseWindowAfterUpdate = False
+        ForceCloseFromMainUI = False
+        Modal.Reset()
+        Questions.Clear()
+        QuestionAnswers.Clear()
+        QuestionWatch.Start()
+        Dim comm = App.MyProject.Forms.frmCommunications
+        comm.Show()
+        Modal.Pump(1500)
+        comm.lbUSBDevices.SelectedItem = d.Port
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
+        Modal.Pump(1500)
+        App.MyProject.Forms.frmMain.Activate()
+        Modal.Pump(500)
+        Return App.MyProject.Forms.frmMain
+    End Function
+
+    Private Shared Sub CloseMain(main As frmMain)
+        Modal.DefaultAnswer = DialogResult.No
+        main.EXITToolStripMenuItem.PerformClick()
+        Modal.Pump(800)
+        Dim comm = App.MyProject.Forms.frmCommunications
+        PollForData = False
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.btnDisconnect, {EventArgs.Empty})
+        Modal.Pump(300)
+        QuestionWatch.Stop()
+    End Sub
+
+    ' L6: the dashboard shows and follows the transmitter; closing asks about flash and returns to communications.
+    <Fact>
+    Public Sub DashboardFollowsTheTransmitterAndClosingAsksAboutFlash()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Dim main = Connect(d)
+            Try
+                Assert.True(main.Visible)
+                Assert.Equal("845", main.lblValveAirflow.Text)
+                Assert.Equal("4-20mA", main.lblAnalogOutputSignalType.Text)
+                d.SetValues("flowStatus=1234.0,0", "flDirty=1")
+                Modal.Pump(2500)
+                Assert.Equal("1234", main.lblValveAirflow.Text)
+                Assert.True(main.lblUpdateFlash.Visible)
+                Modal.Answers.Enqueue(DialogResult.Yes)
+                main.EXITToolStripMenuItem.PerformClick()
+                Modal.Pump(1500)
+                Assert.Contains(Modal.Messages, Function(m) m.Contains("Save Changes To Flash?"))
+                Assert.Contains("Changes Saved, Flash Updated", Questions)
+                Assert.False(main.Visible)
+                Assert.True(App.MyProject.Forms.frmCommunications.Visible)
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+
+    ' The balancer report opens on its commissioning page with the transmitter's values; the print items print the current tab or every tab.
+    <Fact>
+    Public Sub ReportsShowTheValuesAndPrintTheCurrentOrAllTabs()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Dim main = Connect(d)
+            Try
+                Dim selected As TabPage = Nothing, serial = "", tag = "", signal = "", printedCurrent = "", printedAll = ""
+                OnDialog(Of frmViewTransmitterParameters)(
+                    Sub(r)
+                        selected = r.tcTransmitterParameters.SelectedTab
+                        serial = r.lblCommisheSn.Text
+                        tag = r.lblCommishTagName.Text
+                        signal = r.lblCommishaoCfg1.Text
+                        r.PrintForm1.PrintAction = PrintAction.PrintToPreview
+                        PrintWindows.Clear()
+                        PrintWatch.Start()
+                        Modal.Messages.Clear()
+                        r.CurrentTabToolStripMenuItem.PerformClick()
+                        printedCurrent = String.Join(",", PrintWindows.Concat(Modal.Messages))
+                        PrintWindows.Clear()
+                        Modal.Messages.Clear()
+                        r.AllTabsToolStripMenuItem.PerformClick()
+                        printedAll = String.Join(",", PrintWindows.Concat(Modal.Messages))
+                        PrintWatch.Stop()
+                    End Sub)
+                main.BalancerReportToolStripMenuItem.PerformClick()
+                Assert.Equal("TabCommissioningPage", selected.Name)
+                Assert.Equal("1000456", serial.Trim())
+                Assert.Equal("EX-07", tag.Trim())
+                Assert.Equal("4-20mA", signal)
+                Assert.Equal(1, printedCurrent.Split(","c).Count(Function(w) w.EndsWith("preview")))
+                Assert.Equal(5, printedAll.Split(","c).Count(Function(w) w.EndsWith("preview")))
+
+                d.SetValues("tagString=EX-99")
+                Modal.Pump(300)
+                OnDialog(Of frmViewTransmitterParameters)(
+                    Sub(r)
+                        selected = r.tcTransmitterParameters.SelectedTab
+                        tag = r.lblInfo_TagName.Text
+                    End Sub)
+                main.AllParametersToolStripMenuItem.PerformClick()
+                Assert.Equal("TabAdjustment", selected.Name)
+                Assert.Equal("EX-99", tag.Trim())
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+    ' The balancer offset, the filters and the units dialogs show the transmitter's values, write the edited ones and read them back.
+    <Fact>
+    Public Sub OffsetFiltersAndUnitsAreWrittenAndReadBack()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Dim main = Connect(d)
+            Try
+                d.SetValues("adjCfm=0.05,0.05")
+                Modal.Pump(300)
+                Dim before = "", proposed = "", after = "", lower = ""
+                OnDialog(Of frmAirflowAdjustments)(
+                    Sub(f)
+                        before = f.lblCurrentActiveOffset.Text
+                        Type(f.txtDisplayedAirflow, "1000")
+                        Type(f.txtMeasuredAirflow, "1045")
+                        proposed = f.txtVelociytEqualPercentAdjust.Text
+                        Type(f.txtMeasuredAirflow, "800")
+                        lower = f.txtVelociytEqualPercentAdjust.Text
+                        Click(f.btnSend)
+                        after = f.lblCurrentActiveOffset.Text
+                    End Sub)
+                main.AirflowAdjustToolStripMenuItem.PerformClick()
+                Assert.Equal("5.00", before)
+                Assert.Equal("10", proposed)
+                Assert.Equal("-18.75", lower)
+                Assert.Equal("-18.75", after)
+
+                Dim shown = "", reread = ""
+                OnDialog(Of frmFilters)(
+                    Sub(f)
+                        f.sliderVolumeFilter.Value = 75
+                        shown = f.lblVolumeFilterValue.Text & "," & f.btnSend.Visible
+                        Click(f.btnSend)
+                    End Sub)
+                main.FiltersToolStripMenuItem.PerformClick()
+                OnDialog(Of frmFilters)(Sub(f) reread = f.lblVolumeFilterValue.Text & "," & f.btnSend.Visible)
+                main.FiltersToolStripMenuItem.PerformClick()
+                Assert.Equal("75,True", shown)
+                Assert.Equal("75,False", reread)
+
+                Dim units = ""
+                OnDialog(Of frmUnitsSelect)(
+                    Sub(f)
+                        units = Bac(f).SelectedIndex & "," & f.cmboAfcVolumeUnits.SelectedIndex
+                        Choose(Bac(f), 2)
+                        Choose(f.cmboAfcVolumeUnits, 2)
+                        Click(f.cmdUpdateController)
+                    End Sub)
+                main.AirflowUnitsToolStripMenuItem.PerformClick()
+                OnDialog(Of frmUnitsSelect)(Sub(f) units &= ";" & Bac(f).SelectedIndex & "," & f.cmboAfcVolumeUnits.SelectedIndex)
+                main.AirflowUnitsToolStripMenuItem.PerformClick()
+                Assert.Equal("0,0;2,2", units)
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+
+    ' The analog output full scale takes digits only, is written and read back.
+    <Fact>
+    Public Sub AnalogOutputFullScaleIsWrittenAndReadBack()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Dim main = Connect(d)
+            Try
+                Dim scale = ""
+                OnDialog(Of frmConfigAnalogOutput1)(
+                    Sub(f)
+                        scale = f.txtAnalogOutputFullScale.Text
+                        Type(f.txtAnalogOutputFullScale, "18x00")
+                        Click(f.btnSend)
+                        scale &= ";" & f.txtAnalogOutputFullScale.Text & "," & f.btnSend.Visible
+                    End Sub)
+                Click(main.lblDeviceFullScale)
+                Assert.Equal("2000;1800,False", scale)
+
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+End Class
