@@ -40,8 +40,9 @@ Public Class DashboardTests
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(target)
     End Function
 
-    ' L4: the controller dashboard shows and follows the device, opens its dialogs, keeps band colours,
-    ' runs the strip chart, keeps a moved panel, and closing asks about flash and returns to communications.
+    ' L4: the controller dashboard shows and follows the device, keeps band colours, runs the strip chart,
+    ' opens each dialog from its menu item or button, closing asks about flash and returns to
+    ' communications, and a moved panel keeps its place when the dashboard opens again.
     <Fact>
     Public Sub DashboardFollowsTheControllerAndKeepsItsLayout()
         Using d As New Device("controller.avc6", Port)
@@ -79,17 +80,36 @@ Public Class DashboardTests
             Call_(main, "Panel_MouseUp", main.PanelAlarmControl, New MouseEventArgs(MouseButtons.Left, 1, 30, 25, 0))
             Assert.Equal(New Drawing.Point(720, 465), main.PanelAlarmControl.Location)
 
-            Dim alarmsShown As Boolean
-            Dim closer As New Timer With {.Interval = 1500}
+            Dim opened As New List(Of String)
+            Dim closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
-                                        closer.Stop()
-                                        alarmsShown = App.MyProject.Forms.frmAVC_Alarms.Visible
-                                        App.MyProject.Forms.frmAVC_Alarms.Close()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                            If f.Visible AndAlso f.Modal AndAlso Not f.GetType().Name.EndsWith("MessageBoxForm") Then
+                                                opened.Add(f.GetType().Name)
+                                                If TypeOf f Is frmQuestionBox Then CType(f, frmQuestionBox).btn1QuestionBox.PerformClick() Else f.DialogResult = DialogResult.Cancel
+                                            End If
+                                        Next
                                     End Sub
             closer.Start()
-            main.cmdConfigAlarms.PerformClick()
-            Modal.Pump(1500)
-            Assert.True(alarmsShown)
+            Dim dialogs As New Dictionary(Of Object, String) From {
+                {main.AboutToolStripMenuItem, "frmAbout"}, {main.AirflowToolStripMenuItem1, "frmAVC_Airflow"},
+                {main.VolumeControlToolStripMenuItem, "frmAVC_PIDControlInput"}, {main.AnalogInputToolStripMenuItem, "frmAVC_SelectSetpointInput"},
+                {main.AnalogOutputToolStripMenuItem, "frmAVC_AoConfig"}, {main.CFMCalibrationAdjustToolStripMenuItem, "frmAVC_CfmAdjust"},
+                {main.ControllerIdentificationToolStripMenuItem, "frmAVC_Identification"}, {main.SelectFormToolStripMenuItem, "frmAVC_SelectFormToDisplay"},
+                {main.ControllerToolStripMenuItem, "frmAVC_System"}, {main.AurflowUnitsToolStripMenuItem, "frmAVC_UnitsSelect"},
+                {main.BACnetCommunicationsToolStripMenuItem, "frmAVC_BACnetCommunicationsTools"}, {main.AddressSwitchSettingsToolStripMenuItem, "frmAVC_DecBin"},
+                {main.VelocityMeasurementAdjToolStripMenuItem, "frmAVC_VelAdjust"}, {main.ActuatorToolStripMenuItem, "frmAVC_ActuatorPositionFeedbackAdjust"},
+                {main.DisplayValueFiltersToolStripMenuItem, "frmAVC_DisplayAndIoFilters"}, {main.ConfigureDigitalInputsToolStripMenuItem, "frmAVC_DiConfig"},
+                {main.ConfigureFumehoodTypeToolStripMenuItem, "frmAVC_ConfigureFumehoodType"}, {main.CalibrateSashInputToolStripMenuItem, "frmAVC_CalibrateSash"},
+                {main.ConfigureControlSetpointsToolStripMenuItem, "frmAVC_ConfigureControlSetpoints"}, {main.ConfigurePurgeModeToolStripMenuItem, "frmAVC_ConfigurePurgeMode"},
+                {main.ConfigureAlarmsToolStripMenuItem, "frmAVC_ConfigureAlarms"}, {main.cmdAirflowOutputConfig, "frmAVC_AoConfig"},
+                {main.cmdControlOutputOverride, "frmAVC_Actuator"}, {main.cmdConfigAlarms, "frmAVC_Alarms"}}
+            For Each item In dialogs
+                opened.Clear()
+                CallByName(item.Key, "PerformClick", CallType.Method)
+                Assert.Contains(item.Value, opened)
+            Next
+            closer.Stop()
 
             d.SetValues("flDirty=1")
             Modal.Pump(600)
@@ -104,6 +124,18 @@ Public Class DashboardTests
             Assert.True(App.MyProject.Forms.frmCommunications.Visible)
             Assert.True(App.MySettings.Default.UserDashboard)
             Assert.Equal(New Drawing.Point(720, 465), App.MySettings.Default.PanelAlarmControlLocation)
+
+            App.MySettings.Default.Reload()
+            Connect(d)
+            main = App.MyProject.Forms.frmAVC_Main
+            Assert.True(main.Visible)
+            Assert.Equal(New Drawing.Point(720, 465), main.PanelAlarmControl.Location)
+            Modal.Answers.Enqueue(DialogResult.No)
+            QuestionWatch.Start()
+            main.Close()
+            Modal.Pump(3000)
+            QuestionWatch.Stop()
+            Assert.True(App.MyProject.Forms.frmCommunications.Visible)
         End Using
     End Sub
     ' Rules: the cfm average is over the last 12 readings without the highest and the lowest.
@@ -141,5 +173,58 @@ Public Class DashboardTests
         Call_(form, "AnalogOutput1GaugeCode")
         Assert.Equal(40.0, form.GaugeAnalogOut1.Value)
         Assert.Equal(100.0, form.GaugeAnalogOut1.Range.Maximum)
+    End Sub
+    ' Rules: the main meter's deviation band is the setpoint +/- the deviation threshold, the alarm bands
+    ' run from 0 to the low threshold and from the high threshold to the top of the scale (the active
+    ' limits from mode 3), the setpoint marker spans 5 % either side, a disabled alarm draws its band grey,
+    ' an empty band keeps a width of 1, and the older controllers show no bands.
+    <Fact>
+    Public Sub MainMeterBandsFollowTheSetpointAndAlarmLimits()
+        Dim form As New frmAVC_Main()
+        Dim tick = Sub()
+                       form.GetType().GetField("DataReceivedComplete", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, True)
+                       Call_(form, "tmrUpdateData_Tick", form, EventArgs.Empty)
+                   End Sub
+        Dim band = Function(i As Integer) New Double() {form.nimAirflow.RangeFills(i).Range.Minimum, form.nimAirflow.RangeFills(i).Range.Maximum}
+        Dim ui = Function(cfm As Double) CDbl(ConvertCfmToUiUnits(cfm))
+        For Each f In GetType(frmAVC_Main).Assembly.GetType("LanteZo.Mod1_AVCPublicVars").GetFields().Where(Function(x) x.FieldType Is GetType(String) AndAlso x.GetValue(Nothing) Is Nothing)
+            f.SetValue(Nothing, "0")
+        Next
+        DeviceType = "AVC6000"
+        ActiveChannels = 2
+        maxCfm1_2 = 2000
+        AVC5_avSet1_Mode = "1"
+        AVC5_pidFflowSetpoint = "1000"
+        AVC5_devAlrmUpperThreshold = "10"
+        AVC5_devAlrmEnabled = "1"
+        AVC5_cfmAlrmLowerthreshold = "300"
+        AVC5_cfmAlrmUpperThreshold = "1800"
+        AVC5_cfmAlrmEnabled = "0"
+        tick()
+        Assert.Equal({ui(900), ui(1100)}, band(0))
+        Assert.Equal({0, ui(300)}, band(1))
+        Assert.Equal({ui(1800), ui(2000)}, band(2))
+        Assert.Equal({ui(950), ui(1050)}, band(3))
+        Assert.Equal(App.MySettings.Default.SetpointDeviationAlarmColorSelect.ToArgb(), form.nimAirflow.RangeFills(0).Style.Color.ToArgb())
+        Assert.Equal(Drawing.Color.Gray.ToArgb(), form.nimAirflow.RangeFills(1).Style.Color.ToArgb())
+        Assert.True(form.nimAirflow.RangeFills(2).Visible)
+
+        AVC5_pidFflowSetpoint = "0"
+        AVC5_cfmAlrmLowerthreshold = "0"
+        AVC5_cfmAlrmUpperThreshold = "2500"
+        tick()
+        Assert.Equal({0, 1}, band(0))
+        Assert.Equal({0, 1}, band(1))
+        Assert.Equal({ui(2500), ui(2500) + 1}, band(2))
+
+        AVC5_avSet1_Mode = "3"
+        form.GetType().GetField("ActiveCfmLowLimit", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, 400)
+        form.GetType().GetField("ActiveCfmHighLimit", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, 1500)
+        DeviceType = "AVC4000"
+        tick()
+        Assert.Equal(ui(400), band(1)(1))
+        Assert.Equal(ui(1500), band(2)(0))
+        Assert.False(form.nimAirflow.RangeFills(0).Visible)
+        Assert.False(form.nimAirflow.RangeFills(2).Visible)
     End Sub
 End Class
