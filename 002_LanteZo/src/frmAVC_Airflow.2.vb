@@ -252,6 +252,10 @@ Partial Public Class frmAVC_Airflow
         WaitTicker(10)
 
         v1 = txtFlowUnits.Text
+        v2 = AVC5_BacNetVelUnits
+        v3 = AVC5_DisplayVolUnits
+        v4 = AVC5_DisplayVelUnits
+        v5 = AVC5_FhDisplayMode
         Write_AVC5_flUnits()
         WaitTicker(10)
 

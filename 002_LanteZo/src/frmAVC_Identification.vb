@@ -139,6 +139,10 @@ Public Class frmAVC_Identification
                 Write_AVC5_vlvId_2()
                 WaitTicker(10)
                 v1 = CmboUnits.SelectedIndex
+                v2 = AVC5_BacNetVelUnits
+                v3 = AVC5_DisplayVolUnits
+                v4 = AVC5_DisplayVelUnits
+                v5 = AVC5_FhDisplayMode
                 Write_AVC5_flUnits()
                 WaitTicker(10)
                 v1 = txtTagName.Text
@@ -214,6 +218,10 @@ Public Class frmAVC_Identification
                 Write_AVC5_vlvId_2()
                 WaitTicker(10)
                 v1 = CmboUnits.SelectedIndex
+                v2 = AVC5_BacNetVelUnits
+                v3 = AVC5_DisplayVolUnits
+                v4 = AVC5_DisplayVelUnits
+                v5 = AVC5_FhDisplayMode
                 Write_AVC5_flUnits()
                 WaitTicker(10)
                 WaitTicker(10)
@@ -277,6 +285,10 @@ Public Class frmAVC_Identification
             Write_AVC5_vlvId_2()
             WaitTicker(10)
             v1 = CmboUnits.SelectedIndex
+            v2 = AVC5_BacNetVelUnits
+            v3 = AVC5_DisplayVolUnits
+            v4 = AVC5_DisplayVelUnits
+            v5 = AVC5_FhDisplayMode
             Write_AVC5_flUnits()
             WaitTicker(10)
             v1 = txtModelNumber.Text

@@ -7,7 +7,7 @@ Public Class frmLFECLowThresholdConfig
     End Sub
 
     ''' <summary>
-    ''' The poll flags are saved first. For the write, PollForData is forced on and Autopoll off.
+    ''' The poll flags are saved first. For the write, PollForData and Autopoll are turned off.
     ''' Both are then put back to what the caller had.
     ''' </summary>
     Private Sub cmdUpdateControllerView_Click(sender As Object, e As EventArgs) Handles cmdUpdateControllerView.Click
@@ -15,7 +15,7 @@ Public Class frmLFECLowThresholdConfig
         Dim saveAutoPoll As Boolean
         savePollForData = PollForData
         saveAutoPoll = AutopollEnable
-        PollForData = True
+        PollForData = False
         AutopollEnable = False
 
         UpdateControllerThreshold()

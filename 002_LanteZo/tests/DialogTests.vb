@@ -85,8 +85,49 @@ Public Class DialogTests
                     Type(f.txtValve1Id, "VLV-C101")
                     f.cmdUpdateController.PerformClick()
                     Assert.Equal("vlvId=1,VLV-C101", CStr(App.MyProject.Forms.frmCommunications.PollData("vlvId", "vlvId=1")))
+                    Assert.Equal("flUnits=0,0,0,0,0", Ask("flUnits"))
                     f.RefreshToolStripMenuItem.PerformClick()
                     Assert.Equal("VLV-C101", f.txtValve1Id.Text)
+                End Sub)
+            Dialog(Of frmAVC_PIDControlInput)(Sub() main.AirflowVolumeControlToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Assert.Equal("80", f.txtPidP.Text)
+                    Assert.Equal("100", f.txtUpperLimit.Text)
+                    Type(f.txtPidP, "90")
+                    Type(f.txtControlDeadband, "5")
+                    Type(f.txtUpperLimit, "95")
+                    f.cmdUpdateController.PerformClick()
+                    Assert.Equal("flPid=.9,.2,0,0,.05,8,50", Ask("flPid"))
+                    Assert.Equal("actLimit=0,95,10,30", Ask("actLimit"))
+                    f.RefreshScreenData()
+                    Assert.Equal("90", f.txtPidP.Text)
+                    Assert.Equal("95", f.txtUpperLimit.Text)
+                End Sub)
+            Dialog(Of frmAVC_BACnetCommunicationsTools)(Sub() main.BACnetCommunicationsToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Assert.Equal("12012", f.txtbacDevId.Text)
+                    Type(f.txtbacDevId, "12013")
+                    Type(f.txtbacDevObjName, "AVC-0013")
+                    f.txtRelinquish.Checked = True
+                    Questions.Clear()
+                    f.cmdUpdateController.PerformClick()
+                    Assert.Contains("The BACnet Device Object Instance Number will be changed from 12012 to 12013", Questions.Single())
+                    Assert.Equal("bacDevId=12013", Ask("bacDevId"))
+                    Assert.Equal("bacBaud=38400,AVC-0013,Fume Hood 101", Ask("bacBaud"))
+                    Assert.Equal("flPid=.9,.2,0,0,.05,-8,50", Ask("flPid"))
+                End Sub)
+            Dialog(Of frmAVC_Airflow)(Sub() main.AirflowToolStripMenuItem1.PerformClick(),
+                Sub(a)
+                    a.csmConfigLFECLowThresholdValues.PerformClick()
+                    Dim f = App.MyProject.Forms.frmLFECLowThresholdConfig
+                    WaitFor(Function() f.txtSensor1_2LfecOnAt.Text <> "")
+                    Assert.Equal("2", f.txtSensor1_2LfecOnAt.Text)
+                    Type(f.txtSensor1_2LfecOnAt, "2.5")
+                    f.cmdUpdateControllerView.PerformClick()
+                    Assert.Equal("lfecCut=1.5,2.5,1.5,2,10,5", Ask("lfecCut"))
+                    f.RefreshScreen.PerformClick()
+                    Assert.Equal("2.5", f.txtSensor1_2LfecOnAt.Text)
+                    f.Close()
                 End Sub)
             Dialog(Of frmAVC_System)(Sub() main.SystemUtilitiesToolStripMenuItem.PerformClick(),
                 Sub(f)
@@ -95,6 +136,12 @@ Public Class DialogTests
                     Modal.Pump(500)
                     Assert.Equal({"Save Controller Memory to Flash", "Controller Memory Saved to Flash"}, Questions)
                     Assert.Equal("flshCnt=28", CStr(App.MyProject.Forms.frmCommunications.PollData("flshCnt", "flshCnt=")))
+                    Ask("cfmAlrm", "cfmAlrm=10,10,200,1500,0,1,0")
+                    Questions.Clear()
+                    f.cmdRestoreOperatingParms.PerformClick()
+                    Modal.Pump(500)
+                    Assert.Equal({"Restore Controller Memory from Flash?", "Controller Memory Restored from Flash"}, Questions)
+                    Assert.Contains(",1300,", Ask("cfmAlrm"))
                 End Sub)
             Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
                 Sub(f)
@@ -216,6 +263,10 @@ Public Class DialogTests
         If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
         Assert.True(ran, GetType(T).Name & " did not open")
     End Sub
+
+    Private Shared Function Ask(key As String, Optional request As String = Nothing) As String
+        Return CStr(App.MyProject.Forms.frmCommunications.PollData(key, If(request, key & "=")))
+    End Function
 
     Private Shared Sub WaitFor(condition As Func(Of Boolean))
         Dim until = Now.AddSeconds(10)
