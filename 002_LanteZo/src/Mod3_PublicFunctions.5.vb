@@ -43,9 +43,10 @@ Partial Module Mod3_PublicFunctions
                 _process.StartInfo = configStartInfo
                 _process.Start()
 
-                ' Spins until a process with this name appears that was not in the snapshot, or
-                ' until 30 seconds have passed since maxTime, taken before launch.
-                Do While Process.GetProcessesByName(processToCheck).Count() = existingProcesses.Count ' may not work if there's more than two instances running on the computer, but I couldn't figure out a way around that. :\ '
+                ' Spins, while the started process has already ended, until a process with this name
+                ' appears that was not in the snapshot, or until 30 seconds have passed since maxTime,
+                ' taken before launch.
+                Do While Process.GetProcessesByName(processToCheck).Count() = existingProcesses.Count AndAlso _process.HasExited ' may not work if there's more than two instances running on the computer, but I couldn't figure out a way around that. :\ '
                     If (Date.Now - maxTime).TotalSeconds > 30 Then Exit Do
                 Loop
 

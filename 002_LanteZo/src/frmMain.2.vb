@@ -239,6 +239,7 @@ Partial Public Class frmMain
 
         Dim MessageResponse As Object = (openMessageForm(PromptMessage, PublicMessageOptions.INFORMATION, "Save Controller Configuration To File"))
         If MessageResponse = DialogResult.OK Then
+            PollForData = False
             ' Thread.Sleep blocks the UI thread for SleepX before the save form is shown.
             System.Threading.Thread.Sleep(SleepX)
             frmSaveLoadConfigurationFile.Visible = True
@@ -262,6 +263,8 @@ Partial Public Class frmMain
         frmSaveLoadConfigurationFile.DiskProgressBar.Visible = False
         frmSaveLoadConfigurationFile.lblDiskAction.Text = ""
         frmSaveLoadConfigurationFile.Close()
+
+        PollForData = True
 
     End Sub
 

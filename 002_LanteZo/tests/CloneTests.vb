@@ -1,0 +1,170 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports App = LanteZo.My
+Imports LanteZo
+Imports Xunit
+
+Public Class CloneTests
+    Private Const Port As String = "/dev/ttyUSB46"
+
+    Private Shared Function Connect(d As Device) As frmCommunications
+        App.MySettings.Default.AcceptUserAgreement = True
+        App.MySettings.Default.SoftwareProductKeysConfirmed = True
+        ForceCloseFromMainUI = False
+        Dim comm = App.MyProject.Forms.frmCommunications
+        comm.Show()
+        Modal.Pump(2500)
+        comm.Activate()
+        Modal.Pump(1200)
+        comm.chkShowAllComm.Checked = False
+        comm.lbUSBDevices.SelectedItem = d.Port
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
+        Modal.Pump(1500)
+        Return comm
+    End Function
+
+    Private Shared Sub Disconnect(comm As frmCommunications)
+        PollForData = False
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.btnDisconnect, {EventArgs.Empty})
+        Modal.Pump(300)
+    End Sub
+
+    Private Shared ReadOnly Questions As New List(Of String)
+    Private Shared ReadOnly QuestionAnswers As New Queue(Of DialogResult)
+    Private Shared ReadOnly FileNames As New Queue(Of String)
+    Private Shared WithEvents QuestionWatch As New Timer With {.Interval = 100}
+
+    ' Answers the program's own message form: the queued answer (Yes is its first button, No its second), else its first button.
+    Private Shared Sub QuestionWatch_Tick(sender As Object, e As EventArgs) Handles QuestionWatch.Tick
+        For Each f As frmQuestionBox In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
+            If f.Visible AndAlso f.Modal Then
+                Questions.Add(f.lblQuestionBoxQuestion.Text)
+                Dim answer As DialogResult = If(QuestionAnswers.Count > 0, QuestionAnswers.Dequeue(), DialogResult.None)
+                If answer = DialogResult.No Then f.btn2QuestionBox.PerformClick() Else f.btn1QuestionBox.PerformClick()
+            End If
+        Next
+        If FileNames.Count > 0 AndAlso Modal.Answers.Count = 0 AndAlso Questions.Count > 0 AndAlso Not Application.OpenForms.OfType(Of frmQuestionBox)().Any(Function(f) f.Visible) Then
+            Modal.Answers.Enqueue(FileNames.Dequeue())
+        End If
+    End Sub
+
+    ' The pid of the process whose command line holds the given program, or 0.
+    Private Shared Function RunningProgram(program As String) As Integer
+        For Each dir As String In Directory.GetDirectories("/proc")
+            Dim pid As Integer
+            If Not Integer.TryParse(Path.GetFileName(dir), pid) Then Continue For
+            Try
+                If File.ReadAllText(Path.Combine(dir, "cmdline")).Split(ChrW(0)).Contains(program) Then Return pid
+            Catch
+            End Try
+        Next
+        Return 0
+    End Function
+
+    ' L7: File > Load > Clone > From Configuration File hands over to the built 001_TorvaTia, found under
+    ' the Programs folder and started with the check file in the temp folder, waits for it, writes the
+    ' clone file it leaves back to the controller and copies it to a clone file of the user's. The test
+    ' stands in for the user's clicks in 001_TorvaTia's window: it writes the temp clone file as its
+    ' Generate Clone does (one scrambled line a setting, the flash write last) and closes it.
+    <Fact>
+    Public Sub CloneFromAConfigurationFileGoesThroughTheUtilityAndBack()
+        Dim home As String = Path.Combine(Path.GetTempPath(), "hf3-clone-" & Process.GetCurrentProcess().Id)
+        Dim installed As String = Path.Combine(home, "applications", "TorvaTia")
+        Dim here As String = Path.GetDirectoryName(GetType(CloneTests).Assembly.Location)
+        Dim built As String = Path.Combine(here, "..", "TorvaTia")
+        If Not File.Exists(Path.Combine(built, "TorvaTia.exe")) Then built = Path.Combine(here, "..", "TorvaTia.Tests")
+        Directory.CreateDirectory(installed)
+        For Each f As String In Directory.GetFiles(built)
+            File.Copy(f, Path.Combine(installed, Path.GetFileName(f)), True)
+        Next
+        Dim utility As String = Path.Combine(installed, "TorvaTia.exe")
+        Dim check As String = Path.Combine(Path.GetTempPath(), "CloneFileCheck.txt")
+        Dim tmpClone As String = Path.Combine(Path.GetTempPath(), "acfutmpclone.avc6c")
+        Dim saved As String = Path.Combine(Path.GetTempPath(), "hf3-saved.avc6c")
+        File.Delete(tmpClone)
+        File.Delete(saved)
+        Dim xdg As String = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", home)
+        Dim checkText As String = Nothing
+        Dim standIn As New Threading.Thread(
+            Sub()
+                Dim until As Date = Now.AddSeconds(60)
+                Do While Now < until
+                    Dim pid As Integer = RunningProgram(utility)
+                    If pid <> 0 Then
+                        Threading.Thread.Sleep(3000)
+                        checkText = File.ReadAllText(check)
+                        Dim lines As String() = {"version= v9.0.0.014,Mar 10 2021,v9.0.14", "cavSet=310,520,810,1010", "flSafeSet=650"}
+                        File.WriteAllText(tmpClone, String.Concat(lines.Select(Function(l) Scramble(l) & vbCrLf)) & Scramble("flshWrite=1"))
+                        Process.GetProcessById(pid).Kill()
+                        Exit Do
+                    End If
+                    Threading.Thread.Sleep(200)
+                Loop
+            End Sub)
+        Try
+            Using d As New Device("controller.avc6", Port)
+                Modal.Reset()
+                Dim comm = Connect(d)
+                Dim main = App.MyProject.Forms.frmAVC_Main
+                main.tmrPollForActiveData.Enabled = False
+                Questions.Clear()
+                QuestionWatch.Start()
+                standIn.Start()
+                QuestionAnswers.Enqueue(DialogResult.Yes)
+                FileNames.Enqueue(saved)
+                main.FromExistingConfigFileToolStripMenuItem.PerformClick()
+                QuestionWatch.Stop()
+                standIn.Join()
+                Assert.Equal("TRUE" & vbCrLf & "1" & vbCrLf & "False", checkText)
+                Assert.Equal({"Cloning complete! Would you like to generate a clone file?", "Clone file generated successfully!"}, Questions)
+                Assert.Equal("cavSet=310,520,810,1010", CStr(comm.PollData("cavSet", "cavSet=")).Replace(" ", ""))
+                Assert.Equal("flSafeSet=650", CStr(comm.PollData("flSafeSet", "flSafeSet=")).Replace(" ", ""))
+                Assert.Equal("flSafeSet=650", Unscramble(File.ReadAllLines(saved)(2)))
+                Assert.False(File.Exists(tmpClone) OrElse File.Exists(check))
+                Disconnect(comm)
+                main.Hide()
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", xdg)
+            Directory.Delete(home, True)
+        End Try
+    End Sub
+    ' L7: a transmitter's configuration saved to a file (scrambled, one reply a line, the dashboard's
+    ' polling kept out of it) loads back into a transmitter whose values were changed.
+    <Fact>
+    Public Sub TransmitterConfigurationSavedToFileLoadsBack()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Modal.Reset()
+            Dim comm = Connect(d)
+            Dim main = App.MyProject.Forms.frmMain
+            Dim saved As String = Path.Combine(Path.GetTempPath(), "hf3-saved.garvidex6")
+            File.Delete(saved)
+            Questions.Clear()
+            QuestionWatch.Start()
+            FileNames.Enqueue(saved)
+            main.ToComputerDiskFileToolStripMenuItem.PerformClick()
+            Assert.Contains("Configuration has been saved To Disk", Questions)
+            Dim lines = File.ReadAllText(saved).Split({vbCr}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) Unscramble(l)).ToList()
+            Assert.DoesNotContain("fArea=", File.ReadAllText(saved))
+            Assert.StartsWith("version=", lines(0))
+            Assert.Contains("fArea=3.0", lines)
+            Assert.Equal(lines.Count, lines.Distinct().Count())
+            main.tmrPollForActiveData.Enabled = False
+            d.SetValues("fArea=4.5", "tagString=ZZ-99")
+            Modal.Pump(600)
+            Assert.Equal("fArea=4.5", CStr(comm.PollData("fArea", "fArea=")))
+            FileNames.Enqueue(saved)
+            main.FromComputerDiskFileToolStripMenuItem.PerformClick()
+            QuestionWatch.Stop()
+            Assert.Contains("Configuration Loaded", Questions)
+            Assert.Equal("fArea=3.0", CStr(comm.PollData("fArea", "fArea=")))
+            Assert.Equal("tagString=EX-07", CStr(comm.PollData("tagString", "tagString=")))
+            Modal.DefaultAnswer = DialogResult.No
+            main.EXITToolStripMenuItem.PerformClick()
+            Modal.Pump(800)
+            Disconnect(comm)
+        End Using
+    End Sub
+End Class
