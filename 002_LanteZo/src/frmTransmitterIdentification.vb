@@ -185,6 +185,7 @@ Public Class frmTransmitterIdentification
                     ' the forms.
                     Me.Enabled = False
                     cmdUpdateController.Visible = False
+                    frmMain.Enabled = True
                     frmMain.Close()
                     Me.Visible = False
                     frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)
@@ -247,6 +248,7 @@ Public Class frmTransmitterIdentification
 
                         Me.Enabled = False
                         cmdUpdateController.Visible = False
+                        frmMain.Enabled = True
                         frmMain.Close()
                         Me.Visible = False
                         frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)
@@ -310,6 +312,7 @@ Public Class frmTransmitterIdentification
 
                     Me.Enabled = False
                     cmdUpdateController.Visible = False
+                    frmMain.Enabled = True
                     frmMain.Close()
                     Me.Visible = False
                     frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)

@@ -87,7 +87,7 @@ Public Class TransmitterTests
         Raise(c, "OnClick", EventArgs.Empty)
     End Sub
 
-    Private Shared Function Connect(d As Device) As frmMain
+    Private Shared Function Connect(d As Device, Optional factory As Boolean = False) As frmMain
         App.MySettings.Default.AcceptUserAgreement = True
         App.MySettings.Default.SoftwareProductKeysConfirmed = True
         App.MySettings.Default.CloseWindowAfterUpdate = False
@@ -99,6 +99,7 @@ Public Class TransmitterTests
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Show()
         Modal.Pump(1500)
+        comm.chkFactoryMode.Checked = factory
         comm.lbUSBDevices.SelectedItem = d.Port
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
         Modal.Pump(1500)
@@ -109,7 +110,7 @@ Public Class TransmitterTests
 
     Private Shared Sub CloseMain(main As frmMain)
         Modal.DefaultAnswer = DialogResult.No
-        main.EXITToolStripMenuItem.PerformClick()
+        If Not main.IsDisposed Then main.EXITToolStripMenuItem.PerformClick()
         Modal.Pump(800)
         Dim comm = App.MyProject.Forms.frmCommunications
         PollForData = False
@@ -243,17 +244,38 @@ Public Class TransmitterTests
                 OnDialog(Of frmUnitsSelect)(Sub(f) units &= ";" & Bac(f).SelectedIndex & "," & f.cmboAfcVolumeUnits.SelectedIndex)
                 main.AirflowUnitsToolStripMenuItem.PerformClick()
                 Assert.Equal("0,0;2,2", units)
+
+                Dim ident = ""
+                OnDialog(Of frmTransmitterIdentification)(
+                    Sub(f)
+                        ident = f.txtTagName.Text & "," & f.txtModelNumber.Text
+                        Type(f.txtModelNumber, "GARVIDEX6000-X")
+                        Click(f.cmdUpdateController)
+                    End Sub)
+                main.TransmitterIdentificationToolStripMenuItem1.PerformClick()
+                OnDialog(Of frmTransmitterIdentification)(
+                    Sub(f)
+                        ident &= ";" & f.txtModelNumber.Text & "," & f.cmdUpdateController.Visible
+                        Type(f.txtTagName, "EX-08")
+                        QuestionAnswers.Enqueue("OK")
+                        Click(f.cmdUpdateController)
+                    End Sub)
+                main.TransmitterIdentificationToolStripMenuItem1.PerformClick()
+                Assert.Equal("EX-07,GARVIDEX6000-D-STD;GARVIDEX6000-X,False", ident)
+                Assert.Contains("Tag name change completed!", Questions)
+                Assert.True(main.IsDisposed)
+                Assert.True(App.MyProject.Forms.frmCommunications.Visible)
             Finally
                 CloseMain(main)
             End Try
         End Using
     End Sub
 
-    ' The analog output full scale takes digits only, is written and read back.
+    ' The analog output full scale, signal type and source, the AccuNet gauge full scale and (in factory mode) the airflow settings are written and read back.
     <Fact>
-    Public Sub AnalogOutputFullScaleIsWrittenAndReadBack()
+    Public Sub AnalogOutputAccuNetAndAirflowAreWrittenAndReadBack()
         Using d As New Device("transmitter.garvidex6", Port)
-            Dim main = Connect(d)
+            Dim main = Connect(d, True)
             Try
                 Dim scale = ""
                 OnDialog(Of frmConfigAnalogOutput1)(
@@ -266,9 +288,62 @@ Public Class TransmitterTests
                 Click(main.lblDeviceFullScale)
                 Assert.Equal("2000;1800,False", scale)
 
+                Dim signal = ""
+                OnDialog(Of frmConfigAnalogOutput1Units)(
+                    Sub(f)
+                        signal = f.cmboAnalogOutputSignalType.SelectedIndex.ToString()
+                        Choose(f.cmboAnalogOutputSignalType, 4)
+                        Click(f.btnSend)
+                    End Sub)
+                Click(main.lblAnalogOutputSignalType)
+                OnDialog(Of frmConfigAnalogOutput1Units)(Sub(f) signal &= ";" & f.cmboAnalogOutputSignalType.SelectedIndex)
+                Click(main.lblAnalogOutputSignalType)
+                Assert.Equal("1;4", signal)
+
+                Dim source = ""
+                OnDialog(Of frmOverrideAnalogOutput)(
+                    Sub(f)
+                        source = f.cmboNormalOverride.SelectedIndex & "," & f.txtAnalogOutputManualPercent.Visible
+                        Choose(f.cmboNormalOverride, 1)
+                        Click(f.btnSend)
+                    End Sub)
+                Click(main.lblAnalogOutputSignalSource)
+                OnDialog(Of frmOverrideAnalogOutput)(Sub(f) source &= ";" & f.cmboNormalOverride.SelectedIndex & "," & f.txtAnalogOutputManualPercent.Visible & "," & f.lblOutputFullScale.Text)
+                Click(main.lblAnalogOutputSignalSource)
+                Assert.Equal("0,True;1,False,1800", source)
+
+                Dim gauge = ""
+                Raise(main, "OnActivated", EventArgs.Empty)
+                OnDialog(Of frmSetAccuNetOutputGaugeFullScale)(
+                    Sub(f)
+                        gauge = f.txtGaugeFullScale.Text
+                        Type(f.txtGaugeFullScale, "1500")
+                        Click(f.btnSend)
+                    End Sub)
+                Click(main.gaugeOutputAccuNetAirflow)
+                Raise(main, "OnActivated", EventArgs.Empty)
+                OnDialog(Of frmSetAccuNetOutputGaugeFullScale)(Sub(f) gauge &= ";" & f.txtGaugeFullScale.Text)
+                Click(main.gaugeOutputAccuNetAirflow)
+                Assert.Equal("9999;1500", gauge)
+
+                Dim airflow = ""
+                OnDialog(Of frmAirflow)(
+                    Sub(f)
+                        Raise(f, "OnActivated", EventArgs.Empty)
+                        airflow = f.pnlEnable.Enabled & "," & f.txtSensorPair1CfmAdjust.Text & "," & f.txtCh1HighCfm.Text
+                        Type(f.txtSensorPair1CfmAdjust, "7")
+                        Type(f.txtCh1HighCfm, "1600")
+                        Click(f.cmdUpdateControllerView)
+                    End Sub)
+                main.AirflowMeasurementToolStripMenuItem.PerformClick()
+                OnDialog(Of frmAirflow)(Sub(f) airflow &= ";" & f.txtSensorPair1CfmAdjust.Text & "," & f.txtCh1HighCfm.Text & "," & f.cmdUpdateControllerView.Visible)
+                main.AirflowMeasurementToolStripMenuItem.PerformClick()
+                Assert.Equal("True,100,1500;7,1600,False", airflow)
+
             Finally
                 CloseMain(main)
             End Try
         End Using
     End Sub
+
 End Class
