@@ -206,14 +206,9 @@ Public Class DialogTests
 
     ' --- helpers: connect as the communications form does, drive a modal dialog, answer question boxes ---
 
-    Shared ReadOnly Questions As New List(Of String)
-    Shared WithEvents Answerer As Timer
-
     Private Shared Function Connect(d As Device) As frmAVC_Main
         Modal.Reset()
-        Questions.Clear()
-        If Answerer Is Nothing Then Answerer = New Timer With {.Interval = 100}
-        Answerer.Start()
+        AnswerQuestions()
         App.MySettings.Default.AcceptUserAgreement = True
         App.MySettings.Default.SoftwareProductKeysConfirmed = True
         ForceCloseFromMainUI = False
@@ -227,42 +222,6 @@ Public Class DialogTests
         Assert.True(main.Visible)
         Return main
     End Function
-
-    Private Shared Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
-        For Each q In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
-            If Not q.Visible Then Continue For
-            Questions.Add(q.lblQuestionBoxQuestion.Text)
-            q.btn1QuestionBox.PerformClick()
-        Next
-    End Sub
-
-    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows and no wait of the program is under way (its Load has ended), then closes it.</summary>
-    Private Shared Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
-        Dim failure As Exception = Nothing
-        Dim ran As Boolean = False
-        Dim tick As New Timer With {.Interval = 200}
-        AddHandler tick.Tick,
-            Sub()
-                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                If f Is Nothing OrElse New StackTrace().ToString().Contains("WaitTicker") Then Return
-                tick.Stop()
-                Try
-                    Modal.Pump()
-                    body(f)
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    ran = True
-                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                End Try
-            End Sub
-        tick.Start()
-        open()
-        Modal.Pump()
-        tick.Dispose()
-        If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
-        Assert.True(ran, GetType(T).Name & " did not open")
-    End Sub
 
     Private Shared Function Ask(key As String, Optional request As String = Nothing) As String
         Return CStr(App.MyProject.Forms.frmCommunications.PollData(key, If(request, key & "=")))

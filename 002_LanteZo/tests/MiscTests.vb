@@ -130,34 +130,7 @@ Public Class MiscTests
         Assert.Equal("( 0 )", comm.lblNumberOfUnitsFound.Text)
     End Sub
 
-    ' --- helpers: drive a modal dialog the program opens, type and click as a user would ---
-
-    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows, then closes it.</summary>
-    Private Shared Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
-        Dim failure As Exception = Nothing
-        Dim ran As Boolean = False
-        Dim tick As New Timer With {.Interval = 200}
-        AddHandler tick.Tick,
-            Sub()
-                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                If f Is Nothing Then Return
-                tick.Stop()
-                Try
-                    body(f)
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    ran = True
-                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                End Try
-            End Sub
-        tick.Start()
-        open()
-        Modal.Pump()
-        tick.Dispose()
-        If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
-        Assert.True(ran, GetType(T).Name & " did not open")
-    End Sub
+    ' --- helpers: type and click as a user would ---
 
     Private Shared Sub Type(box As TextBox, text As String)
         box.Text = text

@@ -8,9 +8,6 @@ Imports Xunit
 Public MustInherit Class ReportsTestBase
     Protected Const PortName As String = "/dev/ttyUSB42"
 
-    Protected Shared ReadOnly Questions As New List(Of String)
-    Private Shared WithEvents Answerer As Timer
-
     Protected Shared Function Report(f As Form) As String
         Dim texts As New List(Of String)
         Dim walk As Action(Of Control) = Nothing
@@ -26,9 +23,7 @@ Public MustInherit Class ReportsTestBase
 
     Protected Shared Function Connect(d As Device, password As String) As Object
         Modal.Reset()
-        Questions.Clear()
-        If Answerer Is Nothing Then Answerer = New Timer With {.Interval = 100}
-        Answerer.Start()
+        AnswerQuestions()
         App.MySettings.Default.AcceptUserAgreement = True
         App.MySettings.Default.SoftwareProductKeysConfirmed = True
         App.MySettings.Default.CloseWindowAfterUpdate = False
@@ -56,42 +51,6 @@ Public MustInherit Class ReportsTestBase
         Dim comm = App.MyProject.Forms.frmCommunications
         GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.btnDisconnect, {EventArgs.Empty})
         Modal.Pump(300)
-    End Sub
-
-    Private Shared Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
-        For Each q In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
-            If Not q.Visible Then Continue For
-            Questions.Add(q.lblQuestionBoxQuestion.Text)
-            q.btn1QuestionBox.PerformClick()
-        Next
-    End Sub
-
-    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows and no wait of the program is under way, then closes it.</summary>
-    Protected Shared Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
-        Dim failure As Exception = Nothing
-        Dim ran As Boolean = False
-        Dim tick As New Timer With {.Interval = 200}
-        AddHandler tick.Tick,
-            Sub()
-                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                If f Is Nothing OrElse New StackTrace().ToString().Contains("WaitTicker") Then Return
-                tick.Stop()
-                Try
-                    Modal.Pump()
-                    body(f)
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    ran = True
-                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                End Try
-            End Sub
-        tick.Start()
-        open()
-        Modal.Pump()
-        tick.Dispose()
-        If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
-        Assert.True(ran, GetType(T).Name & " did not open")
     End Sub
 
     ''' <summary>Types text into a box as a user would: the box's KeyDown follows.</summary>

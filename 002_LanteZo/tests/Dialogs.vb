@@ -1,0 +1,52 @@
+' Test helper: answers the program's own question boxes and drives the modal dialogs it opens.
+Imports System.Windows.Forms
+Imports LanteZo
+Imports Xunit
+
+Public Module Dialogs
+    Public ReadOnly Questions As New List(Of String)
+    Private WithEvents Answerer As Timer
+
+    ''' <summary>From now on each question box the program shows is kept in Questions and answered with its first button.</summary>
+    Public Sub AnswerQuestions()
+        Questions.Clear()
+        If Answerer Is Nothing Then Answerer = New Timer With {.Interval = 100}
+        Answerer.Start()
+    End Sub
+
+    Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each q In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
+            If Not q.Visible Then Continue For
+            Questions.Add(q.lblQuestionBoxQuestion.Text)
+            q.btn1QuestionBox.PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows and no wait of the program is under way (its Load has ended), then closes it.</summary>
+    Public Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim ran As Boolean = False
+        Dim tick As New Timer With {.Interval = 200}
+        AddHandler tick.Tick,
+            Sub()
+                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                If f Is Nothing OrElse New StackTrace().ToString().Contains("WaitTicker") Then Return
+                tick.Stop()
+                Try
+                    Modal.Pump()
+                    body(f)
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    ran = True
+                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                End Try
+            End Sub
+        tick.Start()
+        open()
+        Modal.Pump()
+        tick.Dispose()
+        If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
+        Assert.True(ran, GetType(T).Name & " did not open")
+    End Sub
+End Module
