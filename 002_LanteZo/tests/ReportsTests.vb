@@ -173,6 +173,11 @@ Public Class TotalizerTests
                 Sub(f)
                     Assert.Equal("127", f.lblAccuNetId.Text)
                     f.txtAccunetDefaultValue1.Text = "480"
+                    ' A click counts only once the form takes input.
+                    Dim until As Date = Now.AddSeconds(5)
+                    Do Until f.btnAccunetId1Config.CanSelect OrElse Now > until
+                        Modal.Pump(100)
+                    Loop
                     f.btnAccunetId1Config.PerformClick()
                     Modal.Pump()
                     Assert.Contains("Device Configured as Accunet Device ID 1", Questions)
