@@ -73,6 +73,7 @@ Public Class frmAVC_System
             WaitTicker(10)
             ' Both branches close the same forms, so the answer to the reconnect message does not
             ' change the outcome.
+            Enabled = True : frmAVC_Main.Enabled = True
             If AnswerToQuestion = MsgBoxResult.Ok Then
                 Close() : frmAVC_Main.Close()
             Else

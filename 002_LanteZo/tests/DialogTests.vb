@@ -8,7 +8,8 @@ Public Class DialogTests
     Const PortName As String = "/dev/ttyUSB35"
 
     ' L5: dialogs opened from the controller dashboard show the device's values, write a change back
-    ' that shows again after a refresh, and give the program's own message for a value it checks.
+    ' that shows again after a refresh, and give the program's own message for a value it checks;
+    ' factory defaults from System Utilities close the dashboard for a reconnect.
     <Fact>
     Public Sub ControllerDialogsReadWriteAndCheckValues()
         Using d As New Device("controller.avc6", PortName)
@@ -129,6 +130,12 @@ Public Class DialogTests
                     Assert.Equal("2.5", f.txtSensor1_2LfecOnAt.Text)
                     f.Close()
                 End Sub)
+            Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    WaitFor(Function() f.chkAcPowerAttached.Checked)
+                    Assert.True(f.chkUSBPowerSelected.Checked)
+                    Assert.True(f.chkAcPowerAttached.Checked)
+                End Sub)
             Dialog(Of frmAVC_System)(Sub() main.SystemUtilitiesToolStripMenuItem.PerformClick(),
                 Sub(f)
                     Questions.Clear()
@@ -142,13 +149,11 @@ Public Class DialogTests
                     Modal.Pump(500)
                     Assert.Equal({"Restore Controller Memory from Flash?", "Controller Memory Restored from Flash"}, Questions)
                     Assert.Contains(",1300,", Ask("cfmAlrm"))
+                    Questions.Clear()
+                    f.cmdRestoreConfigurationParms.PerformClick()
+                    Assert.Contains("You MUST RECONNECT to the controller.", Questions)
                 End Sub)
-            Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
-                Sub(f)
-                    WaitFor(Function() f.chkAcPowerAttached.Checked)
-                    Assert.True(f.chkUSBPowerSelected.Checked)
-                    Assert.True(f.chkAcPowerAttached.Checked)
-                End Sub)
+            Assert.False(main.Visible)
             main.tmrPollForActiveData.Enabled = False
             PollForData = False
             GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.MyProject.Forms.frmCommunications.btnDisconnect, {EventArgs.Empty})
