@@ -38,7 +38,7 @@ Partial Public Class frmGARVIDEXConverter
     Friend Sub btnCreateOutputFile_Click(sender As Object, e As EventArgs) Handles btnCreateOutputFile.Click
         SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Custom Configuration Files"
         SaveFileDialog1.Filter = "(*.garvidex6)|*.garvidex6"
-        SaveFileDialog1.FileName = UserFilePath.Substring(0, UserFilePath.Length - 4)
+        SaveFileDialog1.FileName = UserFilePath.Substring(0, UserFilePath.Length - ".garvidex".Length)
         SaveFileDialog1.ShowDialog()
 
         Try

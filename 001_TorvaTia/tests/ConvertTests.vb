@@ -169,6 +169,23 @@ Public Class ConvertTests
         Next
     End Sub
 
+    ' Write rules: accepting the save dialog's proposed name writes <input name>.garvidex6.
+    <Fact>
+    Public Sub GarvidexSaveDialogProposesTheInputName()
+        App.MySettings.Default.UserAccessLevel = 1
+        UpdateFile(MakeFile("duct.garvidex", GarvidexInput))
+        Dim accept As New Timer With {.Interval = 20}
+        AddHandler accept.Tick, Sub()
+                                    Dim dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.GetType().FullName.Contains("CommonDialog"))
+                                    If dlg Is Nothing Then Return
+                                    accept.Stop()
+                                    Modal.Answers.Enqueue(Modal.Find(dlg, Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Parent Is dlg AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList).Text)
+                                End Sub
+        accept.Start()
+        App.MyProject.Forms.frmGARVIDEXConverter.btnCreateOutputFile.PerformClick()
+        Assert.True(File.Exists(Path.Combine(dir, "duct.garvidex6")))
+    End Sub
+
     ' Load rules: a wrong extension or a wrong version gets the code's message, and the same form then takes the next file.
     <Fact>
     Public Sub WrongInputIsRefusedAndTheNextFileLoads()

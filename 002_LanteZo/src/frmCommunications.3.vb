@@ -23,7 +23,7 @@ Partial Public Class frmCommunications
         End Try
         If Not My.Settings.AcceptUserAgreement Then ShowUiWindow("frmFirstRun", 0, 0)
         frmSoftwareRegistrationForm1.ShowDialog()
-        If ForceCloseFromMainUI Then Exit Sub
+        If ForceCloseFromMainUI Then Close() : Exit Sub
         SetUserLevelFunctions()
         cmboComBaud.SelectedItem = "115200"
         discoveredDevices = New BindingList(Of ScanInfo)
