@@ -716,6 +716,7 @@ Partial Public Class frmMain
         WaitTicker(10)
         Me.Enabled = False
         Call frmTransmitterIdentification.ShowDialog()
+        If IsDisposed Then Exit Sub
         Me.Enabled = True
         tmrPollForActiveData.Enabled = True
         tmrUpdateDisplayData.Enabled = True

@@ -346,4 +346,29 @@ Public Class TransmitterTests
         End Using
     End Sub
 
+    ' A tag change disconnects the dashboard; after reconnecting, the identification reads the device again.
+    <Fact>
+    Public Sub TagChangeDisconnectsAndTheReconnectedDashboardReadsAgain()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Dim main = Connect(d)
+            Try
+                OnDialog(Of frmTransmitterIdentification)(
+                    Sub(f)
+                        Type(f.txtTagName, "EX-08")
+                        QuestionAnswers.Enqueue("OK")
+                        Click(f.cmdUpdateController)
+                    End Sub)
+                main.TransmitterIdentificationToolStripMenuItem1.PerformClick()
+                Assert.True(main.IsDisposed)
+                main = Connect(d)
+                Dim ident = ""
+                OnDialog(Of frmTransmitterIdentification)(Sub(f) ident = f.txtTagName.Text & "," & f.txtElectronicSerialNumber.Text)
+                main.TransmitterIdentificationToolStripMenuItem1.PerformClick()
+                Assert.Equal("EX-08,1000456", ident)
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+
 End Class
