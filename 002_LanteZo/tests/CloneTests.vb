@@ -6,47 +6,11 @@ Imports LanteZo
 Imports Xunit
 
 Public Class CloneTests
+    Inherits ConfigurationFileTestBase
     Private Const Port As String = "/dev/ttyUSB46"
 
-    Private Shared Function Connect(d As Device) As frmCommunications
-        App.MySettings.Default.AcceptUserAgreement = True
-        App.MySettings.Default.SoftwareProductKeysConfirmed = True
-        ForceCloseFromMainUI = False
-        Dim comm = App.MyProject.Forms.frmCommunications
-        comm.Show()
-        Modal.Pump(2500)
-        comm.Activate()
-        Modal.Pump(1200)
-        comm.chkShowAllComm.Checked = False
-        comm.lbUSBDevices.SelectedItem = d.Port
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
-        Modal.Pump(1500)
-        Return comm
-    End Function
-
-    Private Shared Sub Disconnect(comm As frmCommunications)
-        PollForData = False
-        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.btnDisconnect, {EventArgs.Empty})
-        Modal.Pump(300)
-    End Sub
-
-    Private Shared ReadOnly Questions As New List(Of String)
-    Private Shared ReadOnly QuestionAnswers As New Queue(Of DialogResult)
-    Private Shared ReadOnly FileNames As New Queue(Of String)
-    Private Shared WithEvents QuestionWatch As New Timer With {.Interval = 100}
-
-    ' Answers the program's own message form: the queued answer (Yes is its first button, No its second), else its first button.
-    Private Shared Sub QuestionWatch_Tick(sender As Object, e As EventArgs) Handles QuestionWatch.Tick
-        For Each f As frmQuestionBox In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
-            If f.Visible AndAlso f.Modal Then
-                Questions.Add(f.lblQuestionBoxQuestion.Text)
-                Dim answer As DialogResult = If(QuestionAnswers.Count > 0, QuestionAnswers.Dequeue(), DialogResult.None)
-                If answer = DialogResult.No Then f.btn2QuestionBox.PerformClick() Else f.btn1QuestionBox.PerformClick()
-            End If
-        Next
-        If FileNames.Count > 0 AndAlso Modal.Answers.Count = 0 AndAlso Questions.Count > 0 AndAlso Not Application.OpenForms.OfType(Of frmQuestionBox)().Any(Function(f) f.Visible) Then
-            Modal.Answers.Enqueue(FileNames.Dequeue())
-        End If
+    Public Sub New()
+        MyBase.New(True)
     End Sub
 
     ' The pid of the process whose command line holds the given program, or 0.

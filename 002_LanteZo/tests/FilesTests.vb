@@ -5,10 +5,16 @@ Imports App = LanteZo.My
 Imports LanteZo
 Imports Xunit
 
-Public Class FilesTests
-    Private Const Port As String = "/dev/ttyUSB38"
+' Helpers shared by the configuration file tests: connect, disconnect, answer questions and file dialogs.
+Public MustInherit Class ConfigurationFileTestBase
+    Private Shared FileNameAfterQuestion As Boolean
 
-    Private Shared Function Connect(d As Device) As frmCommunications
+    ' With fileNameAfterQuestion a queued file name waits until a question has been answered.
+    Protected Sub New(fileNameAfterQuestion As Boolean)
+        ConfigurationFileTestBase.FileNameAfterQuestion = fileNameAfterQuestion
+    End Sub
+
+    Protected Shared Function Connect(d As Device) As frmCommunications
         App.MySettings.Default.AcceptUserAgreement = True
         App.MySettings.Default.SoftwareProductKeysConfirmed = True
         ForceCloseFromMainUI = False
@@ -24,19 +30,19 @@ Public Class FilesTests
         Return comm
     End Function
 
-    Private Shared Sub Disconnect(comm As frmCommunications)
+    Protected Shared Sub Disconnect(comm As frmCommunications)
         PollForData = False
         GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.btnDisconnect, {EventArgs.Empty})
         Modal.Pump(300)
     End Sub
 
-    Private Shared ReadOnly Questions As New List(Of String)
-    Private Shared ReadOnly QuestionAnswers As New Queue(Of DialogResult)
-    Private Shared ReadOnly FileNames As New Queue(Of String)
-    Private Shared WithEvents QuestionWatch As New Timer With {.Interval = 100}
+    Protected Shared ReadOnly Questions As New List(Of String)
+    Protected Shared ReadOnly QuestionAnswers As New Queue(Of DialogResult)
+    Protected Shared ReadOnly FileNames As New Queue(Of String)
+    Protected Shared WithEvents QuestionWatch As New Timer With {.Interval = 100}
 
-    ' Answers the program's own message form: the queued answer (Yes is OK, No is Cancel on its buttons), else its first button.
-    Private Shared Sub QuestionWatch_Tick(sender As Object, e As EventArgs) Handles QuestionWatch.Tick
+    ' Answers the program's own message form: the queued answer (Yes is its first button, No its second), else its first button.
+    Protected Shared Sub QuestionWatch_Tick(sender As Object, e As EventArgs) Handles QuestionWatch.Tick
         For Each f As frmQuestionBox In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
             If f.Visible AndAlso f.Modal Then
                 Questions.Add(f.lblQuestionBoxQuestion.Text)
@@ -45,14 +51,23 @@ Public Class FilesTests
                 b.PerformClick()
             End If
         Next
-        If FileNames.Count > 0 AndAlso Modal.Answers.Count = 0 AndAlso Not Application.OpenForms.OfType(Of frmQuestionBox)().Any(Function(f) f.Visible) Then
+        If FileNames.Count > 0 AndAlso Modal.Answers.Count = 0 AndAlso (Questions.Count > 0 OrElse Not FileNameAfterQuestion) AndAlso Not Application.OpenForms.OfType(Of frmQuestionBox)().Any(Function(f) f.Visible) Then
             Modal.Answers.Enqueue(FileNames.Dequeue())
         End If
     End Sub
 
-    Private Shared Function Value(d As Device, key As String) As String
+    Protected Shared Function Value(d As Device, key As String) As String
         Return CStr(App.MyProject.Forms.frmCommunications.PollData(key, key & "=")).Replace(" ", "")
     End Function
+End Class
+
+Public Class FilesTests
+    Inherits ConfigurationFileTestBase
+    Private Const Port As String = "/dev/ttyUSB38"
+
+    Public Sub New()
+        MyBase.New(False)
+    End Sub
 
     ' L7: a controller configuration saved to a file (scrambled) loads back into a device whose values were changed.
     <Fact>
