@@ -130,12 +130,6 @@ Public Class DialogTests
                     Assert.Equal("2.5", f.txtSensor1_2LfecOnAt.Text)
                     f.Close()
                 End Sub)
-            Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
-                Sub(f)
-                    WaitFor(Function() f.chkAcPowerAttached.Checked)
-                    Assert.True(f.chkUSBPowerSelected.Checked)
-                    Assert.True(f.chkAcPowerAttached.Checked)
-                End Sub)
             Dialog(Of frmAVC_System)(Sub() main.SystemUtilitiesToolStripMenuItem.PerformClick(),
                 Sub(f)
                     Questions.Clear()
@@ -149,6 +143,15 @@ Public Class DialogTests
                     Modal.Pump(500)
                     Assert.Equal({"Restore Controller Memory from Flash?", "Controller Memory Restored from Flash"}, Questions)
                     Assert.Contains(",1300,", Ask("cfmAlrm"))
+                End Sub)
+            Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    WaitFor(Function() f.chkAcPowerAttached.Checked)
+                    Assert.True(f.chkUSBPowerSelected.Checked)
+                    Assert.True(f.chkAcPowerAttached.Checked)
+                End Sub)
+            Dialog(Of frmAVC_System)(Sub() main.SystemUtilitiesToolStripMenuItem.PerformClick(),
+                Sub(f)
                     Questions.Clear()
                     f.cmdRestoreConfigurationParms.PerformClick()
                     Assert.Contains("You MUST RECONNECT to the controller.", Questions)
