@@ -536,14 +536,14 @@ Partial Module SaveAndLoadFunctions
                         .tbAVC6_cavSet1.Text = SplitLine(1)
                         AVC6_cavSet1 = SplitLine(1)
 
-                        .tbAVC6_cavSet2.Text = SplitLine(1)
-                        AVC6_cavSet2 = SplitLine(1)
+                        .tbAVC6_cavSet2.Text = SplitLine(2)
+                        AVC6_cavSet2 = SplitLine(2)
 
-                        .tbAVC6_cavSet3.Text = SplitLine(2)
-                        AVC6_cavSet3 = SplitLine(2)
+                        .tbAVC6_cavSet3.Text = SplitLine(3)
+                        AVC6_cavSet3 = SplitLine(3)
 
-                        .tbAVC6_cavSet4.Text = SplitLine(3)
-                        AVC6_cavSet4 = SplitLine(3)
+                        .tbAVC6_cavSet4.Text = SplitLine(4)
+                        AVC6_cavSet4 = SplitLine(4)
                     ElseIf SplitLine(0).Contains("doKiCal") Then
                         .tbAVC6_KiCalLowDp.Text = SplitLine(1)
                         AVC6_KiCalLowDp = SplitLine(1)

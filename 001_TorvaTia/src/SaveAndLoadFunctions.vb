@@ -610,12 +610,12 @@ Partial Module SaveAndLoadFunctions
                         ' cavSetName test comes earlier.
                         .tbAVC5_cavSet1.Text = ReadFile(1)
                         AVC5_cavSet1 = ReadFile(1)
-                        .tbAVC5_cavSet2.Text = ReadFile(1)
-                        AVC5_cavSet2 = ReadFile(1)
-                        .tbAVC5_cavSet3.Text = ReadFile(2)
-                        AVC5_cavSet3 = ReadFile(2)
-                        .tbAVC5_cavSet4.Text = ReadFile(3)
-                        AVC5_cavSet4 = ReadFile(3)
+                        .tbAVC5_cavSet2.Text = ReadFile(2)
+                        AVC5_cavSet2 = ReadFile(2)
+                        .tbAVC5_cavSet3.Text = ReadFile(3)
+                        AVC5_cavSet3 = ReadFile(3)
+                        .tbAVC5_cavSet4.Text = ReadFile(4)
+                        AVC5_cavSet4 = ReadFile(4)
 #Region "dokiCal"
                     ElseIf ReadFile(0).Contains("doKiCal") Then
                         ' No index field. Low Dp, low integral, high Dp, high integral and filter
@@ -639,17 +639,17 @@ Partial Module SaveAndLoadFunctions
                     ElseIf ReadFile(0).Contains("doKpCal") Then
                         .tbAVC5_KpCalLowDp.Text = ReadFile(1)
                         AVC5_KpCalLowDp = ReadFile(1)
-                        .tbAVC5_KpCalLowIntegral.Text = ReadFile(1)
-                        AVC5_KpCalLowIntegral = ReadFile(1)
+                        .tbAVC5_KpCalLowIntegral.Text = ReadFile(2)
+                        AVC5_KpCalLowIntegral = ReadFile(2)
 
-                        .tbAVC5_KpCalHighDp.Text = ReadFile(2)
-                        AVC5_KpCalHighDp = ReadFile(2)
+                        .tbAVC5_KpCalHighDp.Text = ReadFile(3)
+                        AVC5_KpCalHighDp = ReadFile(3)
 
-                        .tbAVC5_KpCalHighIntegral.Text = ReadFile(3)
-                        AVC5_KpCalHighIntegral = ReadFile(3)
+                        .tbAVC5_KpCalHighIntegral.Text = ReadFile(4)
+                        AVC5_KpCalHighIntegral = ReadFile(4)
 
-                        .tbAVC5_KpCalFilter.Text = ReadFile(4)
-                        AVC5_KpCalFilter = ReadFile(4)
+                        .tbAVC5_KpCalFilter.Text = ReadFile(5)
+                        AVC5_KpCalFilter = ReadFile(5)
 
 #End Region
 #Region "doSet"
@@ -1266,8 +1266,8 @@ Partial Module SaveAndLoadFunctions
                         End Select
 
                     ElseIf ReadFile(0).Contains("adjCfm") Then
-                        .tbAVC5_adjCfm0.Text = ReadFile(2)
-                        User_adjCfm0 = CDbl(ReadFile(2))
+                        .tbAVC5_adjCfm0.Text = ReadFile(1)
+                        User_adjCfm0 = CDbl(ReadFile(1))
 
                         .tbAVC5_adjCfm1.Text = ReadFile(2)
                         User_adjCfm1 = CDbl(ReadFile(2))
@@ -1995,11 +1995,11 @@ Partial Module SaveAndLoadFunctions
                         .tbAVC6_cavSet1.Text = .tbAVC5_cavSet1.Text
                         AVC6_cavSet1 = ReadFactoryString(1)
                         .tbAVC6_cavSet2.Text = .tbAVC5_cavSet2.Text
-                        AVC6_cavSet2 = ReadFactoryString(1)
+                        AVC6_cavSet2 = ReadFactoryString(2)
                         .tbAVC6_cavSet3.Text = .tbAVC5_cavSet3.Text
-                        AVC6_cavSet3 = ReadFactoryString(2)
+                        AVC6_cavSet3 = ReadFactoryString(3)
                         .tbAVC6_cavSet4.Text = .tbAVC5_cavSet4.Text
-                        AVC6_cavSet4 = ReadFactoryString(3)
+                        AVC6_cavSet4 = ReadFactoryString(4)
 #Region "dokiCal"
                     ElseIf ReadFactoryString(0).Contains("doKiCal") Then
                         .tbAVC6_KiCalLowDp.Text = .tbAVC5_KiCalLowDp.Text
@@ -2702,7 +2702,7 @@ Partial Module SaveAndLoadFunctions
 
                     ElseIf ReadFactoryString(0).Contains("adjCfm") Then
                         .tbAVC6_adjCfm0.Text = .tbAVC5_adjCfm0.Text
-                        Factory_adjCfm0 = CDbl(ReadFactoryString(2))
+                        Factory_adjCfm0 = CDbl(ReadFactoryString(1))
 
                         .tbAVC6_adjCfm1.Text = .tbAVC5_adjCfm1.Text
                         Factory_adjCfm1 = CDbl(ReadFactoryString(2))

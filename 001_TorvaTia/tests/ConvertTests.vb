@@ -25,6 +25,9 @@ Public Class ConvertTests
         "fArea=1.5" & vbCrLf &
         "bacBaud=76800,Hood 3,Fume hood" & vbCrLf &
         "vlvId= 1,Supply" & vbCrLf &
+        "cavSet=120,240,360,480" & vbCrLf &
+        "doKpCal=11,21,31,41,51" & vbCrLf &
+        "adjCfm=0,1.05" & vbCrLf &
         "cavSetName=0,Occupied" & vbCrLf &
         "flshCnt=12" & vbCrLf &
         "eSn=9876" & vbCrLf
@@ -113,7 +116,7 @@ Public Class ConvertTests
         Return lines
     End Function
 
-    ' T2: a level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter (aiScale primary 2y is the factory value).
+    ' T2: a level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter (aiScale primary 2y and KpCal high Dp are the factory values).
     <Fact>
     Public Sub AvcFileBecomesAvc6File()
         App.MySettings.Default.UserAccessLevel = 1
@@ -133,7 +136,8 @@ Public Class ConvertTests
         Assert.Equal("flshWrite=1", lines.Last())
         For Each expected In {"cpuType=7", "macAddr=55", "tagString=Lab 12", "bacDevId=4321", "actCh=2", "maxCfm=800,900",
                               "fArea=1.5", "bacBaud=76800,Hood 3,Fume hood", "vlvId= 1,Supply", "cavSetName=0,Occupied",
-                              "flshCnt=12", "eSn=-1", "modelString=AVC6101-0A-400"}
+                              "flshCnt=12", "eSn=-1", "modelString=AVC6101-0A-400", "cavSet=120,240,360,480", "adjCfm=0,1.05",
+                              "doKpCal=11,21,0,41,51"}
             Assert.Contains(expected, lines)
         Next
         Assert.Equal("aiScale=1,10,5,0.1,0.2,9.8,10,1,0,0,0,0,0.7,0.3,9.5,9.6,0,10", lines.First(Function(l) l.StartsWith("aiScale=1")))

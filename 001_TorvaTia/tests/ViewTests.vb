@@ -192,6 +192,7 @@ Public Class ViewTests
         Assert.Contains("Configuration file updated successfully.", Modal.Messages)
         Dim lines = ReadBack(saved)
         Assert.Contains("tagString=FH-909", lines)
+        Assert.Contains("cavSet=300,500,800,1000", lines)
         Assert.Contains("sashDef=5,2.5,0.08,0.1,0,0,0,1.00,1,3900,200,0,0,1", lines)
         CloseViewer(avc)
         OpenThroughViewer(saved)
