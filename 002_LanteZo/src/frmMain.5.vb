@@ -131,7 +131,7 @@ Partial Public Class frmMain
         tmrUpdateDisplayData.Enabled = False
         tmrCommFlash.Enabled = False
         WaitTicker(10)
-        My.Forms.frmAVC_BACnetCommunicationsTools.ShowDialog()
+        My.Forms.frmBacNetConfiguration.ShowDialog()
         tmrPollForActiveData.Enabled = True
         tmrUpdateDisplayData.Enabled = True
         tmrCommFlash.Enabled = True

@@ -253,7 +253,7 @@ Partial Public Class frmMain
         tmrCommFlash.Enabled = False
         WaitTicker(10)
         Me.Enabled = False
-        frmAVC_BACnetCommunicationsTools.ShowDialog()
+        frmBacNetConfiguration.ShowDialog()
         Me.Enabled = True
         'Restart the polling and data refreshing! 0
         tmrPollForActiveData.Enabled = True
