@@ -346,6 +346,35 @@ Public Class TransmitterTests
         End Using
     End Sub
 
+    ' The BACnet dialog writes a changed MAC address, baud, device id and units with the transmitter's own commands and reads them back.
+    <Fact>
+    Public Sub BacNetConfigurationIsWrittenAndReadBack()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Dim main = Connect(d)
+            Try
+                Dim bac = ""
+                OnDialog(Of frmBacNetConfiguration)(
+                    Sub(f)
+                        bac = f.txtBACnetMACAddress.Text & "," & f.cmboBacBaud.Text & "," & f.txtbacDevId.Text & "," & f.cmboBacNetUnits.Text
+                        Type(f.txtBACnetMACAddress, "12")
+                        Raise(f.txtBACnetMACAddress, "OnKeyUp", New KeyEventArgs(Keys.D2))
+                        Choose(f.cmboBacBaud, 4)
+                        Type(f.txtbacDevId, "7012")
+                        Raise(f.txtbacDevId, "OnKeyUp", New KeyEventArgs(Keys.D2))
+                        Choose(f.cmboBacNetUnits, 3)
+                        Click(f.cmdUpdateController)
+                    End Sub)
+                main.BACnetConfigurationToolStripMenuItem.PerformClick()
+                OnDialog(Of frmBacNetConfiguration)(Sub(f) bac &= ";" & f.txtBACnetMACAddress.Text & "," & f.cmboBacBaud.Text & "," & f.txtbacDevId.Text & "," & f.cmboBacNetUnits.Text & "," & f.cmdUpdateController.Visible)
+                main.BACnetConfigurationToolStripMenuItem.PerformClick()
+                Assert.Equal("7,38400,7007,CFM;12,115200,7012,CMH,False", bac)
+                Assert.Empty(Modal.Messages)
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+
     ' A tag change disconnects the dashboard; after reconnecting, the identification reads the device again.
     <Fact>
     Public Sub TagChangeDisconnectsAndTheReconnectedDashboardReadsAgain()
