@@ -169,11 +169,15 @@ Partial Public Class frmAVC_Main
                             "Please connect via USB and try again.", PublicMessageOptions.EXCLAMATION)
         Else
             openConfigUtility(Me, isCloning, isCreatingCloneFile)
+            PollForData = False
+            DisableControllerDataRequests = True
             Me.Cursor = Cursors.WaitCursor   ' show the hour glass cursor
             createCloneFile()
             Me.Cursor = Cursors.Default
             flDirty()
             WaitTicker(10)
+            PollForData = True
+            DisableControllerDataRequests = False
         End If
 
         isCreatingCloneFile = False

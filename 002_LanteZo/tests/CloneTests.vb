@@ -26,13 +26,10 @@ Public Class CloneTests
         Return 0
     End Function
 
-    ' L7: File > Load > Clone > From Configuration File hands over to the built 001_TorvaTia, found under
-    ' the Programs folder and started with the check file in the temp folder, waits for it, writes the
-    ' clone file it leaves back to the controller and copies it to a clone file of the user's. The test
-    ' stands in for the user's clicks in 001_TorvaTia's window: it writes the temp clone file as its
-    ' Generate Clone does (one scrambled line a setting, the flash write last) and closes it.
-    <Fact>
-    Public Sub CloneFromAConfigurationFileGoesThroughTheUtilityAndBack()
+    ' Installs the built 001_TorvaTia under a Programs folder of its own and runs click, the menu item that
+    ' hands over to it. A stand-in for the user's clicks in its window waits for it to run, writes the temp
+    ' file its button writes and closes it. Returns the check file's text as the utility found it.
+    Private Function ThroughUtility(click As Action, written As String, text As String) As String
         Dim home As String = Path.Combine(Path.GetTempPath(), "hf3-clone-" & Process.GetCurrentProcess().Id)
         Dim installed As String = Path.Combine(home, "applications", "TorvaTia")
         Dim here As String = Path.GetDirectoryName(GetType(CloneTests).Assembly.Location)
@@ -43,11 +40,6 @@ Public Class CloneTests
             File.Copy(f, Path.Combine(installed, Path.GetFileName(f)), True)
         Next
         Dim utility As String = Path.Combine(installed, "TorvaTia.exe")
-        Dim check As String = Path.Combine(Path.GetTempPath(), "CloneFileCheck.txt")
-        Dim tmpClone As String = Path.Combine(Path.GetTempPath(), "acfutmpclone.avc6c")
-        Dim saved As String = Path.Combine(Path.GetTempPath(), "hf3-saved.avc6c")
-        File.Delete(tmpClone)
-        File.Delete(saved)
         Dim xdg As String = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", home)
         Dim checkText As String = Nothing
@@ -58,9 +50,8 @@ Public Class CloneTests
                     Dim pid As Integer = RunningProgram(utility)
                     If pid <> 0 Then
                         Threading.Thread.Sleep(3000)
-                        checkText = File.ReadAllText(check)
-                        Dim lines As String() = {"version= v9.0.0.014,Mar 10 2021,v9.0.14", "cavSet=310,520,810,1010", "flSafeSet=650"}
-                        File.WriteAllText(tmpClone, String.Concat(lines.Select(Function(l) Scramble(l) & vbCrLf)) & Scramble("flshWrite=1"))
+                        checkText = File.ReadAllText(Path.Combine(Path.GetTempPath(), "CloneFileCheck.txt"))
+                        File.WriteAllText(Path.Combine(Path.GetTempPath(), written), text)
                         Process.GetProcessById(pid).Kill()
                         Exit Do
                     End If
@@ -68,32 +59,70 @@ Public Class CloneTests
                 Loop
             End Sub)
         Try
-            Using d As New Device("controller.avc6", Port)
-                Modal.Reset()
-                Dim comm = Connect(d)
-                Dim main = App.MyProject.Forms.frmAVC_Main
-                main.tmrPollForActiveData.Enabled = False
-                Questions.Clear()
-                QuestionWatch.Start()
-                standIn.Start()
-                QuestionAnswers.Enqueue(DialogResult.Yes)
-                FileNames.Enqueue(saved)
-                main.FromExistingConfigFileToolStripMenuItem.PerformClick()
-                QuestionWatch.Stop()
-                standIn.Join()
-                Assert.Equal("TRUE" & vbCrLf & "1" & vbCrLf & "False", checkText)
-                Assert.Equal({"Cloning complete! Would you like to generate a clone file?", "Clone file generated successfully!"}, Questions)
-                Assert.Equal("cavSet=310,520,810,1010", CStr(comm.PollData("cavSet", "cavSet=")).Replace(" ", ""))
-                Assert.Equal("flSafeSet=650", CStr(comm.PollData("flSafeSet", "flSafeSet=")).Replace(" ", ""))
-                Assert.Equal("flSafeSet=650", Unscramble(File.ReadAllLines(saved)(2)))
-                Assert.False(File.Exists(tmpClone) OrElse File.Exists(check))
-                Disconnect(comm)
-                main.Hide()
-            End Using
+            standIn.Start()
+            click()
+            standIn.Join()
         Finally
             Environment.SetEnvironmentVariable("XDG_DATA_HOME", xdg)
             Directory.Delete(home, True)
         End Try
+        Return checkText
+    End Function
+
+    ' L7: File > Load > Clone > From Configuration File hands over to the built 001_TorvaTia, found under
+    ' the Programs folder and started with the check file in the temp folder, waits for it, writes the
+    ' clone file it leaves back to the controller and copies it to a clone file of the user's. The
+    ' stand-in writes the temp clone file as its Generate Clone does (one scrambled line a setting, the
+    ' flash write last).
+    <Fact>
+    Public Sub CloneFromAConfigurationFileGoesThroughTheUtilityAndBack()
+        Dim tmpClone As String = Path.Combine(Path.GetTempPath(), "acfutmpclone.avc6c")
+        Dim saved As String = Path.Combine(Path.GetTempPath(), "hf3-saved.avc6c")
+        File.Delete(tmpClone)
+        File.Delete(saved)
+        Dim lines As String() = {"version= v9.0.0.014,Mar 10 2021,v9.0.14", "cavSet=310,520,810,1010", "flSafeSet=650"}
+        Using d As New Device("controller.avc6", Port)
+            Modal.Reset()
+            Dim comm = Connect(d)
+            Dim main = App.MyProject.Forms.frmAVC_Main
+            main.tmrPollForActiveData.Enabled = False
+            Questions.Clear()
+            QuestionWatch.Start()
+            QuestionAnswers.Enqueue(DialogResult.Yes)
+            FileNames.Enqueue(saved)
+            Dim checkText As String = ThroughUtility(Sub() main.FromExistingConfigFileToolStripMenuItem.PerformClick(), "acfutmpclone.avc6c",
+                                                     String.Concat(lines.Select(Function(l) Scramble(l) & vbCrLf)) & Scramble("flshWrite=1"))
+            QuestionWatch.Stop()
+            Assert.Equal("TRUE" & vbCrLf & "1" & vbCrLf & "False", checkText)
+            Assert.Equal({"Cloning complete! Would you like to generate a clone file?", "Clone file generated successfully!"}, Questions)
+            Assert.Equal("cavSet=310,520,810,1010", CStr(comm.PollData("cavSet", "cavSet=")).Replace(" ", ""))
+            Assert.Equal("flSafeSet=650", CStr(comm.PollData("flSafeSet", "flSafeSet=")).Replace(" ", ""))
+            Assert.Equal("flSafeSet=650", Unscramble(File.ReadAllLines(saved)(2)))
+            Assert.False(File.Exists(tmpClone) OrElse File.Exists(Path.Combine(Path.GetTempPath(), "CloneFileCheck.txt")))
+            Disconnect(comm)
+            main.Hide()
+        End Using
+    End Sub
+
+    ' L7: File > Save > To Clone File with the dashboard polling, as a user has it: the utility leaves the
+    ' chosen settings' keys and the clone file holds the device's values for them, then the flash write.
+    <Fact>
+    Public Sub CloneFileSavedWhilePollingHoldsTheDevicesValues()
+        Dim saved As String = Path.Combine(Path.GetTempPath(), "hf4-saved.avc6c")
+        File.Delete(saved)
+        Using d As New Device("controller.avc6", Port)
+            Modal.Reset()
+            Dim comm = Connect(d)
+            Dim main = App.MyProject.Forms.frmAVC_Main
+            d.SetValues("flSafeSet=777", "cavSet=1,2,3,4")
+            QuestionWatch.Start()
+            Modal.Answers.Enqueue(saved)
+            ThroughUtility(Sub() main.ToCloneFileToolStripMenuItem.PerformClick(), "acfucloneparams.txt", "cavSet=,,," & vbCrLf & "flSafeSet=" & vbCrLf)
+            QuestionWatch.Stop()
+            Assert.Equal({"cavSet=1,2,3,4", "flSafeSet=777", "flshWrite=1"}, File.ReadAllLines(saved).Select(Function(l) Unscramble(l)))
+            Disconnect(comm)
+            main.Hide()
+        End Using
     End Sub
     ' L7: a transmitter's configuration saved to a file (scrambled, one reply a line, the dashboard's
     ' polling kept out of it) loads back into a transmitter whose values were changed.
