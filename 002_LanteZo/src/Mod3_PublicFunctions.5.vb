@@ -58,6 +58,9 @@ Partial Module Mod3_PublicFunctions
                     End If
                 Next
                 If processId = 0 Then processId = _process.Id
+                ' Lets the clicked menu close and the minimize reach the screen before the wait, so the
+                ' utility takes the mouse.
+                Application.DoEvents()
                 Process.GetProcessById(processId).WaitForExit()
             Else
                 sender.Activate()
