@@ -29,6 +29,15 @@ Public Module Modal
         Loop
     End Sub
 
+    ''' <summary>Lets the program's UI run until the condition holds or the bound passes; returns the condition.</summary>
+    Public Function WaitFor(condition As Func(Of Boolean), Optional milliseconds As Integer = 15000) As Boolean
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do Until condition() OrElse Now > until
+            Pump(10)
+        Loop
+        Return condition()
+    End Function
+
     Private Sub watch_Tick(sender As Object, e As EventArgs) Handles watch.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For

@@ -117,7 +117,6 @@ Public Class CloneTests
             Assert.Equal(lines.Count, lines.Distinct().Count())
             main.tmrPollForActiveData.Enabled = False
             d.SetValues("fArea=4.5", "tagString=ZZ-99")
-            Modal.Pump(600)
             Assert.Equal("fArea=4.5", CStr(comm.PollData("fArea", "fArea=")))
             FileNames.Enqueue(saved)
             main.FromComputerDiskFileToolStripMenuItem.PerformClick()

@@ -7,16 +7,17 @@ Imports Xunit
 Public Class ConnectTests
     Private Const Port As String = "/dev/ttyUSB31"
 
-    Private Shared Function OpenCommunications() As frmCommunications
+    ' Shows the communications form and activates it, as the window manager does (without one Mono
+    ' raises no Activated), so that it lists the ports again; waits till the given port is listed.
+    Private Shared Function OpenCommunications(Optional listed As String = Port) As frmCommunications
         App.MySettings.Default.AcceptUserAgreement = True
         App.MySettings.Default.SoftwareProductKeysConfirmed = True
         ForceCloseFromMainUI = False
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Hide()
         comm.Show()
-        Modal.Pump(2500)
-        comm.Activate()
-        Modal.Pump(1200)
+        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm, {EventArgs.Empty})
+        Modal.WaitFor(Function() comm.lbUSBDevices.Items.Contains(listed))
         Return comm
     End Function
 
@@ -115,7 +116,6 @@ Public Class ConnectTests
     Public Sub RefusedVersionIsReportedAsIncorrectDevice()
         Using d As New Device("controller.avc6", Port)
             d.SetValues("version=v7.0.0.001,Jan 01 2020,v7.0.1")
-            Modal.Pump(600)
             Modal.Reset()
             Dim comm = OpenCommunications()
             comm.chkShowAllComm.Checked = False
@@ -142,7 +142,7 @@ Public Class ConnectTests
             Next
             Modal.Reset()
             App.MyProject.Forms.frmCommunications.USBUserStatus = False
-            Dim comm = OpenCommunications()
+            Dim comm = OpenCommunications(Silent)
             comm.chkShowAllComm.Checked = False
             Questions.Clear()
             QuestionWatch.Start()
@@ -173,7 +173,7 @@ Public Class ConnectTests
             comm.chkPull.Checked = True
             Modal.Pump(300)
             d.SetValues("cpuId=0000BEEF")
-            Modal.Pump(1500)
+            Modal.WaitFor(Function() comm.txtReceived.Text = "cpuId=0000BEEF")
             comm.chkPull.Checked = False
             comm.cb2.Checked = False
             Assert.Equal("cpuId=0000BEEF", comm.txtReceived.Text)

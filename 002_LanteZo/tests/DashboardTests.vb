@@ -13,7 +13,7 @@ Public Class DashboardTests
         ForceCloseFromMainUI = False
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Show()
-        Modal.Pump(1500)
+        Modal.WaitFor(Function() comm.lbUSBDevices.Items.Contains(d.Port))
         comm.lbUSBDevices.SelectedItem = d.Port
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
         Modal.Pump(3000)
@@ -51,15 +51,16 @@ Public Class DashboardTests
             Connect(d)
             Dim main = App.MyProject.Forms.frmAVC_Main
             Assert.True(main.Visible)
+            Modal.WaitFor(Function() Modal.Messages.Any(Function(m) m.Contains("No Cameras were detected")))
             Assert.Contains(Modal.Messages, Function(m) m.Contains("No Cameras were detected"))
-            Modal.Pump(2500)
+            Modal.WaitFor(Function() CInt(Val(main.lblMeasurement.Text)) = 512)
             Assert.Equal(512, CInt(Val(main.lblMeasurement.Text)))
             d.SetValues("pidFlow=900.0,500.0,43.5,12.3,101.2,45.0,100.8,5.06,0,500.0,200.0,1200.0", "flow=900.0")
-            Modal.Pump(4000)
+            Modal.WaitFor(Function() AVC5_pidFflowCfm = "900.0")
             Assert.Equal("900.0", AVC5_pidFflowCfm)
 
             Dim before = main.WaveformPlot2.HistoryCount
-            Modal.Pump(2500)
+            Modal.WaitFor(Function() main.WaveformPlot2.HistoryCount > before AndAlso main.WaveformPlot2.GetYData().Last() = 900.0)
             Assert.True(main.WaveformPlot2.HistoryCount > before)
             Assert.Equal(900.0, main.WaveformPlot2.GetYData().Last(), 0)
             main.rbStripChartStop.Checked = True
@@ -74,6 +75,8 @@ Public Class DashboardTests
             main.CFMAlarmBandColorDefault.PerformClick()
             Assert.Equal(Drawing.Color.Red.ToArgb(), App.MySettings.Default.CfmHiLoAlarmBandColorSelect.ToArgb())
 
+            ' Reset Gauges shows every panel, also the airflow output one that the v9 firmware hides.
+            main.ResetGaugesToolStripMenuItem.PerformClick()
             main.PanelAlarmControl.Location = New Drawing.Point(700, 450)
             Call_(main, "Panel_MouseDown", main.PanelAlarmControl, New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
             Call_(main, "Panel_MouseMove", main.PanelAlarmControl, New MouseEventArgs(MouseButtons.Left, 0, 30, 25, 0))
@@ -112,11 +115,10 @@ Public Class DashboardTests
             closer.Stop()
 
             d.SetValues("flDirty=1")
-            Modal.Pump(600)
             Modal.Answers.Enqueue(DialogResult.No)
             QuestionWatch.Start()
             main.Close()
-            Modal.Pump(3000)
+            Modal.WaitFor(Function() App.MyProject.Forms.frmCommunications.Visible)
             QuestionWatch.Stop()
             Assert.Contains(Modal.Messages, Function(m) m.Contains("Save Changes To Flash?"))
             Assert.Contains(Questions, Function(m) m.Contains("CONTROLLER RESET FROM FLASH"))
@@ -133,7 +135,7 @@ Public Class DashboardTests
             Modal.Answers.Enqueue(DialogResult.No)
             QuestionWatch.Start()
             main.Close()
-            Modal.Pump(3000)
+            Modal.WaitFor(Function() App.MyProject.Forms.frmCommunications.Visible)
             QuestionWatch.Stop()
             Assert.True(App.MyProject.Forms.frmCommunications.Visible)
         End Using

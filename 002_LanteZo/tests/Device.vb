@@ -24,10 +24,11 @@ Public Class Device
         End Using
     End Sub
 
-    ''' <summary>Changes values at the device, as if measured there (its side file).</summary>
+    ''' <summary>Changes values at the device, as if measured there (its side file), and waits till the device has taken them.</summary>
     Public Sub SetValues(ParamArray lines As String())
         File.WriteAllLines(ConfigFile & ".tmp", lines)
         File.Move(ConfigFile & ".tmp", ConfigFile & ".set")
+        Modal.WaitFor(Function() Not File.Exists(ConfigFile & ".set"))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -222,7 +222,7 @@ Public Class DialogTests
         ForceCloseFromMainUI = False
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Show()
-        Modal.Pump(2500)
+        Modal.WaitFor(Function() comm.lbUSBDevices.Items.Contains(d.Port))
         comm.lbUSBDevices.SelectedItem = d.Port
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
         Modal.Pump(1500)
@@ -234,13 +234,6 @@ Public Class DialogTests
     Private Shared Function Ask(key As String, Optional request As String = Nothing) As String
         Return CStr(App.MyProject.Forms.frmCommunications.PollData(key, If(request, key & "=")))
     End Function
-
-    Private Shared Sub WaitFor(condition As Func(Of Boolean))
-        Dim until = Now.AddSeconds(10)
-        While Not condition() AndAlso Now < until
-            Modal.Pump(100)
-        End While
-    End Sub
 
     Private Shared Sub Validate(box As TextBox)
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New System.ComponentModel.CancelEventArgs()})

@@ -20,9 +20,7 @@ Public MustInherit Class ConfigurationFileTestBase
         ForceCloseFromMainUI = False
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Show()
-        Modal.Pump(2500)
-        comm.Activate()
-        Modal.Pump(1200)
+        Modal.WaitFor(Function() comm.lbUSBDevices.Items.Contains(d.Port))
         comm.chkShowAllComm.Checked = False
         comm.lbUSBDevices.SelectedItem = d.Port
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
@@ -86,7 +84,6 @@ Public Class FilesTests
             Assert.True(File.Exists(saved), String.Join("|", Questions) & "|" & String.Join("|", Modal.Messages))
             Assert.DoesNotContain("flSafeSet=", File.ReadAllText(saved))
             d.SetValues("flSafeSet=777", "cavSet=1,2,3,4")
-            Modal.Pump(600)
             FileNames.Enqueue(saved)
             main.FromFileToolStripMenuItem.PerformClick()
             QuestionWatch.Stop()
@@ -118,14 +115,12 @@ Public Class FilesTests
             Assert.StartsWith("version=", lines(0))
             Assert.Contains("flSafeSet=500", lines)
             d.SetValues("flSafeSet=777")
-            Modal.Pump(600)
             FileNames.Enqueue(saved)
             main.FromFileToolStripMenuItem.PerformClick()
             Assert.Equal("flSafeSet=500", Value(d, "flSafeSet"))
 
             comm.chkRemoveFileEncryption.Checked = False
             d.SetValues("flSafeSet=777")
-            Modal.Pump(600)
             Questions.Clear()
             FileNames.Enqueue(saved)
             main.FromFileToolStripMenuItem.PerformClick()
@@ -151,11 +146,9 @@ Public Class FilesTests
             Questions.Clear()
             QuestionWatch.Start()
             d.SetValues("flSafeSet=600")
-            Modal.Pump(600)
             main.ToTransmitterFlashMemoryToolStripMenuItem.PerformClick()
             Assert.Equal("flshCnt=28", Value(d, "flshCnt"))
             d.SetValues("flSafeSet=777")
-            Modal.Pump(600)
             main.FromTransmitterFlashMemoryToolStripMenuItem.PerformClick()
             Assert.Equal("flSafeSet=600", Value(d, "flSafeSet"))
             Modal.Answers.Enqueue(DialogResult.Yes)

@@ -120,10 +120,7 @@ Public Class MiscTests
         Assert.True(comm.btnScanForBTDevicesLevel0.Visible)
         comm.btnScanForBTDevicesLevel0.PerformClick()
         Assert.True(comm.pbBluetoothScanProgress.Visible)
-        Dim until As Date = Now.AddSeconds(30)
-        Do While comm.pbBluetoothScanProgress.Visible AndAlso Now < until
-            Modal.Pump(200)
-        Loop
+        Modal.WaitFor(Function() Not comm.pbBluetoothScanProgress.Visible, 30000)
         Assert.False(comm.pbBluetoothScanProgress.Visible)
         Assert.True(comm.lbBTDevices.Enabled)
         Assert.Equal(0, comm.lbBTDevices.Items.Count)

@@ -30,7 +30,7 @@ Public MustInherit Class ReportsTestBase
         ForceCloseFromMainUI = False
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Show()
-        Modal.Pump(2500)
+        Modal.WaitFor(Function() comm.lbUSBDevices.Items.Contains(d.Port))
         comm.txtPassword.Text = password
         comm.lbUSBDevices.SelectedItem = d.Port
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
@@ -174,10 +174,7 @@ Public Class TotalizerTests
                     Assert.Equal("127", f.lblAccuNetId.Text)
                     f.txtAccunetDefaultValue1.Text = "480"
                     ' A click counts only once the form takes input.
-                    Dim until As Date = Now.AddSeconds(5)
-                    Do Until f.btnAccunetId1Config.CanSelect OrElse Now > until
-                        Modal.Pump(100)
-                    Loop
+                    Modal.WaitFor(Function() f.btnAccunetId1Config.CanSelect)
                     f.btnAccunetId1Config.PerformClick()
                     Modal.Pump()
                     Assert.Contains("Device Configured as Accunet Device ID 1", Questions)

@@ -98,7 +98,7 @@ Public Class TransmitterTests
         QuestionWatch.Start()
         Dim comm = App.MyProject.Forms.frmCommunications
         comm.Show()
-        Modal.Pump(1500)
+        Modal.WaitFor(Function() comm.lbUSBDevices.Items.Contains(d.Port))
         comm.chkFactoryMode.Checked = factory
         comm.lbUSBDevices.SelectedItem = d.Port
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(comm.lbUSBDevices, {EventArgs.Empty})
@@ -126,15 +126,16 @@ Public Class TransmitterTests
             Dim main = Connect(d)
             Try
                 Assert.True(main.Visible)
+                Modal.WaitFor(Function() main.lblValveAirflow.Text = "845")
                 Assert.Equal("845", main.lblValveAirflow.Text)
                 Assert.Equal("4-20mA", main.lblAnalogOutputSignalType.Text)
                 d.SetValues("flowStatus=1234.0,0", "flDirty=1")
-                Modal.Pump(2500)
+                Modal.WaitFor(Function() main.lblValveAirflow.Text = "1234" AndAlso main.lblUpdateFlash.Visible)
                 Assert.Equal("1234", main.lblValveAirflow.Text)
                 Assert.True(main.lblUpdateFlash.Visible)
                 Modal.Answers.Enqueue(DialogResult.Yes)
                 main.EXITToolStripMenuItem.PerformClick()
-                Modal.Pump(1500)
+                Modal.WaitFor(Function() App.MyProject.Forms.frmCommunications.Visible)
                 Assert.Contains(Modal.Messages, Function(m) m.Contains("Save Changes To Flash?"))
                 Assert.Contains("Changes Saved, Flash Updated", Questions)
                 Assert.False(main.Visible)
@@ -179,7 +180,6 @@ Public Class TransmitterTests
                 Assert.Equal(5, printedAll.Split(","c).Count(Function(w) w.EndsWith("preview")))
 
                 d.SetValues("tagString=EX-99")
-                Modal.Pump(300)
                 OnDialog(Of frmViewTransmitterParameters)(
                     Sub(r)
                         selected = r.tcTransmitterParameters.SelectedTab
@@ -200,7 +200,6 @@ Public Class TransmitterTests
             Dim main = Connect(d)
             Try
                 d.SetValues("adjCfm=0.05,0.05")
-                Modal.Pump(300)
                 Dim before = "", proposed = "", after = "", lower = ""
                 OnDialog(Of frmAirflowAdjustments)(
                     Sub(f)

@@ -5,7 +5,7 @@
 ' output. The state starts from the config file (the programs' key=value format); a write changes it
 ' and is answered with the key's full fields. dataDump streams the settings; flshWrite/flshRest/
 ' flshDflt keep a flash copy and the start values. Lines put into "<config-file>.set" are applied as
-' writes without a reply, and the file is deleted (write it elsewhere and rename it into place).
+' writes without a reply, then the file is deleted (write it elsewhere and rename it into place).
 Imports System.IO
 Imports System.Linq
 Imports System.Text
@@ -74,12 +74,12 @@ Module Device
             Thread.Sleep(200)
             If File.Exists(path) Then
                 Dim lines = File.ReadAllLines(path)
-                File.Delete(path)
                 SyncLock Gate
                     For Each line In lines
                         Handle(line, True)
                     Next
                 End SyncLock
+                File.Delete(path)
             End If
         Loop
     End Sub
