@@ -270,7 +270,7 @@ Public Class frmSoftwareRegistrationForm1
                                     txtLocalRepCompany.Text & vbNewLine & _
                                     txtLocalRepContact.Text & vbNewLine & _
                                     My.Application.Info.ProductName & ", " & _
-                                    My.Application.Deployment.CurrentVersion.ToString & vbNewLine & _
+                                    DeploymentVersion() & vbNewLine & _
                                     UName.Text & vbNewLine & _
                                     SerNo.Text & vbNewLine & _
                                     "- - - - - - - - - - -" & vbNewLine)
@@ -345,7 +345,7 @@ Public Class frmSoftwareRegistrationForm1
                                     txtLocalRepCompany.Text & "%0A" & _
                                     txtLocalRepContact.Text & "%0A" & _
                                     My.Application.Info.ProductName & ", " & _
-                                    My.Application.Deployment.CurrentVersion.ToString & "%0A" & _
+                                    DeploymentVersion() & "%0A" & _
                                     UName.Text & "%0A" & _
                                     SerNo.Text & "%0A- - - - - - - - - - -%0A"
 
@@ -401,6 +401,14 @@ Skip_Requesting_Product_Key:
         Me.Close()
 
     End Sub
+
+    ''' <summary>
+    ''' Kept out of cmdRequestKey_Click: where System.Deployment holds no ApplicationDeployment
+    ''' (Mono), the type cannot load, and the failure then reaches the handler's Catch.
+    ''' </summary>
+    Private Function DeploymentVersion() As String
+        Return My.Application.Deployment.CurrentVersion.ToString
+    End Function
 
     ''' <summary>
     ''' Enables cmdRequestKey only when e-mail, last name, company, job function, address 1, city,

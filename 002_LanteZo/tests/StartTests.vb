@@ -29,4 +29,29 @@ Public Class StartTests
         Assert.False(main.Visible)
         Assert.True(main.IsDisposed)
     End Sub
+
+    ' L1: Request Product Key, with the form filled in, puts the request text ending in the serial
+    ' on the clipboard and offers to write the e-mail (answered Cancel); the program then ends.
+    <Fact>
+    Public Sub RequestKeyPutsTheRequestOnTheClipboard()
+        App.MySettings.Default.AcceptUserAgreement = True
+        App.MySettings.Default.SoftwareProductKeysConfirmed = False
+        ForceCloseFromMainUI = False
+        Modal.Reset()
+        Modal.DefaultAnswer = DialogResult.Cancel
+        Dim main = App.MyProject.Forms.frmCommunications
+        Dialog(Of frmSoftwareRegistrationForm1)(Sub() main.Show(),
+            Sub(r)
+                For Each box In {r.UName, r.txtLastName, r.txtCompanyName, r.txtAddress1, r.txtCity, r.txtPostalZip, r.txtPhoneNumber}
+                    box.Text = "A"
+                Next
+                r.CmboJobFunction.SelectedIndex = 0
+                r.cmboState.SelectedIndex = 0
+                r.cmdRequestKey.PerformClick()
+                Assert.StartsWith("The information provided has been saved to your clipboard.", Modal.Messages.Single())
+                Assert.EndsWith(r.SerNo.Text & vbNewLine & "- - - - - - - - - - -" & vbNewLine, Clipboard.GetText())
+            End Sub)
+        Modal.Pump()
+        Assert.True(main.IsDisposed)
+    End Sub
 End Class
