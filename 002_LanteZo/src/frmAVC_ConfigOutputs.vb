@@ -433,9 +433,11 @@ SkipUpdate50:
                 v4 = 1.0# - Val(lblfiltc_analog_out_fv.Text) / 100.0#
                 v5 = AVC5_DisplayedFaceOpenAreaFilter
                 v6 = 1.0# - Val(lblfiltc_analog_out_face_open_area.Text) / 100.0#
+                v7 = AVC5_DisplayedFvSecondFilter
 
-                ' The displayed-value filters in v1, v3 and v5 are passed through unchanged. Only
-                ' the three analog-output filters come from the sliders.
+                ' The displayed-value filters in v1, v3 and v5 and the second face-velocity filter
+                ' in v7 are passed through unchanged. Only the three analog-output filters come
+                ' from the sliders.
                 Call Write_AVC5_filtc()
                 Call WaitTicker(50)
 

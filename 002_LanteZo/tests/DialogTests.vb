@@ -70,6 +70,10 @@ Public Class DialogTests
                     Assert.Contains("aoScale=1,1300,", CStr(App.MyProject.Forms.frmCommunications.PollData("aoScale", "aoScale=1")))
                     f.RefreshScreenToolStripMenuItem.PerformClick()
                     Assert.Equal("1300", f.txtAnalogOutput1FullScaleOutput.Text)
+                    ' A second write keeps the device's second face-velocity filter flag in filtc.
+                    Type(f.txtAnalogOutput1FullScaleOutput, "1200")
+                    f.cmdUpdateController.PerformClick()
+                    Assert.Equal("filtc=0.25,0.25,0.25,0.25,0.25,0.25,0", Ask("filtc"))
                 End Sub)
             Dialog(Of frmAVC_CfmAdjust)(Sub() main.VolumeMeasurementAdjustToolStripMenuItem1.PerformClick(),
                 Sub(f)
