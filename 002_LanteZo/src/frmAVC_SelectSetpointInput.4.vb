@@ -127,6 +127,7 @@ Partial Public Class frmAVC_SelectSetpointInput
     End Sub
 
     Private Sub ShowSashDimensions(vert As Boolean, horz As Boolean, sender As Object)
+        SashModeSelect = CStr(If(vert, 1, 0) + If(horz, 2, 0)) ' 0 none, 1 vertical, 2 horizontal, 3 combined
         gbSashDimensions.Enabled = vert Or horz
         If vert Or horz Then
             gbVertDim.Enabled = vert

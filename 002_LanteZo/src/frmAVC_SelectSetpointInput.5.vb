@@ -490,7 +490,7 @@ Partial Public Class frmAVC_SelectSetpointInput
             Write_AVC5_vavCfg_2()
             WaitTicker(10)
             '---------------------------------------------------------------------------
-            v1 = "vfvalrm"
+            v1 = "fvalrm"
             v2 = txtvav0123_Cfg_fvAlarm_indelay.Text
             v3 = txtvav0123_Cfg_fvAlarm_outdelay.Text
             v4 = txt_vav2_Cfg_fvAlarm_lower_limit.Text

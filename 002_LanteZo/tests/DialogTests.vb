@@ -148,6 +148,18 @@ Public Class DialogTests
                     Assert.Equal({"Restore Controller Memory from Flash?", "Controller Memory Restored from Flash"}, Questions)
                     Assert.Contains(",1300,", Ask("cfmAlrm"))
                 End Sub)
+            ' A fume hood: the setpoint source sends the chosen sash mode and row 2's own
+            ' face-velocity alarm record.
+            d.SetValues("avSet=3,10,300")
+            WaitFor(Function() Val(AVC5_avSet1_Mode) = 3)
+            Dialog(Of frmAVC_SelectSetpointInput)(Sub() main.cmdAirflowSetpointSource.PerformClick(),
+                Sub(f)
+                    Assert.True(f.rbFumehoodMode.Checked)
+                    f.rbVertSash.Checked = True
+                    f.UpdateController.PerformClick()
+                    Assert.Equal("1", Ask("sashDef").Split(","c)(6))
+                    Assert.StartsWith("vavCfg= 2,60,", Ask("vavCfg", "vavCfg=2"))
+                End Sub)
             Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
                 Sub(f)
                     WaitFor(Function() f.chkAcPowerAttached.Checked)
