@@ -251,6 +251,7 @@ Partial Class frmViewControllerParameters
 			Me.lbl_vav1_cfg_setpoint.Text = ConvertFpmToUiVelUnits(AVC5_vavCfg1Setpoint)
 			Me.lbl_vav2_cfg_setpoint.Text = ConvertFpmToUiVelUnits(AVC5_vavCfg2Setpoint)
 			Me.lbl_vav3_cfg_setpoint.Text = ConvertFpmToUiVelUnits(AVC5_vavCfg3Setpoint)
+		End If
 
 			' Val gives a number that is formatted as a whole number, so any non-numeric text
 			' shows as 0. The other MAC labels show the raw text.
@@ -384,7 +385,6 @@ Partial Class frmViewControllerParameters
 			Me.lblSensorOff2FH.Text = lfecOff2
 			Me.lblSensorOff3FH.Text = lfecOff3
 			Me.lblSensorOff4FH.Text = lfecOff4
-		End If
 
 	End Sub
 #End Region

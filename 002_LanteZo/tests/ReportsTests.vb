@@ -138,6 +138,18 @@ Public Class ControllerReportTests
                     Assert.Contains("Print preview", Modal.Messages)
                     Assert.True(f.lblDateTimeStamp.Visible)
                 End Sub)
+
+            ' A fume hood without sash inputs (sash mode 0): setpoints as volumes, the rest filled in.
+            d.SetValues("avSet=3,10,300")
+            Dim until As Date = Now.AddSeconds(20)
+            Do Until Val(AVC5_avSet1_Mode) = 3 OrElse Now > until
+                Modal.Pump(100)
+            Loop
+            Dialog(Of frmViewControllerParameters)(Sub() main.TestPrintToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Assert.Equal("Volume", f.Label83.Text)
+                    Assert.Equal("FH-101", f.lblTagNameFH.Text)
+                End Sub)
             Disconnect()
         End Using
     End Sub
