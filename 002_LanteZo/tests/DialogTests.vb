@@ -70,6 +70,10 @@ Public Class DialogTests
                     Assert.Contains("aoScale=1,1300,", CStr(App.MyProject.Forms.frmCommunications.PollData("aoScale", "aoScale=1")))
                     f.RefreshScreenToolStripMenuItem.PerformClick()
                     Assert.Equal("1300", f.txtAnalogOutput1FullScaleOutput.Text)
+                    ' A second write keeps the device's second face-velocity filter flag in filtc.
+                    Type(f.txtAnalogOutput1FullScaleOutput, "1200")
+                    f.cmdUpdateController.PerformClick()
+                    Assert.Equal("filtc=0.25,0.25,0.25,0.25,0.25,0.25,0", Ask("filtc"))
                 End Sub)
             Dialog(Of frmAVC_CfmAdjust)(Sub() main.VolumeMeasurementAdjustToolStripMenuItem1.PerformClick(),
                 Sub(f)
@@ -143,6 +147,18 @@ Public Class DialogTests
                     Modal.Pump(500)
                     Assert.Equal({"Restore Controller Memory from Flash?", "Controller Memory Restored from Flash"}, Questions)
                     Assert.Contains(",1300,", Ask("cfmAlrm"))
+                End Sub)
+            ' A fume hood: the setpoint source sends the chosen sash mode and row 2's own
+            ' face-velocity alarm record.
+            d.SetValues("avSet=3,10,300")
+            WaitFor(Function() Val(AVC5_avSet1_Mode) = 3)
+            Dialog(Of frmAVC_SelectSetpointInput)(Sub() main.cmdAirflowSetpointSource.PerformClick(),
+                Sub(f)
+                    Assert.True(f.rbFumehoodMode.Checked)
+                    f.rbVertSash.Checked = True
+                    f.UpdateController.PerformClick()
+                    Assert.Equal("1", Ask("sashDef").Split(","c)(6))
+                    Assert.StartsWith("vavCfg= 2,60,", Ask("vavCfg", "vavCfg=2"))
                 End Sub)
             Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
                 Sub(f)
