@@ -344,6 +344,7 @@ Partial Class frmCommunications
         Me.txtMainPollTimerInterval.Name = "txtMainPollTimerInterval"
         Me.txtMainPollTimerInterval.Size = New System.Drawing.Size(36, 20)
         Me.txtMainPollTimerInterval.TabIndex = 105
+        Me.txtMainPollTimerInterval.Text = "500"
         Me.ToolTip1.SetToolTip(Me.txtMainPollTimerInterval, "Setting this to value to low can realy screw things up!")
         Me.txtMainPollTimerInterval.Visible = False
         '

@@ -119,6 +119,28 @@ Public Class TransmitterTests
         QuestionWatch.Stop()
     End Sub
 
+    ' L6: at user level 0, set anew (communications is rebuilt), the dashboard polls once the window manager activates it as it shows.
+    <Fact>
+    Public Sub DashboardPollsOnceActivatedAtLevel0()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Modal.Reset()
+            Modal.Answers.Enqueue("0")
+            Click(App.MyProject.Forms.frmCommunications.btnSetUserLevel)
+            AddHandler App.MyProject.Forms.frmMain.Shown, Sub(f, e) Raise(f, "OnActivated", e)
+            Dim main = Connect(d)
+            Try
+                d.SetValues("flowStatus=1234.0,0")
+                Dim until = Now.AddSeconds(15)
+                While main.lblValveAirflow.Text <> "1234" AndAlso Now < until
+                    Modal.Pump(100)
+                End While
+                Assert.Equal("1234", main.lblValveAirflow.Text)
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+
     ' L6: the dashboard shows and follows the transmitter; closing asks about flash and returns to communications.
     <Fact>
     Public Sub DashboardFollowsTheTransmitterAndClosingAsksAboutFlash()
