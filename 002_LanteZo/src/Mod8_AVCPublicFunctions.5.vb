@@ -17,15 +17,18 @@ Partial Module Mod8_AVCPublicFunctions
 
         Dim LocationArry As System.Drawing.Point
         ' PollForData is cleared first so no new poll cycle starts. The loop below then waits for
-        ' any cycle already running to finish before a window is touched.
+        ' the poll Tick to mark the cycle completed before a window is touched.
         PollForData = False
         Dim StartTime As Date = Now
 
         Dim mstopwatch = System.Diagnostics.Stopwatch.StartNew()
-        ' There is no timeout here. The loop leaves only once PollForDataCompleted turns True, so
-        ' a poll cycle that never reports completion holds the caller on this line.
+        ' The flag is False only while a poll cycle runs, as when this is called from a click
+        ' handled in that cycle's wait. On Windows the poll timer's Tick re-enters during this wait
+        ' and, with PollForData False, sets PollForDataCompleted; Mono's timer never re-enters its
+        ' Tick, so the flag is set here as that Tick sets it.
         While PollForDataCompleted = False
             WaitTicker(10)
+            If PollForData = False Then PollForDataCompleted = True
         End While
 
         Dim StopTime As Date = Now

@@ -32,6 +32,13 @@ Public Class DashboardTests
         Next
     End Sub
 
+    Private Shared Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = Now.AddSeconds(20)
+        While Not condition() AndAlso Now < until
+            Modal.Pump(100)
+        End While
+    End Sub
+
     Private Shared Function Call_(target As Object, name As String, ParamArray args As Object()) As Object
         Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Function
@@ -138,6 +145,40 @@ Public Class DashboardTests
             Assert.True(App.MyProject.Forms.frmCommunications.Visible)
         End Using
     End Sub
+    ' L4: a click that falls inside a running poll tick opens its dialog at once, and polling goes on after it closes.
+    <Fact>
+    Public Sub DialogOpensFromAClickInsideAPollTick()
+        Using d As New Device("controller.avc6", Port)
+            Modal.Reset()
+            Modal.Answers.Enqueue(DialogResult.OK)
+            Connect(d)
+            Dim main = App.MyProject.Forms.frmAVC_Main
+            Dim clicked As Stopwatch = Nothing, opened As Double = -1
+            Dim click As New Timer With {.Interval = 10}, watch As New Timer With {.Interval = 50}
+            AddHandler click.Tick, Sub()
+                                       If PollForDataCompleted Then Return
+                                       click.Stop()
+                                       clicked = Stopwatch.StartNew()
+                                       main.cmdAnalogOutput1Config.PerformClick()
+                                   End Sub
+            AddHandler watch.Tick, Sub()
+                                       Dim f = Application.OpenForms.OfType(Of frmAVC_AoConfig)().FirstOrDefault(Function(x) x.Visible)
+                                       If f IsNot Nothing Then opened = clicked.Elapsed.TotalSeconds : f.DialogResult = DialogResult.Cancel
+                                       If clicked?.Elapsed.TotalSeconds > 10 Then PollForDataCompleted = True ' frees a click left waiting, so the test ends
+                                   End Sub
+            click.Start()
+            watch.Start()
+            WaitFor(Function() opened >= 0)
+            watch.Stop()
+            Assert.InRange(opened, 0, 5)
+            d.SetValues("pidFlow=700.0,500.0,43.5,12.3,101.2,45.0,100.8,5.06,0,500.0,200.0,1200.0", "flow=700.0")
+            WaitFor(Function() AVC5_pidFflowCfm = "700.0")
+            Assert.Equal("700.0", AVC5_pidFflowCfm)
+            main.Close()
+            Modal.Pump(1500)
+        End Using
+    End Sub
+
     ' Rules: the cfm average is over the last 12 readings without the highest and the lowest.
     <Fact>
     Public Sub CfmAverageDropsTheHighestAndLowestOfTwelve()
