@@ -181,6 +181,7 @@ Public Class frmAVC_Identification
                 Write_flshWrite()
                 WaitTicker(10)
                 cmdUpdateController.Visible = False
+                frmAVC_Main.Enabled = True
                 frmAVC_Main.Close()
                 ' The disconnect and the 4000-tick wait only happen for a user Bluetooth
                 ' connection. Otherwise the form just closes.
@@ -250,6 +251,7 @@ Public Class frmAVC_Identification
                         Me.Visible = False
                         Write_flshWrite()
                         WaitTicker(10)
+                        frmAVC_Main.Enabled = True
                         frmAVC_Main.Close()
                         If frmCommunications.BleUserStatus = True Then
                             frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)
@@ -320,6 +322,7 @@ Public Class frmAVC_Identification
                     Me.Visible = False
                     Write_flshWrite()
                     WaitTicker(10)
+                    frmAVC_Main.Enabled = True
                     frmAVC_Main.Close()
                     If frmCommunications.BleUserStatus = True Then
                         frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)

@@ -165,6 +165,26 @@ Public Class DialogTests
         End Using
     End Sub
 
+    ' L5: a tag change in controller identification closes the dashboard, and communications is back.
+    <Fact>
+    Public Sub TagChangeClosesTheDashboard()
+        Using d As New Device("controller.avc6", PortName)
+            Dim main = Connect(d)
+            Dialog(Of frmAVC_Identification)(Sub() main.ControllerIdentificationToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Type(f.txtTagName, "FH-102")
+                    f.cmdUpdateController.PerformClick()
+                End Sub)
+            WaitFor(Function() main.IsDisposed)
+            Assert.True(main.IsDisposed)
+            Assert.True(App.MyProject.Forms.frmCommunications.Visible)
+            App.MyProject.Forms.frmAVC_Identification = Nothing ' the tag change leaves it disabled (as on Windows), so the other tests get a new one
+            PollForData = False
+            GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.MyProject.Forms.frmCommunications.btnDisconnect, {EventArgs.Empty})
+            Modal.Pump()
+        End Using
+    End Sub
+
     ' Rules: airflow entries and the PID output limits are held to their ranges as typed; the
     ' setpoint-input radio buttons set the input units and which sash dimensions can be entered.
     <Fact>
