@@ -337,6 +337,7 @@ Public Class frmAVC_Identification
                         frmCommunications.Enabled = True
                         MsgBox("Tag name change completed!")
                     End If
+                    Me.Enabled = True
                     Me.Close()
                 Else  ' Do not intend to overwrite the tag name
                 End If

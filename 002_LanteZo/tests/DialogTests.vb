@@ -177,8 +177,7 @@ Public Class DialogTests
                 End Sub)
             WaitFor(Function() main.IsDisposed)
             Assert.True(main.IsDisposed)
-            Assert.True(App.MyProject.Forms.frmCommunications.Visible)
-            App.MyProject.Forms.frmAVC_Identification = Nothing ' the tag change leaves it disabled (as on Windows), so the other tests get a new one
+            Assert.True(App.MyProject.Forms.frmCommunications.Visible AndAlso App.MyProject.Forms.frmCommunications.Enabled)
             PollForData = False
             GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.MyProject.Forms.frmCommunications.btnDisconnect, {EventArgs.Empty})
             Modal.Pump()
