@@ -175,7 +175,7 @@ Public Class DashboardTests
             WaitFor(Function() AVC5_pidFflowCfm = "700.0")
             Assert.Equal("700.0", AVC5_pidFflowCfm)
             main.Close()
-            Modal.Pump(1500)
+            WaitFor(Function() main.IsDisposed)
         End Using
     End Sub
 
