@@ -391,7 +391,11 @@ Partial Module Mod3_PublicFunctions
         End Select
 
         newMessageForm.Text = title
-        newMessageForm.Height = newMessageForm.lblQuestionBoxQuestion.Height + 100
+        ' Mono keeps the bottom-anchored buttons in place in a form that sizes itself, so the form
+        ' keeps the width the message gave it and stops sizing itself before its height is set.
+        Dim messageWidth As Integer = newMessageForm.Width
+        newMessageForm.AutoSize = False
+        newMessageForm.Size = New Size(messageWidth, newMessageForm.lblQuestionBoxQuestion.Height + 100)
         newMessageForm.StartPosition = FormStartPosition.CenterScreen
         newMessageForm.Icon = Nothing
         newMessageForm.ShowDialog()

@@ -753,7 +753,7 @@ Partial Class frmAVC_Main
         Me.RecalGauges.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.RecalGauges.ContextMenuStrip = Me.ClosedGaugeSelection
         Me.RecalGauges.Image = My.Resources.Resources.Recal_Gauges
-        Me.RecalGauges.Location = New System.Drawing.Point(973, 1352)
+        Me.RecalGauges.Location = New System.Drawing.Point(973, 642)
         Me.RecalGauges.Name = "RecalGauges"
         Me.RecalGauges.Size = New System.Drawing.Size(44, 40)
         Me.RecalGauges.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage

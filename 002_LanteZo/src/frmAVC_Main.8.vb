@@ -176,6 +176,14 @@ Partial Public Class frmAVC_Main
         PanelCaptured = False
     End Sub
 
+    Private Sub CloseGauge_Click(sender As Object, e As EventArgs) Handles CloseValvePositionGauge.Click, CloseAirflowOutputGauge.Click
+        Dim p As Control = DirectCast(sender, Control).Parent
+        p.Visible = False
+        ClosedGaugeSelection.Items.Add(p.Name).Name = p.Name
+        GaugeMinCount = ClosedGaugeSelection.Items.Count
+        DashboardConfigurationChanged = True
+    End Sub
+
     Private Sub RecalGauges_Click(sender As Object, e As EventArgs) Handles RecalGauges.Click
         ClosedGaugeSelection.Show(RecalGauges, New Point(0, RecalGauges.Height))
     End Sub

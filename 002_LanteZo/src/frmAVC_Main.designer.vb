@@ -447,9 +447,9 @@ Partial Class frmAVC_Main
 		Me.lblMeasurement.FlatStyle = System.Windows.Forms.FlatStyle.Flat
 		Me.lblMeasurement.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblMeasurement.ForeColor = System.Drawing.Color.Lime
-		Me.lblMeasurement.Location = New System.Drawing.Point(312, 240)
+		Me.lblMeasurement.Location = New System.Drawing.Point(312, 233)
 		Me.lblMeasurement.Name = "lblMeasurement"
-		Me.lblMeasurement.Size = New System.Drawing.Size(104, 24)
+		Me.lblMeasurement.Size = New System.Drawing.Size(104, 31)
 		Me.lblMeasurement.TabIndex = 58
 		Me.lblMeasurement.Text = "123456"
 		Me.lblMeasurement.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -227,4 +227,56 @@ Public Class DashboardTests
         Assert.False(form.nimAirflow.RangeFills(0).Visible)
         Assert.False(form.nimAirflow.RangeFills(2).Visible)
     End Sub
+
+    ' L4 for a new user under Mono: the camera boxes leave the menus free, the main reading is drawn,
+    ' a closed gauge comes back from the recalibrate button, and a question shows its buttons.
+    <Fact>
+    Public Sub DashboardKeepsMenusReadingGaugesAndQuestionButtonsUsable()
+        Using d As New Device("controller.avc6", Port)
+            App.MySettings.Default.UserDashboard = False ' Mono's Reset resets only settings already loaded
+            App.MySettings.Default.Reset()
+            Modal.Reset()
+            Connect(d)
+            Dim main = App.MyProject.Forms.frmAVC_Main
+            Assert.True(WaitFor(Function() Modal.Messages.Contains("No Cameras were detected") AndAlso Val(main.lblMeasurement.Text) = 512))
+            Assert.DoesNotContain({main.pbCam1, main.pbCam2}, Function(c) c.Visible AndAlso c.Bounds.IntersectsWith(main.MainMenuBar.Bounds))
+            Dim shot As New Drawing.Bitmap(main.lblMeasurement.Width, main.lblMeasurement.Height)
+            main.lblMeasurement.DrawToBitmap(shot, New Drawing.Rectangle(0, 0, shot.Width, shot.Height))
+            Assert.Contains(main.lblMeasurement.ForeColor.ToArgb(), From x In Enumerable.Range(0, shot.Width) From y In Enumerable.Range(0, shot.Height) Select shot.GetPixel(x, y).ToArgb())
+
+            main.ResetGaugesToolStripMenuItem.PerformClick()
+            Call_(main.CloseValvePositionGauge, "OnClick", EventArgs.Empty)
+            Assert.False(main.PanelValvePosition.Visible)
+            Assert.True(WaitFor(Function() main.RecalGauges.Visible AndAlso main.ClientRectangle.Contains(main.RecalGauges.Bounds)))
+            Call_(main.RecalGauges, "OnClick", EventArgs.Empty)
+            Call_(main.ClosedGaugeSelection, "OnItemClicked", New ToolStripItemClickedEventArgs(main.ClosedGaugeSelection.Items(0)))
+            Assert.True(main.PanelValvePosition.Visible)
+
+            Dim fits As New List(Of Boolean)
+            Dim answer As New Timer With {.Interval = 100}
+            AddHandler answer.Tick, Sub()
+                                        For Each q In Application.OpenForms.OfType(Of frmQuestionBox)().Where(Function(f) f.Visible).ToList()
+                                            fits.Add(q.ClientRectangle.Contains(q.btn1QuestionBox.Bounds))
+                                            q.btn1QuestionBox.PerformClick()
+                                        Next
+                                    End Sub
+            answer.Start()
+            d.SetValues("flDirty=1")
+            Assert.True(WaitFor(Function() Not IO.File.Exists(d.ConfigFile & ".set")))
+            Modal.Answers.Enqueue(DialogResult.No)
+            main.Close()
+            Assert.True(WaitFor(Function() fits.Count > 0 AndAlso App.MyProject.Forms.frmCommunications.Visible))
+            answer.Dispose()
+            Assert.DoesNotContain(False, fits)
+            App.MySettings.Default.Reset()
+        End Using
+    End Sub
+
+    Private Shared Function WaitFor(condition As Func(Of Boolean)) As Boolean
+        Dim until = Now.AddSeconds(30)
+        While Not condition() AndAlso Now < until
+            Modal.Pump(100)
+        End While
+        Return condition()
+    End Function
 End Class

@@ -682,7 +682,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
         Public Property Camera1Hide() As Boolean
             Get
                 Return CType(Me("Camera1Hide"), Boolean)
@@ -730,7 +730,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
         Public Property Camera2Hide() As Boolean
             Get
                 Return CType(Me("Camera2Hide"), Boolean)
