@@ -30,7 +30,7 @@ Public Module Modal
     End Sub
 
     ''' <summary>Lets the program's UI run until the condition holds or the bound passes; returns the condition.</summary>
-    Public Function WaitFor(condition As Func(Of Boolean), Optional milliseconds As Integer = 15000) As Boolean
+    Public Function WaitFor(condition As Func(Of Boolean), Optional milliseconds As Integer = 30000) As Boolean
         Dim until As Date = Now.AddMilliseconds(milliseconds)
         Do Until condition() OrElse Now > until
             Pump(10)

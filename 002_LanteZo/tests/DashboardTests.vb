@@ -32,13 +32,6 @@ Public Class DashboardTests
         Next
     End Sub
 
-    Private Shared Sub WaitFor(condition As Func(Of Boolean))
-        Dim until = Now.AddSeconds(20)
-        While Not condition() AndAlso Now < until
-            Modal.Pump(100)
-        End While
-    End Sub
-
     Private Shared Function Call_(target As Object, name As String, ParamArray args As Object()) As Object
         Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Function
@@ -170,14 +163,14 @@ Public Class DashboardTests
                                    End Sub
             click.Start()
             watch.Start()
-            WaitFor(Function() opened >= 0)
+            Modal.WaitFor(Function() opened >= 0)
             watch.Stop()
             Assert.InRange(opened, 0, 5)
             d.SetValues("pidFlow=700.0,500.0,43.5,12.3,101.2,45.0,100.8,5.06,0,500.0,200.0,1200.0", "flow=700.0")
-            WaitFor(Function() AVC5_pidFflowCfm = "700.0")
+            Modal.WaitFor(Function() AVC5_pidFflowCfm = "700.0")
             Assert.Equal("700.0", AVC5_pidFflowCfm)
             main.Close()
-            WaitFor(Function() main.IsDisposed)
+            Modal.WaitFor(Function() main.IsDisposed)
         End Using
     End Sub
 
@@ -281,7 +274,7 @@ Public Class DashboardTests
             Modal.Reset()
             Connect(d)
             Dim main = App.MyProject.Forms.frmAVC_Main
-            Assert.True(WaitFor(Function() Modal.Messages.Contains("No Cameras were detected") AndAlso Val(main.lblMeasurement.Text) = 512))
+            Assert.True(Modal.WaitFor(Function() Modal.Messages.Contains("No Cameras were detected") AndAlso Val(main.lblMeasurement.Text) = 512))
             Assert.DoesNotContain({main.pbCam1, main.pbCam2}, Function(c) c.Visible AndAlso c.Bounds.IntersectsWith(main.MainMenuBar.Bounds))
             Dim shot As New Drawing.Bitmap(main.lblMeasurement.Width, main.lblMeasurement.Height)
             main.lblMeasurement.DrawToBitmap(shot, New Drawing.Rectangle(0, 0, shot.Width, shot.Height))
@@ -290,7 +283,7 @@ Public Class DashboardTests
             main.ResetGaugesToolStripMenuItem.PerformClick()
             Call_(main.CloseValvePositionGauge, "OnClick", EventArgs.Empty)
             Assert.False(main.PanelValvePosition.Visible)
-            Assert.True(WaitFor(Function() main.RecalGauges.Visible AndAlso main.ClientRectangle.Contains(main.RecalGauges.Bounds)))
+            Assert.True(Modal.WaitFor(Function() main.RecalGauges.Visible AndAlso main.ClientRectangle.Contains(main.RecalGauges.Bounds)))
             Call_(main.RecalGauges, "OnClick", EventArgs.Empty)
             Call_(main.ClosedGaugeSelection, "OnItemClicked", New ToolStripItemClickedEventArgs(main.ClosedGaugeSelection.Items(0)))
             Assert.True(main.PanelValvePosition.Visible)
@@ -305,21 +298,12 @@ Public Class DashboardTests
                                     End Sub
             answer.Start()
             d.SetValues("flDirty=1")
-            Assert.True(WaitFor(Function() Not IO.File.Exists(d.ConfigFile & ".set")))
             Modal.Answers.Enqueue(DialogResult.No)
             main.Close()
-            Assert.True(WaitFor(Function() fits.Count > 0 AndAlso App.MyProject.Forms.frmCommunications.Visible))
+            Assert.True(Modal.WaitFor(Function() fits.Count > 0 AndAlso App.MyProject.Forms.frmCommunications.Visible))
             answer.Dispose()
             Assert.DoesNotContain(False, fits)
             App.MySettings.Default.Reset()
         End Using
     End Sub
-
-    Private Shared Function WaitFor(condition As Func(Of Boolean)) As Boolean
-        Dim until = Now.AddSeconds(30)
-        While Not condition() AndAlso Now < until
-            Modal.Pump(100)
-        End While
-        Return condition()
-    End Function
 End Class

@@ -141,10 +141,7 @@ Public Class ControllerReportTests
 
             ' A fume hood without sash inputs (sash mode 0): setpoints as volumes, the rest filled in.
             d.SetValues("avSet=3,10,300")
-            Dim until As Date = Now.AddSeconds(20)
-            Do Until Val(AVC5_avSet1_Mode) = 3 OrElse Now > until
-                Modal.Pump(100)
-            Loop
+            Modal.WaitFor(Function() Val(AVC5_avSet1_Mode) = 3)
             Dialog(Of frmViewControllerParameters)(Sub() main.TestPrintToolStripMenuItem.PerformClick(),
                 Sub(f)
                     Assert.Equal("Volume", f.Label83.Text)

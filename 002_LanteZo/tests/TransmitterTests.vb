@@ -130,10 +130,7 @@ Public Class TransmitterTests
             Dim main = Connect(d)
             Try
                 d.SetValues("flowStatus=1234.0,0")
-                Dim until = Now.AddSeconds(15)
-                While main.lblValveAirflow.Text <> "1234" AndAlso Now < until
-                    Modal.Pump(100)
-                End While
+                Modal.WaitFor(Function() main.lblValveAirflow.Text = "1234")
                 Assert.Equal("1234", main.lblValveAirflow.Text)
             Finally
                 CloseMain(main)
