@@ -512,6 +512,7 @@ Partial Public Class frmAVC_SelectSetpointInput
                         ' before the read.
                         If openMessageFormResult = 2 Then
                             Me.Cursor = Cursors.Default
+                            Enabled = True
                             Me.Close()
                         ElseIf openMessageFormResult = 5 Then
                             StartupDirectory = "\Custom Configuration Files"
@@ -558,6 +559,7 @@ Partial Public Class frmAVC_SelectSetpointInput
                 FormLoading = False
                 ' Gives focus back to the main window before this one closes.
                 frmAVC_Main.Select()
+                Enabled = True
                 Me.Close()
             End If
 

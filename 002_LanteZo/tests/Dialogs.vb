@@ -5,11 +5,14 @@ Imports Xunit
 
 Public Module Dialogs
     Public ReadOnly Questions As New List(Of String)
+    ''' <summary>While True, question boxes are answered with their last button (No, Cancel) instead.</summary>
+    Public AnswerWithLastButton As Boolean
     Private WithEvents Answerer As Timer
 
     ''' <summary>From now on each question box the program shows is kept in Questions and answered with its first button.</summary>
     Public Sub AnswerQuestions()
         Questions.Clear()
+        AnswerWithLastButton = False
         If Answerer Is Nothing Then Answerer = New Timer With {.Interval = 100}
         Answerer.Start()
     End Sub
@@ -18,7 +21,7 @@ Public Module Dialogs
         For Each q In Application.OpenForms.OfType(Of frmQuestionBox)().ToList()
             If Not q.Visible Then Continue For
             Questions.Add(q.lblQuestionBoxQuestion.Text)
-            q.btn1QuestionBox.PerformClick()
+            If AnswerWithLastButton Then q.Controls.OfType(Of Button)().Where(Function(b) b.Visible).OrderBy(Function(b) b.Left).Last().PerformClick() Else q.btn1QuestionBox.PerformClick()
         Next
     End Sub
 
