@@ -54,8 +54,15 @@ Public MustInherit Class ConfigurationFileTestBase
         End If
     End Sub
 
+    ' A poll tick of the dashboard, back on after a load, may run inside the wait and take the reply:
+    ' ask again until the reply is this key's, within the bound.
     Protected Shared Function Value(d As Device, key As String) As String
-        Return CStr(App.MyProject.Forms.frmCommunications.PollData(key, key & "=")).Replace(" ", "")
+        Dim reply As String = ""
+        Modal.WaitFor(Function()
+                          reply = CStr(App.MyProject.Forms.frmCommunications.PollData(key, key & "=")).Replace(" ", "")
+                          Return reply.StartsWith(key & "=")
+                      End Function)
+        Return reply
     End Function
 End Class
 
