@@ -160,33 +160,15 @@ Public Class DialogTests
                     Assert.Equal("1", Ask("sashDef").Split(","c)(6))
                     Assert.StartsWith("vavCfg= 2,60,", Ask("vavCfg", "vavCfg=2"))
                 End Sub)
-            ' Leaving fume-hood mode, No to the save and Cancel to the file choice close the dialog by
-            ' itself; a dialog still open after the bound is closed here and the test fails.
-            Dim left As frmAVC_SelectSetpointInput = Nothing
-            Dim change As New Timer With {.Interval = 200}
-            Dim bound As New Timer With {.Interval = 20000}
-            AddHandler change.Tick,
-                Sub()
-                    Dim f = Application.OpenForms.OfType(Of frmAVC_SelectSetpointInput)().FirstOrDefault(Function(x) x.Visible)
-                    If f Is Nothing OrElse New StackTrace().ToString().Contains("WaitTicker") Then Return
-                    change.Stop()
+            ' Leaving fume-hood mode, No to the save and Cancel to the file choice close the dialog by itself.
+            Dialog(Of frmAVC_SelectSetpointInput)(Sub() main.cmdAirflowSetpointSource.PerformClick(),
+                Sub(f)
                     Questions.Clear()
                     AnswerWithLastButton = True
                     f.chkSetpointModeSelect.Checked = True
                     AnswerWithLastButton = False
-                    bound.Start()
-                End Sub
-            AddHandler bound.Tick,
-                Sub()
-                    bound.Stop()
-                    left = Application.OpenForms.OfType(Of frmAVC_SelectSetpointInput)().FirstOrDefault(Function(x) x.Visible)
-                    If left IsNot Nothing Then left.Close()
-                End Sub
-            change.Start()
-            main.cmdAirflowSetpointSource.PerformClick()
-            bound.Stop()
-            Assert.Equal(2, Questions.Count)
-            Assert.Null(left)
+                    Assert.Equal(2, Questions.Count)
+                End Sub, closesItselfWithin:=20000)
             Dialog(Of frmSystemInfo)(Sub() main.HardwareStatusToolStripMenuItem.PerformClick(),
                 Sub(f)
                     WaitFor(Function() f.chkAcPowerAttached.Checked)

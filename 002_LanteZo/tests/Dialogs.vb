@@ -25,10 +25,12 @@ Public Module Dialogs
         Next
     End Sub
 
-    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows and no wait of the program is under way (its Load has ended), then closes it.</summary>
-    Public Sub Dialog(Of T As Form)(open As Action, body As Action(Of T))
+    ''' <summary>Opens a modal dialog through the program and runs body on it once it shows and no wait of the program is under way (its Load has ended), then closes it;
+    ''' with closesItselfWithin the dialog must close by itself within that many milliseconds, else it is closed and the call fails.</summary>
+    Public Sub Dialog(Of T As Form)(open As Action, body As Action(Of T), Optional closesItselfWithin As Integer = 0)
         Dim failure As Exception = Nothing
         Dim ran As Boolean = False
+        Dim bound As Timer = Nothing
         Dim tick As New Timer With {.Interval = 200}
         AddHandler tick.Tick,
             Sub()
@@ -42,13 +44,25 @@ Public Module Dialogs
                     failure = ex
                 Finally
                     ran = True
-                    If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                    If closesItselfWithin > 0 AndAlso failure Is Nothing Then
+                        bound = New Timer With {.Interval = closesItselfWithin}
+                        AddHandler bound.Tick,
+                            Sub()
+                                bound.Stop()
+                                failure = New Exception("did not close by itself")
+                                f.Close()
+                            End Sub
+                        bound.Start()
+                    ElseIf Not f.IsDisposed AndAlso f.Visible Then
+                        f.Close()
+                    End If
                 End Try
             End Sub
         tick.Start()
         open()
         Modal.Pump()
         tick.Dispose()
+        If bound IsNot Nothing Then bound.Dispose()
         If failure IsNot Nothing Then Throw New Exception(GetType(T).Name & ": " & failure.Message, failure)
         Assert.True(ran, GetType(T).Name & " did not open")
     End Sub
