@@ -54,11 +54,11 @@ Partial Module SaveAndLoadFunctions
             PrintSaveLine(1, configString.Replace(ControlChars.Cr, "").Replace(ControlChars.CrLf, "").Replace(ControlChars.Lf, ""))
             ' write energy Conservation to the config file
             If My.Settings.EncryptOutputFile = CheckState.Checked Then
-                ' Six fields: state, enabled, sensor digital input, sash max-open trigger, in
-                ' delay, out delay.
-                configString = "EnrgConsAlrm=" + myForm.tbAVC6_EnrgConsAlrmState.Text + "," + myForm.tbAVC6_EnrgConsAlrmEnabled.Text + "," + myForm.tbAVC6_EnrgConsAlrmSensorDigitalInput.Text + "," + myForm.tbAVC6_EnrgConsAlrmSashMaxOpenTrigger.Text + "," + myForm.tbAVC6_EnrgConsAlrmInDelay.Text + "," + myForm.tbAVC6_EnrgConsAlrmOutDelay.Text
+                ' Seven fields: state, enabled, sensor digital input, presence detected state, sash
+                ' max-open trigger, in delay, out delay.
+                configString = "EnrgConsAlrm=" + myForm.tbAVC6_EnrgConsAlrmState.Text + "," + myForm.tbAVC6_EnrgConsAlrmEnabled.Text + "," + myForm.tbAVC6_EnrgConsAlrmSensorDigitalInput.Text + "," + myForm.tbAVC6_EnrgConsAlrmPresenceDetectedState.Text + "," + myForm.tbAVC6_EnrgConsAlrmSashMaxOpenTrigger.Text + "," + myForm.tbAVC6_EnrgConsAlrmInDelay.Text + "," + myForm.tbAVC6_EnrgConsAlrmOutDelay.Text
             Else
-                configString = "EnrgConsAlrm=" + myForm.tbAVC6_EnrgConsAlrmState.Text + "," + myForm.tbAVC6_EnrgConsAlrmEnabled.Text + "," + myForm.tbAVC6_EnrgConsAlrmSensorDigitalInput.Text + "," + myForm.tbAVC6_EnrgConsAlrmSashMaxOpenTrigger.Text + "," + myForm.tbAVC6_EnrgConsAlrmInDelay.Text + "," + myForm.tbAVC6_EnrgConsAlrmOutDelay.Text
+                configString = "EnrgConsAlrm=" + myForm.tbAVC6_EnrgConsAlrmState.Text + "," + myForm.tbAVC6_EnrgConsAlrmEnabled.Text + "," + myForm.tbAVC6_EnrgConsAlrmSensorDigitalInput.Text + "," + myForm.tbAVC6_EnrgConsAlrmPresenceDetectedState.Text + "," + myForm.tbAVC6_EnrgConsAlrmSashMaxOpenTrigger.Text + "," + myForm.tbAVC6_EnrgConsAlrmInDelay.Text + "," + myForm.tbAVC6_EnrgConsAlrmOutDelay.Text
             End If
             PrintSaveLine(1, configString.Replace(ControlChars.Cr, "").Replace(ControlChars.CrLf, "").Replace(ControlChars.Lf, ""))
             ' write vav0 setpoint to the config file

@@ -60,11 +60,11 @@ Partial Module SaveAndLoadFunctions
 
                 If My.Settings.EncryptOutputFile = CheckState.Checked Then
                     temp55 = "EnrgConsAlrm=" & .tbAVC6_EnrgConsAlrmState.Text & "," & .tbAVC6_EnrgConsAlrmEnabled.Text _
-                            & "," & .tbAVC6_EnrgConsAlrmSensorDigitalInput.Text & "," & .tbAVC6_EnrgConsAlrmSashMaxOpenTrigger.Text _
+                            & "," & .tbAVC6_EnrgConsAlrmSensorDigitalInput.Text & "," & .tbAVC6_EnrgConsAlrmPresenceDetectedState.Text & "," & .tbAVC6_EnrgConsAlrmSashMaxOpenTrigger.Text _
                             & "," & .tbAVC6_EnrgConsAlrmInDelay.Text & "," & .tbAVC6_EnrgConsAlrmOutDelay.Text
                 Else
                     temp55 = "EnrgConsAlrm=" & .tbAVC6_EnrgConsAlrmState.Text & "," & .tbAVC6_EnrgConsAlrmEnabled.Text _
-                    & "," & .tbAVC6_EnrgConsAlrmSensorDigitalInput.Text & "," & .tbAVC6_EnrgConsAlrmSashMaxOpenTrigger.Text _
+                    & "," & .tbAVC6_EnrgConsAlrmSensorDigitalInput.Text & "," & .tbAVC6_EnrgConsAlrmPresenceDetectedState.Text & "," & .tbAVC6_EnrgConsAlrmSashMaxOpenTrigger.Text _
                     & "," & .tbAVC6_EnrgConsAlrmInDelay.Text & "," & .tbAVC6_EnrgConsAlrmOutDelay.Text
                 End If
                 PrintSaveLine(1, temp55.Replace(vbCr, "").Replace(vbCrLf, "").Replace(vbLf, ""))

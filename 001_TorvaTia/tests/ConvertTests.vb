@@ -142,7 +142,7 @@ Public Class ConvertTests
         Next
         Assert.Equal("aiScale=1,10,5,0.1,0.2,9.8,10,1,0,0,0,0,0.7,0.3,9.5,9.6,0,10", lines.First(Function(l) l.StartsWith("aiScale=1")))
         Assert.Contains(lines, Function(l) l.StartsWith("sashDef=5,6,0.5,0.25,3,2.5,1,0,1,100,10,200,20,"))
-        Assert.Contains(lines, Function(l) l.StartsWith("EnrgConsAlrm=1,2,3,"))
+        Assert.Contains("EnrgConsAlrm=1,2,3,4,5,6,7", lines)
     End Sub
 
     ' T3: a level-0 user updates a .garvidex file through frmGARVIDEXUserInfo, changing the tag; the output is scrambled.

@@ -16,7 +16,7 @@ Public Class ViewTests
         "macAddr=12",
         "AimAccunetId=12",
         "BACnetFHSetpoint=0,Normal,0,0,0,0",
-        "EnrgConsAlrm=0,0,0,0,100,30,30",
+        "EnrgConsAlrm=1,0,1,1,95,35,50",
         "vavCfg= 0,set,100,200,1200",
         "vavCfg= 0,cfmalrm,10,10,200,1200,1",
         "vavCfg= 0,cfmdev,10,10,10,10,1",
@@ -193,6 +193,7 @@ Public Class ViewTests
         Dim lines = ReadBack(saved)
         Assert.Contains("tagString=FH-909", lines)
         Assert.Contains("cavSet=300,500,800,1000", lines)
+        Assert.Contains("EnrgConsAlrm=1,0,1,1,95,35,50", lines)
         Assert.Contains("sashDef=5,2.5,0.08,0.1,0,0,0,1.00,1,3900,200,0,0,1", lines)
         CloseViewer(avc)
         OpenThroughViewer(saved)
