@@ -151,9 +151,9 @@ Public Class frmAVC_Alarms
             txtFlowAlarmLowerThreshold.Text = ConvertCfmToUiUnits(AVC5_cfmAlrmLowerthreshold)
             Label10.Text = UiUnitsText
             chkFlowAlarmActive.Checked = Val(AVC5_cfmAlrmEnabled)
-            ' A value equal to Nothing under VB comparison, such as an empty string or zero, shows
-            ' "Relay Not Energized". Any other value shows "Relay Energized".
-            If AVC5_cfmAlrmPolarity <> Nothing Then
+            ' A polarity that reads as the number zero (or an empty string) shows "Relay Not
+            ' Energized". Any other number shows "Relay Energized".
+            If Val(AVC5_cfmAlrmPolarity) <> 0 Then
                 cmboFlowAlarmPolarity.SelectedIndex = 1
             Else
                 cmboFlowAlarmPolarity.SelectedIndex = 0

@@ -45,9 +45,10 @@ Public Class DialogTests
             Dialog(Of frmAVC_Alarms)(Sub() main.cmdConfigAlarms.PerformClick(),
                 Sub(f)
                     Assert.Equal(1200, Val(f.txtFlowAlarmUpperThreshold.Text))
+                    Assert.Equal("Relay Not Energized", f.cmboFlowAlarmPolarity.Text)
                     Type(f.txtFlowAlarmUpperThreshold, "1300")
                     f.cmdUpdateController.PerformClick()
-                    Assert.Contains(",1300,", CStr(App.MyProject.Forms.frmCommunications.PollData("cfmAlrm", "cfmAlrm=")))
+                    Assert.Contains(",1300,0,", CStr(App.MyProject.Forms.frmCommunications.PollData("cfmAlrm", "cfmAlrm=")))
                     f.RefreshToolStripMenuItem.PerformClick()
                     Assert.Equal(1300, Val(f.txtFlowAlarmUpperThreshold.Text))
                 End Sub)
