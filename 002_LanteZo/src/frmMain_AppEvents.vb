@@ -167,25 +167,35 @@ Partial Public Class frmMain
             If tssCommTxCounter.Visible = True Then
                 usbStatus()
             End If
+            ' A click handled in a wait of this tick may close the dashboard (its FormClosed
+            ' disconnects); the tick then ends without another device read.
+            If IsDisposed Then Exit Sub
             '==============get local frequency
             lfecOn()
             WaitTicker(10)
+            If IsDisposed Then Exit Sub
             lfecOff()
             WaitTicker(10)
+            If IsDisposed Then Exit Sub
             rawHz()
             WaitTicker(10)
+            If IsDisposed Then Exit Sub
             '==============get flow status
             flowStatus()
             WaitTicker(10)
+            If IsDisposed Then Exit Sub
             '==============get computer calculated sum
             AimSum()
             WaitTicker(10)
+            If IsDisposed Then Exit Sub
             '==============aoScale
             aoScale()
             WaitTicker(10)
+            If IsDisposed Then Exit Sub
             '==============get flDirty
             flDirty()
             WaitTicker(10)
+            If IsDisposed Then Exit Sub
 
             '==============get device name via sysInfo1GARVIDEX
             sysInfo1GARVIDEX()

@@ -180,14 +180,14 @@ Public Class frmTransmitterIdentification
                     Write_bleConfig1()
                     WaitTicker(10)
 
-                    ' Teardown order: close the main form, hide this one, drop the Bluetooth link,
-                    ' then wait 4000 ticks with the connect bar in marquee mode before re-enabling
-                    ' the forms.
+                    ' Teardown order: hide this one (Mono ignores Close while another modal form is
+                    ' active), close the main form, drop the Bluetooth link, then wait 4000 ticks
+                    ' with the connect bar in marquee mode before re-enabling the forms.
                     Me.Enabled = False
                     cmdUpdateController.Visible = False
+                    Me.Visible = False
                     frmMain.Enabled = True
                     frmMain.Close()
-                    Me.Visible = False
                     frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)
                     frmCommunications.Enabled = False
                     frmCommunications.pbAVCConnect.Style = ProgressBarStyle.Marquee
@@ -248,9 +248,9 @@ Public Class frmTransmitterIdentification
 
                         Me.Enabled = False
                         cmdUpdateController.Visible = False
+                        Me.Visible = False
                         frmMain.Enabled = True
                         frmMain.Close()
-                        Me.Visible = False
                         frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)
                         frmCommunications.Enabled = False
                         frmCommunications.pbAVCConnect.Style = ProgressBarStyle.Marquee
@@ -312,9 +312,9 @@ Public Class frmTransmitterIdentification
 
                     Me.Enabled = False
                     cmdUpdateController.Visible = False
+                    Me.Visible = False
                     frmMain.Enabled = True
                     frmMain.Close()
-                    Me.Visible = False
                     frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)
                     frmCommunications.Enabled = False
                     frmCommunications.pbAVCConnect.Style = ProgressBarStyle.Marquee

@@ -11,6 +11,7 @@ Public Class TransmitterTests
     Private Shared ReadOnly Questions As New List(Of String)
     Private Shared ReadOnly QuestionAnswers As New Queue(Of String)
     Private Shared WithEvents QuestionWatch As New Timer With {.Interval = 100}
+    Private Shared AfterAnswer As Action
 
     ' Answers the program's own message form (frmQuestionBox) with the next queued button caption (OK when none) and keeps its text.
     Private Shared Sub QuestionWatch_Tick(sender As Object, e As EventArgs) Handles QuestionWatch.Tick
@@ -20,6 +21,7 @@ Public Class TransmitterTests
                 Dim caption As String = If(QuestionAnswers.Count > 0, QuestionAnswers.Dequeue(), "OK")
                 Dim b = CType(Modal.Find(f, Function(c) TypeOf c Is Button AndAlso c.Text = caption), Button)
                 If b IsNot Nothing Then b.PerformClick() Else f.Close()
+                If AfterAnswer IsNot Nothing Then AfterAnswer() : AfterAnswer = Nothing
             End If
         Next
     End Sub
@@ -108,6 +110,40 @@ Public Class TransmitterTests
         Return App.MyProject.Forms.frmMain
     End Function
 
+    ' Runs act from a timer once it fires inside a dashboard poll tick's wait, as a user's click lands here.
+    Private Shared Sub InsidePollTick(act As Action)
+        Dim done As Boolean = False
+        Dim t As New Timer With {.Interval = 10}
+        AddHandler t.Tick, Sub()
+                               If Not New StackTrace().ToString().Contains("tmrPollForActiveData_Tick") Then Return
+                               t.Stop()
+                               act()
+                               done = True
+                           End Sub
+        t.Start()
+        Modal.WaitFor(Function() done)
+        t.Dispose()
+    End Sub
+
+    ' A window manager marks the window it activates on the root window (_NET_ACTIVE_WINDOW), where Mono's
+    ' Form.ActiveForm reads it; with no window manager here, MarkActive does that for a form (0 clears it).
+    <Runtime.InteropServices.DllImport("libX11.so.6")> Private Shared Function XOpenDisplay(name As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")> Private Shared Function XDefaultRootWindow(display As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")> Private Shared Function XInternAtom(display As IntPtr, name As String, onlyIfExists As Boolean) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")> Private Shared Function XChangeProperty(display As IntPtr, window As IntPtr, [property] As IntPtr, type As IntPtr, format As Integer, mode As Integer, ByRef data As IntPtr, count As Integer) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")> Private Shared Function XCloseDisplay(display As IntPtr) As Integer
+    End Function
+
+    Private Shared Sub MarkActive(window As IntPtr)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        XChangeProperty(display, XDefaultRootWindow(display), XInternAtom(display, "_NET_ACTIVE_WINDOW", False), New IntPtr(33), 32, 0, window, 1)
+        XCloseDisplay(display)
+    End Sub
+
     Private Shared Sub CloseMain(main As frmMain)
         Modal.DefaultAnswer = DialogResult.No
         If Not main.IsDisposed Then main.EXITToolStripMenuItem.PerformClick()
@@ -159,6 +195,25 @@ Public Class TransmitterTests
                 Assert.Contains("Changes Saved, Flash Updated", Questions)
                 Assert.False(main.Visible)
                 Assert.True(App.MyProject.Forms.frmCommunications.Visible)
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+
+    ' L6: SYSTEM > Exit clicked while a poll tick runs ends on a usable communications form, with no
+    ' device read from that tick afterwards; a new connection opens the dashboard again.
+    <Fact>
+    Public Sub ExitClickedInsideAPollTickEndsOnTheCommunicationsForm()
+        Using d As New Device("transmitter.garvidex6", Port)
+            Dim main = Connect(d)
+            Try
+                InsidePollTick(Sub() main.EXITToolStripMenuItem.PerformClick())
+                Assert.True(main.IsDisposed)
+                Assert.True(App.MyProject.Forms.frmCommunications.Visible AndAlso App.MyProject.Forms.frmCommunications.pnlCommForm.Enabled)
+                main = Connect(d)
+                Modal.WaitFor(Function() main.lblValveAirflow.Text = "845")
+                Assert.Equal("845", main.lblValveAirflow.Text)
             Finally
                 CloseMain(main)
             End Try
@@ -393,19 +448,22 @@ Public Class TransmitterTests
         End Using
     End Sub
 
-    ' A tag change disconnects the dashboard; after reconnecting, the identification reads the device again.
+    ' A tag change (its menu clicked while a poll tick runs) disconnects the dashboard; after reconnecting, the identification reads the device again.
     <Fact>
     Public Sub TagChangeDisconnectsAndTheReconnectedDashboardReadsAgain()
         Using d As New Device("transmitter.garvidex6", Port)
             Dim main = Connect(d)
+            App.MyProject.Forms.frmTransmitterIdentification = Nothing   ' opened for the first time, as the window manager then activates it
             Try
                 OnDialog(Of frmTransmitterIdentification)(
                     Sub(f)
                         Type(f.txtTagName, "EX-08")
                         QuestionAnswers.Enqueue("OK")
+                        AfterAnswer = Sub() MarkActive(f.Handle)   ' the window manager activates the dialog again once its question closes
                         Click(f.cmdUpdateController)
+                        MarkActive(IntPtr.Zero)
                     End Sub)
-                main.TransmitterIdentificationToolStripMenuItem1.PerformClick()
+                InsidePollTick(Sub() main.TransmitterIdentificationToolStripMenuItem1.PerformClick())
                 Assert.True(main.IsDisposed)
                 main = Connect(d)
                 Dim ident = ""
