@@ -54,15 +54,17 @@ Public MustInherit Class ConfigurationFileTestBase
         End If
     End Sub
 
-    ' A poll tick of the dashboard, back on after a load, may run inside the wait and take the reply:
-    ' ask again until the reply is this key's, within the bound.
+    ' The dashboard's poll timer is back on after a load, and its tick would run inside PollData's wait
+    ' and take the reply; while PollForData is off a tick polls nothing, as during the program's own
+    ' loads. PollData waits for this key's reply within its own bound.
     Protected Shared Function Value(d As Device, key As String) As String
-        Dim reply As String = ""
-        Modal.WaitFor(Function()
-                          reply = CStr(App.MyProject.Forms.frmCommunications.PollData(key, key & "=")).Replace(" ", "")
-                          Return reply.StartsWith(key & "=")
-                      End Function)
-        Return reply
+        Dim polling As Boolean = PollForData
+        PollForData = False
+        Try
+            Return CStr(App.MyProject.Forms.frmCommunications.PollData(key, key & "=")).Replace(" ", "")
+        Finally
+            PollForData = polling
+        End Try
     End Function
 End Class
 
