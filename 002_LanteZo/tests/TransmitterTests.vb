@@ -174,7 +174,9 @@ Public Class TransmitterTests
         End Using
     End Sub
 
-    ' L6: the dashboard shows and follows the transmitter; closing asks about flash and returns to communications.
+    ' L6: the dashboard shows and follows the transmitter; SYSTEM > Exit, clicked while a poll tick runs, asks
+    ' about flash and ends on a usable communications form (no device read from that tick afterwards), from
+    ' which a new connection opens the dashboard again.
     <Fact>
     Public Sub DashboardFollowsTheTransmitterAndClosingAsksAboutFlash()
         Using d As New Device("transmitter.garvidex6", Port)
@@ -189,31 +191,14 @@ Public Class TransmitterTests
                 Assert.Equal("1234", main.lblValveAirflow.Text)
                 Assert.True(main.lblUpdateFlash.Visible)
                 Modal.Answers.Enqueue(DialogResult.Yes)
-                main.EXITToolStripMenuItem.PerformClick()
-                Modal.WaitFor(Function() App.MyProject.Forms.frmCommunications.Visible)
+                InsidePollTick(Sub() main.EXITToolStripMenuItem.PerformClick())
                 Assert.Contains(Modal.Messages, Function(m) m.Contains("Save Changes To Flash?"))
                 Assert.Contains("Changes Saved, Flash Updated", Questions)
-                Assert.False(main.Visible)
-                Assert.True(App.MyProject.Forms.frmCommunications.Visible)
-            Finally
-                CloseMain(main)
-            End Try
-        End Using
-    End Sub
-
-    ' L6: SYSTEM > Exit clicked while a poll tick runs ends on a usable communications form, with no
-    ' device read from that tick afterwards; a new connection opens the dashboard again.
-    <Fact>
-    Public Sub ExitClickedInsideAPollTickEndsOnTheCommunicationsForm()
-        Using d As New Device("transmitter.garvidex6", Port)
-            Dim main = Connect(d)
-            Try
-                InsidePollTick(Sub() main.EXITToolStripMenuItem.PerformClick())
                 Assert.True(main.IsDisposed)
                 Assert.True(App.MyProject.Forms.frmCommunications.Visible AndAlso App.MyProject.Forms.frmCommunications.pnlCommForm.Enabled)
                 main = Connect(d)
-                Modal.WaitFor(Function() main.lblValveAirflow.Text = "845")
-                Assert.Equal("845", main.lblValveAirflow.Text)
+                Modal.WaitFor(Function() main.lblValveAirflow.Text = "1234")
+                Assert.Equal("1234", main.lblValveAirflow.Text)
             Finally
                 CloseMain(main)
             End Try
