@@ -163,6 +163,7 @@ Module Public_Functions
         Dim AVC6 As String = ""
         Dim modelOptions As String = ""
 
+        frmAVCConverter.AVC6ModelOptionsShown = modelNumber.IndexOf("AVC5") <> -1
         If modelNumber.IndexOf("AVC5") <> -1 Then
             frmAVCConverter.tbAVC6_DevModelString.Size = New Point(55, 20)
             'Enable the actuatorType and modelOptions boxes
@@ -401,10 +402,11 @@ Module Public_Functions
             Next
         Next
 
-        frmAVCConverter.tpAVC5_LFEC.Show()
-        frmAVCConverter.tpAVC6_LFEC.Show()
-        frmAVCConverter.tpAVC5_EPI.Show()
-        frmAVCConverter.tpAVC6_EPI.Show()
+        'Visible = True rather than Show(): Mono's TabControl leaves a page shown that way drawn over the selected page
+        frmAVCConverter.tpAVC5_LFEC.Visible = True
+        frmAVCConverter.tpAVC6_LFEC.Visible = True
+        frmAVCConverter.tpAVC5_EPI.Visible = True
+        frmAVCConverter.tpAVC6_EPI.Visible = True
     End Sub
 
     Private Sub twoLevelAVCConverterInit()
@@ -452,8 +454,9 @@ Module Public_Functions
             Next
         Next
         'Needed because the other tabs will not initiate if they are hidden
-        frmGARVIDEXConverter.tpGARVIDEX3_LFEC.Show()
-        frmGARVIDEXConverter.tpGARVIDEX6_LFEC.Show()
+        'Visible = True rather than Show(): Mono's TabControl leaves a page shown that way drawn over the selected page
+        frmGARVIDEXConverter.tpGARVIDEX3_LFEC.Visible = True
+        frmGARVIDEXConverter.tpGARVIDEX6_LFEC.Visible = True
 
     End Sub
 
@@ -503,10 +506,11 @@ Module Public_Functions
         frmAVCViewer.btnCreateOutputFile.Visible = True
 
         'Needed because the other tabs will not initiate if they are hidden
-        frmAVCConverter.tpAVC5_LFEC.Show()
-        frmAVCConverter.tpAVC6_LFEC.Show()
-        frmAVCConverter.tpAVC5_EPI.Show()
-        frmAVCConverter.tpAVC6_EPI.Show()
+        'Visible = True rather than Show(): Mono's TabControl leaves a page shown that way drawn over the selected page
+        frmAVCConverter.tpAVC5_LFEC.Visible = True
+        frmAVCConverter.tpAVC6_LFEC.Visible = True
+        frmAVCConverter.tpAVC5_EPI.Visible = True
+        frmAVCConverter.tpAVC6_EPI.Visible = True
     End Sub
 
     Private Sub twoLevelAVCViewerInit()
@@ -557,8 +561,9 @@ Module Public_Functions
         frmGARVIDEXViewer.btnCreateOutputFile.Visible = True
 
         'Needed because the other tabs will not initiate if they are hidden
-        frmGARVIDEXConverter.tpGARVIDEX3_LFEC.Show()
-        frmGARVIDEXConverter.tpGARVIDEX6_LFEC.Show()
+        'Visible = True rather than Show(): Mono's TabControl leaves a page shown that way drawn over the selected page
+        frmGARVIDEXConverter.tpGARVIDEX3_LFEC.Visible = True
+        frmGARVIDEXConverter.tpGARVIDEX6_LFEC.Visible = True
     End Sub
 
     Private Sub twoLevelGARVIDEXViewerInit()

@@ -346,14 +346,14 @@ Partial Module SaveAndLoadFunctions
             PrintSaveLine(1, configString.Replace(ControlChars.Cr, "").Replace(ControlChars.CrLf, "").Replace(ControlChars.Lf, ""))
 
             ' write out devices model string to the config file
-            If (myForm.cbAVC6_actuatorType.Visible = False) And (myForm.tbAVC6_ModelOptions.Visible = False) Then
-                ' The plain model string is written only when both the actuator-type box and the
-                ' model-options box are hidden.
+            If Not myForm.AVC6ModelOptionsShown Then
+                ' The plain model string is written when the actuator-type and model-options
+                ' boxes are hidden (the model is not an AVC5 one).
                 configString = "modelString=" + myForm.tbAVC6_DevModelString.Text
             Else
-                ' If either box is visible, all three parts are joined with hyphens, including the
-                ' text of a box that is hidden. For example, model "A", actuator "B" and options
-                ' "C" give "modelString=A-B-C", and an empty options box gives "modelString=A-B-".
+                ' Otherwise all three parts are joined with hyphens. For example, model "A",
+                ' actuator "B" and options "C" give "modelString=A-B-C", and an empty options box
+                ' gives "modelString=A-B-".
                 configString = "modelString=" + myForm.tbAVC6_DevModelString.Text + "-" + myForm.cbAVC6_actuatorType.Text + "-" + myForm.tbAVC6_ModelOptions.Text
             End If
             PrintSaveLine(1, configString.Replace(ControlChars.Cr, "").Replace(ControlChars.CrLf, "").Replace(ControlChars.Lf, ""))

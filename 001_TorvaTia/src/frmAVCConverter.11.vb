@@ -11,6 +11,8 @@ Partial Public Class frmAVCConverter
 
 #Region "Variable, Array, and Tooltip Definitions"
     Dim tip As New ToolTip
+    'Whether parseAVCModelNumber shows the actuator type and model option boxes (their Visible also reads False on a tab not shown)
+    Friend AVC6ModelOptionsShown As Boolean = True
 
     'Tool Tip for tcAVC6_aiScale
     Dim aiScaleToolTipText = "Analog Input Types:" & Chr(13) & Chr(10) & " 1: Voltage" & Chr(13) & Chr(10) & " 2: Amperage" & Chr(13) & Chr(10) & " 3: Low Resistive" & Chr(13) & Chr(10) & " 4: Thermistor" & Chr(13) & Chr(10) & " 5: Raw" & Chr(13) & Chr(10) & " 6: High Resistive"

@@ -77,9 +77,8 @@ Partial Public Class frmAVCPrint
     Private Sub frmAVCPrint_Load(sender As System.Windows.Forms.Form, e As System.EventArgs) Handles MyBase.Load
         If Me.Owner.Name = "frmAVCConverter" Or Me.Owner.Name = "frmAVCUserInfo" Then
             ' Mirrors the converter screen's fields, even when the opener is frmAVCUserInfo. The
-            ' fields here are hidden only when both fields there are hidden. If just one of them
-            ' is hidden, both show here.
-            If frmAVCConverter.cbAVC6_actuatorType.Visible = False And frmAVCConverter.tbAVC6_ModelOptions.Visible = False Then
+            ' fields here show when the converter's model parsing shows them there.
+            If Not frmAVCConverter.AVC6ModelOptionsShown Then
                 Me.cbAVC6_actuatorType.Visible = False
                 tbAVC6_ModelOptions.Visible = False
                 Label1581.Visible = False

@@ -78,9 +78,8 @@ Partial Public Class frmAVR6Print
         ' skips this setup.
         If Me.Owner.Name = "frmAVCConverter" Or Me.Owner.Name = "frmAVCUserInfo" Then
             ' Follows the converter form's fields even when the owner is frmAVCUserInfo. The extra
-            ' fields stay hidden only when both are hidden there; if either one is visible, all
-            ' four are shown.
-            If frmAVCConverter.cbAVC6_actuatorType.Visible = False And frmAVCConverter.tbAVC6_ModelOptions.Visible = False Then
+            ' fields show when the converter's model parsing shows them there.
+            If Not frmAVCConverter.AVC6ModelOptionsShown Then
                 cbAVC6_actuatorType.Visible = False
                 tbAVC6_ModelOptions.Visible = False
                 Label1581.Visible = False

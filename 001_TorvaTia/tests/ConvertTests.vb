@@ -145,6 +145,35 @@ Public Class ConvertTests
         Assert.Contains("EnrgConsAlrm=1,2,3,4,5,6,7", lines)
     End Sub
 
+    ' At level 1, a tab change shows only the chosen page on each side, not the LFEC and EPI pages the level init unhides.
+    <Fact>
+    Public Sub LevelOneConverterShowsOnlyTheSelectedPage()
+        App.MySettings.Default.UserAccessLevel = 1
+        UpdateFile(MakeFile("lab.avc", AvcInput))
+        Dim avc = App.MyProject.Forms.frmAVCConverter
+        avc.tcAVC5.SelectedTab = avc.tpAVC5_HoodStateTable
+        avc.tcAVC6.SelectedTab = avc.tpAVC6_HoodStateTable
+        For Each tc In {avc.tcAVC5, avc.tcAVC6}
+            Assert.Equal({tc.SelectedTab}, tc.TabPages.Cast(Of TabPage).Where(Function(page) page.Visible))
+        Next
+    End Sub
+
+    ' Write rules: the model string follows the model parsed from the .avc, whichever tab shows (an AVC5 model gets its actuator and options).
+    <Theory>
+    <InlineData("AVC5/2C012B003-010-250", "modelString=AVC6212-0C-250")>
+    <InlineData("AVC6212-0C-250", "modelString=AVC6212-0C-250")>
+    Public Sub ModelStringDoesNotDependOnTheTabShowing(model As String, expected As String)
+        App.MySettings.Default.UserAccessLevel = 1
+        UpdateFile(MakeFile("hood.avc", AvcInput.Replace("AVC5/1A001A001-001-400", model)))
+        Dim avc = App.MyProject.Forms.frmAVCConverter
+        avc.tcAVC6.SelectedTab = avc.tpAVC6_HoodStateTable
+        avc.cbEncryptOutputFile.Checked = False
+        Dim output As String = Path.Combine(dir, "hood.avc6")
+        Modal.Answers.Enqueue(output)
+        avc.btnCreateOutputFile.PerformClick()
+        Assert.Contains(expected, ReadOutput(output))
+    End Sub
+
     ' T3: a level-0 user updates a .garvidex file through frmGARVIDEXUserInfo, changing the tag; the output is scrambled.
     <Fact>
     Public Sub GarvidexFileBecomesGarvidex6FileAtLevelZero()
