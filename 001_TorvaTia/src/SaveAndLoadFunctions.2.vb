@@ -13,6 +13,7 @@ Partial Module SaveAndLoadFunctions
         Dim unscrambled As Boolean = False
         Dim firstLine As Boolean = True
         FileOpen(1, UserFilePath, OpenMode.Input)
+        Try
         While Not EOF(1)
 
             ' Get a line from the file
@@ -41,8 +42,8 @@ Partial Module SaveAndLoadFunctions
                 ' whatever was assigned before the missing index. For example, "lfecOn=5,6" sets
                 ' lfecOn1 and lfecOn2 and leaves 3 and 4 as they were. A blank line splits to one
                 ' empty word and matches nothing. A non-numeric value given to CInt or CDbl raises
-                ' an exception this Try does not catch, and that exception leaves the Sub before
-                ' FileClose(1) runs.
+                ' an exception this Try does not catch, and that exception leaves the Sub after
+                ' FileClose(1) runs in the Finally below.
                 Try
 
                     ' Global info
@@ -55,8 +56,8 @@ Partial Module SaveAndLoadFunctions
                             MsgBox("File format does not match file extension! This will produce an invalid configuration file. Please load a correctly formatted file.", MsgBoxStyle.Critical, "Incorrect File Format")
                             frmConverter.interruptLoad = True
 
-                            ' This exit bypasses FileClose(1) at the end, so the file is closed
-                            ' here. The default pass below is also skipped, so the GARVIDEX6 fields and
+                            ' The file is closed here before the exit.
+                            ' The default pass below is also skipped, so the GARVIDEX6 fields and
                             ' Factory_ globals keep their previous values.
                             FileClose(1)
                             Exit Sub
@@ -252,7 +253,9 @@ Partial Module SaveAndLoadFunctions
 
         End While
 
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
         ' The split is on CR alone. If the text uses CR LF endings, every following line starts
         ' with an LF. Matching uses Contains, so that leading character does not stop a key from
         ' matching.

@@ -14,6 +14,7 @@ Partial Module SaveAndLoadFunctions
         ' File number 2 must not already be open elsewhere in the program, since FileOpen throws
         ' if the number is in use. The same number is used by every read below and by FileClose.
         FileOpen(2, UserFilePath, OpenMode.Input)
+        Try
         ' These repeat the declarations' initial values, so each call starts in the same state.
         Initial_Scan = False
         FirstPass = True
@@ -1344,8 +1345,11 @@ Partial Module SaveAndLoadFunctions
                 End Try
             End With
         End While
-        ' This is reached only after the loop has read to the end of the file.
+        Finally
+        ' The Finally closes file 2 after the loop reads to the end, and also when a line raises
+        ' an exception that the Catch above does not handle.
         FileClose(2)
+        End Try
     End Sub
 #End Region
 End Module

@@ -14,9 +14,9 @@ Partial Module SaveAndLoadFunctions
         ' line also goes through Unscramble.
         Dim interruptLoad As Boolean = False
 
-        ' File number 1 is fixed, so it must not be open elsewhere when this runs. Every way out
-        ' of the loop has to reach a FileClose(1); the v5 rejection below closes it itself before
-        ' Exit Sub. A path that does not exist throws here, before any field on the form changes.
+        ' File number 1 is fixed, so it must not be open elsewhere when this runs. The Finally
+        ' after the loop closes it on every way out, including an exception. A path that does not
+        ' exist throws here, before any field on the form changes.
         FileOpen(1, userFilePath, OpenMode.Input)
 
         ' The scrambled-or-plain decision rests on the first line only. If that line holds
@@ -25,6 +25,7 @@ Partial Module SaveAndLoadFunctions
         ' therefore also puts the whole file in scrambled mode, and an empty file skips the loop
         ' entirely and goes straight to the factory pass.
         Dim firstPass As Boolean = True
+        Try
         While Not EOF(1)
             Dim line As String = LineInput(1)
             ' This test looks at the whole raw line before any unscrambling, whereas the version
@@ -70,8 +71,8 @@ Partial Module SaveAndLoadFunctions
                         ' both accepted.
                         If Not ReadFile(1).Contains("v5") Then
                             MsgBox("File format does not match file extension! This will produce an invalid configuration file. Please load a correctly formatted file.", MsgBoxStyle.Critical, "Incorrect File Format")
-                            ' Closes file 1 here because Exit Sub skips the FileClose after the
-                            ' loop. The factory pass never runs on this path, and fields already
+                            ' File 1 is closed here and again, harmlessly, by the Finally after
+                            ' the loop. The factory pass never runs on this path, and fields already
                             ' filled from earlier lines stay on the form.
                             frmConverter.interruptLoad = True : FileClose(1)
                             Exit Sub
@@ -1495,10 +1496,12 @@ Partial Module SaveAndLoadFunctions
             End With
 
         End While
+        Finally
         ' Closes the user file before the factory pass, which reads the chosen factory file on
         ' file number 2 or else a compiled-in resource. From here on, the older-model text boxes are final, and the
         ' factory pass reads them as the user's values.
         FileClose(1)
+        End Try
 
 
 #Region "Import Factory Values"
