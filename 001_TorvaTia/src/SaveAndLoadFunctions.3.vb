@@ -669,7 +669,7 @@ Partial Module SaveAndLoadFunctions
                                         AVC6_vavCfg0FvDevAlarmOutDelay = SplitLine(4)
 
                                         .tbAVC6_vavCfg0FvDevAlarmLowerLimit.Text = SplitLine(5)
-                                        AVC6_vavCfg0FvDevAlarmUpperLimit = SplitLine(5)
+                                        AVC6_vavCfg0FvDevAlarmLowerLimit = SplitLine(5)
 
                                         .tbAVC6_vavCfg0FvDevAlarmUpperLimit.Text = SplitLine(6)
                                         AVC6_vavCfg0FvDevAlarmUpperLimit = SplitLine(6)
@@ -762,7 +762,7 @@ Partial Module SaveAndLoadFunctions
                                         AVC6_vavCfg1FvDevAlarmOutDelay = SplitLine(4)
 
                                         .tbAVC6_vavCfg1FvDevAlarmLowerLimit.Text = SplitLine(5)
-                                        AVC6_vavCfg1FvDevAlarmUpperLimit = SplitLine(5)
+                                        AVC6_vavCfg1FvDevAlarmLowerLimit = SplitLine(5)
 
                                         .tbAVC6_vavCfg1FvDevAlarmUpperLimit.Text = SplitLine(6)
                                         AVC6_vavCfg1FvDevAlarmUpperLimit = SplitLine(6)
@@ -853,7 +853,7 @@ Partial Module SaveAndLoadFunctions
                                         AVC6_vavCfg2FvDevAlarmOutDelay = SplitLine(4)
 
                                         .tbAVC6_vavCfg2FvDevAlarmLowerLimit.Text = SplitLine(5)
-                                        AVC6_vavCfg2FvDevAlarmUpperLimit = SplitLine(5)
+                                        AVC6_vavCfg2FvDevAlarmLowerLimit = SplitLine(5)
 
                                         .tbAVC6_vavCfg2FvDevAlarmUpperLimit.Text = SplitLine(6)
                                         AVC6_vavCfg2FvDevAlarmUpperLimit = SplitLine(6)
@@ -944,7 +944,7 @@ Partial Module SaveAndLoadFunctions
                                         AVC6_vavCfg3FvDevAlarmOutDelay = SplitLine(4)
 
                                         .tbAVC6_vavCfg3FvDevAlarmLowerLimit.Text = SplitLine(5)
-                                        AVC6_vavCfg3FvDevAlarmUpperLimit = SplitLine(5)
+                                        AVC6_vavCfg3FvDevAlarmLowerLimit = SplitLine(5)
 
                                         .tbAVC6_vavCfg3FvDevAlarmUpperLimit.Text = SplitLine(6)
                                         AVC6_vavCfg3FvDevAlarmUpperLimit = SplitLine(6)

@@ -2147,7 +2147,7 @@ Partial Module SaveAndLoadFunctions
                                         AVC6_vavCfg0FvDevAlarmOutDelay = ReadFactoryString(4)
 
                                         .tbAVC6_vavCfg0FvDevAlarmLowerLimit.Text = .tbAVC5_vavCfg0FvDevAlarmLowerLimit.Text
-                                        AVC6_vavCfg0FvDevAlarmUpperLimit = ReadFactoryString(5)
+                                        AVC6_vavCfg0FvDevAlarmLowerLimit = ReadFactoryString(5)
 
                                         .tbAVC6_vavCfg0FvDevAlarmUpperLimit.Text = .tbAVC5_vavCfg0FvDevAlarmUpperLimit.Text
                                         AVC6_vavCfg0FvDevAlarmUpperLimit = ReadFactoryString(6)
@@ -2250,7 +2250,7 @@ Partial Module SaveAndLoadFunctions
                                         AVC6_vavCfg1FvDevAlarmOutDelay = ReadFactoryString(4)
 
                                         .tbAVC6_vavCfg1FvDevAlarmLowerLimit.Text = .tbAVC5_vavCfg1FvDevAlarmLowerLimit.Text
-                                        AVC6_vavCfg1FvDevAlarmUpperLimit = ReadFactoryString(5)
+                                        AVC6_vavCfg1FvDevAlarmLowerLimit = ReadFactoryString(5)
 
                                         .tbAVC6_vavCfg1FvDevAlarmUpperLimit.Text = .tbAVC5_vavCfg1FvDevAlarmUpperLimit.Text
                                         AVC6_vavCfg1FvDevAlarmUpperLimit = ReadFactoryString(6)
@@ -2352,7 +2352,7 @@ Partial Module SaveAndLoadFunctions
                                         AVC6_vavCfg2FvDevAlarmOutDelay = ReadFactoryString(4)
 
                                         .tbAVC6_vavCfg2FvDevAlarmLowerLimit.Text = .tbAVC5_vavCfg2FvDevAlarmLowerLimit.Text
-                                        AVC6_vavCfg2FvDevAlarmUpperLimit = ReadFactoryString(5)
+                                        AVC6_vavCfg2FvDevAlarmLowerLimit = ReadFactoryString(5)
 
                                         .tbAVC6_vavCfg2FvDevAlarmUpperLimit.Text = .tbAVC5_vavCfg2FvDevAlarmUpperLimit.Text
                                         AVC6_vavCfg2FvDevAlarmUpperLimit = ReadFactoryString(6)
@@ -2453,7 +2453,7 @@ Partial Module SaveAndLoadFunctions
                                         AVC6_vavCfg3FvDevAlarmOutDelay = ReadFactoryString(4)
 
                                         .tbAVC6_vavCfg3FvDevAlarmLowerLimit.Text = .tbAVC5_vavCfg3FvDevAlarmLowerLimit.Text
-                                        AVC6_vavCfg3FvDevAlarmUpperLimit = ReadFactoryString(5)
+                                        AVC6_vavCfg3FvDevAlarmLowerLimit = ReadFactoryString(5)
 
                                         .tbAVC6_vavCfg3FvDevAlarmUpperLimit.Text = .tbAVC5_vavCfg3FvDevAlarmUpperLimit.Text
                                         AVC6_vavCfg3FvDevAlarmUpperLimit = ReadFactoryString(6)
