@@ -983,7 +983,14 @@ Partial Module SaveAndLoadFunctions
                 PrintSaveLine(1, "flshWrite=1")
             End With
         Finally
-            FileSystem.FileClose(1)
+            ' A failed write leaves text in the buffer, and the first close tries to write it
+            ' again. If that close fails too, the second one releases file number 1.
+            Try
+                FileSystem.FileClose(1)
+            Catch
+                FileSystem.FileClose(1)
+                Throw
+            End Try
         End Try
 
     End Sub

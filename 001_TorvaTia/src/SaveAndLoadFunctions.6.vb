@@ -9,12 +9,14 @@ Partial Module SaveAndLoadFunctions
     ''' their places.
     ''' </summary>
     Friend Sub AVCCreateConfigFile()
+        Dim fileOpened As Boolean = False
         Try
             ' OpenMode.Output creates the file, or empties it if it exists, so the previous
             ' contents at that path are gone as soon as this runs. File number 1 is used for every
             ' write and for the close at the end. It must not already be open elsewhere in the
             ' program when this is called, or FileOpen fails.
             FileOpen(1, frmAVCConverter.SaveFileDialog1.FileName, OpenMode.Output)
+            fileOpened = True
             ' write version number to the config file
             Dim configString As String = ""
             ' Controls are read through the form's default instance, so only the values in that
@@ -447,6 +449,15 @@ Partial Module SaveAndLoadFunctions
         Catch ex As System.Exception
             ' Throw with no argument rethrows the same exception with its original stack trace, so
             ' the caller receives the failure and must report it.
+            ' A failed write leaves text in the buffer, and the first close tries to write it
+            ' again. If that close fails too, the second one releases file number 1.
+            If fileOpened Then
+                Try
+                    FileClose(1)
+                Catch
+                    FileClose(1)
+                End Try
+            End If
             Throw
         End Try
     End Sub
