@@ -34,7 +34,7 @@ Partial Public Class frmAVCCloner
 
                 For Each line In outputList
                     If line IsNot Nothing Then
-                        line.Replace(Chr(13), "").Replace(Chr(13) + Chr(10), "").Replace(vbLf, "")
+                        line = line.Replace(Chr(13), "").Replace(Chr(13) + Chr(10), "").Replace(vbLf, "")
                         ' Each entry is scrambled on its own and the CRLF is added afterwards, so
                         ' line breaks stay plain and each line can be unscrambled separately.
                         Print(2, Scramble(line) & vbCrLf)
@@ -51,13 +51,13 @@ Partial Public Class frmAVCCloner
                 Dim strFileName As String
 
                 fd.Filter = "*.avc6c|*.avc6c"
-                fd.ShowDialog()
+                If fd.ShowDialog() <> DialogResult.OK Then Exit Sub
                 strFileName = fd.FileName
 
                 FileOpen(3, strFileName, OpenMode.Output)
                 For Each line In outputList
                     If line IsNot Nothing Then
-                        line.Replace(Chr(13), "").Replace(Chr(13) + Chr(10), "").Replace(vbLf, "")
+                        line = line.Replace(Chr(13), "").Replace(Chr(13) + Chr(10), "").Replace(vbLf, "")
                         Print(3, Scramble(line) & vbCrLf)
                     End If
                 Next
