@@ -178,7 +178,7 @@ Partial Public Class frmAVCConverter
         ' dialog offers the base name with the .avc6 filter. A path shorter than four characters
         ' makes Substring throw.
         SaveFileDialog1.FileName = UserFilePath.Substring(0, UserFilePath.Length - 4) 'sets the name of the file.
-        SaveFileDialog1.ShowDialog() 'Opens the saveAs window.
+        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub 'Opens the saveAs window.
 
         ' Any exception from writing the file gets the same generic message and skips the success
         ' message, so the user never sees both.
@@ -196,7 +196,7 @@ Partial Public Class frmAVCConverter
 
 #Region "Scroll Link"
     Private Sub tpAVC5_Flow_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC5_DisplayUnits.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             ' Only the vertical position is mirrored, and the other page keeps its horizontal
             ' offset. e.NewValue is the positive offset that AutoScrollPosition expects when set.
             tpAVC6_DisplayUnits.AutoScrollPosition = New Point(tpAVC6_DisplayUnits.AutoScrollPosition.X, e.NewValue)
@@ -204,7 +204,7 @@ Partial Public Class frmAVCConverter
     End Sub
 
     Private Sub tpAVC5_vavCfg0_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC5_vavCfg0.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             ' Setting AutoScrollPosition in code does not raise Scroll, so the two pages do not
             ' keep driving each other.
             tpAVC6_vavCfg0.AutoScrollPosition = New Point(tpAVC6_vavCfg0.AutoScrollPosition.X, e.NewValue)
@@ -212,49 +212,49 @@ Partial Public Class frmAVCConverter
     End Sub
 
     Private Sub tpAVC5_vavCfg1_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC5_vavCfg1.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             tpAVC6_vavCfg1.AutoScrollPosition = New Point(tpAVC6_vavCfg1.AutoScrollPosition.X, e.NewValue)
         End If
     End Sub
 
     Private Sub tpAVC5_vavCfg2_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC5_vavCfg2.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             tpAVC6_vavCfg2.AutoScrollPosition = New Point(tpAVC6_vavCfg2.AutoScrollPosition.X, e.NewValue)
         End If
     End Sub
 
     Private Sub tpAVC5_vavCfg3_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC5_vavCfg3.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             tpAVC6_vavCfg3.AutoScrollPosition = New Point(tpAVC6_vavCfg3.AutoScrollPosition.X, e.NewValue)
         End If
     End Sub
 
     Private Sub tpAVC6_Flow_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC6_DisplayUnits.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             tpAVC5_DisplayUnits.AutoScrollPosition = New Point(tpAVC5_DisplayUnits.AutoScrollPosition.X, e.NewValue)
         End If
     End Sub
 
     Private Sub tpAVC6_vavCfg0_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC6_vavCfg0.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             tpAVC5_vavCfg0.AutoScrollPosition = New Point(tpAVC5_vavCfg0.AutoScrollPosition.X, e.NewValue)
         End If
     End Sub
 
     Private Sub tpAVC6_vavCfg1_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC6_vavCfg1.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             tpAVC5_vavCfg1.AutoScrollPosition = New Point(tpAVC5_vavCfg1.AutoScrollPosition.X, e.NewValue)
         End If
     End Sub
 
     Private Sub tpAVC6_vavCfg2_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC6_vavCfg2.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             tpAVC5_vavCfg2.AutoScrollPosition = New Point(tpAVC5_vavCfg2.AutoScrollPosition.X, e.NewValue)
         End If
     End Sub
 
     Private Sub tpAVC6_vavCfg3_Scroll(sender As Object, e As ScrollEventArgs) Handles tpAVC6_vavCfg3.Scroll
-        If My.Settings.SyncPages = CheckState.Checked Then
+        If My.Settings.SyncPages = CheckState.Checked AndAlso e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
             tpAVC5_vavCfg3.AutoScrollPosition = New Point(tpAVC5_vavCfg3.AutoScrollPosition.X, e.NewValue)
         End If
     End Sub
@@ -341,8 +341,8 @@ Partial Public Class frmAVCConverter
             End Select
             ' The print file name combines the loaded file path with the outer page title.
             PrintForm1.PrintFileName = UserFilePath & " - " & tcAVC6.SelectedTab.Text
-            ' No shown code sets PrintAction back, so after this every later print through
-            ' PrintForm1 also opens a preview.
+            ' Current-page and summary printing go to preview. The all-pages and selected-pages
+            ' handlers set PrintToPrinter themselves.
             PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPreview
             PrintForm1.Print(avcPrint, 4)
             ' The print form is disposed once it has been printed, and the menu comes back even
@@ -366,6 +366,7 @@ Partial Public Class frmAVCConverter
             Dim avcPrint As New frmAVCPrint
             AddOwnedForm(avcPrint)
             avcPrint.Show()
+            PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPrinter
             ' Each outer page becomes one print job. A page that directly holds one of the nested
             ' tab controls is instead expanded into one job per inner page.
             For Each tabKey As Windows.Forms.TabPage In tcAVC6.TabPages
@@ -445,10 +446,12 @@ Partial Public Class frmAVCConverter
                 Dim sc As New frmAVCPrint
                 AddOwnedForm(sc)
                 sc.Show()
+                PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPrinter
                 ' pageList is filled by the selection dialog and printed in that order, one job
                 ' per page.
                 For Each page In pageList
                     sc.SelectPage(page.Name)
+                    PrintForm1.DocumentName = page.Text
                     PrintForm1.Print(sc, 4)
                     sc.resetVisibility()
                 Next
@@ -489,8 +492,9 @@ Partial Public Class frmAVCConverter
         Enabled = False
         DialogResult = PrintDialog1.ShowDialog()
         If DialogResult = Windows.Forms.DialogResult.OK Then
-            ' Unlike the other print paths, the dialog's printer settings are not copied into
-            ' PrintForm1 here. PrintForm1 keeps whatever settings it had before.
+            ' As in the other print paths, the dialog's printer settings are copied into
+            ' PrintForm1 here.
+            PrintForm1.PrinterSettings = PrintDialog1.PrinterSettings
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = 0
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Right = 0
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Left = 0
