@@ -260,7 +260,7 @@ Partial Class frmAVCConverter
         Me.Label869.Name = "Label869"
         Me.Label869.Size = New System.Drawing.Size(206, 13)
         Me.Label869.TabIndex = 123
-        Me.Label869.Text = "(Min. Input on the Analog Input 2 channel)"
+        Me.Label869.Text = "(Max. Input on the Analog Input 2 channel)"
         '
         'Label870
         '
@@ -781,7 +781,7 @@ Partial Class frmAVCConverter
         Me.Label903.Name = "Label903"
         Me.Label903.Size = New System.Drawing.Size(206, 13)
         Me.Label903.TabIndex = 171
-        Me.Label903.Text = "(Min. Input on the Analog Input 3 channel)"
+        Me.Label903.Text = "(Max. Input on the Analog Input 3 channel)"
         '
         'Label904
         '

@@ -310,7 +310,7 @@ Partial Public Class frmAVCConverter
         Label937.Name = "Label937"
         Label937.Size = New System.Drawing.Size(206, 13)
         Label937.TabIndex = 171
-        Label937.Text = "(Min. Input on the Analog Input 4 channel)"
+        Label937.Text = "(Max. Input on the Analog Input 4 channel)"
         '
         'Label938
         '

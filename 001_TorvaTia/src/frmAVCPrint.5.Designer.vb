@@ -406,7 +406,7 @@ Partial Class frmAVCPrint
         Label835.Name = "Label835"
         Label835.Size = New System.Drawing.Size(206, 13)
         Label835.TabIndex = 126
-        Label835.Text = "(Min. Input on the Analog Input 1 channel)"
+        Label835.Text = "(Max. Input on the Analog Input 1 channel)"
         Label836.AutoSize = True
         Label836.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label836.Location = New System.Drawing.Point(317, 415)

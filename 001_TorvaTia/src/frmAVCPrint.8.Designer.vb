@@ -22,7 +22,7 @@ Partial Class frmAVCPrint
         Me.Label937.Name = "Label937"
         Me.Label937.Size = New System.Drawing.Size(206, 13)
         Me.Label937.TabIndex = 222
-        Me.Label937.Text = "(Min. Input on the Analog Input 4 channel)"
+        Me.Label937.Text = "(Max. Input on the Analog Input 4 channel)"
         '
         'Label938
         '

@@ -334,7 +334,7 @@ Partial Public Class frmAVCViewer
         Me.Label903.Name = "Label903"
         Me.Label903.Size = New System.Drawing.Size(206, 13)
         Me.Label903.TabIndex = 171
-        Me.Label903.Text = "(Min. Input on the Analog Input 3 channel)"
+        Me.Label903.Text = "(Max. Input on the Analog Input 3 channel)"
         '
         'Label904
         '
@@ -855,7 +855,7 @@ Partial Public Class frmAVCViewer
         Me.Label937.Name = "Label937"
         Me.Label937.Size = New System.Drawing.Size(206, 13)
         Me.Label937.TabIndex = 171
-        Me.Label937.Text = "(Min. Input on the Analog Input 4 channel)"
+        Me.Label937.Text = "(Max. Input on the Analog Input 4 channel)"
         '
         'Label938
         '

@@ -301,7 +301,7 @@ Partial Public Class frmAVCViewer
         Me.Label835.Name = "Label835"
         Me.Label835.Size = New System.Drawing.Size(206, 13)
         Me.Label835.TabIndex = 70
-        Me.Label835.Text = "(Min. Input on the Analog Input 1 channel)"
+        Me.Label835.Text = "(Max. Input on the Analog Input 1 channel)"
         '
         'Label836
         '
@@ -823,7 +823,7 @@ Partial Public Class frmAVCViewer
         Me.Label869.Name = "Label869"
         Me.Label869.Size = New System.Drawing.Size(206, 13)
         Me.Label869.TabIndex = 123
-        Me.Label869.Text = "(Min. Input on the Analog Input 2 channel)"
+        Me.Label869.Text = "(Max. Input on the Analog Input 2 channel)"
         '
         'Label870
         '

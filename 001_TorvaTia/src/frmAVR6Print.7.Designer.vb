@@ -907,7 +907,7 @@ Partial Class frmAVR6Print
         Me.Label869.Name = "Label869"
         Me.Label869.Size = New System.Drawing.Size(206, 13)
         Me.Label869.TabIndex = 174
-        Me.Label869.Text = "(Min. Input on the Analog Input 2 channel)"
+        Me.Label869.Text = "(Max. Input on the Analog Input 2 channel)"
         '
         'Label870
         '

@@ -898,7 +898,7 @@ Partial Class frmAVR6Viewer
         Me.Label835.Name = "Label835"
         Me.Label835.Size = New System.Drawing.Size(206, 13)
         Me.Label835.TabIndex = 70
-        Me.Label835.Text = "(Min. Input on the Analog Input 1 channel)"
+        Me.Label835.Text = "(Max. Input on the Analog Input 1 channel)"
         '
         'Label836
         '

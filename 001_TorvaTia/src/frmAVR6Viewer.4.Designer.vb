@@ -410,7 +410,7 @@ Partial Class frmAVR6Viewer
         Label869.Name = "Label869"
         Label869.Size = New System.Drawing.Size(206, 13)
         Label869.TabIndex = 123
-        Label869.Text = "(Min. Input on the Analog Input 2 channel)"
+        Label869.Text = "(Max. Input on the Analog Input 2 channel)"
         '
         'Label870
         '
@@ -931,7 +931,7 @@ Partial Class frmAVR6Viewer
         Label903.Name = "Label903"
         Label903.Size = New System.Drawing.Size(206, 13)
         Label903.TabIndex = 171
-        Label903.Text = "(Min. Input on the Analog Input 3 channel)"
+        Label903.Text = "(Max. Input on the Analog Input 3 channel)"
         '
         'Label904
         '
