@@ -59,11 +59,9 @@ Partial Public Class frmAVCPrint
 
 		Me.tbAVC6_DevModelString.Text = ConverterForm.tbAVC6_DevModelString.Text
 
-		' SelectedText is the highlighted part of a combo box's edit text, not the chosen list
-		' item. Reading it returns only what is highlighted in the converter's box at this moment.
-		' Assigning it replaces the highlighted part of this box's edit text rather than picking
-		' an entry from its list.
-		Me.cbAVC6_actuatorType.SelectedText = ConverterForm.cbAVC6_actuatorType.SelectedText
+		' Text is the whole text shown in a combo box, which is the chosen list item's text when
+		' an item is chosen. Assigning it picks the matching entry from this box's list.
+		Me.cbAVC6_actuatorType.Text = ConverterForm.cbAVC6_actuatorType.Text
 
 		Me.tbAVC6_ModelOptions.Text = ConverterForm.tbAVC6_ModelOptions.Text
 
