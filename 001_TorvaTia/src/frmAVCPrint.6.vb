@@ -34,7 +34,7 @@ Partial Public Class frmAVCPrint
             tbAVC6_cavSetName4.Text = .tbAVC6_cavSetName4.Text
             tbAVC6_DevTagString.Text = .tbAVC6_DevTagString.Text
             tbAVC6_DevModelString.Text = .tbAVC6_DevModelString.Text
-            cbAVC6_actuatorType.SelectedText = .cbAVC6_actuatorType.SelectedText
+            cbAVC6_actuatorType.Text = .cbAVC6_actuatorType.Text
             tbAVC6_ModelOptions.Text = .tbAVC6_ModelOptions.Text
             tbAVC6_DevMfrDate.Text = .tbAVC6_DevMfrDate.Text
             tbAVC6_BACnetDeviceId.Text = .tbAVC6_BACnetDeviceId.Text
