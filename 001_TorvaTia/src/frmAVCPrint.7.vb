@@ -22,7 +22,7 @@ Partial Public Class frmAVCPrint
                 lblSPModelNumber.Text = tbAVC6_DevModelString.Text
 
             ElseIf My.Forms.frmAVCConverter.tbAVC6_DevModelString.Size = New System.Drawing.Size(55, 20) Then
-                lblSPModelNumber.Text = tbAVC6_DevModelString.Text & "-" & cbAVC6_actuatorType.SelectedText & "-" & tbAVC6_ModelOptions.Text
+                lblSPModelNumber.Text = tbAVC6_DevModelString.Text & "-" & cbAVC6_actuatorType.Text & "-" & tbAVC6_ModelOptions.Text
 
             End If
 
