@@ -42,7 +42,7 @@ Partial Public Class frmAVCViewer
         ' shorter than four characters makes Substring throw.
         SaveFileDialog1.FileName = UserFilePath.Substring(0, (UserFilePath.Length - 4)) 'Set the default file name to the last config file used.
 
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Try
             ' Any exception raised while writing the file is reported, and the success message is
@@ -138,7 +138,8 @@ Partial Public Class frmAVCViewer
             End Select
 
 
-            ' This PrintAction value stays set on PrintForm1 after this handler returns.
+            ' Current-page and summary printing go to preview. The all-pages and selected-pages
+            ' handlers set PrintToPrinter themselves.
             PrintForm1.PrintAction = Printing.PrintAction.PrintToPreview
             PrintForm1.Print(tp, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
 
@@ -168,6 +169,7 @@ Partial Public Class frmAVCViewer
             AddOwnedForm(tp)
             tp.Show()
 
+            PrintForm1.PrintAction = Printing.PrintAction.PrintToPrinter
             ' Each top-level page that holds one of the five nested tab controls prints one sheet
             ' per nested page instead of the parent page. Every other page prints once. The check
             ' looks only at direct child controls of the page.
@@ -254,8 +256,10 @@ Partial Public Class frmAVCViewer
                 AddOwnedForm(tp)
                 tp.Show()
 
+                PrintForm1.PrintAction = Printing.PrintAction.PrintToPrinter
                 For Each page In pageList
                     tp.SelectPage(page.Name)
+                    PrintForm1.DocumentName = page.Text
                     PrintForm1.Print(tp, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
                     tp.resetVisibility()
                 Next
