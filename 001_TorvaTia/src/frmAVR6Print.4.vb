@@ -26,7 +26,7 @@ Partial Class frmAVR6Print
             tbAVC6_cavSetName4.Text = .tbAVC6_cavSetName4.Text
             tbAVC6_DevTagString.Text = .tbAVC6_DevTagString.Text
             tbAVC6_DevModelString.Text = .tbAVC6_DevModelString.Text
-            cbAVC6_actuatorType.SelectedText = .cbAVC6_actuatorType.SelectedText
+            cbAVC6_actuatorType.Text = .cbAVC6_actuatorType.Text
             tbAVC6_ModelOptions.Text = .tbAVC6_ModelOptions.Text
             tbAVC6_DevMfrDate.Text = .tbAVC6_DevMfrDate.Text
             tbAVC6_BACnetDeviceId.Text = .tbAVC6_BACnetDeviceId.Text
@@ -195,7 +195,7 @@ Partial Class frmAVR6Print
 
             tbAVC6_KiCalLowDp.Text = .tbAVC6_KiCalLowDp.Text
             tbAVC6_KiCalLowIntegral.Text = .tbAVC6_KiCalLowIntegral.Text
-            tbAVC6_KiCalHighDp.Text = .tbAVC6_KpCalHighDp.Text
+            tbAVC6_KiCalHighDp.Text = .tbAVC6_KiCalHighDp.Text
             tbAVC6_KiCalHighIntegral.Text = .tbAVC6_KiCalHighIntegral.Text
             tbAVC6_KiCalFilter.Text = .tbAVC6_KiCalFilter.Text
             tbAVC6_KpCalLowDp.Text = .tbAVC6_KpCalLowDp.Text
