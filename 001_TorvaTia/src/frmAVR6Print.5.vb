@@ -39,7 +39,7 @@ Partial Class frmAVR6Print
             ' method, from the same viewer field.
             tbAVC6_DevTagString.Text = .tbAVC6_DevTagString.Text    '   not writable
             tbAVC6_DevModelString.Text = .tbAVC6_DevModelString.Text    'not writable
-            cbAVC6_actuatorType.SelectedText = .cbAVC6_actuatorType.SelectedText    '   not writable
+            cbAVC6_actuatorType.Text = .cbAVC6_actuatorType.Text    '   not writable
             tbAVC6_ModelOptions.Text = .tbAVC6_ModelOptions.Text    '   not writable
             tbAVC6_DevMfrDate.Text = .tbAVC6_DevMfrDate.Text    '   not writable
             tbAVC6_BACnetDeviceId.Text = .tbAVC6_BACnetDeviceId.Text
