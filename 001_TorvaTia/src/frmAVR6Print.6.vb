@@ -17,7 +17,7 @@ Partial Public Class frmAVR6Print
             If frmAVCConverter.tbAVC6_DevModelString.Size = New Size(165, 20) Then
                 lblSPModelNumber.Text = tbAVC6_DevModelString.Text
             ElseIf frmAVCConverter.tbAVC6_DevModelString.Size = New Size(55, 20) Then
-                lblSPModelNumber.Text = tbAVC6_DevModelString.Text & "-" & cbAVC6_actuatorType.SelectedText & "-" & tbAVC6_ModelOptions.Text
+                lblSPModelNumber.Text = tbAVC6_DevModelString.Text & "-" & cbAVC6_actuatorType.Text & "-" & tbAVC6_ModelOptions.Text
             End If
 
         ElseIf Owner.Name = "frmAVCViewer" Then
