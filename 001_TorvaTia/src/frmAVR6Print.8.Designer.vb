@@ -452,7 +452,7 @@ Partial Class frmAVR6Print
         Label903.Name = "Label903"
         Label903.Size = New System.Drawing.Size(206, 13)
         Label903.TabIndex = 222
-        Label903.Text = "(Min. Input on the Analog Input 3 channel)"
+        Label903.Text = "(Max. Input on the Analog Input 3 channel)"
         '
         'Label904
         '
