@@ -58,7 +58,7 @@ Partial Public Class frmAVR6Viewer
         ' for example "Lab2.avc" becomes "Lab2". A path shorter than four characters throws here,
         ' outside the Try below.
         SaveFileDialog1.FileName = UserFilePath.Substring(0, UserFilePath.Length - 4)
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
             ' Only the file creation is guarded. Any exception shows the error and returns before
             ' the success message.
@@ -141,14 +141,13 @@ Partial Public Class frmAVR6Viewer
                 Case "tpAVC6_AO" : PrintFormAVCForm.SelectPage(tcAVC6_AnalogOut.SelectedTab.Name) : PrintForm1.DocumentName = tcAVC6_AnalogOut.SelectedTab.Text
                 Case "tpAVC6_Alarms" : PrintFormAVCForm.SelectPage(tcAVC6_Alarms.SelectedTab.Name) : PrintForm1.DocumentName = tcAVC6_Alarms.SelectedTab.Text
                 Case "tpAVC6_CFM" : PrintFormAVCForm.SelectPage(tcAVC6_CFM.SelectedTab.Name) : PrintForm1.DocumentName = tcAVC6_CFM.SelectedTab.Text
-                ' This case uses the inner page's Name for the document title, where the other
-                ' cases use Text.
-                Case "tpAVC6_HoodStateTable" : PrintFormAVCForm.SelectPage(tcAVC6_HoodStateTable.SelectedTab.Name) : PrintForm1.DocumentName = tcAVC6_HoodStateTable.SelectedTab.Name
+                ' Like the other cases, this one uses the inner page's Text for the document title.
+                Case "tpAVC6_HoodStateTable" : PrintFormAVCForm.SelectPage(tcAVC6_HoodStateTable.SelectedTab.Name) : PrintForm1.DocumentName = tcAVC6_HoodStateTable.SelectedTab.Text
                 Case Else : PrintFormAVCForm.SelectPage(tcAVC6.SelectedTab.Name) : PrintForm1.DocumentName = tcAVC6.SelectedTab.Text
             End Select
 
-            ' Only current-page and summary printing set PrintAction. The value stays on
-            ' PrintForm1, so later prints from the other handlers go to preview as well.
+            ' Current-page and summary printing go to preview. The all-pages and selected-pages
+            ' handlers set PrintToPrinter themselves.
             PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPreview
             PrintForm1.Print(PrintFormAVCForm, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
             PrintFormAVCForm.Dispose()
@@ -180,8 +179,9 @@ Partial Public Class frmAVR6Viewer
             MyBase.AddOwnedForm(PrintFormAVCForm)
             PrintFormAVCForm.Show()
 
-            ' PrintAction is not set here, so every job uses whatever PrintForm1 already holds. A
+            ' PrintAction is set to print to the printer before the loop. A
             ' tab removed at load is not in TabPages and is not printed.
+            PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPrinter
             For Each p As TabPage In tcAVC6.TabPages
                 'if the current page is the AI Scale page
                 If p.Controls.Contains(tcAVC6_aiScale) Then
@@ -273,10 +273,11 @@ Partial Public Class frmAVR6Viewer
                 MyBase.AddOwnedForm(PrintFormAVCForm)
                 PrintFormAVCForm.Show()
 
-                ' DocumentName is not set in this loop, so each job keeps the name PrintForm1 last
-                ' had.
+                ' Each job prints to the printer and is titled by its page's Text.
+                PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPrinter
                 For Each p As TabPage In pageList
                     PrintFormAVCForm.SelectPage(p.Name)
+                    PrintForm1.DocumentName = p.Text
                     PrintForm1.Print(PrintFormAVCForm, PowerPacks.Printing.PrintForm.PrintOption.ClientAreaOnly)
                     PrintFormAVCForm.resetVisibility()
                 Next
