@@ -146,6 +146,7 @@ Public Class frmEula
 
         Catch ex As Exception
 
+            FileClose(1)
             My.Settings.CloneFile = False
             avMode = 0
             isCreatingCloneFile = False
