@@ -39,7 +39,7 @@ Partial Public Class frmGARVIDEXConverter
         SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Custom Configuration Files"
         SaveFileDialog1.Filter = "(*.garvidex6)|*.garvidex6"
         SaveFileDialog1.FileName = UserFilePath.Substring(0, UserFilePath.Length - ".garvidex".Length)
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Try
             ' The file is written after the save dialog closes. Any exception shows the error box
@@ -176,8 +176,8 @@ Partial Public Class frmGARVIDEXConverter
             End Select
 
 
-            ' Only this handler and the summary set PrintAction. All-pages and selected-pages
-            ' printing use whatever value PrintAction last held.
+            ' Current-page and summary printing go to preview. The all-pages and selected-pages
+            ' handlers set PrintToPrinter themselves.
             PrintForm1.PrintAction = Printing.PrintAction.PrintToPreview
 
             PrintForm1.Print(printForm, 4)
@@ -205,6 +205,7 @@ Partial Public Class frmGARVIDEXConverter
             Dim printForm As frmGARVIDEXPrint = New frmGARVIDEXPrint
             AddOwnedForm(printForm)
             printForm.Show()
+            PrintForm1.PrintAction = Printing.PrintAction.PrintToPrinter
 
             ' Pages holding a nested tab control are expanded into one print per sub-page. Every
             ' other page prints once.
@@ -267,12 +268,13 @@ Partial Public Class frmGARVIDEXConverter
                 Dim printForm As frmGARVIDEXPrint = New frmGARVIDEXPrint
                 AddOwnedForm(printForm)
                 printForm.Show()
+                PrintForm1.PrintAction = Printing.PrintAction.PrintToPrinter
 
 
-                ' Pages print in pageList order. DocumentName is not set here, so every page
-                ' carries the name from the last print.
+                ' Pages print in pageList order, each named after its page.
                 For Each page As TabPage In pageList
                     printForm.SelectPage(page.Name)
+                    PrintForm1.DocumentName = page.Text
                     PrintForm1.Print(printForm, 4)
                     printForm.resetVisibility()
                 Next
@@ -290,7 +292,7 @@ Partial Public Class frmGARVIDEXConverter
     End Sub
 
     Private Sub cbAVC6_actuatorType_MouseEnter(sender As Object, e As EventArgs) Handles cbGARVIDEX6_actuatorType.MouseEnter
-        Dim tt As ToolTip = New ToolTip
+        Static tt As ToolTip = New ToolTip
 
         ' Hint text only; nothing here checks the value typed in the box.
         tt.SetToolTip(cbGARVIDEX6_actuatorType, "Actuator Types are: " & vbNewLine &
@@ -302,7 +304,7 @@ Partial Public Class frmGARVIDEXConverter
     End Sub
 
     Private Sub tbAVC6_ModelOptions_MouseEnter(sender As Object, e As EventArgs) Handles tbGARVIDEX6_ModelOptions.MouseEnter
-        Dim tt As ToolTip = New ToolTip
+        Static tt As ToolTip = New ToolTip
 
         tt.SetToolTip(tbGARVIDEX6_ModelOptions, "Options are:" & vbNewLine &
                       "BLANK: No Options" & vbNewLine &

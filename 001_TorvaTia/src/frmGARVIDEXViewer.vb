@@ -125,6 +125,7 @@ Partial Public Class frmGARVIDEXViewer
             Dim tp = New frmGARVIDEXPrint
             AddOwnedForm(tp)
             tp.Show()
+            PrintForm1.PrintAction = Printing.PrintAction.PrintToPrinter
 
             For Each page As TabPage In tcGARVIDEX6.TabPages
                 If page.Controls.Contains(tcGARVIDEX6_AnalogOut) Then
@@ -177,6 +178,7 @@ Partial Public Class frmGARVIDEXViewer
                 Dim tp = New frmGARVIDEXPrint
                 AddOwnedForm(tp)
                 tp.Show()
+                PrintForm1.PrintAction = Printing.PrintAction.PrintToPrinter
 
                 For Each page In pageList
                     tp.SelectPage(page.Name)
