@@ -224,11 +224,9 @@ Partial Public Class frmGARVIDEXPrint
         lblCommishbacBaud.Text = tbGARVIDEX6_BACnetSpeed.Text
         ' Only adjCfm0 is printed. adjCfm1 is loaded but not shown.
         lblCommishAdjVol1.Text = convertCfmToUiUnits(tbGARVIDEX6_adjCfm0.Text)
-        ' CDbl throws InvalidCastException when the box is empty or not a number, where Val would
-        ' give 0. A blank channel count therefore stops the summary part way, with the labels
-        ' above already filled. CDbl also follows the current culture's decimal separator, while
-        ' Val always uses a period.
-        If CDbl(tbGARVIDEX6_ActiveChannels.Text) > 2 Then
+        ' Val gives 0 when the box is empty or not a number, so a blank channel count prints
+        ' only the channels 1-2 maximum. Val always uses a period as the decimal separator.
+        If Val(tbGARVIDEX6_ActiveChannels.Text) > 2 Then
             ' With more than two active channels, the maximum is the sum of both channel pairs,
             ' converted once: 1200 and 800 give 2000 before unit conversion. Val turns an empty
             ' pair value into 0, so a missing 3-4 maximum adds nothing.
