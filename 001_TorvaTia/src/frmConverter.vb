@@ -172,7 +172,7 @@ Public Class frmConverter
         ' Items(0) exists here because Update is only enabled while the user list holds an item.
         ' The list shows only the file name, so testing its ending is the same as testing the
         ' path's extension.
-        If (lboUserFile.Items(0).ToString.EndsWith(".garvidex")) And matchedFiles Then
+        If (lboUserFile.Items(0).ToString.ToLower.EndsWith(".garvidex")) And matchedFiles Then
             Me.Cursor = Cursors.WaitCursor
             GARVIDEXLoadFile()
             ' If the load flagged an interruption, this form stays open and no converter screen is
@@ -238,7 +238,7 @@ Public Class frmConverter
             ' converterClosing.
             OpenNewForm = True
             Me.Close()
-        ElseIf (lboUserFile.Items(0).ToString.EndsWith(".avc")) And matchedFiles Then
+        ElseIf (lboUserFile.Items(0).ToString.ToLower.EndsWith(".avc")) And matchedFiles Then
             Me.Cursor = Cursors.WaitCursor
             AVCLoadFile()
             If interruptLoad = True Then Me.Cursor = Cursors.Default : Exit Sub
@@ -289,10 +289,10 @@ Public Class frmConverter
             End If
             OpenNewForm = True
             Me.Close()
-        ElseIf (lboFactoryFile.Items(0).ToString.EndsWith(".garvidex6") And lboUserFile.Items(0).ToString.EndsWith(".avc")) Then
+        ElseIf (lboFactoryFile.Items(0).ToString.ToLower.EndsWith(".garvidex6") And lboUserFile.Items(0).ToString.ToLower.EndsWith(".avc")) Then
             MsgBox("You must have an AVC6 factory file matched up with an AVC configuration file.", MsgBoxStyle.Information)
             btnUpdateFile.Enabled = False
-        ElseIf (lboFactoryFile.Items(0).ToString.EndsWith(".avc6") And lboUserFile.Items(0).ToString.EndsWith(".garvidex")) Then
+        ElseIf (lboFactoryFile.Items(0).ToString.ToLower.EndsWith(".avc6") And lboUserFile.Items(0).ToString.ToLower.EndsWith(".garvidex")) Then
             MsgBox("You must have an GARVIDEX6 factory file matched up with an GARVIDEX configuration file.", MsgBoxStyle.Information)
             btnUpdateFile.Enabled = False
         End If
@@ -305,12 +305,12 @@ Public Class frmConverter
     ''' </summary>
     Private Function compareFileNames() As Boolean
 
-        If (lboFactoryFile.Items(0).ToString.EndsWith(".garvidex6") And lboUserFile.Items(0).ToString.EndsWith(".garvidex")) Then
+        If (lboFactoryFile.Items(0).ToString.ToLower.EndsWith(".garvidex6") And lboUserFile.Items(0).ToString.ToLower.EndsWith(".garvidex")) Then
             matchedFiles = True
             tmrFileNotMatchFlasher.Stop()
             lblFileNotMatch.Visible = False
             Return True
-        ElseIf (lboFactoryFile.Items(0).ToString.EndsWith(".avc6") And lboUserFile.Items(0).ToString.EndsWith(".avc")) Then
+        ElseIf (lboFactoryFile.Items(0).ToString.ToLower.EndsWith(".avc6") And lboUserFile.Items(0).ToString.ToLower.EndsWith(".avc")) Then
             matchedFiles = True
             tmrFileNotMatchFlasher.Stop()
             lblFileNotMatch.Visible = False

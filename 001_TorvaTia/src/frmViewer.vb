@@ -175,14 +175,14 @@ Public Class frmViewer
             OpenNewForm = True
             Me.Close()
 
-        ElseIf lboUserFile.Items(0).ToString.EndsWith(".garvidex6") Or lboUserFile.Items(0).ToString.EndsWith(".vts") Then
+        ElseIf lboUserFile.Items(0).ToString.ToLower.EndsWith(".garvidex6") Or lboUserFile.Items(0).ToString.ToLower.EndsWith(".vts") Then
 
             Me.Cursor = Cursors.WaitCursor
 
             GARVIDEXLoadViewer()
 
             ' For .vts only the group box caption changes. For .garvidex6 the form title changes.
-            If lboUserFile.Items(0).ToString.EndsWith(".vts") Then
+            If lboUserFile.Items(0).ToString.ToLower.EndsWith(".vts") Then
                 frmGARVIDEXViewer.gbGARVIDEX6Config.Text = "BelreVel Configuration"
             Else
                 frmGARVIDEXViewer.Text = "GARVIDEX6000 Configuration"
@@ -219,9 +219,11 @@ Public Class frmViewer
                     Next
                 Next
 
-                ' Disposing the page removes it from the tab control. The page must exist;
-                ' TabPages returns Nothing for an unknown key.
-                frmGARVIDEXViewer.tcGARVIDEX6.TabPages("tpGARVIDEX6_LFEC").Dispose()
+                ' Disposing the page removes it from the tab control. It is skipped when the page
+                ' is already gone; TabPages returns Nothing for an unknown key.
+                If Not frmGARVIDEXViewer.tcGARVIDEX6.TabPages("tpGARVIDEX6_LFEC") Is Nothing Then
+                    frmGARVIDEXViewer.tcGARVIDEX6.TabPages("tpGARVIDEX6_LFEC").Dispose()
+                End If
 
                 ' Encryption is forced on before the checkbox is disabled, so it cannot be turned
                 ' off at this level.
@@ -250,7 +252,7 @@ Public Class frmViewer
             Me.Close()
 
 
-        ElseIf lboUserFile.Items(0).ToString.EndsWith(".avc6") Then
+        ElseIf lboUserFile.Items(0).ToString.ToLower.EndsWith(".avc6") Then
 
             Me.Cursor = Cursors.WaitCursor
 
@@ -307,7 +309,7 @@ Public Class frmViewer
             OpenNewForm = True
             Me.Close()
 
-        ElseIf lboUserFile.Items(0).ToString.EndsWith(".avr6") Then
+        ElseIf lboUserFile.Items(0).ToString.ToLower.EndsWith(".avr6") Then
 
             Me.Cursor = Cursors.WaitCursor
 
