@@ -34,9 +34,9 @@ Module Mod2_PollAimCommands
                     ' commas. A reply with no "=" throws an index error, which the Catch below
                     ' handles.
                     Dim sString As String() = Trim(sResonse.split("="c)(1)).Split(","c)
-                    ' CDbl throws on non-numeric text. The exception is caught below, and nothing
+                    ' Double.Parse throws on non-numeric text. The exception is caught below, and nothing
                     ' after this line is assigned.
-                    AccuNetTotalFlowCfm = CDbl(sString(0))
+                    AccuNetTotalFlowCfm = Double.Parse(sString(0), System.Globalization.CultureInfo.InvariantCulture)
                     AccuNetSum1 = sString(0)
                     ' This needs at least two comma fields. With only one, AccuNetTotalFlowCfm and
                     ' AccuNetSum1 are already updated when the index error is raised.
@@ -261,7 +261,7 @@ Module Mod2_PollAimCommands
                     Dim sString As String() = Trim(sResonse.split("="c)(1)).Split(","c)
                     ' A non-numeric first field throws here and leaves AccuNetTotalizerTotal
                     ' unchanged.
-                    AccuNetTotalizerTotal = CDbl(sString(0))
+                    AccuNetTotalizerTotal = Double.Parse(sString(0), System.Globalization.CultureInfo.InvariantCulture)
                 End If
             Catch ex As Exception
                 If DebugModeFlag Then
@@ -315,7 +315,7 @@ Module Mod2_PollAimCommands
         End If
     End Sub
     ''' <summary>
-    ''' The first comma field must be numeric. CDbl throws otherwise, and AccuNetFlshCnt keeps its
+    ''' The first comma field must be numeric. Double.Parse throws otherwise, and AccuNetFlshCnt keeps its
     ''' previous value.
     ''' </summary>
     Public Sub AimFlshCnt()
@@ -330,7 +330,7 @@ Module Mod2_PollAimCommands
                 Else
                     frmCommunications.ToolTip1.SetToolTip(frmCommunications.btnAimFlshCnt, sResonse)
                     Dim sString As String() = Trim(sResonse.split("="c)(1)).Split(","c)
-                    AccuNetFlshCnt = CDbl(sString(0))
+                    AccuNetFlshCnt = Double.Parse(sString(0), System.Globalization.CultureInfo.InvariantCulture)
                 End If
             Catch ex As Exception
                 If DebugModeFlag Then

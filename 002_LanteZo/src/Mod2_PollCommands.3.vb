@@ -98,14 +98,14 @@ Partial Module Mod2_PollCommands
                 'Split strings on comma
                 Parts = rawData.Split(","c)
 
-                ' CDbl reads the text with the current culture's decimal separator, e.g. "2.50"
-                ' gives 2.5 where the separator is ".".
-                LFECCutDisable1_2 = CDbl(Parts(0))
-                LFECCutEnable1_2 = CDbl(Parts(1))
-                LFECCutDisable3_4 = CDbl(Parts(2))
-                LFECCutEnable3_4 = CDbl(Parts(3))
-                HzToDisableLFEC1SideFlow = CDbl(Parts(4))
-                ValvePercentToDisableLFEC1SideFlow = CDbl(Parts(5))
+                ' Values are read with "." as the decimal separator whatever the current culture,
+                ' e.g. "2.50" gives 2.5.
+                LFECCutDisable1_2 = Double.Parse(Parts(0), System.Globalization.CultureInfo.InvariantCulture)
+                LFECCutEnable1_2 = Double.Parse(Parts(1), System.Globalization.CultureInfo.InvariantCulture)
+                LFECCutDisable3_4 = Double.Parse(Parts(2), System.Globalization.CultureInfo.InvariantCulture)
+                LFECCutEnable3_4 = Double.Parse(Parts(3), System.Globalization.CultureInfo.InvariantCulture)
+                HzToDisableLFEC1SideFlow = Double.Parse(Parts(4), System.Globalization.CultureInfo.InvariantCulture)
+                ValvePercentToDisableLFEC1SideFlow = Double.Parse(Parts(5), System.Globalization.CultureInfo.InvariantCulture)
 
             End If
 
@@ -154,10 +154,10 @@ Partial Module Mod2_PollCommands
                 Parts = rawData.Split(","c)
 
 
-                Hi_LoCutoffRatio1_2 = CDbl(Parts(0))
-                Hi_LoCutoffRatio3_4 = CDbl(Parts(1))
-                MinFreq1_2 = CDbl(Parts(2))
-                MinFreq3_4 = CDbl(Parts(3))
+                Hi_LoCutoffRatio1_2 = Double.Parse(Parts(0), System.Globalization.CultureInfo.InvariantCulture)
+                Hi_LoCutoffRatio3_4 = Double.Parse(Parts(1), System.Globalization.CultureInfo.InvariantCulture)
+                MinFreq1_2 = Double.Parse(Parts(2), System.Globalization.CultureInfo.InvariantCulture)
+                MinFreq3_4 = Double.Parse(Parts(3), System.Globalization.CultureInfo.InvariantCulture)
 
             End If
 

@@ -48,13 +48,13 @@ Partial Module Mod2_PollCommands
 
                 'Split the string and assign each array element to specified variable.
                 Dim Delimiter As Char = ","c
-                ' CDbl throws on text that is not numeric. The Catch then takes over and
+                ' Double.Parse throws on text that is not numeric. The Catch then takes over and
                 ' TotalFlowCfm keeps its previous value.
                 Dim strSplit2 As String() = Responce.Split(Delimiter)
 
                 'Some variables are changed from string to Integer etc... & some first lettes were changed to 
                 'Capitals to match the Hardware.  Additionally, '.Trim' and '.ToUpper' are implemented where necessary. ****
-                TotalFlowCfm = CDbl(strSplit2(0))
+                TotalFlowCfm = Double.Parse(strSplit2(0), System.Globalization.CultureInfo.InvariantCulture)
 
             End If
 
@@ -116,7 +116,7 @@ Partial Module Mod2_PollCommands
 
                 'Split the string and assign each array element to specified variable.
                 Dim Delimiter As Char = ","c
-                ' Unlike the CDbl and CInt polls, Val never throws. It reads digits up to the
+                ' Unlike the Double.Parse and CInt polls, Val never throws. It reads digits up to the
                 ' first character it cannot use, so "12abc" gives 12 and text with no leading
                 ' number gives 0. A bad reply therefore sets FlashCount instead of keeping the old
                 ' value.
@@ -387,10 +387,10 @@ Partial Module Mod2_PollCommands
 
                 'Some variables are changed from string to Integer etc... & some first lettes were changed to 
                 'Capitals to match the Hardware.  Additionally, '.Trim' and '.ToUpper' are implemented where necessary. ****
-                adjCfm0 = CDbl(strSplit2(0))
+                adjCfm0 = Double.Parse(strSplit2(0), System.Globalization.CultureInfo.InvariantCulture)
                 ' If the reply has only one field, adjCfm0 has already been updated before this
                 ' line throws. adjCfm1 then keeps its old value.
-                adjCfm1 = CDbl(strSplit2(1))
+                adjCfm1 = Double.Parse(strSplit2(1), System.Globalization.CultureInfo.InvariantCulture)
 
             End If
 
