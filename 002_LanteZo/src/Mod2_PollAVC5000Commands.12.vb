@@ -51,8 +51,9 @@ Partial Module Mod2_PollAVC5000Commands
 
   Public Sub sysInfo1AVC5()
     Dim tempvar = sysInfo1()
-    ' Expects at least six entries in this order; there is no Try here, so a shorter result throws
-    ' to the caller.
+    ' Expects at least six entries in this order; a shorter result (an error reply gives one)
+    ' leaves the stored values as they were.
+    If tempvar.Length < 6 Then Exit Sub
     BluetoothBoardStatus = CType(tempvar(0), Integer)
     UsbPowerStatus = CType(tempvar(1), Integer)
     AccunetBoardStatus = CType(tempvar(2), Integer)

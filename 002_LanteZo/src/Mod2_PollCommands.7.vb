@@ -228,11 +228,12 @@ Partial Module Mod2_PollCommands
         Return Temp4
     End Function
     ''' <summary>
-    ''' Needs at least five fields, and seven when GARVIDEXFirmwareTest returns True. There is no Try
-    ''' here, so a shorter array raises out of this sub.
+    ''' Needs at least five fields, and seven when GARVIDEXFirmwareTest returns True. A shorter result
+    ''' (an error reply gives one field) returns at once and leaves the stored values as they were.
     ''' </summary>
     Public Sub sysInfo1GARVIDEX()
         Dim sysInfo As Array = sysInfo1()
+        If sysInfo.Length < If(GARVIDEXFirmwareTest(), 7, 5) Then Exit Sub
 
         BACnetBoardStatus = sysInfo(0)
         UsbPowerStatus = sysInfo(1)
