@@ -21,11 +21,11 @@ Partial Module Mod3_PublicFunctions
 
         Try
 
-            ' SleepX is shared state. It is forced to 100 below and restored from this copy on the
-            ' cancel, timeout and success exits.
+            ' SleepX is shared state. It is forced to 100 below and restored from this copy on
+            ' every exit.
             TempSleepX = SleepX
-            ' FileOpen(1, ...) below fails if file number 1 is still open. The Catch block does
-            ' not close it, so this clears a handle left by an earlier save that threw.
+            ' FileOpen(1, ...) below fails if file number 1 is still open, so this clears any
+            ' handle left open before this save started.
             FileClose(1)
             TotalSeconds = 0
             frmSaveLoadConfigurationFile.SaveFileDialog1.InitialDirectory = Application.StartupPath + "\Custom Configuration Files"
@@ -714,10 +714,13 @@ Partial Module Mod3_PublicFunctions
             SleepX = TempSleepX
 
         Catch ex As Exception
-            ' Unless DebugModeFlag or DebugModeVFlag is set, this cursor reset is the only visible
-            ' effect of the exception. File number 1 may still be open, and the FileClose at the
-            ' start of the next save releases it.
+            ' File number 1 is closed and SleepX restored. Unless DebugModeFlag or DebugModeVFlag
+            ' is set, the user is told the save did not complete.
+            FileClose(1)
+            TotalSeconds = 0
+            SleepX = TempSleepX
             frmSaveLoadConfigurationFile.UseWaitCursor = False
+            If (Not DebugModeFlag AndAlso Not DebugModeVFlag) Then MsgBox("Transmitter Configuration Not Saved", MsgBoxStyle.Exclamation, "ERROR")
 
             If (DebugModeFlag) Then
                 MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "ERROR")
