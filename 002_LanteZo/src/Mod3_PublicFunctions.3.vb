@@ -220,7 +220,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -247,7 +248,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -268,7 +270,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -288,7 +291,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -308,7 +312,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -328,7 +333,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -383,7 +389,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -403,7 +410,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -424,7 +432,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -444,7 +453,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -464,7 +474,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -484,7 +495,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -535,7 +547,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -555,7 +568,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -576,7 +590,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -596,7 +611,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -616,7 +632,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -636,7 +653,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -688,7 +706,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -708,7 +727,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -729,7 +749,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -749,7 +770,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -769,7 +791,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
@@ -789,7 +812,8 @@ Partial Module Mod3_PublicFunctions
                             If temp1 > Mod1_PublicVars.TotalWaitSeconds Then
                                 ReadResponce = Mod1_PublicVars.ResponceString
                                 openMessageForm("Communications Error. Please verify AVC USB Comm Port is connected.", PublicMessageOptions.CRITICAL, "") 'No device response after # of tries, close
-                                FileClose(1)
+                                FileClose(2)
+                                frmSaveLoadConfigurationFile.UseWaitCursor = False
                                 Mod1_PublicVars.SleepX = tempSleepX
                                 Exit Sub
                             End If
