@@ -587,12 +587,14 @@ Partial Module Mod3_PublicFunctions
 
                 Catch ex As Exception
                     ' The progress form is closed here so it does not stay on screen after a
-                    ' failure. Outside debug mode the error is not shown at all. The output file
-                    ' keeps whatever lines were written before the exception.
+                    ' failure. Outside debug mode only a short failure message is shown. The output
+                    ' file keeps whatever lines were written before the exception.
                     frmSaveLoadConfigurationFile.Close()
                     If DebugModeFlag Then
                         MsgBox(ex.Message)
                         MsgBox(ex.StackTrace)
+                    Else
+                        openMessageForm("Clone file could not be generated: " & ex.Message, PublicMessageOptions.CRITICAL, "")
                     End If
                 End Try
 
