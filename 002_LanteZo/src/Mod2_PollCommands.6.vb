@@ -166,15 +166,15 @@ Partial Module Mod2_PollCommands
 
                 Dim separator As Char = ","c
                 strList = LongString.Split(separator)
-                maxCfm1_2 = strList(0)
-                maxCfm3_4 = strList(1)
+                maxCfm1_2 = Double.Parse(strList(0), Globalization.CultureInfo.InvariantCulture)
+                maxCfm3_4 = Double.Parse(strList(1), Globalization.CultureInfo.InvariantCulture)
 
                 ' Only GARVIDEX devices are read for a third and fourth value, as in
                 ' "maxCfm=500,600,400,900". If an GARVIDEX reply is shorter, maxCfm1_2 and maxCfm3_4
                 ' are already assigned when strList(2) goes out of range.
                 If DeviceType.Contains("GARVIDEX") Then
-                    maxCfmLocal = strList(2)
-                    maxCfmSystem = strList(3)
+                    maxCfmLocal = Double.Parse(strList(2), Globalization.CultureInfo.InvariantCulture)
+                    maxCfmSystem = Double.Parse(strList(3), Globalization.CultureInfo.InvariantCulture)
                 End If
             End If
 

@@ -169,10 +169,10 @@ Partial Module Mod4_WriteAVC5000Commands
             temp = temp.split("="c)
             temp = Trim(temp(1))
             Dim strArray() As String = temp.Split(","c)
-            ' CDbl follows the current culture, so a reply such as "maxCfm=1200.5,900" parses only
-            ' where "." is the decimal separator.
-            maxCfm1_2 = CDbl(strArray(0))
-            maxCfm3_4 = CDbl(strArray(1))
+            ' Values are parsed with the invariant culture, so a reply such as "maxCfm=1200.5,900"
+            ' parses whatever the machine's decimal separator.
+            maxCfm1_2 = Double.Parse(strArray(0), Globalization.CultureInfo.InvariantCulture)
+            maxCfm3_4 = Double.Parse(strArray(1), Globalization.CultureInfo.InvariantCulture)
 
         End If
 

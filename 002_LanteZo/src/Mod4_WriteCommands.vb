@@ -515,10 +515,10 @@ Module Mod4_WriteCommands
         Dim c As Char = ","c
         Dim RxArg() As String = ResponceString.Split(c)
 
-        maxCfm1_2 = RxArg(0)
-        maxCfm3_4 = RxArg(1)
-        maxCfmLocal = RxArg(2)
-        maxCfmSystem = RxArg(3)
+        maxCfm1_2 = Double.Parse(RxArg(0), Globalization.CultureInfo.InvariantCulture)
+        maxCfm3_4 = Double.Parse(RxArg(1), Globalization.CultureInfo.InvariantCulture)
+        maxCfmLocal = Double.Parse(RxArg(2), Globalization.CultureInfo.InvariantCulture)
+        maxCfmSystem = Double.Parse(RxArg(3), Globalization.CultureInfo.InvariantCulture)
 
     End Sub
 
