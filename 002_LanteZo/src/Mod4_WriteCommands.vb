@@ -654,7 +654,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "" & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "flshWrite=" & "Response: " & ResponceString)
             Exit Sub
         End If
 
