@@ -47,6 +47,8 @@ Module Mod6_UnitConvert
             Case 0 ' CFM
 				If UiDisplayPrecisionIndex = 0 Then
 					CalcValue = Format(Val(Xu), "0")
+				Else
+					CalcValue = Format(Val(Xu), "#" & UiDisplayPrecision)
 				End If
 
 			Case 1' convert CFM to CMS
@@ -115,6 +117,8 @@ Module Mod6_UnitConvert
             Case 0 ' FPM
                 If UiVelDisplayPrecisionIndex = 0 Then
 					CalcValue = Format(Val(Xu), "0")
+                Else
+                    CalcValue = Format(Val(Xu), UiVelDisplayPrecision)
                 End If
 
             Case 1' convert FPM to MPM
