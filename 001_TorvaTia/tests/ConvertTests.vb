@@ -219,6 +219,68 @@ Public Class ConvertTests
         Assert.True(File.Exists(Path.Combine(dir, "duct.garvidex6")))
     End Sub
 
+    ' Write rules: Cancel in the save dialog writes no file and reports no success.
+    <Fact>
+    Public Sub CancelledSaveDialogWritesNothing()
+        App.MySettings.Default.UserAccessLevel = 1
+        UpdateFile(MakeFile("lab.avc", AvcInput))
+        Dim cancel As New Timer With {.Interval = 20}
+        AddHandler cancel.Tick, Sub()
+                                    Dim dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.GetType().FullName.Contains("CommonDialog"))
+                                    If dlg Is Nothing Then Return
+                                    cancel.Stop()
+                                    dlg.DialogResult = DialogResult.Cancel
+                                End Sub
+        cancel.Start()
+        App.MyProject.Forms.frmAVCConverter.btnCreateOutputFile.PerformClick()
+        Assert.Equal({Path.Combine(dir, "lab.avc")}, Directory.GetFiles(dir))
+        Assert.DoesNotContain("Configuration file updated successfully.", Modal.Messages)
+    End Sub
+
+    ' Summary rules: the converter's configuration summary gives the converted AVC5 model with its actuator type.
+    <Fact>
+    Public Sub SummaryModelNumberKeepsTheActuatorType()
+        App.MySettings.Default.UserAccessLevel = 1
+        UpdateFile(MakeFile("hood.avc", AvcInput.Replace("AVC5/1A001A001-001-400", "AVC5/2C012B003-010-250") & "avSet=0,10,300" & vbCrLf & "filtc=0.5,0.2" & vbCrLf))
+        Dim model As String = Nothing
+        ' The Print dialog's OK runs the rest of the print inside its own tick, so the summary is read by a second timer.
+        Dim ok As New Timer With {.Interval = 20}, spy As New Timer With {.Interval = 20}
+        AddHandler ok.Tick, Sub()
+                                Dim dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f.Text = "Print" AndAlso f.GetType().FullName.Contains("CommonDialog"))
+                                If dlg IsNot Nothing Then CType(Modal.Find(dlg, Function(c) TypeOf c Is Button AndAlso c.Text = "OK"), Button).PerformClick()
+                            End Sub
+        AddHandler spy.Tick, Sub()
+                                 Dim p = Application.OpenForms.OfType(Of TorvaTia.frmAVCPrint).FirstOrDefault(Function(f) f.Visible)
+                                 If p IsNot Nothing Then model = p.lblSPModelNumber.Text
+                             End Sub
+        ok.Start()
+        spy.Start()
+        App.MyProject.Forms.frmAVCConverter.ConfigurationSummaryToolStripMenuItem.PerformClick()
+        ok.Stop()
+        spy.Stop()
+        Assert.Equal("AVC6212-0C-250", model)
+    End Sub
+
+    ' File rules: a load that fails on a numeric field holding text, and a save that fails on a full disk, leave file number 1 free for the next one.
+    <Fact>
+    Public Sub AFailedLoadOrSaveLeavesTheNextOneWorking()
+        App.MySettings.Default.UserAccessLevel = 1
+        App.MyProject.Forms.frmConverter.lboFactoryFile.Items.Clear()
+        TorvaTia.Globals.UserFilePath = MakeFile("bad.garvidex", GarvidexInput.Replace("flshCnt=9", "flshCnt=x"))
+        Assert.Throws(Of InvalidCastException)(Sub() TorvaTia.SaveAndLoadFunctions.GARVIDEXLoadFile())
+        TorvaTia.Globals.UserFilePath = MakeFile("bad.avc", AvcInput & "lfecOn=a,b,c,d" & vbCrLf)
+        Assert.Throws(Of InvalidCastException)(Sub() TorvaTia.SaveAndLoadFunctions.AVCLoadFile())
+        UpdateFile(MakeFile("lab.avc", AvcInput))
+        Dim avc = App.MyProject.Forms.frmAVCConverter
+        avc.SaveFileDialog1.FileName = "/dev/full"
+        Assert.Throws(Of IOException)(Sub() TorvaTia.SaveAndLoadFunctions.AVCCreateConfigFile())
+        avc.cbEncryptOutputFile.Checked = False
+        Dim output As String = Path.Combine(dir, "lab.avc6")
+        Modal.Answers.Enqueue(output)
+        avc.btnCreateOutputFile.PerformClick()
+        Assert.Equal("flshWrite=1", ReadOutput(output).Last())
+    End Sub
+
     ' Load rules: a wrong extension or a wrong version gets the code's message, and the same form then takes the next file.
     <Fact>
     Public Sub WrongInputIsRefusedAndTheNextFileLoads()

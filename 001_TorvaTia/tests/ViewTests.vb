@@ -226,6 +226,19 @@ Public Class ViewTests
         CloseViewer(gv)
     End Sub
 
+    ' T5 at level 0: a .garvidex6 opens in the info viewer, and opens again after that viewer is closed.
+    <Fact>
+    Public Sub AGarvidex6FileOpensAgainAtLevelZero()
+        App.MySettings.Default.UserAccessLevel = 0
+        Dim source As String = Make("duct.garvidex6", Transmitter)
+        For i = 1 To 2
+            OpenThroughViewer(source)
+            Dim info = App.MyProject.Forms.frmGARVIDEXInfoViewer
+            Assert.True(info.Visible)
+            CloseViewer(info)
+        Next
+    End Sub
+
     ' T6: the file is written from the AVR6 form's own boxes; the cavSet lines leave avSet's mode alone.
     <Fact>
     Public Sub AnAvr6FileIsViewedAndSavedFromItsOwnForm()

@@ -9,10 +9,11 @@ Public Class Device
     Public ReadOnly ConfigFile As String
     Private ReadOnly socat As Integer
 
-    Public Sub New(sample As String, port As String)
+    ''' <param name="without">Keys the device does not know (it answers them with its error reply).</param>
+    Public Sub New(sample As String, port As String, ParamArray without As String())
         Dim stubs As String = If(Environment.GetEnvironmentVariable("DEVICE_STUB"), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "stubs", "Device"))
         ConfigFile = Path.Combine(Path.GetTempPath(), Path.GetFileNameWithoutExtension(port) & "-" & Process.GetCurrentProcess().Id & "-" & sample)
-        File.Copy(Path.Combine(stubs, sample), ConfigFile, True)
+        File.WriteAllLines(ConfigFile, File.ReadAllLines(Path.Combine(stubs, sample)).Where(Function(l) Not without.Any(Function(k) l.StartsWith(k & "="))))
         Me.Port = port
         Dim start As New ProcessStartInfo("sh", """" & Path.Combine(stubs, "start-device.sh") & """ """ & ConfigFile & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using p As Process = Process.Start(start)

@@ -133,6 +133,15 @@ Public Class DialogTests
                     Assert.Equal("lfecCut=1.5,2.5,1.5,2,10,5", Ask("lfecCut"))
                     f.RefreshScreen.PerformClick()
                     Assert.Equal("2.5", f.txtSensor1_2LfecOnAt.Text)
+                    ' The reply's "." is the decimal point whatever the culture.
+                    Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                    Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                    Try
+                        f.RefreshScreen.PerformClick()
+                    Finally
+                        Threading.Thread.CurrentThread.CurrentCulture = culture
+                    End Try
+                    Assert.Equal(2.5, LFECCutEnable1_2)
                     f.Close()
                 End Sub)
             Dialog(Of frmAVC_System)(Sub() main.SystemUtilitiesToolStripMenuItem.PerformClick(),

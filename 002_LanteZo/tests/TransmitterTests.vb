@@ -205,6 +205,20 @@ Public Class TransmitterTests
         End Using
     End Sub
 
+    ' L6 rules: a transmitter that answers the system information poll with its error reply still connects, and the dashboard follows it.
+    <Fact>
+    Public Sub AnErrorReplyToSystemInfoStillConnects()
+        Using d As New Device("transmitter.garvidex6", Port, "sysInfo1")
+            Dim main = Connect(d)
+            Try
+                Modal.WaitFor(Function() main.lblValveAirflow.Text = "845")
+                Assert.Equal("845", main.lblValveAirflow.Text)
+            Finally
+                CloseMain(main)
+            End Try
+        End Using
+    End Sub
+
     ' The balancer report opens on its commissioning page with the transmitter's values; the print items print the current tab or every tab.
     <Fact>
     Public Sub ReportsShowTheValuesAndPrintTheCurrentOrAllTabs()
