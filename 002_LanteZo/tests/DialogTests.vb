@@ -285,8 +285,15 @@ Public Class DialogTests
         Return main
     End Function
 
+    ' A dashboard poll tick inside PollData's wait would take the reply; while PollForData is off a tick polls nothing, as during the program's own reads.
     Private Shared Function Ask(key As String, Optional request As String = Nothing) As String
-        Return CStr(App.MyProject.Forms.frmCommunications.PollData(key, If(request, key & "=")))
+        Dim polling As Boolean = PollForData
+        PollForData = False
+        Try
+            Return CStr(App.MyProject.Forms.frmCommunications.PollData(key, If(request, key & "=")))
+        Finally
+            PollForData = polling
+        End Try
     End Function
 
     Private Shared Sub Validate(box As TextBox)
