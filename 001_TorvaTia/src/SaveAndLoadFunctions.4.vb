@@ -983,12 +983,12 @@ Partial Module SaveAndLoadFunctions
                 PrintSaveLine(1, "flshWrite=1")
             End With
         Finally
-            ' A failed write leaves text in the buffer, and the first close tries to write it
-            ' again. If that close fails too, the second one releases file number 1.
+            ' A close that fails on text a failed write left is still reported, after
+            ' CloseAfterFailedWrite releases file number 1.
             Try
                 FileSystem.FileClose(1)
             Catch
-                FileSystem.FileClose(1)
+                CloseAfterFailedWrite(1)
                 Throw
             End Try
         End Try

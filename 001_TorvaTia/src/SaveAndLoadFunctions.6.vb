@@ -449,16 +449,20 @@ Partial Module SaveAndLoadFunctions
         Catch ex As System.Exception
             ' Throw with no argument rethrows the same exception with its original stack trace, so
             ' the caller receives the failure and must report it.
-            ' A failed write leaves text in the buffer, and the first close tries to write it
-            ' again. If that close fails too, the second one releases file number 1.
-            If fileOpened Then
-                Try
-                    FileClose(1)
-                Catch
-                    FileClose(1)
-                End Try
-            End If
+            If fileOpened Then CloseAfterFailedWrite(1)
             Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Closes a file number after a failed write. The text the write left in the buffer makes the
+    ''' first close fail again; the second close then releases the number.
+    ''' </summary>
+    Friend Sub CloseAfterFailedWrite(fileNumber As Integer)
+        Try
+            FileClose(fileNumber)
+        Catch
+            FileClose(fileNumber)
         End Try
     End Sub
 End Module

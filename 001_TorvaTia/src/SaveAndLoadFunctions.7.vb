@@ -562,13 +562,8 @@ Partial Module SaveAndLoadFunctions
 
         Catch ex As Exception
             ' Any exception is rethrown unchanged, so the caller sees the original error and stack
-            ' trace. File number 1 is closed first; a failed write leaves text in the buffer, and
-            ' if the first close fails on it, the second one releases the number.
-            Try
-                FileSystem.FileClose(1)
-            Catch
-                FileSystem.FileClose(1)
-            End Try
+            ' trace. File number 1 is closed first.
+            CloseAfterFailedWrite(1)
             Throw
         End Try
 
