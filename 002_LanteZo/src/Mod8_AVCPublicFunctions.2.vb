@@ -378,7 +378,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -408,7 +408,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -435,7 +435,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -462,7 +462,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -489,7 +489,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -517,7 +517,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -578,7 +578,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -605,7 +605,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -632,7 +632,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -660,7 +660,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -686,7 +686,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -713,7 +713,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -772,7 +772,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -800,7 +800,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -827,7 +827,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -854,7 +854,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -881,7 +881,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -910,7 +910,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -967,7 +967,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -995,7 +995,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -1022,7 +1022,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -1049,7 +1049,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -1076,7 +1076,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -1105,7 +1105,7 @@ Partial Module Mod8_AVCPublicFunctions
                             If WaitTime > TotalWaitSeconds Then                     'too Long to wait
                                 HoldString = ResponceString
                                 MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
-                                FileClose(1)
+                                FileClose(2)
                                 AutopollEnable = SaveAutoPollEnable
                                 SleepX = SaveSleepX
                                 Exit Sub
@@ -1201,6 +1201,8 @@ Partial Module Mod8_AVCPublicFunctions
 
         ' Execution reaches here only when the serial port is closed. The file was opened but
         ' nothing was read or sent.
+        FileClose(2)
+        MsgBox("Communications Error. Please verify AVC USB Comm Port is connected.", MsgBoxStyle.Critical)
         AutopollEnable = False
         SleepX = SaveSleepX
 
