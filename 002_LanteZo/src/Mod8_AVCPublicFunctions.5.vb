@@ -48,7 +48,6 @@ Partial Module Mod8_AVCPublicFunctions
                     PollForData = True
                     Return 0
                 Case "frmAVC_Actuator"
-                    frmAVC_Actuator.ShowDialog()
                     frmAVC_Actuator.WindowState = FormWindowState.Normal
                     frmAVC_Actuator.Select()
                     If Index1 = 1 Then
@@ -61,6 +60,7 @@ Partial Module Mod8_AVCPublicFunctions
                         frmAVC_Actuator.gbActuatorOverride.Visible = False
                         frmAVC_Actuator.gbCtrlLimits.Visible = True
                     End If
+                    frmAVC_Actuator.ShowDialog()
                     WaitTicker(10)
                     PollForData = True
                     Return 0
@@ -146,7 +146,6 @@ Partial Module Mod8_AVCPublicFunctions
                     PollForData = True
                     Return 0
                 Case "frmAVC_Alarms"
-                    frmAVC_Alarms.ShowDialog()
                     frmAVC_Alarms.WindowState = FormWindowState.Normal
                     frmAVC_Alarms.Select()
                     ' Val reads the leading digits of the level and gives 0 when there are none,
@@ -159,6 +158,7 @@ Partial Module Mod8_AVCPublicFunctions
                         frmAVC_Alarms.gbActuatorFaultAlarmSettings.Visible = False
                         frmAVC_Alarms.gbRebeep.Visible = False
                     End If
+                    frmAVC_Alarms.ShowDialog()
                     WaitTicker(10)
                     PollForData = True
                     Return 0
@@ -200,7 +200,7 @@ Partial Module Mod8_AVCPublicFunctions
                     Return 0
                 Case "frmCommunications"
                     frmCommunications.ShowDialog()
-                    frmCommunications.Visible = True
+                    frmCommunications.WindowState = FormWindowState.Normal
                     frmCommunications.Select()
                     WaitTicker(10)
                     PollForData = True
