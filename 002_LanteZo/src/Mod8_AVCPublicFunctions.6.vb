@@ -232,11 +232,11 @@ Partial Module Mod8_AVCPublicFunctions
                 Case "Days"
                     DaysCalculated = Convert.ToInt32(DifferenceTime.Days)
                 Case "Hours"
-                    DaysCalculated = Convert.ToInt32(DifferenceTime.Hours)
+                    DaysCalculated = Convert.ToInt64(Math.Truncate(DifferenceTime.TotalHours))
                 Case "Minutes"
-                    DaysCalculated = Convert.ToInt32(DifferenceTime.Minutes)
+                    DaysCalculated = Convert.ToInt64(Math.Truncate(DifferenceTime.TotalMinutes))
                 Case "Seconds"
-                    DaysCalculated = Convert.ToInt32(DifferenceTime.Seconds)
+                    DaysCalculated = Convert.ToInt64(Math.Truncate(DifferenceTime.TotalSeconds))
             End Select
             Return DaysCalculated
         Catch ex As Exception
