@@ -232,7 +232,9 @@ tryDD:
         ' The bar is left at full even when no device was available and nothing was written.
         frmSaveLoadConfigurationFile.DiskProgressBar.Value = frmSaveLoadConfigurationFile.DiskProgressBar.Maximum
 
-        openMessageForm("Configuration has been saved To Disk", PublicMessageOptions.OKONLY, "Save To Disk")
+        If DeviceAvailable = True Then
+            openMessageForm("Configuration has been saved To Disk", PublicMessageOptions.OKONLY, "Save To Disk")
+        End If
 
 
     End Sub
@@ -407,6 +409,8 @@ tryDD:
 
             Print(1, saveString)
             saveString = ""
+
+            DataDumpInProgress = False
             '=================================================================
         End If
 
@@ -423,7 +427,9 @@ tryDD:
         AutopollEnable = TempAutopollEnable
         SleepX = TempSleepX
 
-        openMessageForm("Configuration has been saved To Disk", PublicMessageOptions.OKONLY, "Save To Disk")
+        If DeviceAvailable = True Then
+            openMessageForm("Configuration has been saved To Disk", PublicMessageOptions.OKONLY, "Save To Disk")
+        End If
 
     End Sub
 
