@@ -105,7 +105,7 @@ Public Class frmAVC_Actuator
                         cmboActuatorOverrideSelect.BackColor = Color.White
                         ' In manual mode the override position replaces the PID output written
                         ' into this box above.
-                        txtActuatorOverridePercent.Text = Val(AVC5_actOvr_Position)
+                        If okTc(2) Then txtActuatorOverridePercent.Text = Val(AVC5_actOvr_Position)
                     Else
                         cmboActuatorOverrideSelect.SelectedItem = "Auto"
                         cmboActuatorOverrideSelect.BackColor = Color.White
@@ -135,13 +135,13 @@ Public Class frmAVC_Actuator
 
     Private Sub cmdUpdateScreen_Click(sender As Object, e As EventArgs) Handles cmdUpdateScreen.Click
         'Restore OkTc Values
-        Call RefreshScreenData()
-
         ' Re-arm every field so the next refresh, from the timer or menu, replaces it with device
         ' values.
         For i = 0 To 10
             okTc(i) = True
         Next i
+
+        Call RefreshScreenData()
 
         cmdUpdateScreen.Visible = False
         cmdUpdateController.Visible = False
