@@ -282,6 +282,10 @@ Public Class frmAVC_ActuatorPositionFeedbackAdjust
         WaitTicker(10)
         'Screen Refresh is not called by the timer, you need to force it here to update
         RefreshScreenData()
+
+        'Allow controller data requests again
+        DisableControllerDataRequests = False
+        AutopollEnable = True                   'Now allow poll to start
     End Sub
 
 
