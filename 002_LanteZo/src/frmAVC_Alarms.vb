@@ -93,11 +93,11 @@ Public Class frmAVC_Alarms
             If FWVersionMajor > 3.0 Then
                 'get the set point deviation alarm values , if applicable firmware
                 'api: avc5.devalrm=lo,hi
-                Ideadband = (CDbl(txtDevAlarmPercentSetPoint.Text)) * 1
+                Ideadband = (Val(txtDevAlarmPercentSetPoint.Text)) * 1
                 ' Together with Ideadband, the single percent is sent as a symmetric band: 15
-                ' gives v3 = -15 and v4 = 15. Unlike Val, CDbl raises an exception on empty or
-                ' non-numeric text, so the field must hold a number here.
-                Odeadband = (CDbl(txtDevAlarmPercentSetPoint.Text)) * -1
+                ' gives v3 = -15 and v4 = 15. Val reads empty or non-numeric text, such as a
+                ' lone minus, as 0.
+                Odeadband = (Val(txtDevAlarmPercentSetPoint.Text)) * -1
                 Lo = Val(txtDevAlarmInDelay.Text) * 1
                 Hi = Val(txtDevAlarmOutDelay.Text) * 1
                 ' Hi comes from the out delay and Lo from the in delay. This keeps the same order
@@ -179,7 +179,6 @@ Public Class frmAVC_Alarms
 
         End If
 
-        txtActuatorFaultDev.Text = AVC5_actLimit_ActuatorDeviationFaultPercent
         txtActuatorFaultInDelay.Text = AVC5_actLimit_ActuatorFaultInDelay
 
         ' A deviation percent of 0 means the actuator fault alarm is off.
@@ -194,6 +193,7 @@ Public Class frmAVC_Alarms
             txtActuatorFaultDev.Enabled = True
             txtActuatorFaultInDelay.Enabled = True
         End If
+        txtActuatorFaultDev.Text = AVC5_actLimit_ActuatorDeviationFaultPercent
 
         ' An expiration of 0 means the mute reminder is off. The checkbox handler writes "0" when
         ' unchecked and "10" when checked.
