@@ -343,7 +343,6 @@ Public Class frmAVC_BACnetCommunicationsTools
         sender.BackColor = Color.Yellow
         If DeviceAvailable = True Then
             If Not (frmCommunications.chkDebugMode.Checked And frmCommunications.chkDebugModeV.Checked) Then cmdUpdateController.Visible = True
-            cmdUpdateController.Visible = True
             cmdUpdateScreen.Visible = True
         End If
     End Sub
