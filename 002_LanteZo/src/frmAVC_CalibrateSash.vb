@@ -272,10 +272,10 @@ Public Class frmAVC_CalibrateSash
                             rbVertSashSensor5.Checked = True
                             pnlVertSashSensorImg.BackgroundImage = My.Resources.VertHood5
                     End Select
-                    ' Needs a stored count of 1 to 5: 1 selects index 0 and 5 selects "5+". A
-                    ' count of 0 gives -1, which clears the selection. A count of 6 or more is
-                    ' past the last of the five items, which the ComboBox rejects.
-                    cmboNumberOfVertSashes.SelectedIndex = Val(AVC5_sashDefVertSashSensors) - 1
+                    ' A stored count of 1 selects index 0 and 5 selects "5+". A count of 0 gives
+                    ' -1, which clears the selection. A count of 6 or more is held to "5+", the
+                    ' last of the five items.
+                    cmboNumberOfVertSashes.SelectedIndex = Min(Val(AVC5_sashDefVertSashSensors), 5) - 1
                 Case "2"
                     rbCalVerticalSash.Enabled = False
                     rbCalHorizontalSash.Enabled = True
@@ -337,7 +337,7 @@ Public Class frmAVC_CalibrateSash
                             rbVertSashSensor5.Checked = True
                             pnlVertSashSensorImg.BackgroundImage = My.Resources.VertHood5
                     End Select
-                    cmboNumberOfVertSashes.SelectedIndex = Val(AVC5_sashDefVertSashSensors) - 1
+                    cmboNumberOfVertSashes.SelectedIndex = Min(Val(AVC5_sashDefVertSashSensors), 5) - 1
 
                     Call AVC5_aiScale_3()
                     WaitTicker(10)
@@ -379,7 +379,7 @@ Public Class frmAVC_CalibrateSash
             ' WHY CALIBRATE, NO SASH OPTION SELECTED...TAKE TO AVC MAIN PAGE TO SEE GENERAL SETTINGS?????
         End If
         ' tbNumberOfVertSashes_LostFocus compares against this value and restores it on a refused
-        ' change. It is set only here, once per load.
+        ' change. It is set here on load and again after each confirmed change.
         NumberOfVerticalSashes = tbNumberOfVertSashes.Text
     End Sub
 
@@ -1343,6 +1343,10 @@ Public Class frmAVC_CalibrateSash
 
                 AVC5_sashDefVertSashSensors = Val(tbNumberOfVertSashes.Text)
                 writeSash()
+                NumberOfVerticalSashes = tbNumberOfVertSashes.Text
+                VertSashSensorSelected = Min(Val(tbNumberOfVertSashes.Text), 5)
+                Call ChangeToPriorVertCheckbox()
+                cmboNumberOfVertSashes.SelectedIndex = VertSashSensorSelected - 1
 
                 tbNumberOfVertSashes.BackColor = Color.White
                 Dim NumOfVertSashes2 As Double
