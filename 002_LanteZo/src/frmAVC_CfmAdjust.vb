@@ -42,7 +42,7 @@ Public Class frmAVC_CfmAdjust
             cmdUpdateScreen.Visible = False
             cmdUpdateController.Visible = False
 
-        Else
+        ElseIf Not DeviceAvailable Then
             AutopollEnable = False
         End If
     End Sub
