@@ -167,6 +167,7 @@ Public Class frmAVC_Config
         ' Print the page's text.
         e.Graphics.DrawString(page_text, font, Brushes.Black,
             rect_printing, stringformat)
+        stringformat.Dispose()
 
         ' See if there is more.
         If numChars < StringToPrint.Length Then

@@ -68,6 +68,7 @@ Public Class frmEULA
         ' output the string
         Dim s As String = StringToPrint.Substring(0, CharFit)
         e.Graphics.DrawString(s, f, Brushes.Black, layoutRectangle, sf)
+        sf.Dispose()
         ' set up the variable for the subsequent print step
         If CharFit < StringToPrint.Length Then
             ' Drop the printed part so the next PrintPage call starts where this page stopped; for
