@@ -254,7 +254,7 @@ Partial Public Class frmAVC_ConfigFormPg2_8x11
             lblDTuneLowDPp.Text = Format(Val(AVC5_KpCalLowDp), "#0.00")
             ' Pmult and Imult scale the stored tuning values for display. The dP columns print
             ' unscaled.
-            lblDTuneLowKp.Text = Format(Val(AVC5_KiCalLowIntegral) * Pmult, "#0.00")
+            lblDTuneLowKp.Text = Format(Val(AVC5_KpCalLowIntegral) * Pmult, "#0.00")
             lblDTuneHighDPp.Text = Format(Val(AVC5_KpCalHighDp), "#0.00")
             lblDTuneHighKp.Text = Format(Val(AVC5_KpCalHighIntegral) * Pmult, "#0.00")
             ' A filter of 0.25 prints as "25.0%". Unlike the lines above, this is not the
