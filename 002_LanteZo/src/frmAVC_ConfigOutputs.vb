@@ -48,6 +48,7 @@ Public Class frmAVC_ConfigOutputs
                 openMessageForm("This Controller Does Not Support AFC5000 Functions", PublicMessageOptions.INFORMATION, "AFC5000 Functions Not Support ")
                 frmAVC_Main.Focus()
                 Me.Close()
+                Exit Sub
 
             End If
         End If
@@ -145,18 +146,16 @@ Public Class frmAVC_ConfigOutputs
                 aoDataSource2Temp = AVC5_AoCfg2Mode
 
                 'Get Values From The Cfm Filter Variable
-                tbfiltc_analog_out_cfm.Value = (1 - AVC5_AoCfmFilter) * 100
+                tbfiltc_analog_out_cfm.Value = Math.Min(tbfiltc_analog_out_cfm.Maximum, Math.Max(tbfiltc_analog_out_cfm.Minimum, (1 - AVC5_AoCfmFilter) * 100))
                 ' The slider value set above is (1 - coefficient) * 100, so a coefficient of 0.25
-                ' shows as 75%. A coefficient below 0.05 gives more than the slider Maximum of 95,
-                ' and a coefficient above 1 gives less than 0. Either one makes the TrackBar
-                ' throw, and the Catch below then skips every later step inside the Try.
+                ' shows as 75%. A coefficient below 0.05 or above 1 is held at the slider limit.
                 lblfiltc_analog_out_cfm.Text = CStr(tbfiltc_analog_out_cfm.Value) & "%"
 
 
-                tbfiltc_analog_out_fv.Value = (1 - AVC5_AOFvFilter) * 100
+                tbfiltc_analog_out_fv.Value = Math.Min(tbfiltc_analog_out_fv.Maximum, Math.Max(tbfiltc_analog_out_fv.Minimum, (1 - AVC5_AOFvFilter) * 100))
                 lblfiltc_analog_out_fv.Text = CStr(tbfiltc_analog_out_fv.Value) & "%"
 
-                tbfiltc_analog_out_face_open_area.Value = (1 - AVC5_AoFaceOpenAreaFilter) * 100
+                tbfiltc_analog_out_face_open_area.Value = Math.Min(tbfiltc_analog_out_face_open_area.Maximum, Math.Max(tbfiltc_analog_out_face_open_area.Minimum, (1 - AVC5_AoFaceOpenAreaFilter) * 100))
                 lblfiltc_analog_out_face_open_area.Text = CStr(tbfiltc_analog_out_face_open_area.Value) & "%"
 
 
@@ -379,9 +378,10 @@ SkipUpdate50:
         cmdUpdateScreen.Visible = False
         cmdUpdateController.Visible = False
 
-        ' When the setting closes the window, the refresh below still runs after Close.
+        ' When the setting closes the window, the refresh below is skipped.
         If My.Settings.CloseWindowAfterUpdate Then
             Me.Close()
+            Exit Sub
         End If
         RefreshScreenData()
 
