@@ -65,6 +65,11 @@ Public Class FrmHexDecBinCalculator
         txtHex.Text = Hex(Val(txtDec.Text))
     End Sub
 
+    Private Sub cbBit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb0.Click, cb1.Click, cb2.Click, cb3.Click, cb4.Click, cb5.Click, cb6.Click, cb7.Click
+        txtDec.Text = CalculateDec(0)
+        txtHex.Text = Hex(Val(txtDec.Text))
+    End Sub
+
     ''' <summary>
     ''' Sums the checked boxes by bit weight, giving 0 to 255. With cb0, cb2 and cb7 checked the
     ''' result is 1 + 4 + 128 = 133, hex 85.

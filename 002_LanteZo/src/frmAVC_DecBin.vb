@@ -114,6 +114,13 @@ Public Class frmAVC_DecBin
 
     End Sub
 
+    Private Sub cbBit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb0.Click, cb1.Click, cb2.Click, cb3.Click, cb4.Click, cb5.Click, cb6.Click, cb7.Click
+
+        txtDec.Text = CalculateDec(0)
+        txtHex.Text = Hex(Val(txtDec.Text))
+
+    End Sub
+
     ''' <summary>
     ''' Adds the weight of each checked box, with cbN worth 2^N, so the result runs from 0 to 255.
     ''' For example, cb0, cb3 and cb7 checked give 1 + 8 + 128 = 137, which is hex 89.
