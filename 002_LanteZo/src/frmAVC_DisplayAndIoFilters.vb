@@ -18,6 +18,7 @@ Public Class frmAVC_DisplayAndIoFilters
         Else
             openMessageForm("This Controller Does Not Support AFC5000 Functions", PublicMessageOptions.INFORMATION, "AFC5000 Functions Not Support ")
             Me.Close()
+            Exit Sub
         End If
 
 
@@ -48,13 +49,13 @@ Public Class frmAVC_DisplayAndIoFilters
 
                 ' The slider shows one minus the filter, as a percent. For example, a filter of
                 ' 0.25 shows as 75. The sliders allow 0 to 95, so a filter below 0.05 is out of
-                ' range and the assignment throws.
-                tbfiltc_displayed_cfm.Value = (1 - AVC5_DisplayedCfmFilter) * 100
-                tbfiltc_analog_out_cfm.Value = (1 - AVC5_AoCfmFilter) * 100
-                tbfiltc_displayed_fv.Value = (1 - AVC5_DisplayedFvFilter) * 100
-                tbfiltc_analog_out_fv.Value = (1 - AVC5_AOFvFilter) * 100
-                tbfiltc_displayed_face_open_area.Value = (1 - AVC5_DisplayedFaceOpenAreaFilter) * 100
-                tbfiltc_analog_out_face_open_area.Value = (1 - AVC5_AoFaceOpenAreaFilter) * 100
+                ' range and is held at the slider limit.
+                tbfiltc_displayed_cfm.Value = Math.Min(tbfiltc_displayed_cfm.Maximum, Math.Max(tbfiltc_displayed_cfm.Minimum, (1 - AVC5_DisplayedCfmFilter) * 100))
+                tbfiltc_analog_out_cfm.Value = Math.Min(tbfiltc_analog_out_cfm.Maximum, Math.Max(tbfiltc_analog_out_cfm.Minimum, (1 - AVC5_AoCfmFilter) * 100))
+                tbfiltc_displayed_fv.Value = Math.Min(tbfiltc_displayed_fv.Maximum, Math.Max(tbfiltc_displayed_fv.Minimum, (1 - AVC5_DisplayedFvFilter) * 100))
+                tbfiltc_analog_out_fv.Value = Math.Min(tbfiltc_analog_out_fv.Maximum, Math.Max(tbfiltc_analog_out_fv.Minimum, (1 - AVC5_AOFvFilter) * 100))
+                tbfiltc_displayed_face_open_area.Value = Math.Min(tbfiltc_displayed_face_open_area.Maximum, Math.Max(tbfiltc_displayed_face_open_area.Minimum, (1 - AVC5_DisplayedFaceOpenAreaFilter) * 100))
+                tbfiltc_analog_out_face_open_area.Value = Math.Min(tbfiltc_analog_out_face_open_area.Maximum, Math.Max(tbfiltc_analog_out_face_open_area.Minimum, (1 - AVC5_AoFaceOpenAreaFilter) * 100))
 
                 ' The labels are set here as well because ValueChanged only fires when a slider
                 ' value actually changes.
@@ -102,6 +103,12 @@ Public Class frmAVC_DisplayAndIoFilters
         lblfiltc_displayed_face_open_area.BackColor = Color.Transparent
         lblfiltc_analog_out_cfm.BackColor = Color.Transparent
         chkSecondDisplayFilter.BackColor = Color.Transparent
+        tbfiltc_displayed_fv.BackColor = SystemColors.Control
+        tbfiltc_analog_out_fv.BackColor = SystemColors.Control
+        tbfiltc_displayed_cfm.BackColor = SystemColors.Control
+        tbfiltc_analog_out_face_open_area.BackColor = SystemColors.Control
+        tbfiltc_displayed_face_open_area.BackColor = SystemColors.Control
+        tbfiltc_analog_out_cfm.BackColor = SystemColors.Control
     End Sub
 
     Private Sub cmdUpdateController_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdUpdateController.Click
@@ -123,8 +130,7 @@ Public Class frmAVC_DisplayAndIoFilters
 
         cmdUpdateScreen.Visible = False
         cmdUpdateController.Visible = False
-        If My.Settings.CloseWindowAfterUpdate Then Me.Close()
-        RefreshScreenData()
+        If My.Settings.CloseWindowAfterUpdate Then Me.Close() Else RefreshScreenData()
 
     End Sub
 
