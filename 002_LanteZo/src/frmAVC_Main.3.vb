@@ -185,7 +185,7 @@ Partial Public Class frmAVC_Main
                     lblMeasurement.ForeColor = MainGaugeDigitalFlowMeasurementOverRangeColor
                 End If
             Else
-                nimAirflow.PointerColor = MainGaugeNeedleOverRangeColor
+                nimAirflow.PointerColor = Color.Lime
                 lblMeasurement.ForeColor = Color.Lime ' V4.6.0.2AA
             End If
 
@@ -398,9 +398,9 @@ Partial Public Class frmAVC_Main
                 ' Otherwise if the previous fix didn't occur and alarms off then set to 0.
                 If AVC5_avSet1_Mode < 3 Then ' V4.4.0.40  V6.5.0.7
                     ' This block covers modes 0 to 2 only. The branch runs only when
-                    ' AVC5_cfmAlrmEnabled is above zero; otherwise the Else branch sets the relay
-                    ' image from the polarity alone.
-                    If (AVC5_cfmAlrmEnabled > 0) Or (AVC5_cfmAlrmEnabled > 0) Then ' V4.4.0.40
+                    ' AVC5_cfmAlrmEnabled or AVC5_devAlrmEnabled is above zero; otherwise the Else
+                    ' branch sets the relay image from the polarity alone.
+                    If (AVC5_cfmAlrmEnabled > 0) Or (AVC5_devAlrmEnabled > 0) Then ' V4.4.0.40
                         ' Volume alarm.   V4.4.0.54  4 removed
                         If AVC5_cfmAlrmEnabled > 0 And AVC5_cfmAlrmStatus > 0 Then ' V4.4.0.40
                             ' AirflowAlarmType is built as a sum: 1 for an active volume alarm
@@ -711,7 +711,7 @@ Partial Public Class frmAVC_Main
             ' A CfmAvg inside the deviation band checks chkUseCfmAvg and shows lblCfmAvgNotActive;
             ' outside the band both are cleared. The needle below follows CfmAvg exactly when that
             ' label is visible.
-            If (CfmAvg > airFlowPosUnitHiLim) Or (CfmAvg < airFlowNegUnitLoLim) Then    ' V4.6.0.2L
+            If (Val(ConvertCfmToUiUnits(CfmAvg)) > airFlowPosUnitHiLim) Or (Val(ConvertCfmToUiUnits(CfmAvg)) < airFlowNegUnitLoLim) Then    ' V4.6.0.2L
                 chkUseCfmAvg.CheckState = System.Windows.Forms.CheckState.Unchecked   ' V4.6.0.2L
                 lblCfmAvgNotActive.Visible = False
             Else
@@ -763,7 +763,7 @@ Partial Public Class frmAVC_Main
             '' V8.1.11.0.FixImp
             'End v8.1.11..OB
 
-            If ConvertCfmToUiUnits(Val(AVC5_pidFflowCfm)) <= 10 And (ConvertCfmToUiUnits(Val(AVC5_vavCfg0Setpoint)) <= 10 Or ConvertCfmToUiUnits(Val(AVC5_pidFflowSetpoint)) <= 10) Then      ' V4.6.0.2V          ' If flow or setpoint = 0, force first needle to zero.  ' V4.9.0.19
+            If ConvertCfmToUiUnits(Val(AVC5_pidFflowCfm)) <= 10 And (ConvertFpmToUiVelUnits(Val(AVC5_vavCfg0Setpoint)) <= 10 Or ConvertCfmToUiUnits(Val(AVC5_pidFflowSetpoint)) <= 10) Then      ' V4.6.0.2V          ' If flow or setpoint = 0, force first needle to zero.  ' V4.9.0.19
                 ' This second test runs after the needle update and sets the state for the next
                 ' tick. It is the only place that clears PreviousZero and resets dropCount to 0,
                 ' so any tick with flow above 10 restarts the three-tick hold.
@@ -992,10 +992,10 @@ Partial Public Class frmAVC_Main
                         ActiveCfmHighLimit = Val(AVC5_vavCfg0CfmAlarmUpperLimit)           ' V2.0.9nn
                         ActiveCfmDeviationLowLimit = Val(AVC5_vavCfg0CfmDevAlarmLowerLimit) / 100       ' V3.0.8v  ' V2.0.9nn
                         ActiveCfmDeviationHighLimit = Val(AVC5_vavCfg0CfmDevAlarmUpperLimit) / 100      ' V3.0.8v  ' V2.0.9nn
-                        ActiveFvLowLimit = Val(AVC5_vavCfg0FvDevAlarmLowerLimit)            ' V2.0.8k  ' V2.0.9nn
-                        ActiveFvHighLimit = Val(AVC5_vavCfg0FvDevAlarmUpperLimit)           ' V2.0.8k  ' V2.0.9nn
-                        ActiveFvDeviationLowLimit = Val(AVC5_vavCfg0CfmDevAlarmLowerLimit) / 100       ' V3.0.8v  ' V2.0.9nn    ''V5.0.2.0 Sp OverRange in Velocity Source B (38)
-                        ActiveFvDeviationHighLimit = Val(AVC5_vavCfg0CfmDevAlarmLowerLimit) / 100       ' V3.0.8v  ' V2.0.9nn ' v2.0.8ww    ' V6.0.1.17 Setpoint Marker Velocity V1_NAIE VNP (a)
+                        ActiveFvLowLimit = Val(AVC5_vavCfg0FvAlarmLowerLimit)            ' V2.0.8k  ' V2.0.9nn
+                        ActiveFvHighLimit = Val(AVC5_vavCfg0FvAlarmUpperLimit)           ' V2.0.8k  ' V2.0.9nn
+                        ActiveFvDeviationLowLimit = Val(AVC5_vavCfg0FvDevAlarmLowerLimit) / 100       ' V3.0.8v  ' V2.0.9nn    ''V5.0.2.0 Sp OverRange in Velocity Source B (38)
+                        ActiveFvDeviationHighLimit = Val(AVC5_vavCfg0FvDevAlarmUpperLimit) / 100       ' V3.0.8v  ' V2.0.9nn ' v2.0.8ww    ' V6.0.1.17 Setpoint Marker Velocity V1_NAIE VNP (a)
                         ActiveFaceVelocitySetpoint = AVC5_vavCfg0Setpoint                           ' V2.0.8ww  ' V2.0.9nn
                         ' V4.9.0.19
                         lblDisplayFVSetpoint.Text = "Setpoint: " & ConvertFpmToUiVelUnits(AVC5_vavCfg0Setpoint)    '  V2.0.7v'  V5.0.1.18
@@ -1123,7 +1123,7 @@ Partial Public Class frmAVC_Main
                         GaugeAirVelocity.RangeFills(1).Width = 3.0F     ' V6.1.0.4
                         ' V5.0.1.21 V5.0.1.25
                         unitFiveAirFlowSetptVel = AVC5_vavCfg1FvAlarmUpperLimit  ' V8.9.0.9
-                        unitQuarterAirFlowSetptVel = GaugeAirVelocity.Range.Maximum
+                        unitQuarterAirFlowSetptVel = ConvertUiVelUnitsToFpm(GaugeAirVelocity.Range.Maximum)
 
                         ' V8.9.0.9
                         If unitQuarterAirFlowSetptVel <= unitFiveAirFlowSetptVel Then
@@ -1143,8 +1143,8 @@ Partial Public Class frmAVC_Main
                         GaugeAirVelocity.RangeFills(2).Width = 3.0F
 
                         'Gauge View Velocity Setting Positive/Negative Deviation Limits
-                        unitQuarterAirFlowSetptVel = AVC5_vavCfg1Setpoint + AVC5_vavCfg0Setpoint * ActiveFvDeviationHighLimit  ' v2.0.9aa ' V8.9.0.9
-                        unitFiveAirFlowSetptVel = AVC5_vavCfg1Setpoint + AVC5_vavCfg0Setpoint * ActiveFvDeviationLowLimit   ' v2.0.9aa
+                        unitQuarterAirFlowSetptVel = AVC5_vavCfg1Setpoint + AVC5_vavCfg1Setpoint * ActiveFvDeviationHighLimit  ' v2.0.9aa ' V8.9.0.9
+                        unitFiveAirFlowSetptVel = AVC5_vavCfg1Setpoint + AVC5_vavCfg1Setpoint * ActiveFvDeviationLowLimit   ' v2.0.9aa
                         '' V5.0.2.0.FixMThrs
                         If unitQuarterAirFlowSetptVel <= unitFiveAirFlowSetptVel Then
                             unitQuarterAirFlowSetptVel = unitFiveAirFlowSetptVel + 1
@@ -1170,8 +1170,8 @@ Partial Public Class frmAVC_Main
                         ActiveCfmDeviationHighLimit = Val(AVC5_vavCfg2CfmDevAlarmUpperLimit) / 100  ' V2.0.9nn ' V3.0.8v
                         ActiveFvLowLimit = Val(AVC5_vavCfg2FvAlarmLowerLimit)            ' V2.0.8k  ' V2.0.9nn
                         ActiveFvHighLimit = Val(AVC5_vavCfg2FvAlarmUpperLimit)           ' V2.0.8k  ' V2.0.9nn
-                        ActiveFvDeviationLowLimit = Val(AVC5_vavCfg2FvAlarmLowerLimit) / 100    ' V2.0.8k     ' ' V2.0.9nn' V3.0.8v
-                        ActiveFvDeviationHighLimit = Val(AVC5_vavCfg2FvAlarmUpperLimit) / 100   ' V2.0.8k    ' V2.0.9nn' V3.0.8v
+                        ActiveFvDeviationLowLimit = Val(AVC5_vavCfg2FvDevAlarmLowerLimit) / 100    ' V2.0.8k     ' ' V2.0.9nn' V3.0.8v
+                        ActiveFvDeviationHighLimit = Val(AVC5_vavCfg2FvDevAlarmUpperLimit) / 100   ' V2.0.8k    ' V2.0.9nn' V3.0.8v
                         ActiveFaceVelocitySetpoint = AVC5_vavCfg2Setpoint                          ' V2.0.9nn
                         lblDisplayFVSetpoint.Text = "Setpoint: " & ConvertFpmToUiVelUnits(AVC5_vavCfg2Setpoint)   ' V2.0.9nn  V5.0.1.18
                         ' No clamp at zero here either, so a setpoint of 0 gives a marker from -1
@@ -1210,7 +1210,7 @@ Partial Public Class frmAVC_Main
                         GaugeAirVelocity.RangeFills(1).Width = 3.0F   ' V6.1.0.4
                         ' V5.0.1.21 V5.0.1.25
                         unitFiveAirFlowSetptVel = AVC5_vavCfg2FvAlarmUpperLimit  ' V8.9.0.9
-                        unitQuarterAirFlowSetptVel = GaugeAirVelocity.Range.Maximum
+                        unitQuarterAirFlowSetptVel = ConvertUiVelUnitsToFpm(GaugeAirVelocity.Range.Maximum)
 
                         ' V8.9.0.9
                         If unitQuarterAirFlowSetptVel <= unitFiveAirFlowSetptVel Then
@@ -1231,8 +1231,8 @@ Partial Public Class frmAVC_Main
                         GaugeAirVelocity.RangeFills(2).Width = 3.0F
                         'Gauge View Velocity Setting Positive/Negative Deviation Limits
 
-                        unitQuarterAirFlowSetptVel = AVC5_vavCfg2Setpoint + AVC5_vavCfg0Setpoint * ActiveFvDeviationHighLimit  ' v2.0.9aa  ' V8.9.0.9
-                        unitFiveAirFlowSetptVel = AVC5_vavCfg2Setpoint + AVC5_vavCfg0Setpoint * ActiveFvDeviationLowLimit   ' v2.0.9aa
+                        unitQuarterAirFlowSetptVel = AVC5_vavCfg2Setpoint + AVC5_vavCfg2Setpoint * ActiveFvDeviationHighLimit  ' v2.0.9aa  ' V8.9.0.9
+                        unitFiveAirFlowSetptVel = AVC5_vavCfg2Setpoint + AVC5_vavCfg2Setpoint * ActiveFvDeviationLowLimit   ' v2.0.9aa
                         '' V5.0.2.0.FixMThrs
                         If unitQuarterAirFlowSetptVel <= unitFiveAirFlowSetptVel Then
                             unitQuarterAirFlowSetptVel = unitFiveAirFlowSetptVel + 1
@@ -1258,8 +1258,8 @@ Partial Public Class frmAVC_Main
                         ActiveCfmDeviationHighLimit = Val(AVC5_vavCfg3CfmDevAlarmUpperLimit) / 100  ' V2.0.9nn ' V3.0.8v
                         ActiveFvLowLimit = Val(AVC5_vavCfg3FvAlarmLowerLimit)            ' V2.0.8k  ' V2.0.9nn
                         ActiveFvHighLimit = Val(AVC5_vavCfg3FvAlarmUpperLimit)           ' V2.0.8k  ' V2.0.9nn
-                        ActiveFvDeviationLowLimit = Val(AVC5_vavCfg3CfmDevAlarmLowerLimit) / 100    ' V2.0.8k     ' ' V2.0.9nn' V3.0.8v
-                        ActiveFvDeviationHighLimit = Val(AVC5_vavCfg3CfmDevAlarmLowerLimit) / 100   ' V2.0.8k    ' V2.0.9nn' V3.0.8v
+                        ActiveFvDeviationLowLimit = Val(AVC5_vavCfg3FvDevAlarmLowerLimit) / 100    ' V2.0.8k     ' ' V2.0.9nn' V3.0.8v
+                        ActiveFvDeviationHighLimit = Val(AVC5_vavCfg3FvDevAlarmUpperLimit) / 100   ' V2.0.8k    ' V2.0.9nn' V3.0.8v
                         ActiveFaceVelocitySetpoint = AVC5_vavCfg3Setpoint                          ' V2.0.9nn
                         lblDisplayFVSetpoint.Text = "Setpoint: " & ConvertFpmToUiVelUnits(AVC5_vavCfg3Setpoint)   ' V2.0.9nn  V5.0.1.18
                         ' As in configuration 0, a setpoint of 0 gives a marker from 0 to 3.
@@ -1298,7 +1298,7 @@ Partial Public Class frmAVC_Main
                         GaugeAirVelocity.RangeFills(1).Width = 3.0F
                         '' V5.0.1.21 V5.0.1.25
                         unitFiveAirFlowSetptVel = AVC5_vavCfg3FvAlarmUpperLimit  ' V8.9.0.9
-                        unitQuarterAirFlowSetptVel = GaugeAirVelocity.Range.Maximum
+                        unitQuarterAirFlowSetptVel = ConvertUiVelUnitsToFpm(GaugeAirVelocity.Range.Maximum)
 
                         ' V8.9.0.9
                         If unitQuarterAirFlowSetptVel <= unitFiveAirFlowSetptVel Then
@@ -1321,7 +1321,7 @@ Partial Public Class frmAVC_Main
 
                         ' V6.1.0.4
                         unitQuarterAirFlowSetptVel = AVC5_vavCfg3Setpoint * (AVC5_vavCfg3FvDevAlarmUpperLimit / 100 + 1)   ' V6.1.0.4'' V5.3.0.38 End
-                        unitFiveAirFlowSetptVel = AVC5_vavCfg3Setpoint + AVC5_vavCfg0Setpoint * ActiveFvDeviationLowLimit   ' V6.1.0.4
+                        unitFiveAirFlowSetptVel = AVC5_vavCfg3Setpoint + AVC5_vavCfg3Setpoint * ActiveFvDeviationLowLimit   ' V6.1.0.4
                         '' V5.0.2.0.FixMThrs
                         If unitQuarterAirFlowSetptVel <= unitFiveAirFlowSetptVel Then
                             unitQuarterAirFlowSetptVel = unitFiveAirFlowSetptVel + 1
