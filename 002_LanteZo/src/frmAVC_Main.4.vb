@@ -278,7 +278,7 @@ Partial Public Class frmAVC_Main
                 tsbComStatus.BackColor = System.Drawing.Color.Black
             End If
 
-            If tsbComStatus2.BackColor = System.Drawing.Color.Black Then
+            If tsbComStatus.BackColor = System.Drawing.Color.Green Then
                 tsbComStatus2.BackColor = System.Drawing.Color.Green
             Else
                 tsbComStatus2.BackColor = System.Drawing.Color.Black
