@@ -475,11 +475,11 @@ Partial Public Class frmAVC_Main
 
     Private Sub tmrSignalStrength_Tick(sender As Object, e As EventArgs) Handles tmrSignalStrength.Tick
 
-        ' Elapsed.Seconds is the seconds part of the TimeSpan (0 to 59), not the total. Closing
+        ' Elapsed.TotalSeconds is the whole elapsed time in seconds. Closing
         ' needs a nonzero timeout, more than both that timeout and 30 seconds, and the form not
         ' already closing.
-        If (BTConnectionIndicator.Elapsed.Seconds > bleRequestsTimeout) And (bleRequestsTimeout <> 0) _
-            And BTConnectionIndicator.Elapsed.Seconds > 30 And Not WindowClosing Then
+        If (BTConnectionIndicator.Elapsed.TotalSeconds > bleRequestsTimeout) And (bleRequestsTimeout <> 0) _
+            And BTConnectionIndicator.Elapsed.TotalSeconds > 30 And Not WindowClosing Then
 
             ' The BLE status is cleared before closing.
             frmCommunications.BleUserStatus = False
@@ -490,7 +490,7 @@ Partial Public Class frmAVC_Main
             ' DoEvents lets pending messages run before Close.
             Application.DoEvents()
             Me.Close()
-        ElseIf (BTConnectionIndicator.Elapsed.Seconds > (bleRequestsTimeout * 0.1)) And Not PollForDataCompleted Then
+        ElseIf (BTConnectionIndicator.Elapsed.TotalSeconds > (bleRequestsTimeout * 0.1)) And Not PollForDataCompleted Then
             btnBTSignal.BackColor = Color.Red
 
             ' Red stops the data and chart updates; gold and normal start them again.
@@ -499,7 +499,7 @@ Partial Public Class frmAVC_Main
 
             ' Shows the seconds left out of 30; at 12 s elapsed it reads 18.
             btnBTSignal.Text = (30 - BTConnectionIndicator.Elapsed.Seconds).ToString
-        ElseIf (BTConnectionIndicator.Elapsed.Seconds > (bleRequestsTimeout * 0.04)) And Not PollForDataCompleted Then
+        ElseIf (BTConnectionIndicator.Elapsed.TotalSeconds > (bleRequestsTimeout * 0.04)) And Not PollForDataCompleted Then
 
             btnBTSignal.BackColor = Color.Gold
 
