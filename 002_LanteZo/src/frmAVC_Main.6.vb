@@ -335,6 +335,9 @@ Partial Public Class frmAVC_Main
             CurrentState = PlayState.Running
             Debug.WriteLine("The currentstate : " + CurrentState.ToString())
         Catch ex As Exception
+            If capFilter(1) IsNot Nothing Then
+                Marshal.ReleaseComObject(capFilter(1))
+            End If
             MessageBox.Show("An unrecoverable error has occurred." & _
                              "With error : " + ex.ToString())
         End Try

@@ -153,10 +153,14 @@ Partial Public Class frmAVC_Main
                     MediaControl1.Stop()
                     Thread.Sleep(500)
 
-                    ' An out-of-range index2 falls back to device 1. Nothing here keeps index2
-                    ' different from cam1Index.
+                    ' An out-of-range index2 falls back to device 1, or to device 0 when camera 1
+                    ' uses device 1.
                     If index2 < 0 Or index2 >= devices.Length Then
-                        index2 = 1
+                        If index1 = 1 Then
+                            index2 = 0
+                        Else
+                            index2 = 1
+                        End If
                     End If
                     cam2Index = index2
 
@@ -209,7 +213,11 @@ Partial Public Class frmAVC_Main
             Debug.WriteLine("The currentstate : " & CurrentState.ToString())
 
         Catch ex As Exception
-            ' No cleanup happens here. The next loadCameras call starts with closeinterfaces.
+            ' Only the second capture filter is released here. The next loadCameras call starts
+            ' with closeinterfaces.
+            If capfilter2 IsNot Nothing Then
+                Marshal.ReleaseComObject(capfilter2)
+            End If
             MessageBox.Show("An unrecoverable error has occurred." & _
                             "With error : " & ex.ToString())
         End Try
@@ -238,7 +246,7 @@ Partial Public Class frmAVC_Main
                 End If
                 If e.Y >= pbCam1.Height - 10 Then
                     pbCam1.Cursor = Cursors.Cross
-                Else
+                ElseIf e.X < pbCam1.Width - 10 Then
                     pbCam1.Cursor = Cursors.SizeAll
                 End If
             End If
@@ -305,7 +313,7 @@ Partial Public Class frmAVC_Main
                 End If
                 If e.Y >= pbCam2.Height - 10 Then
                     pbCam2.Cursor = Cursors.Cross
-                Else
+                ElseIf e.X < pbCam2.Width - 10 Then
                     pbCam2.Cursor = Cursors.SizeAll
                 End If
             End If
