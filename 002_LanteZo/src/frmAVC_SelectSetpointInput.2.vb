@@ -65,8 +65,9 @@ Partial Public Class frmAVC_SelectSetpointInput
                 MsgBox("The Insight Program Must Be Restarted", MsgBoxStyle.Critical)
                 frmCommunications.Close()
             End If
-            ' Other failures, such as non-numeric box text, are silent unless DebugModeFlag is
-            ' set.
+            ' Any failure, such as non-numeric box text, clears the sensitivity so no stale value
+            ' is shown. Details are displayed only when DebugModeFlag is set.
+            lblSensitivity.Text = ""
             If DebugModeFlag = True Then
                 MsgBox(ex.Message)
                 MsgBox(ex.StackTrace)
