@@ -156,6 +156,9 @@ Public Class frmAVC_System
         'enable chkUsePlainText option depending on frmCommunications state
         If frmCommunications.chkRemoveFileEncryption.Checked = True Then
             Me.chkUsePlainText.Visible = True
+        Else
+            Me.chkUsePlainText.Visible = False
+            Me.chkUsePlainText.Checked = False
         End If
 
         ' flDirty is called only while autopolling. Otherwise flashDirty keeps its last value.
@@ -272,6 +275,7 @@ Public Class frmAVC_System
                 openMessageForm("Please Restart Insight To Load Configuration from Computer Disk File ", PublicMessageOptions.INFORMATION, "")
                 ForceCloseFromMainUI = True
                 frmCommunications.Close()
+                Exit Sub
             End If
             ' TotalWaitSeconds is raised to 120 for the update. The prior value is put back on
             ' every exit, including the Catch path and the end of the method.
@@ -349,6 +353,7 @@ Public Class frmAVC_System
                     ' touched.
                     If SaveFileDialog1.FileName = "" Then
                         TotalWaitSeconds = TotalWaitSecondsPrior
+                        RestoreUpdateConfiguration()
                         pnlUtilitiesFunctions.Enabled = True
                         Exit Sub
                     End If
@@ -386,7 +391,7 @@ Public Class frmAVC_System
                             openMessageForm("A Valid Firmware Update File MUST BE PLACED on the Desktop", PublicMessageOptions.EXCLAMATION, "")
                             ValidFile = True
                         End If
-
+                        RestoreUpdateConfiguration()
                     End If
             End Select
             TotalWaitSeconds = TotalWaitSecondsPrior
@@ -402,6 +407,19 @@ Public Class frmAVC_System
         End Try
         TotalWaitSeconds = TotalWaitSecondsPrior
         pnlUtilitiesFunctions.Enabled = True
+    End Sub
+    Private Sub RestoreUpdateConfiguration()
+        If PwUpdateController = True And DeviceAvailable = True Then
+            OpenFileDialog1.FileName = Application.StartupPath & "\Custom Configuration Files\Step1-UpdateControllerConfigurationFile.avc"
+            UpdateControllerFilename = OpenFileDialog1.FileName
+            GARVIDEX_Read_Config_From_Disk()
+        End If
+    End Sub
+    Private Sub EndProbeProcess(ByVal ProcessId As Integer)
+        Try
+            System.Diagnostics.Process.GetProcessById(ProcessId).Kill()
+        Catch ex As Exception
+        End Try
     End Sub
     ''' <summary>
     ''' Sends the bootloader request, runs the external flashing tool on the serial port, then
@@ -435,7 +453,7 @@ Public Class frmAVC_System
             ' Each candidate location is launched once, and a thrown exception marks it absent.
             ' The first one that started is used below, in this order: Program Files FM, fmpsnet,
             ' x86 FM, x86 fmpsnet, then FM and fmpsnet from the PATH.
-            Shell("c:\Program Files\Flash Magic\FM", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("c:\Program Files\Flash Magic\FM", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             FMRESPONS = False
             If DebugModeFlag = True Then MsgBox("c:\Program Files\Flash Magic\fm.exe not found")
@@ -443,7 +461,7 @@ Public Class frmAVC_System
         End Try
         Dim FMPSNETRESPONS As Boolean = True
         Try
-            Shell("c:\Program Files\Flash Magic\fmpsnet", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("c:\Program Files\Flash Magic\fmpsnet", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             FMPSNETRESPONS = False
             If DebugModeFlag = True Then MsgBox("c:\Program Files\Flash Magic\fmpsnet.exe not found")
@@ -452,7 +470,7 @@ Public Class frmAVC_System
 
         Dim FMRESPONS86 As Boolean = True
         Try
-            Shell("c:\Program Files (x86)\Flash Magic\FM", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("c:\Program Files (x86)\Flash Magic\FM", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             FMRESPONS86 = False
             If DebugModeFlag = True Then MsgBox("c:\Program Files (x86)\Flash Magic\fm.exe not found")
@@ -460,7 +478,7 @@ Public Class frmAVC_System
         End Try
         Dim FMPSNETRESPONS86 As Boolean = True
         Try
-            Shell("c:\Program Files (x86)\Flash Magic\fmpsnet", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("c:\Program Files (x86)\Flash Magic\fmpsnet", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             FMPSNETRESPONS86 = False
             If DebugModeFlag = True Then MsgBox("c:\Program Files (x86)\Flash Magic\fmpsnet.exe not found")
@@ -469,7 +487,7 @@ Public Class frmAVC_System
 
         Dim FMNOPATHRESPONS As Boolean = True
         Try
-            Shell("FM", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("FM", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             FMNOPATHRESPONS = False
             If DebugModeFlag = True Then MsgBox("FM.EXE not found")
@@ -477,7 +495,7 @@ Public Class frmAVC_System
         End Try
         Dim FMPSNETNOPATHRESPONS As Boolean = True
         Try
-            Shell("fmpsnet", AppWinStyle.MinimizedFocus, False)
+            EndProbeProcess(Shell("fmpsnet", AppWinStyle.MinimizedFocus, False))
         Catch ex As Exception
             FMPSNETNOPATHRESPONS = False
             If DebugModeFlag = True Then MsgBox("FMPSNET not found")
@@ -509,6 +527,10 @@ Public Class frmAVC_System
                                           "Additional Application Software Is Required To Complete This Task." & vbCrLf & vbCrLf & vbCrLf & _
                                           "Please Contact Valdarel Techinical Support At 555-0100" & vbCrLf & vbCrLf & vbCrLf
                                 openMessageForm(UserMsg, Nothing, "")
+                                FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
+                                Cursor = Cursors.Arrow
+                                lblUploadingSystemFirmware.Visible = False
+                                lblUploadingSystemFirmware1.Visible = False
                                 pnlUtilitiesFunctions.Enabled = True
                                 Exit Sub
                             End If
@@ -560,6 +582,11 @@ Public Class frmAVC_System
             Shell(COMMANDLINE, AppWinStyle.Hide, True)
         Catch ex As Exception
             MsgBox(ex.Message & " - " + COMMANDLINE + " Can not execute")
+            frmCommunications.SerialPort1.Open()
+            FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
+            Cursor = Cursors.Arrow
+            lblUploadingSystemFirmware.Visible = False
+            lblUploadingSystemFirmware1.Visible = False
             pnlUtilitiesFunctions.Enabled = True
             Exit Sub
         End Try
