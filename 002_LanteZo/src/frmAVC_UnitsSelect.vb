@@ -141,12 +141,14 @@ Public Class frmAVC_UnitsSelect
     End Sub
     ''' <summary>
     ''' Activated fires every time the dialog regains focus, so the controls are reloaded from the
-    ''' globals each time. The BACnet combos are reread from AVC5_BacNetVolUnits and
-    ''' AVC5_BacNetVelUnits, which their commit handlers never set, so an unsent BACnet choice
-    ''' reverts. The other combos keep their choice because their handlers write the globals first.
+    ''' globals unless a change is still pending. The BACnet combos are reread from AVC5_BacNetVolUnits and
+    ''' AVC5_BacNetVelUnits, which their commit handlers never set, so the reload is skipped while an
+    ''' unsent choice is shown. The other combos keep their choice because their handlers write the globals first.
     ''' </summary>
     Private Sub frmUnitsSelect_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        RefreshScreenData()
+        If Not cmdUpdateScreen.Visible Then
+            RefreshScreenData()
+        End If
     End Sub
     Private Sub frmUnitsSelect_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
