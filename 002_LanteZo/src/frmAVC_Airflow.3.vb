@@ -58,7 +58,7 @@ Partial Public Class frmAVC_Airflow
     End Sub
 
     Private Sub UpdateController_Click(sender As Object, e As EventArgs) Handles UpdateController.Click
-        UpdateControllerAirflow()
+        cmdUpdateControllerView_Click(sender, e)
     End Sub
 
     Private Sub RefreshScreen_Click(sender As Object, e As EventArgs) Handles RefreshScreen.Click

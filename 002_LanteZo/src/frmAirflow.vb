@@ -490,7 +490,7 @@ Public Class frmAirflow
     End Sub
 
     Private Sub UpdateController_Click(sender As Object, e As EventArgs) Handles UpdateController.Click
-        UpdateControllerAirflow()
+        cmdUpdateControllerView_Click(sender, e)
     End Sub
 
     Private Sub RefreshScreen_Click(sender As Object, e As EventArgs) Handles RefreshScreen.Click
