@@ -17,11 +17,13 @@ Public Class frmAirflowAdjustments
 
     Private Sub frmAirflowAdjustments_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If btnSend.Visible = True Then
+            Dim PendingAdjust As String = txtVelociytEqualPercentAdjust.Text
             Dim Response = openMessageForm("Update Transmitter?", PublicMessageOptions.YESNOCANCEL, "")
             ' A response of 2 keeps the form open; 3 sends the offset before closing.
             If Response = 2 Then
                 e.Cancel = True
             ElseIf Response = 3 Then
+                txtVelociytEqualPercentAdjust.Text = PendingAdjust
                 SendToTransmitter()
                 If My.Settings.CloseWindowAfterUpdate Then Me.Close()
             End If
@@ -205,11 +207,11 @@ Public Class frmAirflowAdjustments
             txtVelociytEqualPercentAdjust.Text = Val(lblCalculatedBalancerError.Text).ToString
             ShowUpdate(txtVelociytEqualPercentAdjust)
         ElseIf MeasuredVelocity < DisplayedAirflow Then
-            ' This side divides by the measured value: displayed 1000, measured 800, no offset
-            ' gives -25.00.
-            CalcError = ((DisplayedAirflow - MeasuredVelocity) / MeasuredVelocity)
+            ' This side divides by the offset-free reading: displayed 1000, measured 800, no offset
+            ' gives -20.00.
+            CalcError = ((DisplayedAirflow - MeasuredVelocity) / DisplayedAirflow)
             CalcErrorPercent = CalcError * 100 * -1 'negative offset
-            lblBalError.Text = Format(((Val(txtDisplayedAirflow.Text) - MeasuredVelocity) / MeasuredVelocity * 100) * -1, "##.00")
+            lblBalError.Text = Format(((Val(txtDisplayedAirflow.Text) - MeasuredVelocity) / Val(txtDisplayedAirflow.Text) * 100) * -1, "##.00")
             If CalcErrorPercent > 100 Then CalcErrorPercent = 100
             If CalcErrorPercent < -100 Then CalcErrorPercent = -100
             lblCalculatedBalancerError.Text = Format(CalcErrorPercent, "##.00").ToString

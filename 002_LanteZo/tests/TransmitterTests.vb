@@ -288,8 +288,8 @@ Public Class TransmitterTests
                 main.AirflowAdjustToolStripMenuItem.PerformClick()
                 Assert.Equal("5.00", before)
                 Assert.Equal("10", proposed)
-                Assert.Equal("-18.75", lower)
-                Assert.Equal("-18.75", after)
+                Assert.Equal("-15.79", lower)
+                Assert.Equal("-15.79", after)
 
                 Dim shown = "", reread = ""
                 OnDialog(Of frmFilters)(
