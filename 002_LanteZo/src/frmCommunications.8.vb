@@ -545,7 +545,7 @@ Partial Public Class frmCommunications
         NumberOfDiscoveredDevices += 1
         Invoke(New CrossThreadInvoke(AddressOf UpdateNumberOfDiscoveredDevices))
         Invoke(New CrossThreadInvoke(AddressOf UpdateComboBox))
-        cmboComBT.Enabled = True
+        Invoke(New CrossThreadInvoke(Sub() cmboComBT.Enabled = True))
     End Sub
 
     Private Delegate Sub CrossThreadInvoke()
