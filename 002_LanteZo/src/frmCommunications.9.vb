@@ -64,9 +64,14 @@ Partial Public Class frmCommunications
             If (connectedDevice Is Nothing) Then
                 pbAVCConnect.Style = ProgressBarStyle.Marquee
                 pbAVCConnect.Enabled = True
-                ' .Result blocks the UI thread until the connect task finishes. The status flag
-                ' and progress bar are only set after that.
-                connectedDevice = lbBTDevices.SelectedItem.ConnectAsync().Result
+                ' The connect task is awaited. The status flag and progress bar are only set
+                ' after it finishes.
+                If lbBTDevices.SelectedItem Is Nothing Then
+                    pbAVCConnect.Style = ProgressBarStyle.Blocks
+                    pbAVCConnect.Enabled = False
+                    Exit Sub
+                End If
+                connectedDevice = Await lbBTDevices.SelectedItem.ConnectAsync()
                 BleUserStatus = True
                 pbAVCConnect.Style = ProgressBarStyle.Blocks
                 pbAVCConnect.Enabled = False
@@ -328,7 +333,7 @@ Partial Public Class frmCommunications
                         Dim description = Port("Name").ToString()
                         Dim portName As String =
                           Port("Name").ToString().Substring(Port("Name").ToString().IndexOf("(COM") + 4).TrimEnd(")"c)
-                        serialPorts.Add(portName, description)
+                        If Not serialPorts.ContainsKey(portName) Then serialPorts.Add(portName, description)
                     End If
                 Next
             Catch ex As Exception
@@ -444,7 +449,10 @@ Partial Public Class frmCommunications
         wlanSearchProcess.StartInfo.RedirectStandardOutput = True
         wlanSearchProcess.StartInfo.UseShellExecute = False
         wlanSearchProcess.Start()
-        Return wlanSearchProcess.StandardOutput.ReadToEnd()
+        Dim out = wlanSearchProcess.StandardOutput.ReadToEnd()
+        wlanSearchProcess.WaitForExit()
+        wlanSearchProcess.Dispose()
+        Return out
 
     End Function
 
@@ -461,6 +469,8 @@ Partial Public Class frmCommunications
         wlanConnectProcess.Start()
 
         Dim out = wlanConnectProcess.StandardOutput.ReadToEnd()
+        wlanConnectProcess.WaitForExit()
+        wlanConnectProcess.Dispose()
         out.Trim().Replace(vbCrLf, "")
 
         ' Success is judged only by the word "successfully" in the netsh output.
@@ -526,6 +536,7 @@ Partial Public Class frmCommunications
 
         End If
         wlanDisconnectProcess.WaitForExit()
+        wlanDisconnectProcess.Dispose()
 
     End Sub
 
