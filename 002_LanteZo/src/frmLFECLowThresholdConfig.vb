@@ -51,8 +51,8 @@ Public Class frmLFECLowThresholdConfig
     End Sub
 
     ''' <summary>
-    ''' This runs on Load, on every Activated, and from Cancel or the menu. Any unsent edit is
-    ''' therefore overwritten when the form regains focus.
+    ''' This runs on Load, on Activated while no edit is pending, and from Cancel or the menu.
+    ''' Unsent edits are kept when the form regains focus.
     ''' </summary>
     Friend Sub RefreshScreenData()
         Try
@@ -123,7 +123,9 @@ Public Class frmLFECLowThresholdConfig
 
 
     Private Sub frmLFECLowThresholdConfig_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        RefreshScreenData()
+        If Not cmdUpdateControllerView.Visible Then
+            RefreshScreenData()
+        End If
     End Sub
 
 
