@@ -73,8 +73,12 @@ Partial Public Class frmMain
 
                     ElseIf MessageResponse = Windows.Forms.DialogResult.Cancel Then
                         ' Only this answer keeps the form open. The timers and polling stopped
-                        ' above stay off, and the Bluetooth disconnect below still runs.
+                        ' above start again, and the Bluetooth disconnect below is skipped.
                         e.Cancel = True
+                        PollForData = True
+                        tmrPollForActiveData.Enabled = True
+                        tmrUpdateDisplayData.Enabled = True
+                        tmrCommFlash.Enabled = True
                     Else
 
 
@@ -107,8 +111,8 @@ Partial Public Class frmMain
 
                 End If
 
-                ' Runs after every answer except a forced close, including Cancel.
-                If frmCommunications.BleUserStatus = True Then
+                ' Runs after every answer except a forced close or Cancel.
+                If frmCommunications.BleUserStatus = True AndAlso e.Cancel = False Then
                     frmCommunications.btnBluetoothDisconnect_Click(Nothing, Nothing)
                 End If
 
