@@ -243,12 +243,12 @@ Partial Public Class frmMain
 
             'update gauge 2
 
-            If AccuNetTotalFlowCfm > gaugeOutputAccuNetAirflow.Range.Maximum Then
+            If Val(ConvertCfmToUiUnits(AccuNetTotalFlowCfm)) > gaugeOutputAccuNetAirflow.Range.Maximum Then
                 gaugeOutputAccuNetAirflow.Value = gaugeOutputAccuNetAirflow.Range.Maximum
-            ElseIf AccuNetTotalFlowCfm < gaugeOutputAccuNetAirflow.Range.Minimum Then
+            ElseIf Val(ConvertCfmToUiUnits(AccuNetTotalFlowCfm)) < gaugeOutputAccuNetAirflow.Range.Minimum Then
                 gaugeOutputAccuNetAirflow.Value = gaugeOutputAccuNetAirflow.Range.Minimum
             Else
-                gaugeOutputAccuNetAirflow.Value = AccuNetTotalFlowCfm
+                gaugeOutputAccuNetAirflow.Value = Val(ConvertCfmToUiUnits(AccuNetTotalFlowCfm))
             End If
             #End Region
 
