@@ -25,11 +25,14 @@ Partial Public Class frmMain
             tmrCommFlash.Enabled = False
             WaitTicker(10)
             My.Forms.frmOverrideAnalogOutput.ShowDialog()
-            ' If the dialog throws, these lines are skipped and the timers stay stopped.
+            ' If the dialog throws, these lines are skipped and the Catch block restarts the timers.
             tmrPollForActiveData.Enabled = True
             tmrUpdateDisplayData.Enabled = True
             tmrCommFlash.Enabled = True
         Catch ex As Exception
+            tmrPollForActiveData.Enabled = True
+            tmrUpdateDisplayData.Enabled = True
+            tmrCommFlash.Enabled = True
             If DebugModeFlag Then
                 MsgBox(ex.ToString(), MsgBoxStyle.Exclamation, "ERROR")
                 MessageResponse = MsgBox("Force EXIT?", MsgBoxStyle.YesNo, "OOPS! Something went wrong")
