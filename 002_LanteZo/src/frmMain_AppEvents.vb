@@ -287,6 +287,10 @@ Partial Public Class frmMain
             tmrUpdateDisplayData.Enabled = True
             tmrCommFlash.Enabled = True
         Catch ex As Exception
+            Me.Enabled = True
+            tmrPollForActiveData.Enabled = True
+            tmrUpdateDisplayData.Enabled = True
+            tmrCommFlash.Enabled = True
             If DebugModeFlag = True Then
                 MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "ERROR")
                 MessageResponse = MsgBox("Force EXIT?", MsgBoxStyle.YesNo, "OOPS! Something went wrong")
