@@ -98,8 +98,12 @@ Public Class frmOverrideAnalogOutput
 
         Dim numericOutputType As String
 
-        ' SelectedIndex is -1 when nothing is selected, which would be stored as "-1".
-        numericOutputType = Val(cmboNormalOverride.SelectedIndex)
+        ' SelectedIndex is -1 when nothing is selected; the device's current mode is kept then.
+        If cmboNormalOverride.SelectedIndex = -1 Then
+            numericOutputType = AoCfg1Mode
+        Else
+            numericOutputType = Val(cmboNormalOverride.SelectedIndex)
+        End If
 
         AoCfg1Mode = numericOutputType
         AoCfg1UserSetting = txtAnalogOutputManualPercent.Text
@@ -113,9 +117,9 @@ Public Class frmOverrideAnalogOutput
         WaitTicker(10)
 
         v1 = "1"
-        ' The full scale is sent from the label's "##0" text, so decimals are rounded before
-        ' writing; for example, 12.6 is sent as "13".
-        v2 = lblOutputFullScale.Text
+        ' The full scale is sent as the device reported it, not from the label's rounded
+        ' "##0" text.
+        v2 = aoScale1FullScaleOutput
         v3 = aoScale1Cal1x
         v4 = aoScale1Cal1y
         v5 = aoScale1Cal2x
