@@ -1,9 +1,11 @@
 Public Class frmSetValveOutputGaugeFullScale
 
     Private Sub frmSetValveOutputGaugeFullScale_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
-        ' Runs on every activation, resetting the box to the gauge maximum; "##0" rounds, so
-        ' 1499.6 shows as 1500.
-        txtGaugeFullScale.Text = Format(Val(frmMain.gaugeOutputValveAirflow.Range.Maximum), "##0")
+        ' Runs on every activation, resetting the box to the gauge maximum unless an edit is
+        ' pending; "##0" rounds, so 1499.6 shows as 1500.
+        If btnSend.Visible = False Then
+            txtGaugeFullScale.Text = Format(Val(frmMain.gaugeOutputValveAirflow.Range.Maximum), "##0")
+        End If
     End Sub
 
     Private Sub frmSetValveOutputGaugeFullScale_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
