@@ -10,6 +10,7 @@ Partial Public Class frmTotalizerConfiguration
     ''' only the file name on the form changes.
     ''' </summary>
     Sub LoadExsitingAccuNetNetworkConfigurationFile()
+        Dim AccuNetFileOpened As Boolean = False
         Try
             'read in accunet network configuration file 
             TotalNumberOfAccunetDevices = 0
@@ -27,6 +28,7 @@ Partial Public Class frmTotalizerConfiguration
                 ' LockReadWrite stops any other open of the file, from this or another process,
                 ' from reading or writing it while it is open here.
                 FileOpen(1, AccuNetNetworkFileName, OpenMode.Input, OpenAccess.Read, OpenShare.LockReadWrite)
+                AccuNetFileOpened = True
             Else
                 ValidFileName = False
                 Exit Sub
@@ -104,8 +106,12 @@ Partial Public Class frmTotalizerConfiguration
                     pnlTotalizerId20.Visible = True
             End Select
 
-            ' If the file holds only the totalizer line, LineInput reads past the end here and
-            ' throws into the Catch.
+            ' If the file holds only the totalizer line, it is closed here and the device lines
+            ' are skipped, so the count below stays at 0.
+            If EOF(1) Then
+                FileClose(1)
+                GoTo PromptForDeviceCount
+            End If
             AccuNetNetworkDeviceInfo = LineInput(1)
             ' InStr returns 0 when there is no comma, and Nothing compares equal to 0 for a
             ' number, so this rejects any line without a comma, including an empty one. For
@@ -805,13 +811,13 @@ Partial Public Class frmTotalizerConfiguration
                                                                                         checkESN()
                                                                                     Else
                                                                                         AccuNetNetworkDeviceInfo = LineInput(1)
-                                                                                        ' Unlike slots 1 to 19, a bad twentieth line does
-                                                                                        ' not return. The file is closed, and the layout
-                                                                                        ' block below still runs with 19 counted devices.
-                                                                                        ' checkESN is not called on this path.
+                                                                                        ' As for slots 1 to 19, a bad twentieth line closes
+                                                                                        ' the file and returns, so neither the layout
+                                                                                        ' block below nor checkESN runs.
                                                                                         If (InStr(AccuNetNetworkDeviceInfo, ",") = Nothing) Then
                                                                                             Call openMessageForm("Error", PublicMessageOptions.CRITICAL, "")
                                                                                             FileClose(1)
+                                                                                            Exit Sub
                                                                                         Else
 
                                                                                             Me.columns = Me.AccuNetNetworkDeviceInfo.Split(",") 't1, t2, t3, t4, t5'
@@ -849,6 +855,10 @@ Partial Public Class frmTotalizerConfiguration
 
 
                                                                                                 checkESN()
+                                                                                            Else
+                                                                                                FileClose(1)
+                                                                                                AccuNetESNList.AddRange(New String() {txtAccunetDevice1Esn.Text, txtAccunetDevice2Esn.Text, txtAccunetDevice3Esn.Text, txtAccunetDevice4Esn.Text, txtAccunetDevice5Esn.Text, txtAccunetDevice6Esn.Text, txtAccunetDevice7Esn.Text, txtAccunetDevice8Esn.Text, txtAccunetDevice9Esn.Text, txtAccunetDevice10Esn.Text, txtAccunetDevice11Esn.Text, txtAccunetDevice12Esn.Text, txtAccunetDevice13Esn.Text, txtAccunetDevice14Esn.Text, txtAccunetDevice15Esn.Text, txtAccunetDevice16Esn.Text, txtAccunetDevice17Esn.Text, txtAccunetDevice18Esn.Text, txtAccunetDevice19Esn.Text, txtAccunetDevice20Esn.Text})
+                                                                                                checkESN()
 
                                                                                             End If
                                                                                         End If
@@ -878,6 +888,7 @@ Partial Public Class frmTotalizerConfiguration
             ' number from the typed text and gives 0 for empty or non-numeric input, which
             ' includes a cancelled box. CInt then rounds, so "7.5" gives 8. Any result outside 1
             ' to 20 skips the whole layout block below.
+PromptForDeviceCount:
             If (TotalNumberOfAccunetDevices = 0) Then
                 TotalNumberOfAccunetDevices = CInt(Val(InputBox(Prompt:="ENTER The Total Number Of AccuNet Devices for this network.",
                                                        Title:="Configure A New AccuNet Network")))
@@ -988,6 +999,7 @@ Partial Public Class frmTotalizerConfiguration
             ' With DebugModeFlag set, the full exception text is shown and the user may end the
             ' program. With neither debug flag set, the exception is dropped with no message and
             ' the method stops where it failed.
+            If AccuNetFileOpened Then FileClose(1)
             If DebugModeFlag = True Then
                 MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "ERROR")
                 MessageResponse = MsgBox("Force EXIT?", MsgBoxStyle.YesNo, "OOPS! Something went wrong")
