@@ -2,10 +2,10 @@ Public Class frmUnitsSelect
 
     Private Sub cmdUpdateController_Click(sender As Object, e As EventArgs) Handles cmdUpdateController.Click
         SendToTransmitter()
+        RefreshScreenData()
         If My.Settings.CloseWindowAfterUpdate = True Then
             Me.Close()
         End If
-        RefreshScreenData()
     End Sub
     Public Sub SendToTransmitter()
         ' Nothing is written, and no message is shown, unless the port is open or offline mode is
@@ -55,11 +55,11 @@ Public Class frmUnitsSelect
     End Sub
 
     ''' <summary>
-    ''' Runs every time the window regains focus, so selections that were not sent are reset to the
-    ''' stored values when the user switches away and back.
+    ''' Runs every time the window regains focus and reloads the stored values, unless a selection
+    ''' is waiting to be sent.
     ''' </summary>
     Private Sub frmUnitsSelect_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        RefreshScreenData()
+        If cmdUpdateController.Visible = False Then RefreshScreenData()
     End Sub
 
     Private Sub frmUnitsSelect_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -68,6 +68,8 @@ Public Class frmUnitsSelect
         ' The visible Update button is the only marker of unsent BACnet or display-unit changes.
         ' Desktop-tool units are stored immediately and never trigger this prompt.
         If cmdUpdateController.Visible = True Then
+            Dim bacnetIndex As Integer = cmboBacNetUnits.SelectedIndex
+            Dim displayIndex As Integer = cmboAfcVolumeUnits.SelectedIndex
             Dim msgResult = openMessageForm("Update Transmitter?", PublicMessageOptions.YESNOCANCEL, "")
 
             ' A result of 2 keeps the window open and 3 sends before closing. Any other result
@@ -75,6 +77,8 @@ Public Class frmUnitsSelect
             If msgResult = 2 Then
                 e.Cancel = True
             ElseIf msgResult = 3 Then
+                cmboBacNetUnits.SelectedIndex = bacnetIndex
+                cmboAfcVolumeUnits.SelectedIndex = displayIndex
                 SendToTransmitter()
             End If
 
@@ -134,7 +138,7 @@ Public Class frmUnitsSelect
                 cmboUiDisplayPrecision.Items.Add("0.000")
                 cmboUiDisplayPrecision.Items.Add("0.0000")
                 UiDisplayPrecision = "0.00"
-                UiDisplayPrecisionIndex = 4
+                UiDisplayPrecisionIndex = 3
 
             Case 2 '"CMM"
                 cmboUiDisplayPrecision.Items.Clear()
@@ -148,7 +152,7 @@ Public Class frmUnitsSelect
                 cmboUiDisplayPrecision.Items.Add("0")
                 cmboUiDisplayPrecision.Items.Add("0.")
 
-                UiDisplayPrecision = "0.0"
+                UiDisplayPrecision = "0."
                 UiDisplayPrecisionIndex = 1
 
             Case 4 '"LPS"
