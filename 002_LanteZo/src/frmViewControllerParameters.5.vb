@@ -92,7 +92,7 @@ Partial Public Class frmViewControllerParameters
 		' This test must pick the same mode as the tab choice at the top, so the screen that gets
 		' filled is the one that is visible. It runs only after every read above, so the refresh
 		' comes after all the scaling, configuration, flow, units, filter and version requests.
-		If AVC5_avSet1_Mode >= 3 Then
+		If Val(AVC5_avSet1_Mode) >= 3 Then
 			Call RefreshFHScreen()
 		Else
 				Call RefreshSPScreen()

@@ -40,7 +40,7 @@ Partial Public Class frmViewControllerParameters
 
                 ' A mode of 3 or more prints the fume hood tab set, and any lower value prints the
                 ' setpoint tab set, so only one of the two tab controls is printed.
-                If AVC5_avSet1_Mode >= 3 Then ' full flow 
+                If Val(AVC5_avSet1_Mode) >= 3 Then ' full flow 
                     'print all tabs in the tab control not just the one tab in view
 
                     tcControllerFHParameters.SelectedTab = TabFHAdjustment
