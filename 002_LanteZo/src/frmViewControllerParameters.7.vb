@@ -257,7 +257,7 @@ Partial Public Class frmViewControllerParameters
             'Find out if Bacnet is enabled or disabled
             '1/6/2014
             'Display the bacnet status & bacnet resonsiveness
-            If BACnetBoardStatus = 1 Then
+            If BACnetBoardStatus = 1 Or (DeviceType = "AVC4000" Or DeviceType = "AVC2000") Then
                 lblCommishbacBaud.Text = BACnetSpeed
                 lblCommishBACnet.Text = "BACnet"
             Else
@@ -350,7 +350,7 @@ Partial Public Class frmViewControllerParameters
 
             lblMacAddress.Text = macAddress
             lblDataRate.Text = BACnetSpeed
-            lblAfVolUnits.Text = AVC5_BacNetVolUnits
+            lblAfVolUnits.Text = lblCfg_flUnits1.Text
             lblBacnetDefaultSetpoint.Text = AVC5_flSafeSet_bacNETDefaultStpt
             lblInstanceNumber.Text = BACnetDeviceId
             lblPrioLevel.Text = AVC5_flPid_BacPrioLvl
