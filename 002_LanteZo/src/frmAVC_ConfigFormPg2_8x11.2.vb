@@ -1,6 +1,8 @@
 Partial Public Class frmAVC_ConfigFormPg2_8x11
     Inherits System.Windows.Forms.Form
 
+    Private printPageSettings As System.Drawing.Printing.PageSettings
+
     Private Sub PrintToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintToolStripMenuItem.Click
 
         PrintCalibrationForm()
@@ -18,9 +20,11 @@ Partial Public Class frmAVC_ConfigFormPg2_8x11
             ' The printer picked in the dialog is used for printing; margins are then set on these
             ' settings.
             PrintForm1.PrinterSettings = PrintDialog1.PrinterSettings
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Top = 0
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Right = 0
-            PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Left = 0
+            If printPageSettings Is Nothing Then printPageSettings = PrintForm1.PrinterSettings.DefaultPageSettings
+            printPageSettings.PrinterSettings = PrintForm1.PrinterSettings
+            printPageSettings.Margins.Top = 0
+            printPageSettings.Margins.Right = 0
+            printPageSettings.Margins.Left = 0
             ' FullWindow prints the whole window, including its title bar and borders, not only
             ' the client area.
             PrintForm1.Print(Me, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
@@ -31,12 +35,16 @@ Partial Public Class frmAVC_ConfigFormPg2_8x11
     Private Sub PageSetupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PageSetupToolStripMenuItem.Click
 
         ' Preloads the dialog with the page settings that printing uses.
-        PageSetupDialog1.PageSettings = PrintForm1.PrinterSettings.DefaultPageSettings
+        PageSetupDialog1.PageSettings = If(printPageSettings, PrintForm1.PrinterSettings.DefaultPageSettings)
         DialogResult = PageSetupDialog1.ShowDialog()
         If DialogResult = DialogResult.OK Then
-            PrintForm1.PrinterSettings.DefaultPageSettings.PrinterSettings = PageSetupDialog1.PageSettings.PrinterSettings
+            printPageSettings = PageSetupDialog1.PageSettings
         End If
 
+    End Sub
+
+    Private Sub PrintForm1_QueryPageSettings(sender As Object, e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles PrintForm1.QueryPageSettings
+        If printPageSettings IsNot Nothing Then e.PageSettings = CType(printPageSettings.Clone(), System.Drawing.Printing.PageSettings)
     End Sub
 
     Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CloseToolStripMenuItem.Click

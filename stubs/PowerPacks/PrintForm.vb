@@ -25,6 +25,9 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Property PrintFileName As String
         Public Property PrintAction As PrintAction = PrintAction.PrintToPrinter
 
+        ''' <summary>Raised before each page, as PrintDocument's QueryPageSettings: a handler may set the page's settings.</summary>
+        Public Event QueryPageSettings As QueryPageSettingsEventHandler
+
         ''' <summary>The printer settings; setting Nothing (a form resource that is absent) keeps the defaults.</summary>
         Public Property PrinterSettings As PrinterSettings
             Get
@@ -53,6 +56,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                 document.PrinterSettings = settings
                 document.DefaultPageSettings.Margins = settings.DefaultPageSettings.Margins
                 AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs) DrawPage(image, e)
+                AddHandler document.QueryPageSettings, Sub(sender As Object, e As QueryPageSettingsEventArgs) RaiseEvent QueryPageSettings(Me, e)
                 Select Case PrintAction
                     Case PrintAction.PrintToPreview
                         Using preview As New PrintPreviewDialog()
