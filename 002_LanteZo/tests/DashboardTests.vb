@@ -252,6 +252,13 @@ Public Class DashboardTests
         Assert.Equal({0, 1}, band(0))
         Assert.Equal({0, 1}, band(1))
         Assert.Equal({ui(2500), ui(2500) + 1}, band(2))
+        Assert.Equal(Drawing.Color.Lime.ToArgb(), form.nimAirflow.PointerColor.ToArgb())
+
+        AVC5_devAlrmStatus = "1"
+        DeviceAvailable = True
+        tick()
+        DeviceAvailable = False
+        Assert.Equal("Alarm", form.lblDevAlarmStatus.Text)
 
         AVC5_avSet1_Mode = "3"
         form.GetType().GetField("ActiveCfmLowLimit", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, 400)
@@ -262,6 +269,14 @@ Public Class DashboardTests
         Assert.Equal(ui(1500), band(2)(0))
         Assert.False(form.nimAirflow.RangeFills(0).Visible)
         Assert.False(form.nimAirflow.RangeFills(2).Visible)
+
+        AVC5_diPollValueFiltered = "2"
+        AVC5_vavCfg0Setpoint = "100"
+        AVC5_vavCfg2Setpoint = "200"
+        AVC5_vavCfg2FvDevAlarmLowerLimit = "10"
+        AVC5_vavCfg2FvDevAlarmUpperLimit = "20"
+        tick()
+        Assert.Equal({CDbl(ConvertFpmToUiVelUnits(220)), CDbl(ConvertFpmToUiVelUnits(240))}, {form.GaugeAirVelocity.RangeFills(0).Range.Minimum, form.GaugeAirVelocity.RangeFills(0).Range.Maximum})
     End Sub
 
     ' L4 for a new user under Mono: the camera boxes leave the menus free, the main reading is drawn,

@@ -13,6 +13,8 @@ Public Class DialogTests
     <Fact>
     Public Sub ControllerDialogsReadWriteAndCheckValues()
         Using d As New Device("controller.avc6", PortName)
+            ' The actuator fault alarm is at 25 % and the actuator in manual override at 30 %.
+            d.SetValues("actLimit=0,100,25,30", "actOvr=1,30")
             Dim main = Connect(d)
             App.MySettings.Default.CloseWindowAfterUpdate = False
 
@@ -46,11 +48,44 @@ Public Class DialogTests
                 Sub(f)
                     Assert.Equal(1200, Val(f.txtFlowAlarmUpperThreshold.Text))
                     Assert.Equal("Relay Not Energized", f.cmboFlowAlarmPolarity.Text)
+                    Assert.Equal("25", f.txtActuatorFaultDev.Text)
                     Type(f.txtFlowAlarmUpperThreshold, "1300")
                     f.cmdUpdateController.PerformClick()
                     Assert.Contains(",1300,0,", CStr(App.MyProject.Forms.frmCommunications.PollData("cfmAlrm", "cfmAlrm=")))
+                    Assert.Equal("actLimit=0,100,25,30", Ask("actLimit"))
                     f.RefreshToolStripMenuItem.PerformClick()
                     Assert.Equal(1300, Val(f.txtFlowAlarmUpperThreshold.Text))
+                    ' An empty deviation percent goes out as no band, and polling is back after the write
+                    ' (the actuator fault goes back to the sample's 10 % for the PID write below).
+                    Type(f.txtActuatorFaultDev, "10")
+                    Type(f.txtDevAlarmPercentSetPoint, "")
+                    f.cmdUpdateController.PerformClick()
+                    Assert.False(DisableControllerDataRequests)
+                    Assert.True(AutopollEnable)
+                    Assert.Equal("devAlrm=10,10,0,0,0,1,0", Ask("devAlrm"))
+                End Sub)
+            ' In manual override a typed percent stays through Refresh until Cancel.
+            Dialog(Of frmAVC_Actuator)(Sub() main.cmdControlOutputOverride.PerformClick(),
+                Sub(f)
+                    Assert.Equal("30", f.txtActuatorOverridePercent.Text)
+                    Type(f.txtActuatorOverridePercent, "55")
+                    f.RefreshToolStripMenuItem.PerformClick()
+                    Assert.Equal("55", f.txtActuatorOverridePercent.Text)
+                    f.cmdUpdateScreen.PerformClick()
+                    Assert.Equal("30", f.txtActuatorOverridePercent.Text)
+                    Assert.Equal(Drawing.Color.White, f.txtActuatorOverridePercent.BackColor)
+                End Sub)
+            ' After a calibration step the window shows the valve position the device measures again.
+            Dialog(Of frmAVC_ActuatorPositionFeedbackAdjust)(Sub() main.ActuatorToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    ' Under Xvfb no window manager activates the window, and activation starts its position timer.
+                    GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+                    f.btnCalibrateOpenPosition.PerformClick()
+                    f.btnRaiseMaximumVoltageSetting.PerformClick()
+                    d.SetValues("aiPoll=4,1000,20.0")
+                    WaitFor(Function() f.lblValvePosition.Text = "20.0 %", 10000)
+                    f.tmrUpdateData.Stop()
+                    Assert.Equal("20.0 %", f.lblValvePosition.Text)
                 End Sub)
             main.ResetGaugesToolStripMenuItem.PerformClick()
             Dialog(Of frmAVC_AoConfig)(Sub() main.cmdAirflowOutputConfig.PerformClick(),
@@ -75,6 +110,13 @@ Public Class DialogTests
                     Type(f.txtAnalogOutput1FullScaleOutput, "1200")
                     f.cmdUpdateController.PerformClick()
                     Assert.Equal("filtc=0.25,0.25,0.25,0.25,0.25,0.25,0", Ask("filtc"))
+                End Sub)
+            ' A filter below the sliders' 5 % shows at that limit, and the filters after it show the device's values.
+            d.SetValues("filtc=0.02,0.40,0.25,0.25,0.25,0.25,0")
+            Dialog(Of frmAVC_DisplayAndIoFilters)(Sub() main.DisplayValueFiltersToolStripMenuItem.PerformClick(),
+                Sub(f)
+                    Assert.Equal("60%", f.lblfiltc_analog_out_cfm.Text)
+                    Assert.Equal("95%", f.lblfiltc_displayed_cfm.Text)
                 End Sub)
             Dialog(Of frmAVC_CfmAdjust)(Sub() main.VolumeMeasurementAdjustToolStripMenuItem1.PerformClick(),
                 Sub(f)
@@ -170,6 +212,10 @@ Public Class DialogTests
                     Assert.Equal("1", Ask("sashDef").Split(","c)(6))
                     Assert.StartsWith("vavCfg= 2,60,", Ask("vavCfg", "vavCfg=2"))
                 End Sub)
+            ' Sash calibration shows a stored count of more than five vertical sashes as "5+".
+            d.SetValues("sashDef=5.0,2.5,0.08,0.10,0,0,1,1.00,1,3900,200,0,0,7")
+            Dialog(Of frmAVC_CalibrateSash)(Sub() main.CalibrateSashInputToolStripMenuItem.PerformClick(),
+                Sub(f) Assert.Equal("5+", f.cmboNumberOfVertSashes.Text))
             ' Leaving fume-hood mode, No to the save and Cancel to the file choice close the dialog by itself.
             Dialog(Of frmAVC_SelectSetpointInput)(Sub() main.cmdAirflowSetpointSource.PerformClick(),
                 Sub(f)

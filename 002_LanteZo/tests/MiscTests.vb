@@ -21,6 +21,9 @@ Public Class MiscTests
                 Click(f.cb0)
                 Assert.Equal("45", f.txtDec.Text)
                 Assert.Equal("2D", f.txtHex.Text)
+                Press(f.cb1, Keys.Space)
+                Assert.Equal("47", f.txtDec.Text)
+                Assert.Equal("2F", f.txtHex.Text)
                 Type(f.txtDec, "abc")
                 Assert.Equal("0", f.txtHex.Text)
                 Assert.DoesNotContain(True, Bits(f))
@@ -39,6 +42,9 @@ Public Class MiscTests
                 Type(f.txtDec, "300")
                 Assert.Equal("12C", f.txtHex.Text)
                 Assert.Equal({False, False, True, True, False, True, False, False}, Bits(f))
+                Press(f.cb0, Keys.Space)
+                Assert.Equal("45", f.txtDec.Text)
+                Assert.Equal("2D", f.txtHex.Text)
                 f.chkZeroBase.Checked = True
                 Assert.Equal("0", f.cb0.Text)
                 f.cmdClear.PerformClick()
@@ -136,6 +142,13 @@ Public Class MiscTests
 
     Private Shared Sub Click(box As Control)
         GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+    End Sub
+
+    ''' <summary>Presses a key on a focused control: its own KeyDown and KeyUp handling follows.</summary>
+    Private Shared Sub Press(box As Control, key As Keys)
+        box.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(key)})
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(key)})
     End Sub
 
     Private Shared Function Bits(f As Form) As Boolean()

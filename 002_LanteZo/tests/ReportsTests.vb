@@ -95,6 +95,12 @@ Public Class ControllerReportTests
     Public Sub ControllerReportsShowTheValuesAndPrint()
         Using d As New Device("controller.avc6", PortName)
             Dim main As frmAVC_Main = Connect(d, "PrintAllPages")
+            ' The D-Tune values for page 2 are read with the communications form's AVC6000 commands.
+            Dim click = GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+            PollForData = False
+            click.Invoke(App.MyProject.Forms.frmCommunications.btnAVC5_KpCal, {EventArgs.Empty})
+            click.Invoke(App.MyProject.Forms.frmCommunications.btnAVC5_KiCal, {EventArgs.Empty})
+            PollForData = True
             Dim shown As New List(Of String)
             Dim watch As New Timer With {.Interval = 200}
             AddHandler watch.Tick,
@@ -104,6 +110,8 @@ Public Class ControllerReportTests
                         If Not f.Visible OrElse Not f.Modal Then Continue For
                         If TypeOf f Is frmViewControllerParameters OrElse TypeOf f Is frmAVC_ConfigFormPg2_8x11 Then
                             watch.Stop()
+                            ' Under Xvfb no window manager activates the window, and page 2 fills its labels on activation.
+                            GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
                             Modal.Pump()
                             shown.Add(f.GetType().Name & ":" & Report(f))
                             f.Close()
@@ -117,6 +125,8 @@ Public Class ControllerReportTests
             watch.Dispose()
             Assert.Equal(4, shown.Count)
             Assert.Contains(shown, Function(s) s.StartsWith("frmAVC_ConfigFormPg2_8x11:"))
+            ' The low proportional D-Tune value is the device's Kp (0.50), not its Ki (0.10).
+            Assert.Contains(shown, Function(s) s.Contains("lblDTuneLowKp=50.00"))
 
             Dialog(Of frmViewControllerParameters)(Sub() main.TestPrintToolStripMenuItem.PerformClick(),
                 Sub(f)
@@ -188,13 +198,22 @@ Public Class TotalizerTests
                     Modal.Pump()
                     Assert.Contains("Device Configured as Accunet Device ID 1", Questions)
                 End Sub)
-            count.Dispose()
             Dim rows = File.ReadAllLines(network)
             Assert.Equal(3, rows.Length)
             Assert.Equal("0", rows(0).Trim())
             Assert.Equal("False,1,480,1000123,FH-101", rows(1))
             Assert.StartsWith("True,2,0,", rows(2))
             Assert.Equal("AimAccunetId=1", CStr(App.MyProject.Forms.frmCommunications.PollData("AimAccunetId", "AimAccunetId=")))
+
+            ' An existing file with only the totalizer line, as left by a cancelled count prompt,
+            ' asks for the count again and is written back with the devices when closed.
+            File.WriteAllLines(network, {"0"})
+            Modal.Answers.Enqueue(network)
+            count.Start()
+            Dialog(Of frmTotalizerConfiguration)(Sub() main.ExistingNetworkConfigurationFileToolStripMenuItem.PerformClick(),
+                Sub(f) Assert.False(count.Enabled, "no count prompt"))
+            count.Dispose()
+            Assert.Equal(3, File.ReadAllLines(network).Length)
 
             Dialog(Of frmAccuNetInfo)(Sub() main.DeviceConfigurationListToolStripMenuItem.PerformClick(),
                 Sub(f)

@@ -174,9 +174,9 @@ Public Class TransmitterTests
         End Using
     End Sub
 
-    ' L6: the dashboard shows and follows the transmitter; SYSTEM > Exit, clicked while a poll tick runs, asks
-    ' about flash and ends on a usable communications form (no device read from that tick afterwards), from
-    ' which a new connection opens the dashboard again.
+    ' L6: the dashboard shows and follows the transmitter; SYSTEM > Exit asks about flash: Cancel keeps it open
+    ' and following, Yes (clicked while a poll tick runs) ends on a usable communications form (no device read
+    ' from that tick afterwards), from which a new connection opens the dashboard again.
     <Fact>
     Public Sub DashboardFollowsTheTransmitterAndClosingAsksAboutFlash()
         Using d As New Device("transmitter.garvidex6", Port)
@@ -186,6 +186,11 @@ Public Class TransmitterTests
                 Modal.WaitFor(Function() main.lblValveAirflow.Text = "845")
                 Assert.Equal("845", main.lblValveAirflow.Text)
                 Assert.Equal("4-20mA", main.lblAnalogOutputSignalType.Text)
+                d.SetValues("flDirty=1")
+                Modal.WaitFor(Function() main.lblUpdateFlash.Visible)
+                Modal.Answers.Enqueue(DialogResult.Cancel)
+                main.EXITToolStripMenuItem.PerformClick()
+                Assert.False(main.IsDisposed)
                 d.SetValues("flowStatus=1234.0,0", "flDirty=1")
                 Modal.WaitFor(Function() main.lblValveAirflow.Text = "1234" AndAlso main.lblUpdateFlash.Visible)
                 Assert.Equal("1234", main.lblValveAirflow.Text)
@@ -266,14 +271,14 @@ Public Class TransmitterTests
             End Try
         End Using
     End Sub
-    ' The balancer offset, the filters and the units dialogs show the transmitter's values, write the edited ones and read them back.
+    ' The balancer offset (sent, or kept when closing answers Yes), the filters and the units dialogs show the transmitter's values, write the edited ones and read them back.
     <Fact>
     Public Sub OffsetFiltersAndUnitsAreWrittenAndReadBack()
         Using d As New Device("transmitter.garvidex6", Port)
             Dim main = Connect(d)
             Try
                 d.SetValues("adjCfm=0.05,0.05")
-                Dim before = "", proposed = "", after = "", lower = ""
+                Dim before = "", proposed = "", after = "", lower = "", kept = ""
                 OnDialog(Of frmAirflowAdjustments)(
                     Sub(f)
                         before = f.lblCurrentActiveOffset.Text
@@ -284,12 +289,19 @@ Public Class TransmitterTests
                         lower = f.txtVelociytEqualPercentAdjust.Text
                         Click(f.btnSend)
                         after = f.lblCurrentActiveOffset.Text
+                        Type(f.txtVelociytEqualPercentAdjust, "12")
+                        QuestionAnswers.Enqueue("Yes")   ' to "Update Transmitter?" on closing
+                        AfterAnswer = Sub() MarkActive(f.Handle)   ' the window manager activates the dialog again once its question closes
                     End Sub)
+                main.AirflowAdjustToolStripMenuItem.PerformClick()
+                MarkActive(IntPtr.Zero)
+                OnDialog(Of frmAirflowAdjustments)(Sub(f) kept = f.lblCurrentActiveOffset.Text)
                 main.AirflowAdjustToolStripMenuItem.PerformClick()
                 Assert.Equal("5.00", before)
                 Assert.Equal("10", proposed)
                 Assert.Equal("-15.79", lower)
                 Assert.Equal("-15.79", after)
+                Assert.Equal("12.00", kept)
 
                 Dim shown = "", reread = ""
                 OnDialog(Of frmFilters)(
@@ -343,7 +355,8 @@ Public Class TransmitterTests
         End Using
     End Sub
 
-    ' The analog output full scale, signal type and source, the AccuNet gauge full scale and (in factory mode) the airflow settings are written and read back.
+    ' The analog output full scale, signal type and source (the device's full scale sent back unrounded), the AccuNet gauge full scale
+    ' and (in factory mode) the airflow settings are written and read back; a context-menu airflow update below the High CFM point is refused.
     <Fact>
     Public Sub AnalogOutputAccuNetAndAirflowAreWrittenAndReadBack()
         Using d As New Device("transmitter.garvidex6", Port)
@@ -372,17 +385,20 @@ Public Class TransmitterTests
                 Click(main.lblAnalogOutputSignalType)
                 Assert.Equal("1;4", signal)
 
-                Dim source = ""
+                Dim source = "", fullScale = ""
+                d.SetValues("aoScale=1,1799.6")
                 OnDialog(Of frmOverrideAnalogOutput)(
                     Sub(f)
                         source = f.cmboNormalOverride.SelectedIndex & "," & f.txtAnalogOutputManualPercent.Visible
                         Choose(f.cmboNormalOverride, 1)
                         Click(f.btnSend)
+                        fullScale = CStr(App.MyProject.Forms.frmCommunications.PollData("aoScale", "aoScale=1"))
                     End Sub)
                 Click(main.lblAnalogOutputSignalSource)
                 OnDialog(Of frmOverrideAnalogOutput)(Sub(f) source &= ";" & f.cmboNormalOverride.SelectedIndex & "," & f.txtAnalogOutputManualPercent.Visible & "," & f.lblOutputFullScale.Text)
                 Click(main.lblAnalogOutputSignalSource)
                 Assert.Equal("0,True;1,False,1800", source)
+                Assert.StartsWith("aoScale=1,1799.6,", fullScale)
 
                 Dim gauge = ""
                 Raise(main, "OnActivated", EventArgs.Empty)
@@ -406,11 +422,14 @@ Public Class TransmitterTests
                         Type(f.txtSensorPair1CfmAdjust, "7")
                         Type(f.txtCh1HighCfm, "1600")
                         Click(f.cmdUpdateControllerView)
+                        Type(f.txtCh1HighCfm, "2500")   ' above the full scale 2000: refused, so the reread still shows 1600
+                        f.UpdateController.PerformClick()
                     End Sub)
                 main.AirflowMeasurementToolStripMenuItem.PerformClick()
                 OnDialog(Of frmAirflow)(Sub(f) airflow &= ";" & f.txtSensorPair1CfmAdjust.Text & "," & f.txtCh1HighCfm.Text & "," & f.cmdUpdateControllerView.Visible)
                 main.AirflowMeasurementToolStripMenuItem.PerformClick()
                 Assert.Equal("True,100,1500;7,1600,False", airflow)
+                Assert.Contains("Full Scale must be greater than the High CFM Calibration Point", Questions)
 
             Finally
                 CloseMain(main)
