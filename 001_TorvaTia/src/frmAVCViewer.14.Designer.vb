@@ -1,4 +1,0 @@
-Partial Class frmAVCViewer
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmAVR6Viewer
-    Inherits System.Windows.Forms.Form
-
-End Class

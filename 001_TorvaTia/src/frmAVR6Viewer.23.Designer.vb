@@ -1,4 +1,0 @@
-Partial Public Class frmAVR6Viewer
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmGARVIDEXPrint
-    Inherits System.Windows.Forms.Form
-
-End Class

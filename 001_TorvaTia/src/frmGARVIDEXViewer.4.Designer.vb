@@ -1,4 +1,0 @@
-Partial Class frmGARVIDEXViewer
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmTotalizerConfiguration
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmViewAll
-    Inherits System.Windows.Forms.Form
-
-End Class

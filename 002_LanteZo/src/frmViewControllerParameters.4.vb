@@ -1,4 +1,0 @@
-Partial Public Class frmViewControllerParameters
-    Inherits System.Windows.Forms.Form
-
-End Class
