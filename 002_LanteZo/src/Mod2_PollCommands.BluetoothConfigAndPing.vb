@@ -102,7 +102,7 @@ Partial Module Mod2_PollCommands
         ' value.
         Console.WriteLine("BT Connection Indicator watch value: " + frmAVC_Main.BTConnectionIndicator.Elapsed.ToString)
     End Sub
-    Friend Function BScallIamMakingUp(command As String, Optional params As Array = Nothing) As Array
+    Friend Function PollWithParameters(command As String, Optional params As Array = Nothing) As Array
         'This is a botched together function that does shot that it knows nothing about, and can not explain
         'I have a feeling that the building AVC files function in the firmware opens a file of variables that are equal to these
         'They start off empty, then if provided with something; they will say something is what we're hoping the file looks like'

@@ -9,7 +9,7 @@ Partial Module Mod4_WriteAVC5000Commands
             Dim thisProcess As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess()
             Dim Dummy1 As Boolean
             Dim JustTheData As Object
-            Dim DelimADog As Char
+            Dim Delimiter As Char
             Dim DataArray() As String
 
             ' The priority is not lowered again here, so the process stays at High priority after
@@ -35,10 +35,10 @@ Partial Module Mod4_WriteAVC5000Commands
             ' handles it. Only the text between the first and second "=" is kept.
             JustTheData = JustTheData.split("=")
             JustTheData = Trim(JustTheData(1))
-            DelimADog = ","
+            Delimiter = ","
             ' Index 0 of the reply is not stored. Fields are assigned one by one, so a reply with
             ' fewer than five fields updates the earlier ones and then fails.
-            DataArray = JustTheData.Split(DelimADog)
+            DataArray = JustTheData.Split(Delimiter)
 
             AVC5_diCfg1ActiveInactiveDelay = DataArray(1)
             AVC5_diCfg1InactiveActiveDelay = DataArray(2)
@@ -73,7 +73,7 @@ Partial Module Mod4_WriteAVC5000Commands
             Dim thisProcess As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess()
             Dim Dummy1 As Boolean
             Dim JustTheData As Object
-            Dim DelimADog As Char
+            Dim Delimiter As Char
             Dim DataArray() As String
 
             thisProcess.PriorityClass = ProcessPriorityClass.High 'change the priority of the process so cannot be interrupted 
@@ -90,8 +90,8 @@ Partial Module Mod4_WriteAVC5000Commands
             frmCommunications.ToolTip1.SetToolTip(frmCommunications.btnAVC5_bleConfig1, JustTheData)
             JustTheData = JustTheData.split("=")
             JustTheData = Trim(JustTheData(1))
-            DelimADog = ","
-            DataArray = JustTheData.Split(DelimADog)
+            Delimiter = ","
+            DataArray = JustTheData.Split(Delimiter)
 
             ' Unlike diCfg, index 0 is stored here. A reply needs at least five fields, or the
             ' earlier assignments stay and the rest are skipped.
@@ -126,9 +126,9 @@ Partial Module Mod4_WriteAVC5000Commands
             Dim thisProcess As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess()
             Dim Dummy1 As Boolean
             Dim JustTheData As Object
-            Dim DelimADog As Char
+            Dim Delimiter As Char
             Dim DataArray() As String
-            Dim thisScaleNumerb As String
+            Dim thisScaleNumber As String
 
 
             thisProcess.PriorityClass = ProcessPriorityClass.High 'change the priority of the process so cannot be interrupted 
@@ -145,13 +145,13 @@ Partial Module Mod4_WriteAVC5000Commands
             frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_aoScale, JustTheData)
             JustTheData = JustTheData.split("=")
             JustTheData = Trim(JustTheData(1))
-            DelimADog = ","
-            DataArray = JustTheData.Split(DelimADog)
+            Delimiter = ","
+            DataArray = JustTheData.Split(Delimiter)
 
             ' The scale number is taken from the reply, not from the request. A value other than
             ' "1" to "4" matches no Case, so nothing is stored and no error is raised.
-            thisScaleNumerb = DataArray(0)
-            Select Case thisScaleNumerb
+            thisScaleNumber = DataArray(0)
+            Select Case thisScaleNumber
                 ' Each case needs fields 0 to 17. A shorter reply writes fields up to the missing
                 ' index and then falls to the Catch, which leaves that scale partly updated.
                 Case "1"

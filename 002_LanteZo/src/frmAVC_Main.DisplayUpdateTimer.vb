@@ -41,7 +41,7 @@ Partial Public Class frmAVC_Main
             Me.Cursor = Cursors.Default
 
             ' Initialize variables.
-            Dim p241 As String
+            Dim macAddressHex As String
             Dim gaugeRange As NationalInstruments.UI.Range
             Dim gaugeFillStyle As NationalInstruments.UI.ScaleRangeFillStyle
 
@@ -113,17 +113,17 @@ Partial Public Class frmAVC_Main
             lblDebugModeActive.Visible = DebugModeFlag
 
             ' Set the address display shown at the bottom of the main display screen.
-            p241 = Hex(Val(macAddress))
+            macAddressHex = Hex(Val(macAddress))
             ' Hex of the numeric MAC, padded to two digits. "10" gives "A", then "0A"; "200" gives
             ' "C8". A non-numeric macAddress gives Val 0 and shows "00". Values of 256 and above
             ' produce three or more digits and are not padded.
-            If Len(p241) < 2 Then                   ' pad the hex display if necessary. 
-                p241 = "0" + p241
+            If Len(macAddressHex) < 2 Then                   ' pad the hex display if necessary. 
+                macAddressHex = "0" + macAddressHex
             End If
             ' The first label shows macAddress as stored and the second shows Val(macAddress), so
             ' "007" appears as 007 in one and 7 in the other.
-            tslAvcAddress.Text = "   |  MAC: ( DEC= " & macAddress & ", " & " HEX= " & p241 & " ) " & "   |  S/N: " & ElecSerialNumber & " | " & "AVC Tag: " & DevTagString & " | "
-            tslAvcAddress2.Text = "   MAC: ( DEC= " & Val(macAddress) & ",  HEX= " & p241 & " )    |  S/N: " & ElecSerialNumber & " | AVC Tag: " & DevTagString & " "
+            tslAvcAddress.Text = "   |  MAC: ( DEC= " & macAddress & ", " & " HEX= " & macAddressHex & " ) " & "   |  S/N: " & ElecSerialNumber & " | " & "AVC Tag: " & DevTagString & " | "
+            tslAvcAddress2.Text = "   MAC: ( DEC= " & Val(macAddress) & ",  HEX= " & macAddressHex & " )    |  S/N: " & ElecSerialNumber & " | AVC Tag: " & DevTagString & " "
 
             ' Display serial number if on the AVC2000
 

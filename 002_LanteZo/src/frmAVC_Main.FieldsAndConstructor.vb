@@ -57,8 +57,8 @@ Partial Public Class frmAVC_Main
     ''' Hex 8000 parses to 32768, the start of the Windows WM_APP range kept for an application's
     ''' own messages, so WM_GRAPHNOTIFY is 32769 and cannot clash with system messages.
     ''' </summary>
-    Private D As Integer = Convert.ToInt32("0X8000", 16)
-    Public WM_GRAPHNOTIFY As Integer = D + 1
+    Private WM_APP As Integer = Convert.ToInt32("0X8000", 16)
+    Public WM_GRAPHNOTIFY As Integer = WM_APP + 1
 
     Dim dragmode As Boolean = True
     Dim movemode As Boolean = False

@@ -500,13 +500,13 @@ Partial Public Class frmViewAll
         End If
     End Sub
 
-    Private Sub TextBox49_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAimTotalizerMode1.KeyDown
+    Private Sub txtAimTotalizerMode1_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAimTotalizerMode1.KeyDown
         If e.KeyCode <> Keys.Tab Then
             btnWriteAimTotalizer.Enabled = True
         End If
     End Sub
 
-    Private Sub TextBox52_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAimTotalizerMode2.KeyDown
+    Private Sub txtAimTotalizerMode2_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAimTotalizerMode2.KeyDown
         If e.KeyCode <> Keys.Tab Then
             btnWriteAimTotalizer.Enabled = True
         End If
