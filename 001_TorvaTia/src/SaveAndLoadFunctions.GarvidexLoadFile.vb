@@ -235,11 +235,11 @@ Partial Module SaveAndLoadFunctions
                         ' BACnet
                     ElseIf words(0).Contains("bacBaud") Then
                         .tbGARVIDEX3_BACnetSpeed.Text = words(1)
-                        User_BACnetSpeed = CStr(words(1))
+                        User_BACnetSpeed = words(1)
                         .tbGARVIDEX3_BACnetDeviceObjectName.Text = words(2)
-                        User_BACnetDeviceObjectName = CStr(words(2))
+                        User_BACnetDeviceObjectName = words(2)
                         .tbGARVIDEX3_BACnetDeviceObjectDescription.Text = words(3)
-                        User_BACnetDeviceObjectDescription = CStr(words(3))
+                        User_BACnetDeviceObjectDescription = words(3)
 
                         ' ABS Flash Count
                     ElseIf words(0).Contains("flshCnt") Then
@@ -475,11 +475,11 @@ Partial Module SaveAndLoadFunctions
                         ' BACnet
                     ElseIf words(0).Contains("bacBaud") Then
                         .tbGARVIDEX6_BACnetSpeed.Text = .tbGARVIDEX3_BACnetSpeed.Text
-                        Factory_BACnetSpeed = CStr(words(1))
+                        Factory_BACnetSpeed = words(1)
                         .tbGARVIDEX6_BACnetDeviceObjectName.Text = .tbGARVIDEX3_BACnetDeviceObjectName.Text
-                        Factory_BACnetDeviceObjectName = CStr(words(2))
+                        Factory_BACnetDeviceObjectName = words(2)
                         .tbGARVIDEX6_BACnetDeviceObjectDescription.Text = .tbGARVIDEX3_BACnetDeviceObjectDescription.Text
-                        Factory_BACnetDeviceObjectDescription = CStr(words(3))
+                        Factory_BACnetDeviceObjectDescription = words(3)
 
                         ' ABS Flash Count
                     ElseIf words(0).Contains("flshCnt") Then

@@ -150,8 +150,7 @@ Partial Public Class frmAVCCloner
     ''' converted to String at the call, so a field holding Nothing arrives as a Nothing string.
     ''' </summary>
     Private Sub updateOutputList(sender As Object, updateStr As String)
-        Dim senderChecked As Boolean = sender.Checked
-        If senderChecked Then
+        If sender.Checked Then
             ' Add does not check for an existing copy, so the same value can appear more than once
             ' if it is added twice.
             outputList.Add(updateStr)

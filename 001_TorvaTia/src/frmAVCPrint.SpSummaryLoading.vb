@@ -110,7 +110,7 @@ Partial Public Class frmAVCPrint
         lblSPBACnetPassword.Text = tbAVC6_CpuType.Text
 
         ' PID and Limits
-        lblSPSetpointOffset.Text = convertCfmToUiUnits((tbAVC6_cfmBiasSetValue.Text))
+        lblSPSetpointOffset.Text = convertCfmToUiUnits(tbAVC6_cfmBiasSetValue.Text)
         ' The deadband is stored as a fraction and printed as a whole percent. A stored 0.05
         ' prints as "5".
         lblSPDeadband.Text = Format(Val(tbAVC6_flPid_DeadBand.Text) * 100, "#0")

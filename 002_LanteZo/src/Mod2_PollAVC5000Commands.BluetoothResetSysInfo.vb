@@ -24,7 +24,7 @@ Partial Module Mod2_PollAVC5000Commands
         ' the Catch below.
         TempReading = TempReading.split("="c)
         TempReading = Trim(TempReading(1))
-        Dim SD As Char = CType(",", Char)
+        Dim SD As Char = ","c
         ' split the string at this character, delimiters can be anything...
         Dim mySplitResult() As String = TempReading.Split(SD)
       End If

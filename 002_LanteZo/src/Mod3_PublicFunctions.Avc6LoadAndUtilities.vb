@@ -301,8 +301,7 @@ Partial Module Mod3_PublicFunctions
 
     Public Function GetRelativePosition() As System.Drawing.Point
         Dim newPoint As New System.Drawing.Point(ParentLocation.X + 50, ParentLocation.Y + 50)
-        Dim temp As Object = newPoint
-        Return temp
+        Return newPoint
     End Function
 
     Public Function CalcActiveOutput(outputValue, outputFullScale, outputUnits) As String

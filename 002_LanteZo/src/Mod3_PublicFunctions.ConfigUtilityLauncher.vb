@@ -30,13 +30,12 @@ Partial Module Mod3_PublicFunctions
             ' apart from them.
             Dim existingProcesses As New List(Of Integer)
             For Each p As Process In Process.GetProcessesByName(processToCheck)
-                Dim processCheck As Process = p
-                existingProcesses.Add(processCheck.Id)
+                existingProcesses.Add(p.Id)
             Next
             Dim configStartInfo As New ProcessStartInfo
             Dim configPath As Object = findConfigUtilityFilePath(My.Computer.FileSystem.SpecialDirectories.Programs)
             If configPath IsNot Nothing Then
-                configStartInfo.FileName = CStr(findConfigUtilityFilePath(My.Computer.FileSystem.SpecialDirectories.Programs))
+                configStartInfo.FileName = CStr(configPath)
                 configStartInfo.UseShellExecute = True
                 configStartInfo.WindowStyle = ProcessWindowStyle.Normal
                 Dim _process As New Process()
@@ -51,9 +50,8 @@ Partial Module Mod3_PublicFunctions
                 Loop
 
                 For Each p As Process In Process.GetProcessesByName(processToCheck)
-                    Dim processCheck As Process = p
-                    If Not existingProcesses.Contains(processCheck.Id) Then
-                        processId = processCheck.Id
+                    If Not existingProcesses.Contains(p.Id) Then
+                        processId = p.Id
                         Exit For
                     End If
                 Next

@@ -29,10 +29,10 @@ Partial Module Mod4_WriteAVC5000Commands
                 ' Fields are assigned in order, so a reply with too few values updates the earlier
                 ' settings and then throws; extra values are ignored. For "actLimit=10,90,5,30" lo
                 ' is "10", hi "90", deviation percent "5", in-delay "30".
-                AVC5_actLimit_lo = CStr(strArray(0))
-                AVC5_actLimit_hi = CStr(strArray(1))
-                AVC5_actLimit_ActuatorDeviationFaultPercent = CStr(strArray(2))
-                AVC5_actLimit_ActuatorFaultInDelay = CStr(strArray(3))
+                AVC5_actLimit_lo = strArray(0)
+                AVC5_actLimit_hi = strArray(1)
+                AVC5_actLimit_ActuatorDeviationFaultPercent = strArray(2)
+                AVC5_actLimit_ActuatorFaultInDelay = strArray(3)
 
             End If
 
@@ -74,8 +74,8 @@ Partial Module Mod4_WriteAVC5000Commands
                 temp = temp.split("="c)
                 temp = Trim(temp(1))
                 Dim strArray() As String = temp.Split(","c)
-                AVC5_actOvr_Enabled = CStr(strArray(0))
-                AVC5_actOvr_Position = CStr(strArray(1))
+                AVC5_actOvr_Enabled = strArray(0)
+                AVC5_actOvr_Position = strArray(1)
 
             End If
 
@@ -116,13 +116,13 @@ Partial Module Mod4_WriteAVC5000Commands
                 Dim strArray() As String = temp.Split(","c)
                 ' Seven values in the order out-delay, in-delay, lower threshold, upper threshold,
                 ' polarity, enabled, status; the devAlrm reply uses the same layout.
-                AVC5_cfmAlrmOutDelay = CStr(strArray(0))
-                AVC5_cfmAlrmIndelay = CStr(strArray(1))
-                AVC5_cfmAlrmLowerthreshold = CStr(strArray(2))
-                AVC5_cfmAlrmUpperThreshold = CStr(strArray(3))
-                AVC5_cfmAlrmPolarity = CStr(strArray(4))
-                AVC5_cfmAlrmEnabled = CStr(strArray(5))
-                AVC5_cfmAlrmStatus = CStr(strArray(6))
+                AVC5_cfmAlrmOutDelay = strArray(0)
+                AVC5_cfmAlrmIndelay = strArray(1)
+                AVC5_cfmAlrmLowerthreshold = strArray(2)
+                AVC5_cfmAlrmUpperThreshold = strArray(3)
+                AVC5_cfmAlrmPolarity = strArray(4)
+                AVC5_cfmAlrmEnabled = strArray(5)
+                AVC5_cfmAlrmStatus = strArray(6)
 
             End If
 
@@ -192,13 +192,13 @@ Partial Module Mod4_WriteAVC5000Commands
                 temp = temp.split("="c)
                 temp = Trim(temp(1))
                 Dim strArray() As String = temp.Split(","c)
-                AVC5_devAlrmOutDelay = CStr(strArray(0))
-                AVC5_devAlrmIndelay = CStr(strArray(1))
-                AVC5_devAlrmLowerthreshold = CStr(strArray(2))
-                AVC5_devAlrmUpperThreshold = CStr(strArray(3))
-                AVC5_devAlrmPolarity = CStr(strArray(4))
-                AVC5_devAlrmEnabled = CStr(strArray(5))
-                AVC5_devAlrmStatus = CStr(strArray(6))
+                AVC5_devAlrmOutDelay = strArray(0)
+                AVC5_devAlrmIndelay = strArray(1)
+                AVC5_devAlrmLowerthreshold = strArray(2)
+                AVC5_devAlrmUpperThreshold = strArray(3)
+                AVC5_devAlrmPolarity = strArray(4)
+                AVC5_devAlrmEnabled = strArray(5)
+                AVC5_devAlrmStatus = strArray(6)
 
             End If
 

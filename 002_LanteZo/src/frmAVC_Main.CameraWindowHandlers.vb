@@ -235,7 +235,6 @@ Partial Public Class frmAVC_Main
         If dragmode = True Then
             movemode = True 'can begin move or size picturebox
             If e.Button = Windows.Forms.MouseButtons.Left Then 'left mouse button held down
-                pbCam1 = CType(sender, PictureBox)
                 curloc.X = e.X
                 curloc.Y = e.Y
                 'Set the cursor.
@@ -259,7 +258,6 @@ Partial Public Class frmAVC_Main
     End Sub
 
     Private Sub pbCam1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbCam1.MouseUp
-        pbCam1 = CType(sender, PictureBox)
         ' The cursor doubles as the mode flag: MouseMove resizes while it is Cross and moves the
         ' panel otherwise.
         If pbCam1.Cursor = Cursors.Cross Then
@@ -302,7 +300,6 @@ Partial Public Class frmAVC_Main
         If dragmode2 = True Then
             movemode2 = True 'can begin move or size picturebox
             If e.Button = Windows.Forms.MouseButtons.Left Then 'left mouse button held down
-                pbCam2 = CType(sender, PictureBox)
                 curloc2.X = e.X
                 curloc2.Y = e.Y
                 'Set the cursor.
@@ -321,7 +318,6 @@ Partial Public Class frmAVC_Main
     End Sub
 
     Private Sub pbCam2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbCam2.MouseUp
-        pbCam2 = CType(sender, PictureBox)
         If pbCam2.Cursor = Cursors.Cross Then
             pbCam2.Cursor = Cursors.SizeAll
         End If

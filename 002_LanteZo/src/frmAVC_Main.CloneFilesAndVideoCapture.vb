@@ -290,7 +290,7 @@ Partial Public Class frmAVC_Main
 
                 ' Registers graph 1 in the running object table so external graph tools can
                 ' inspect it. The entry is disposed in closeinterfaces.
-                rot1 = New DsROTEntry(CType(GraphBuilder1, IFilterGraph))
+                rot1 = New DsROTEntry(GraphBuilder1)
                 ' The graph keeps its own reference to the filter after AddFilter, so the local
                 ' reference can be released here.
                 Marshal.ReleaseComObject(capFilter(0))
@@ -321,7 +321,7 @@ Partial Public Class frmAVC_Main
                     Debug.WriteLine("Start previewing video data : " + DsError.GetErrorText(hr))
                     DsError.ThrowExceptionForHR(hr)
 
-                    rot2 = New DsROTEntry(CType(GraphBuilder2, IFilterGraph))
+                    rot2 = New DsROTEntry(GraphBuilder2)
 
                     ' Give the running camera a second to spool up then start the other.
                     Thread.Sleep(500)

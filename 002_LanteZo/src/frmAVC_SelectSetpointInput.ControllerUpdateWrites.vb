@@ -36,7 +36,7 @@ Partial Public Class frmAVC_SelectSetpointInput
         ' highlighting is reset, yet the closing scaling write and the refresh still happen.
         If rbAnalogInput.Checked = True Then
             '--------------------------------------------------------
-            v1 = CStr(0)
+            v1 = "0"
             v2 = AVC5_avSet2_oosMinSashPercent
             v3 = AVC5_avSet3_oosVolCtrlStpt
             Write_AVC5_avSet()
@@ -112,7 +112,7 @@ Partial Public Class frmAVC_SelectSetpointInput
             '--------------------------------------------------------------------
         ElseIf rbCommunicationsBacnet.Checked = True Then
 
-            v1 = CStr(2)
+            v1 = "2"
             v2 = AVC5_avSet2_oosMinSashPercent
             v3 = AVC5_avSet3_oosVolCtrlStpt
             Write_AVC5_avSet()
@@ -173,7 +173,7 @@ Partial Public Class frmAVC_SelectSetpointInput
             cmdUpdateScreen.Visible = False
             '------------------------------------------------
         ElseIf rbDryContactInput.Checked = True Then
-            v1 = CStr(1)
+            v1 = "1"
             v2 = AVC5_avSet2_oosMinSashPercent
             v3 = AVC5_avSet3_oosVolCtrlStpt
             Write_AVC5_avSet()
@@ -219,16 +219,16 @@ Partial Public Class frmAVC_SelectSetpointInput
 
                 ' Both digital inputs receive the same four values, and only in the firmware-range
                 ' branch.
-                v1 = CStr(0)
-                v2 = CStr(0)
-                v3 = CStr(1)
+                v1 = "0"
+                v2 = "0"
+                v3 = "1"
                 v4 = "CV"
                 Write_AVC5diCfg0()
                 WaitTicker(10)
                 '---------------------------------------------------
-                v1 = CStr(0)
-                v2 = CStr(0)
-                v3 = CStr(1)
+                v1 = "0"
+                v2 = "0"
+                v3 = "1"
                 v4 = "CV"
                 Write_AVC5diCfg1()
                 WaitTicker(10)
@@ -291,14 +291,14 @@ Partial Public Class frmAVC_SelectSetpointInput
             cmdUpdateScreen.Visible = False
             '------------------------------------------------
         ElseIf rbFumehoodMode.Checked = True Then
-            v1 = CStr(3)
+            v1 = "3"
             v2 = AVC5_avSet2_oosMinSashPercent
             v3 = AVC5_avSet3_oosVolCtrlStpt
             Write_AVC5_avSet()
             WaitTicker(10)
 
             ' Fume hood mode writes a cfm bias of 0.
-            v1 = CStr(0)
+            v1 = "0"
             Write_AVC5_cfmBiasSet()
             WaitTicker(10)
 
