@@ -1,7 +1,7 @@
 Partial Class frmViewControllerParameters
     Inherits System.Windows.Forms.Form
 
-#Region "Windows Form Designer generated code "
+#Region "RefreshFHScreen"
 	''' <summary>
 	''' Copies the controller settings already held in the AVC5_* and device fields into this
 	''' screen's labels. Flow values go through the CFM converter and velocities through the FPM
