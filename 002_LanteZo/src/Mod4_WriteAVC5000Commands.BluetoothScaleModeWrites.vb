@@ -7,7 +7,7 @@ Partial Module Mod4_WriteAVC5000Commands
     Public Sub Write_AVC5diCfg1()
         Try
             Dim thisProcess As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess()
-            Dim Dummy1 As Boolean
+            Dim isErrorReply As Boolean
             Dim JustTheData As Object
             Dim Delimiter As Char
             Dim DataArray() As String
@@ -21,10 +21,10 @@ Partial Module Mod4_WriteAVC5000Commands
             ' The raw reply is kept even when it turns out to be an error.
             ResponceString = JustTheData
             ' InStr gives the match position, or 0 if there is none, so any nonzero result or an
-            ' exact "ERROR" reply makes Dummy1 True. On that path the stored values are left as
+            ' exact "ERROR" reply makes isErrorReply True. On that path the stored values are left as
             ' they were.
-            Dummy1 = (InStr(JustTheData, "Unknown Command/Key") Or JustTheData = "ERROR")
-            If Dummy1 = True Then
+            isErrorReply = (InStr(JustTheData, "Unknown Command/Key") Or JustTheData = "ERROR")
+            If isErrorReply = True Then
                 MsgBox(JustTheData, MsgBoxStyle.Critical, JustTheData)
                 Exit Sub
             End If
@@ -71,7 +71,7 @@ Partial Module Mod4_WriteAVC5000Commands
     Public Sub Write_AVC5_bleConfig1()
         Try
             Dim thisProcess As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess()
-            Dim Dummy1 As Boolean
+            Dim isErrorReply As Boolean
             Dim JustTheData As Object
             Dim Delimiter As Char
             Dim DataArray() As String
@@ -81,8 +81,8 @@ Partial Module Mod4_WriteAVC5000Commands
             'URL QUERY-----
             JustTheData = frmCommunications.PollData("bleConfig1", "bleConfig1=," & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5)
             ResponceString = JustTheData
-            Dummy1 = (InStr(JustTheData, "Unknown Command/Key") Or JustTheData = "ERROR")
-            If Dummy1 = True Then
+            isErrorReply = (InStr(JustTheData, "Unknown Command/Key") Or JustTheData = "ERROR")
+            If isErrorReply = True Then
                 MsgBox(JustTheData, MsgBoxStyle.Critical, JustTheData)
                 Exit Sub
             End If
@@ -124,7 +124,7 @@ Partial Module Mod4_WriteAVC5000Commands
     Public Sub Write_AVC5_aiScaleChangeMode()
         Try
             Dim thisProcess As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess()
-            Dim Dummy1 As Boolean
+            Dim isErrorReply As Boolean
             Dim JustTheData As Object
             Dim Delimiter As Char
             Dim DataArray() As String
@@ -136,8 +136,8 @@ Partial Module Mod4_WriteAVC5000Commands
             'URL QUERY-----
             JustTheData = frmCommunications.PollData("aiScale", "aiScale=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "," & v6 & "," & v7 & "," & v8)
             ResponceString = JustTheData
-            Dummy1 = (InStr(JustTheData, "Unknown Command/Key") Or JustTheData = "ERROR")
-            If Dummy1 = True Then
+            isErrorReply = (InStr(JustTheData, "Unknown Command/Key") Or JustTheData = "ERROR")
+            If isErrorReply = True Then
                 MsgBox(JustTheData, MsgBoxStyle.Critical, JustTheData)
                 Exit Sub
             End If
