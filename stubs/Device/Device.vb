@@ -36,7 +36,7 @@ Module Device
         For Each line In File.ReadAllLines(args(0))
             Handle(line, True)
         Next
-        Dim major = Get1("version", 0).TrimStart("v"c).Split("."c)(0)
+        Dim major = GetField("version", 0).TrimStart("v"c).Split("."c)(0)
         IsController = major = "9" OrElse major = "10" OrElse major = "13"
         Flash = Snapshot()
         Factory = Snapshot()
@@ -164,7 +164,7 @@ Module Device
         Return LiveKeys.Contains(key) OrElse (key.StartsWith("Aim") AndAlso key <> "AimAccunetId")
     End Function
 
-    Function Get1(name As String, index As Integer) As String
+    Function GetField(name As String, index As Integer) As String
         If Not Values.ContainsKey(name) OrElse Values(name).Count <= index Then Return ""
         Return Values(name)(index)
     End Function
@@ -175,7 +175,7 @@ Module Device
 
     Sub Increment(name As String)
         Dim n As Integer
-        Integer.TryParse(Get1(name, 0), n)
+        Integer.TryParse(GetField(name, 0), n)
         SetValue(name, (n + 1).ToString())
     End Sub
 

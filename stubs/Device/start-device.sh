@@ -1,7 +1,8 @@
 #!/bin/sh
 # Stand-in for the controller / transmitter device: builds what is missing, then runs Device.exe
 # behind socat on a pseudo-terminal linked at <port-path> (default /dev/ttyUSB7, a name that Mono's
-# SerialPort.GetPortNames lists). Prints the port, the PIDs and the LD_PRELOAD line for the program.
+# SerialPort.GetPortNames lists). Prints the port, the socat PID, the side file and the LD_PRELOAD
+# line for the program.
 # Usage: start-device.sh <config-file> [port-path]
 set -e
 here=$(cd "$(dirname "$0")" && pwd)

@@ -433,7 +433,7 @@ Namespace NationalInstruments.UI.WindowsForms
 
         Private Sub SetFromMouse(y As Integer)
             If track.Height <= 0 Then Return
-            Dim f As Double = Math.Max(0, Math.Min(1, (track.Bottom - y) / CDbl(track.Height)))
+            Dim f As Double = Math.Max(0, Math.Min(1, (track.Bottom - y) / track.Height))
             Value = Range.Minimum + f * (Range.Maximum - Range.Minimum)
             tip.Show(ToolTipFormat.FormatValue(Value), Me, track.Right + 14, YOf(Value) - 8, 1000)
         End Sub
@@ -533,7 +533,7 @@ Namespace NationalInstruments.UI.WindowsForms
         Public ReadOnly Property XAxes As New ItemList(Of XAxis)(Me)
         Public ReadOnly Property YAxes As New ItemList(Of YAxis)(Me)
 
-        ' Appends one column of yData per row to the plot of that index, keeping each plot's
+        ' Appends each row of yData to the plot of that index, keeping each plot's
         ' HistoryCapacity; a Y axis that is not Fixed is scaled to the points on screen.
         Public Sub PlotYAppendMultiple(yData As Double(,))
             For i As Integer = 0 To Math.Min(yData.GetLength(0), Plots.Count) - 1
