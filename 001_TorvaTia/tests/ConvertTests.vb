@@ -116,7 +116,7 @@ Public Class ConvertTests
         Return lines
     End Function
 
-    ' T2: a level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter (aiScale primary 2y and KpCal high Dp are the factory values).
+    ' A level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter (aiScale primary 2y and KpCal high Dp are the factory values).
     <Fact>
     Public Sub AvcFileBecomesAvc6File()
         App.MySettings.Default.UserAccessLevel = 1
@@ -174,7 +174,7 @@ Public Class ConvertTests
         Assert.Contains(expected, ReadOutput(output))
     End Sub
 
-    ' T3: a level-0 user updates a .garvidex file through frmGARVIDEXUserInfo, changing the tag; the output is scrambled.
+    ' A level-0 user updates a .garvidex file through frmGARVIDEXUserInfo, changing the tag; the output is scrambled.
     <Fact>
     Public Sub GarvidexFileBecomesGarvidex6FileAtLevelZero()
         App.MySettings.Default.UserAccessLevel = 0

@@ -21,8 +21,7 @@ Public Class PrintHelpLevelTests
     Private Shared Sub spy_Tick(sender As Object, e As EventArgs) Handles spy.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso f.Text = "Print" AndAlso f.GetType().FullName.Contains("CommonDialog") Then
-                Dim ok = CType(Modal.Find(f, Function(c) TypeOf c Is Button AndAlso c.Text = "OK"), Button)
-                ok.PerformClick()
+                CType(Modal.Find(f, Function(c) TypeOf c Is Button AndAlso c.Text = "OK"), Button).PerformClick()
             End If
         Next
         If onOpen Is Nothing Then Return
@@ -32,7 +31,7 @@ Public Class PrintHelpLevelTests
     End Sub
 
     Private Shared Function ViewAvc6(level As Integer, Optional extension As String = ".avc6") As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), "h11-" & Guid.NewGuid().ToString("N") & extension)
+        Dim file As String = Path.Combine(Path.GetTempPath(), "print-tests-" & Guid.NewGuid().ToString("N") & extension)
         Dim given As String() = {"eSn=7654321", "tagString=FH-LAB-12", "modelString=AVC6000-03-AS", "mfrDate=1615334400", "avSet=1,10,300"}
         IO.File.WriteAllLines(file, TorvaTia.My.Resources.AVC6000_Default.Split(ChrW(13)).Select(
             Function(l) If(given.FirstOrDefault(Function(g) l.Trim().StartsWith(g.Split("="c)(0) & "=")), l.Trim())))
@@ -55,7 +54,7 @@ Public Class PrintHelpLevelTests
         onOpen = Nothing
     End Sub
 
-    ' T7: the print choices fill frmAVCPrint from the viewer and show it in a print preview.
+    ' The print choices fill frmAVCPrint from the viewer and show it in a print preview.
     <Fact>
     Public Sub PrintChoicesShowTheFilledPageInAPreview()
         Modal.Reset()
@@ -79,7 +78,7 @@ Public Class PrintHelpLevelTests
         CloseQuietly(view)
     End Sub
 
-    ' T7 for .avr6 files: the AVR6 viewer's summary and selected pages fill frmAVCPrint from the AVR6 viewer.
+    ' For .avr6 files: the AVR6 viewer's configuration summary fills frmAVCPrint from the AVR6 viewer.
     <Fact>
     Public Sub Avr6ViewerPrintsTheSummaryWithItsOwnValues()
         Modal.Reset()
@@ -94,7 +93,7 @@ Public Class PrintHelpLevelTests
         CloseQuietly(view)
     End Sub
 
-    ' T9: help shows the text for the form and level; about opens the revisions.
+    ' Help shows the text for the form and level; about opens the revisions.
     <Fact>
     Public Sub HelpAboutAndRevisionsOpenFromTheMainMenu()
         Modal.Reset()
@@ -130,7 +129,7 @@ Public Class PrintHelpLevelTests
         main.Close()
     End Sub
 
-    ' T10: at level 1 the User Level menu sets the level, and the viewer then lets the user edit nothing.
+    ' At level 1 the User Level menu sets the level, and the viewer then lets the user edit nothing.
     <Fact>
     Public Sub UserLevelMenuChangesWhatTheViewerLetsTheUserEdit()
         Modal.Reset()

@@ -6,7 +6,7 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
-    ' T1: a new user accepts the EULA and gets the main menu.
+    ' A new user accepts the EULA and gets the main menu.
     <Fact>
     Public Sub AcceptingTheEulaOpensTheMainMenu()
         File.Delete(Path.Combine(Path.GetTempPath(), "CloneFileCheck.txt"))

@@ -6,7 +6,7 @@ Imports Xunit
 Public Class ViewTests
     Implements IDisposable
 
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "h10view-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "view-tests-" & Guid.NewGuid().ToString("N"))
     ' A controller and a transmitter as they save their configuration (made up).
     Private Shared ReadOnly Sample As String = String.Join(vbCrLf, {
         "version=v9.0.0.014,Mar 10 2021,v9.0.14",
@@ -175,7 +175,6 @@ Public Class ViewTests
         Modal.Pump()
     End Sub
 
-    ' T4
     <Fact>
     Public Sub AnAvc6FileIsViewedEditedAndSavedIntoANewFile()
         Dim source As String = Make("hood.avc6", Sample)
@@ -203,7 +202,6 @@ Public Class ViewTests
         CloseViewer(avc)
     End Sub
 
-    ' T5
     <Fact>
     Public Sub AGarvidex6FileIsViewedEditedAndSavedIntoANewFile()
         Dim source As String = Make("duct.garvidex6", Transmitter)
@@ -226,7 +224,7 @@ Public Class ViewTests
         CloseViewer(gv)
     End Sub
 
-    ' T5 at level 0: a .garvidex6 opens in the info viewer, and opens again after that viewer is closed.
+    ' At level 0, a .garvidex6 opens in the info viewer, and opens again after that viewer is closed.
     <Fact>
     Public Sub AGarvidex6FileOpensAgainAtLevelZero()
         App.MySettings.Default.UserAccessLevel = 0
@@ -239,7 +237,7 @@ Public Class ViewTests
         Next
     End Sub
 
-    ' T6: the file is written from the AVR6 form's own boxes; the cavSet lines leave avSet's mode alone.
+    ' The file is written from the AVR6 form's own boxes; the cavSet lines leave avSet's mode alone.
     <Fact>
     Public Sub AnAvr6FileIsViewedAndSavedFromItsOwnForm()
         Dim source As String = Make("station.avr6", Sample)
@@ -281,7 +279,7 @@ Public Class ViewTests
         App.MySettings.Default.Save()
     End Sub
 
-    ' T8: from 002_LanteZo's check file, frmViewer clones a file; unticked boxes leave their lines out.
+    ' From 002_LanteZo's check file, frmViewer clones a file; unticked boxes leave their lines out.
     <Fact>
     Public Sub TheCheckFileFromLanteZoMakesTheTempCloneFileOfTheTickedLines()
         Dim tmpClone As String = Path.Combine(Path.GetTempPath(), "acfutmpclone.avc6c")

@@ -30,7 +30,7 @@ Public Class CloneTests
     ' hands over to it. A stand-in for the user's clicks in its window waits for it to run, writes the temp
     ' file its button writes and closes it. Returns the check file's text as the utility found it.
     Private Function ThroughUtility(click As Action, written As String, text As String) As String
-        Dim home As String = Path.Combine(Path.GetTempPath(), "hf3-clone-" & Process.GetCurrentProcess().Id)
+        Dim home As String = Path.Combine(Path.GetTempPath(), "clone-tests-" & Process.GetCurrentProcess().Id)
         Dim installed As String = Path.Combine(home, "applications", "TorvaTia")
         Dim here As String = Path.GetDirectoryName(GetType(CloneTests).Assembly.Location)
         Dim built As String = Path.Combine(here, "..", "TorvaTia")
@@ -69,7 +69,7 @@ Public Class CloneTests
         Return checkText
     End Function
 
-    ' L7: File > Load > Clone > From Configuration File hands over to the built 001_TorvaTia, found under
+    ' File > Load > Clone > From Configuration File hands over to the built 001_TorvaTia, found under
     ' the Programs folder and started with the check file in the temp folder, waits for it, writes the
     ' clone file it leaves back to the controller and copies it to a clone file of the user's. The
     ' stand-in writes the temp clone file as its Generate Clone does (one scrambled line a setting, the
@@ -77,7 +77,7 @@ Public Class CloneTests
     <Fact>
     Public Sub CloneFromAConfigurationFileGoesThroughTheUtilityAndBack()
         Dim tmpClone As String = Path.Combine(Path.GetTempPath(), "acfutmpclone.avc6c")
-        Dim saved As String = Path.Combine(Path.GetTempPath(), "hf3-saved.avc6c")
+        Dim saved As String = Path.Combine(Path.GetTempPath(), "clone-tests-from-file.avc6c")
         File.Delete(tmpClone)
         File.Delete(saved)
         Dim lines As String() = {"version= v9.0.0.014,Mar 10 2021,v9.0.14", "cavSet=310,520,810,1010", "flSafeSet=650"}
@@ -104,11 +104,11 @@ Public Class CloneTests
         End Using
     End Sub
 
-    ' L7: File > Save > To Clone File with the dashboard polling, as a user has it: the utility leaves the
+    ' File > Save > To Clone File with the dashboard polling, as a user has it: the utility leaves the
     ' chosen settings' keys and the clone file holds the device's values for them, then the flash write.
     <Fact>
     Public Sub CloneFileSavedWhilePollingHoldsTheDevicesValues()
-        Dim saved As String = Path.Combine(Path.GetTempPath(), "hf4-saved.avc6c")
+        Dim saved As String = Path.Combine(Path.GetTempPath(), "clone-tests-while-polling.avc6c")
         File.Delete(saved)
         Using d As New Device("controller.avc6", Port)
             Modal.Reset()
@@ -124,7 +124,7 @@ Public Class CloneTests
             main.Hide()
         End Using
     End Sub
-    ' L7: a transmitter's configuration saved to a file (scrambled, one reply a line, the dashboard's
+    ' A transmitter's configuration saved to a file (scrambled, one reply a line, the dashboard's
     ' polling kept out of it) loads back into a transmitter whose values were changed.
     <Fact>
     Public Sub TransmitterConfigurationSavedToFileLoadsBack()
@@ -132,7 +132,7 @@ Public Class CloneTests
             Modal.Reset()
             Dim comm = Connect(d)
             Dim main = App.MyProject.Forms.frmMain
-            Dim saved As String = Path.Combine(Path.GetTempPath(), "hf3-saved.garvidex6")
+            Dim saved As String = Path.Combine(Path.GetTempPath(), "clone-tests-transmitter.garvidex6")
             File.Delete(saved)
             Questions.Clear()
             QuestionWatch.Start()

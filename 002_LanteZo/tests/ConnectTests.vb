@@ -46,7 +46,7 @@ Public Class ConnectTests
         Modal.Pump(300)
     End Sub
 
-    ' L2: the stand-in's port is listed; a double-click identifies the controller and opens its dashboard.
+    ' The stand-in's port is listed; a double-click identifies the controller and opens its dashboard.
     <Fact>
     Public Sub DoubleClickOnThePortOpensTheControllerDashboard()
         Using d As New Device("controller.avc6", Port)
@@ -65,7 +65,7 @@ Public Class ConnectTests
         End Using
     End Sub
 
-    ' L3: on the console (all communications shown) a typed command, a command button and a soft key show their replies; an unknown key's error reply is shown as a message.
+    ' On the console (all communications shown) a typed command, a command button and a soft key show their replies; an unknown key's error reply is shown as a message.
     <Fact>
     Public Sub ConsoleSendsTypedCommandsAndButtons()
         Using d As New Device("transmitter.garvidex6", Port)

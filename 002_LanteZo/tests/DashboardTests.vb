@@ -40,7 +40,7 @@ Public Class DashboardTests
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(target)
     End Function
 
-    ' L4: the controller dashboard shows and follows the device, keeps band colours, runs the strip chart,
+    ' The controller dashboard shows and follows the device, keeps band colours, runs the strip chart,
     ' opens each dialog from its menu item or button, closing asks about flash and returns to
     ' communications, and a moved panel keeps its place when the dashboard opens again.
     <Fact>
@@ -140,7 +140,7 @@ Public Class DashboardTests
             Assert.True(App.MyProject.Forms.frmCommunications.Visible)
         End Using
     End Sub
-    ' L4: a click that falls inside a running poll tick opens its dialog at once, and polling goes on after it closes.
+    ' A click that falls inside a running poll tick opens its dialog at once, and polling goes on after it closes.
     <Fact>
     Public Sub DialogOpensFromAClickInsideAPollTick()
         Using d As New Device("controller.avc6", Port)
@@ -279,7 +279,7 @@ Public Class DashboardTests
         Assert.Equal({CDbl(ConvertFpmToUiVelUnits(220)), CDbl(ConvertFpmToUiVelUnits(240))}, {form.GaugeAirVelocity.RangeFills(0).Range.Minimum, form.GaugeAirVelocity.RangeFills(0).Range.Maximum})
     End Sub
 
-    ' L4 for a new user under Mono: the camera boxes leave the menus free, the main reading is drawn,
+    ' For a new user under Mono: the camera boxes leave the menus free, the main reading is drawn,
     ' a closed gauge comes back from the recalibrate button, and a question shows its buttons.
     <Fact>
     Public Sub DashboardKeepsMenusReadingGaugesAndQuestionButtonsUsable()

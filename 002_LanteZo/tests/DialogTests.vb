@@ -7,7 +7,7 @@ Imports Xunit
 Public Class DialogTests
     Const PortName As String = "/dev/ttyUSB35"
 
-    ' L5: dialogs opened from the controller dashboard show the device's values, write a change back
+    ' Dialogs opened from the controller dashboard show the device's values, write a change back
     ' that shows again after a refresh, and give the program's own message for a value it checks;
     ' factory defaults from System Utilities close the dashboard for a reconnect.
     <Fact>
@@ -246,7 +246,7 @@ Public Class DialogTests
         End Using
     End Sub
 
-    ' L5: a tag change in controller identification closes the dashboard, and communications is back.
+    ' A tag change in controller identification closes the dashboard, and communications is back.
     <Fact>
     Public Sub TagChangeClosesTheDashboard()
         Using d As New Device("controller.avc6", PortName)
@@ -312,7 +312,7 @@ Public Class DialogTests
         End Using
     End Sub
 
-    ' --- helpers: connect as the communications form does, drive a modal dialog, answer question boxes ---
+    ' --- helpers: connect as the communications form does (answering question boxes from then on), ask the device for a value, validate and type into a box ---
 
     Private Shared Function Connect(d As Device) As frmAVC_Main
         Modal.Reset()

@@ -76,7 +76,7 @@ Public Class FilesTests
         MyBase.New(False)
     End Sub
 
-    ' L7: a controller configuration saved to a file (scrambled) loads back into a device whose values were changed.
+    ' A controller configuration saved to a file (scrambled) loads back into a device whose values were changed.
     <Fact>
     Public Sub ControllerConfigurationSavedToFileLoadsBack()
         Using d As New Device("controller.avc6", Port)
@@ -84,7 +84,7 @@ Public Class FilesTests
             Dim comm = Connect(d)
             Dim main = App.MyProject.Forms.frmAVC_Main
             main.tmrPollForActiveData.Enabled = False
-            Dim saved As String = Path.Combine(Path.GetTempPath(), "hf-saved.avc6")
+            Dim saved As String = Path.Combine(Path.GetTempPath(), "files-tests-saved.avc6")
             File.Delete(saved)
             Questions.Clear()
             QuestionWatch.Start()
@@ -103,7 +103,7 @@ Public Class FilesTests
         End Using
     End Sub
 
-    ' L7 rules: with encryption removed and "Disable Data Encryption" chosen the file is plain text, one
+    ' Rules: with encryption removed and "Disable Data Encryption" chosen the file is plain text, one
     ' setting a line, and loads back; with encryption on, a plain file is refused and nothing is sent.
     <Fact>
     Public Sub PlainFileLoadsAndIsRefusedWhenEncryptionIsOn()
@@ -112,7 +112,7 @@ Public Class FilesTests
             Dim comm = Connect(d)
             Dim main = App.MyProject.Forms.frmAVC_Main
             main.tmrPollForActiveData.Enabled = False
-            Dim saved As String = Path.Combine(Path.GetTempPath(), "hf2-plain.avc6")
+            Dim saved As String = Path.Combine(Path.GetTempPath(), "files-tests-plain.avc6")
             File.Delete(saved)
             Questions.Clear()
             QuestionWatch.Start()
@@ -142,7 +142,7 @@ Public Class FilesTests
         End Using
     End Sub
 
-    ' L7 rules: To Flash writes flash (the write count goes up), From Flash brings it back over changed
+    ' Rules: To Flash writes flash (the write count goes up), From Flash brings it back over changed
     ' values, and factory defaults leave the device's memory unsaved (it asks to save to flash) and close
     ' the dashboard for a reconnect.
     <Fact>

@@ -6,7 +6,7 @@ Imports Xunit
 
 Public Class MiscTests
 
-    ' L11: the transmitter's hex/dec/bin calculator shows a typed number in the other bases.
+    ' The transmitter's hex/dec/bin calculator shows a typed number in the other bases.
     <Fact>
     Public Sub HexDecBinCalculatorShowsANumberInEveryBase()
         Modal.Reset()
@@ -33,7 +33,7 @@ Public Class MiscTests
         PollForData = False
     End Sub
 
-    ' L11: the controller's address-switch calculator sets the switches for a typed address.
+    ' The controller's address-switch calculator sets the switches for a typed address.
     <Fact>
     Public Sub AddressSwitchCalculatorShowsTheSwitchesForAnAddress()
         Modal.Reset()
@@ -53,7 +53,7 @@ Public Class MiscTests
             End Sub)
     End Sub
 
-    ' L12: About shows the product and version, and leads to the registration form and back, which
+    ' About shows the product and version, and leads to the registration form and back, which
     ' gives it the owner and product key of a registered user.
     <Fact>
     Public Sub AboutShowsTheProductAndLeadsToTheRegistrationForm()
@@ -79,7 +79,7 @@ Public Class MiscTests
             End Sub)
     End Sub
 
-    ' L12: About's Revisions button shows the revision history.
+    ' About's Revisions button shows the revision history.
     <Fact>
     Public Sub RevisionsShowTheRevisionHistory()
         Modal.Reset()
@@ -88,7 +88,7 @@ Public Class MiscTests
                 Sub(r) Assert.StartsWith("Revision History", r.TextBox1.Text)))
     End Sub
 
-    ' L12: About's User Levels button describes each user-level bit.
+    ' About's User Levels button describes each user-level bit.
     <Fact>
     Public Sub UserLevelDescriptionsListTheLevelBits()
         Modal.Reset()
@@ -97,7 +97,7 @@ Public Class MiscTests
                 Sub(u) Assert.Contains("0x10000 65536", u.txtUserLevelDescriptions.Text)))
     End Sub
 
-    ' L12: Help, check for updates, without a deployment says updates are manual.
+    ' Help, check for updates, without a deployment says updates are manual.
     <Fact>
     Public Sub CheckForUpdatesSaysUpdatesAreManual()
         Modal.Reset()
@@ -106,14 +106,14 @@ Public Class MiscTests
         Assert.Contains("Updates to this application must be completed manually", Modal.Messages)
     End Sub
 
-    ' L12: the quick guide is opened from the program's folder; without the file the opening fails.
+    ' The quick guide is opened from the program's folder; without the file the opening fails.
     <Fact>
     Public Sub QuickGuideFailsWhenTheFileIsAbsent()
         Assert.False(IO.File.Exists(IO.Path.Combine(App.MyProject.Application.Info.DirectoryPath, "QuickGuide.pdf")))
         Assert.ThrowsAny(Of Exception)(Sub() App.MyProject.Forms.frmCommunications.QuickHelpToolStripMenuItem.PerformClick())
     End Sub
 
-    ' L12: a Bluetooth scan runs its course and finds no device.
+    ' A Bluetooth scan runs its course and finds no device.
     <Fact>
     Public Sub BluetoothScanFindsNoDevice()
         Modal.Reset()

@@ -64,7 +64,7 @@ End Class
 Public Class ViewAllTests
     Inherits ReportsTestBase
 
-    ' L9: View > All Parameters on the transmitter reads every value, clears them, and writes an edited one.
+    ' View > All Parameters on the transmitter reads every value, clears them, and writes an edited one.
     <Fact>
     Public Sub ViewAllReadsClearsAndWritesAValue()
         Using d As New Device("transmitter.garvidex6", PortName)
@@ -90,7 +90,7 @@ End Class
 Public Class ControllerReportTests
     Inherits ReportsTestBase
 
-    ' L9: the controller's parameters report (all pages) and tabbed print show the device's values and print through the PrintForm preview.
+    ' The controller's parameters report (all pages) and tabbed print show the device's values and print through the PrintForm preview.
     <Fact>
     Public Sub ControllerReportsShowTheValuesAndPrint()
         Using d As New Device("controller.avc6", PortName)
@@ -165,7 +165,7 @@ End Class
 Public Class TotalizerTests
     Inherits ReportsTestBase
 
-    ' L10: the AccuNet configuration is reset, a new network file is made, node 1 is added, and the node is listed.
+    ' The AccuNet configuration is reset, a new network file is made, node 1 is added, and the node is listed.
     <Fact>
     Public Sub AddedTotalizerNodeIsListed()
         Using d As New Device("controller.avc6", PortName)
@@ -175,7 +175,7 @@ Public Class TotalizerTests
             Assert.Contains("Reset Device AccuNet Configuration Completed", Questions)
             Assert.Equal("AimAccunetId=127", CStr(App.MyProject.Forms.frmCommunications.PollData("AimAccunetId", "AimAccunetId=")))
 
-            Dim network = Path.Combine(Path.GetTempPath(), "hr-network.anc")
+            Dim network = Path.Combine(Path.GetTempPath(), "reports-tests-network.anc")
             File.Delete(network)
             Modal.Answers.Enqueue(network)
             Dim count As New Timer With {.Interval = 200}

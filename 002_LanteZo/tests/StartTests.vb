@@ -6,7 +6,7 @@ Imports Xunit
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
-    ' L1: at the start, behind the accepted EULA, the registration form refuses a made-up key, and
+    ' At the start, behind the accepted EULA, the registration form refuses a made-up key, and
     ' closing it unregistered ends the program (the communications form, its main form, closes).
     <Fact>
     Public Sub RegistrationRefusesAKeyAndClosingUnregisteredEndsTheProgram()
@@ -30,7 +30,7 @@ Public Class StartTests
         Assert.True(main.IsDisposed)
     End Sub
 
-    ' L1: Request Product Key, with the form filled in, puts the request text ending in the serial
+    ' Request Product Key, with the form filled in, puts the request text ending in the serial
     ' on the clipboard and offers to write the e-mail (answered Cancel); the program then ends.
     <Fact>
     Public Sub RequestKeyPutsTheRequestOnTheClipboard()

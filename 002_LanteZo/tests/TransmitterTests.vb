@@ -61,8 +61,7 @@ Public Class TransmitterTests
     End Sub
 
     Private Shared Sub Raise(target As Object, method As String, arg As Object)
-        Dim m = target.GetType().GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.Name = method AndAlso x.GetParameters().Length = 1)
-        m.Invoke(target, {arg})
+        target.GetType().GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.Name = method AndAlso x.GetParameters().Length = 1).Invoke(target, {arg})
     End Sub
 
     ' Types the text into the box as the user does: a key press per character.
@@ -155,7 +154,7 @@ Public Class TransmitterTests
         QuestionWatch.Stop()
     End Sub
 
-    ' L6: at user level 0, set anew (communications is rebuilt), the dashboard polls once the window manager activates it as it shows.
+    ' At user level 0, set anew (communications is rebuilt), the dashboard polls once the window manager activates it as it shows.
     <Fact>
     Public Sub DashboardPollsOnceActivatedAtLevel0()
         Using d As New Device("transmitter.garvidex6", Port)
@@ -174,7 +173,7 @@ Public Class TransmitterTests
         End Using
     End Sub
 
-    ' L6: the dashboard shows and follows the transmitter; SYSTEM > Exit asks about flash: Cancel keeps it open
+    ' The dashboard shows and follows the transmitter; SYSTEM > Exit asks about flash: Cancel keeps it open
     ' and following, Yes (clicked while a poll tick runs) ends on a usable communications form (no device read
     ' from that tick afterwards), from which a new connection opens the dashboard again.
     <Fact>
@@ -210,7 +209,7 @@ Public Class TransmitterTests
         End Using
     End Sub
 
-    ' L6 rules: a transmitter that answers the system information poll with its error reply still connects, and the dashboard follows it.
+    ' Rules: a transmitter that answers the system information poll with its error reply still connects, and the dashboard follows it.
     <Fact>
     Public Sub AnErrorReplyToSystemInfoStillConnects()
         Using d As New Device("transmitter.garvidex6", Port, "sysInfo1")
