@@ -40,6 +40,14 @@ Public Class frmAVC_Actuator
             AutopollEnable = False
 
             'Write Updates
+            'Limits; the fault percent and in-delay are not changed here but needed to send all parameters
+            v1 = txtActuatorMinControlOut.Text
+            v2 = txtActuatorMaxControlOut.Text
+            v3 = AVC5_actLimit_ActuatorDeviationFaultPercent
+            v4 = AVC5_actLimit_ActuatorFaultInDelay
+            Write_AVC5_actLimit()
+            WaitTicker(10)
+
             'Actuator
             v1 = cmboActuatorOverrideSelect.SelectedIndex
             v2 = txtActuatorOverridePercent.Text

@@ -74,6 +74,12 @@ Public Class DialogTests
                     f.cmdUpdateScreen.PerformClick()
                     Assert.Equal("30", f.txtActuatorOverridePercent.Text)
                     Assert.Equal(Drawing.Color.White, f.txtActuatorOverridePercent.BackColor)
+                    ' An edited limit is written with the override, then set back for the PID dialog below.
+                    Type(f.txtActuatorMaxControlOut, "90")
+                    f.cmdUpdateController.PerformClick()
+                    Assert.Equal("actLimit=0,90,10,30", Ask("actLimit"))
+                    Type(f.txtActuatorMaxControlOut, "100")
+                    f.cmdUpdateController.PerformClick()
                 End Sub)
             ' After a calibration step the window shows the valve position the device measures again.
             Dialog(Of frmAVC_ActuatorPositionFeedbackAdjust)(Sub() main.ActuatorToolStripMenuItem.PerformClick(),
