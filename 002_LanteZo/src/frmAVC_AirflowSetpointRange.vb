@@ -129,6 +129,18 @@ Public Class frmAVC_AirflowSetpointRange
 
     Private Sub txtAnalogInputMaxInput_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtAnalogInputMaxInput.KeyUp
         txtAnalogInputMaxInput.BackColor = Color.Yellow
+        ' The cap is applied before the button check below, so the buttons reflect the capped value.
+        If ActiveChannels > 2 Then
+            ' With more than two active channels both channel pairs count: maxCfm1_2 "500" plus
+            ' maxCfm3_4 "400" caps the box at ConvertCfmToUiUnits(900).
+            If Val(txtAnalogInputMaxInput.Text) > ConvertCfmToUiUnits(Val(maxCfm1_2) + Val(maxCfm3_4)) Then
+                txtAnalogInputMaxInput.Text = ConvertCfmToUiUnits(Val(maxCfm1_2) + Val(maxCfm3_4))
+            End If
+        Else
+            If Val(txtAnalogInputMaxInput.Text) > ConvertCfmToUiUnits(Val(maxCfm1_2)) Then
+                txtAnalogInputMaxInput.Text = ConvertCfmToUiUnits(Val(maxCfm1_2))
+            End If
+        End If
         If DeviceAvailable Then
             If Val(txtAnalogInputMinInput.Text) < Val(txtAnalogInputMaxInput.Text) Then
                 cmdUpdateScreen.Visible = True
@@ -140,19 +152,6 @@ Public Class frmAVC_AirflowSetpointRange
                 cmdUpdateController.Visible = False
             End If
 
-        End If
-        ' The cap is applied after the button check above, so the buttons reflect the value as
-        ' typed, not the capped one.
-        If ActiveChannels > 2 Then
-            ' With more than two active channels both channel pairs count: maxCfm1_2 "500" plus
-            ' maxCfm3_4 "400" caps the box at ConvertCfmToUiUnits(900).
-            If Val(txtAnalogInputMaxInput.Text) > ConvertCfmToUiUnits(Val(maxCfm1_2) + Val(maxCfm3_4)) Then
-                txtAnalogInputMaxInput.Text = ConvertCfmToUiUnits(Val(maxCfm1_2) + Val(maxCfm3_4))
-            End If
-        Else
-            If Val(txtAnalogInputMaxInput.Text) > ConvertCfmToUiUnits(Val(maxCfm1_2)) Then
-                txtAnalogInputMaxInput.Text = ConvertCfmToUiUnits(Val(maxCfm1_2))
-            End If
         End If
 
     End Sub
