@@ -349,6 +349,9 @@ Partial Public Class frmCommunications
 
         ' Check to see if we need to poll
         If PollForData = True Then
+            ' The timer stays off while the keys poll and while a poll's error message is open,
+            ' so no tick starts inside another.
+            tmrPush.Enabled = False
 
 
             If cb1.Checked = True Then
@@ -375,13 +378,12 @@ Partial Public Class frmCommunications
             ' Key 5 repeats the btnSoftKey5_Click logic inline instead of calling that handler.
             If cb5.Checked = True Then
                 txtSend.Text = btnSoftKey5.Text
-                ' Here sender is tmrPush, not a button, so this stops the timer while PollData
-                ' runs and restarts it afterwards; setting Enabled back to True restarts the full
-                ' interval.
+                ' Here sender is tmrPush, not a button, and is already off for the block; it is
+                ' set back on only after any error message, and the end of the block then sets it
+                ' to the Pull box's state.
                 sender.enabled = False 'This will disable the multiple buttton clicks
                 txtReceived.Text = ""
                 Response = PollData(txtSend.Text, txtSend.Text)
-                sender.enabled = True
                 If InStr(Response, "Unknown Command/Key") Then
                     MsgBox(Response, MsgBoxStyle.Critical, Response)
                     Response = ""
@@ -390,8 +392,10 @@ Partial Public Class frmCommunications
                     End If
                     CommunicationsColor = CommunicationsErrorColor
                 End If
+                sender.enabled = True
 
             End If
+            tmrPush.Enabled = chkPull.Checked
         End If
 
     End Sub
