@@ -133,7 +133,7 @@ Partial Module Mod3_PublicFunctions
                 If InStr(PollResponse, "Unknown Command/Key") Or PollResponse = "ERROR" Then
                     openMessageForm(PollResponse, PublicMessageOptions.CRITICAL, PollResponse)
                     If LogRxErrors = True Then
-                        PrintLine(2, TimeOfDay & "_" & "Command: " & s + "Response: " & PollResponse)
+                        PrintLine(3, TimeOfDay & "_" & "Command: " & s + "Response: " & PollResponse)
                     End If
                 Else
                     frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_version, PollResponse)

@@ -850,7 +850,7 @@ Partial Module Mod3_PublicFunctions
                         data4 = "ERROR" Then
                         openMessageForm(data4, PublicMessageOptions.CRITICAL, data4)
                         If Mod1_PublicVars.LogRxErrors = True Then
-                            PrintLine(2, TimeOfDay & "_" & "Command: " & inString & "Response: " & data4)
+                            PrintLine(3, TimeOfDay & "_" & "Command: " & inString & "Response: " & data4)
                         End If
 
                     Else

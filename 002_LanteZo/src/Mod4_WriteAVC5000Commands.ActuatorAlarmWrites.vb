@@ -159,9 +159,9 @@ Partial Module Mod4_WriteAVC5000Commands
             MsgBox(temp, MsgBoxStyle.Critical, temp)
 
             If LogRxErrors = True Then
-                ' File number 2 must already be open whenever LogRxErrors is set, or PrintLine
+                ' File number 3 must already be open whenever LogRxErrors is set, or PrintLine
                 ' throws.
-                PrintLine(2, TimeOfDay & "_" & "Command: " & "maxCfm=" & v1 & "," & v2 & "Response: " & temp)
+                PrintLine(3, TimeOfDay & "_" & "Command: " & "maxCfm=" & v1 & "," & v2 & "Response: " & temp)
             End If
         Else
 

@@ -31,8 +31,8 @@ Module Mod4_WriteCommands
             MsgBox(ResponceString, vbCritical, ResponceString)
             ' The log line has no separator between the last value and "Response:". For example,
             ' an error on aoCfg with values 1, 2, 3, 4 writes "aoCfg= 1,2,3,4Response: ERROR"
-            ' after the time. File number 2 must already be open whenever LogRxErrors is True.
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "aoCfg= " & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
+            ' after the time. File number 3 must already be open whenever LogRxErrors is True.
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "aoCfg= " & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
             Exit Sub
         End If
         ' The tooltip is set before parsing, so a reply that later fails to parse still appears on
@@ -74,7 +74,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "aoScale=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "," & v6 & "," & v7 & "," & v8 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "aoScale=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "," & v6 & "," & v7 & "," & v8 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_aoScale, ResponceString)
@@ -104,7 +104,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "lfecOn=" & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "lfecOn=" & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_lfecOn, ResponceString)
@@ -130,7 +130,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "lfecOff=" & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "lfecOff=" & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_lfecOff, ResponceString)
@@ -156,7 +156,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "lfecCut=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "," & v6 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "lfecCut=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "," & v6 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_lfecCut, ResponceString)
@@ -184,7 +184,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "fCut=" & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "fCut=" & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_fCut, ResponceString)
@@ -213,7 +213,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "flshCnt=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "flshCnt=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_flshCnt, ResponceString)
@@ -239,7 +239,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "eSn=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "eSn=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_eSn, ResponceString)
@@ -262,7 +262,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "adjCfm=" & v1 & "," & v2 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "adjCfm=" & v1 & "," & v2 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_adjCfm, ResponceString)
@@ -286,7 +286,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "tagString=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "tagString=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_tagString, ResponceString)
@@ -311,7 +311,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "modelString=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "modelString=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -336,7 +336,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "mfrDate=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "mfrDate=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -361,7 +361,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "bacBaud=" & v1 & "," & v2 & "," & v3 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "bacBaud=" & v1 & "," & v2 & "," & v3 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_bacBaud, ResponceString)
@@ -388,7 +388,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "bacDevId=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "bacDevId=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_bacDevId, ResponceString)
@@ -411,7 +411,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "filtc=" & v1 & "," & v2 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "filtc=" & v1 & "," & v2 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_filtc, ResponceString)
@@ -435,7 +435,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "flUnits=" & v1 & "," & v2 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "flUnits=" & v1 & "," & v2 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_flUnits, ResponceString)
@@ -459,7 +459,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "ftune=" & v1 & "," & v2 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "ftune=" & v1 & "," & v2 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_ftune, ResponceString)
@@ -483,7 +483,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "actCh=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "actCh=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_actCh, ResponceString)
@@ -506,7 +506,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "maxCfm=" & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "maxCfm=" & v1 & "," & v2 & "," & v3 & "," & v4 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_MaxCfm, ResponceString)
@@ -532,7 +532,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "macAddr=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "macAddr=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -558,7 +558,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "cfmCal=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "cfmCal=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_cfmCal_0, ResponceString)
@@ -587,7 +587,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "cfmCal=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "cfmCal=" & v1 & "," & v2 & "," & v3 & "," & v4 & "," & v5 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_cfmCal_1, ResponceString)
@@ -614,7 +614,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "fArea=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "fArea=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
         frmCommunications.ToolTip1.SetToolTip(frmCommunications.btn_fArea, ResponceString)
@@ -638,7 +638,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "flshRest=" & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "flshRest=" & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -654,7 +654,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "flshWrite=" & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "flshWrite=" & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -670,7 +670,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "flshDflt=" & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "flshDflt=" & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -686,7 +686,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "mark=" & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "mark=" & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -702,7 +702,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "sysReset=" & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "sysReset=" & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -718,7 +718,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "dataDump=" & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "dataDump=" & "Response: " & ResponceString)
             Exit Sub
         End If
 
@@ -735,7 +735,7 @@ Module Mod4_WriteCommands
 
         If InStr(ResponceString, ("Unknown Command/Key")) Or (ResponceString = ("ERROR")) Then
             MsgBox(ResponceString, vbCritical, ResponceString)
-            If Mod1_PublicVars.LogRxErrors Then PrintLine(2, TimeOfDay & "_" & "Command: " & "bslReq=" & v1 & "Response: " & ResponceString)
+            If Mod1_PublicVars.LogRxErrors Then PrintLine(3, TimeOfDay & "_" & "Command: " & "bslReq=" & v1 & "Response: " & ResponceString)
             Exit Sub
         End If
 

@@ -25,7 +25,7 @@ Partial Public Class frmCommunications
             If LogRxErrors Then
                 ' OpenMode.Output truncates the error log each time logging is turned on. Any
                 ' error from FileOpen is swallowed, and logging stays on.
-                FileOpen(2, Application.UserAppDataPath & "\SendRecieveErrorLog.txt", OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
+                FileOpen(3, Application.UserAppDataPath & "\SendRecieveErrorLog.txt", OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
             End If
         Catch ex As Exception
         End Try

@@ -102,9 +102,9 @@ Partial Public Class frmCommunications
         tmrUpdateCommPorts.Stop()
     End Sub
 
-    ''' <summary>The logs opened by the logging check boxes (file numbers 1 and 2) are closed.</summary>
+    ''' <summary>The logs opened by the logging check boxes (file numbers 1 and 3) are closed.</summary>
     Private Sub frmCommunications_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        FileClose(1, 2)
+        FileClose(1, 3)
     End Sub
 
     Private Sub frmCommunications_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

@@ -311,9 +311,9 @@ Partial Public Class frmCommunications
             MsgBox(Response, MsgBoxStyle.Critical, Response)
             Response = ""
             If LogRxErrors = True Then
-                ' PrintLine writes to file number 2, which must already be open whenever
+                ' PrintLine writes to file number 3, which must already be open whenever
                 ' LogRxErrors is True.
-                PrintLine(2, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
+                PrintLine(3, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
             End If
             CommunicationsColor = CommunicationsErrorColor
             Exit Sub
@@ -388,7 +388,7 @@ Partial Public Class frmCommunications
                     MsgBox(Response, MsgBoxStyle.Critical, Response)
                     Response = ""
                     If LogRxErrors = True Then
-                        PrintLine(2, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
+                        PrintLine(3, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
                     End If
                     CommunicationsColor = CommunicationsErrorColor
                 End If

@@ -55,7 +55,7 @@ Partial Public Class frmCommunications
                 If swTimeOutTimer.ElapsedMilliseconds > CommDoUntilResponseTime Then
                     swTimeOutTimer.Stop()
                     lblReceivedError.Text = "RECIEVED DATA does not match SENT DATA"
-                    If LogRxErrors = True Then PrintLine(2, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
+                    If LogRxErrors = True Then PrintLine(3, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
                     CommunicationsColor = CommunicationsErrorColor
                     Exit Do
                 End If
@@ -65,7 +65,7 @@ Partial Public Class frmCommunications
                 Application.DoEvents()
             Loop
 
-            ' File number 1 holds the traffic log and file number 2 holds receive errors. Both
+            ' File number 1 holds the traffic log and file number 3 holds receive errors. Both
             ' must already be open under those numbers before any logging flag is set.
             If LogTx = True And LogRx = True Then
                 PrintLine(1, (TimeOfDay & "_") & Request & vbCrLf & txtReceived.Text)
@@ -101,7 +101,7 @@ Partial Public Class frmCommunications
                 If swTimeOutTimer.ElapsedMilliseconds > CommDoUntilResponseTime Then
                     swTimeOutTimer.Stop()
                     lblReceivedError.Text = "RECIEVED DATA does not match SENT DATA"
-                    If LogRxErrors = True Then PrintLine(2, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
+                    If LogRxErrors = True Then PrintLine(3, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
                     CommunicationsColor = CommunicationsErrorColor
                     Exit Do
                 End If
@@ -388,7 +388,7 @@ Partial Public Class frmCommunications
             MsgBox(Response, MsgBoxStyle.Critical, Response)
             Response = ""
             If LogRxErrors = True Then
-                PrintLine(2, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
+                PrintLine(3, TimeOfDay & "_Command: " & txtSend.Text & ", Response: " & txtReceived.Text)
             End If
             CommunicationsColor = CommunicationsErrorColor
         End If
