@@ -138,6 +138,7 @@ Partial Module Mod8_AVCPublicFunctions
 
             Dim DDEFound As Boolean = False
             Dim ErroredString As String = ""
+            Dim DataDumpTries As Integer = 0
 tryDD:
 
             frmSaveLoadConfigurationFile.DiskProgressBar.Style =
@@ -170,8 +171,9 @@ tryDD:
 
                     ' A line with more than one "=" or starting with a digit counts as bad. One
                     ' bad line throws away the whole dump, adds one to DataDumpErrorCount and
-                    ' polls again from tryDD, so the file is written only once every line passes.
-                    If wordcount > 1 Or IsNumeric(Word.Trim(" "c).First) Then
+                    ' polls again from tryDD, up to three dumps; the third is written as it came,
+                    ' since a value the user typed may itself hold an "=".
+                    If (wordcount > 1 Or IsNumeric(Word.Trim(" "c).First)) And DataDumpTries < 2 Then
 
                         ' saveArr and ddString are emptied before the retry so the next dump does
                         ' not build on the rejected one.
@@ -179,6 +181,7 @@ tryDD:
                         My.Settings.DataDumpErrorCount = My.Settings.DataDumpErrorCount + 1
                         Console.WriteLine("Data Dump error: " & DD)
                         ddString = ""
+                        DataDumpTries = DataDumpTries + 1
                         GoTo tryDD
                     End If
                 End If

@@ -86,18 +86,21 @@ Public Class FilesTests
             main.tmrPollForActiveData.Enabled = False
             Dim saved As String = Path.Combine(Path.GetTempPath(), "files-tests-saved.avc6")
             File.Delete(saved)
+            ' A tag typed with an "=" gives a dump line that the save takes for a garbled one.
+            d.SetValues("tagString=FH=101")
             Questions.Clear()
             QuestionWatch.Start()
             FileNames.Enqueue(saved)
             main.ToFileToolStripMenuItem.PerformClick()
             Assert.True(File.Exists(saved), String.Join("|", Questions) & "|" & String.Join("|", Modal.Messages))
             Assert.DoesNotContain("flSafeSet=", File.ReadAllText(saved))
-            d.SetValues("flSafeSet=777", "cavSet=1,2,3,4")
+            d.SetValues("flSafeSet=777", "cavSet=1,2,3,4", "tagString=FH-102")
             FileNames.Enqueue(saved)
             main.FromFileToolStripMenuItem.PerformClick()
             QuestionWatch.Stop()
             Assert.Equal("flSafeSet=500", Value(d, "flSafeSet"))
             Assert.Equal("cavSet=300,500,800,1000", Value(d, "cavSet"))
+            Assert.Equal("tagString=FH=101", Value(d, "tagString"))
             Disconnect(comm)
             main.Hide()
         End Using
@@ -126,6 +129,16 @@ Public Class FilesTests
             d.SetValues("flSafeSet=777")
             FileNames.Enqueue(saved)
             main.FromFileToolStripMenuItem.PerformClick()
+            Assert.Equal("flSafeSet=500", Value(d, "flSafeSet"))
+
+            ' With receive errors logged, a line the device refuses is logged and the load goes on.
+            comm.chkLogRxErrors.Checked = True
+            File.WriteAllLines(saved, lines.Take(1).Concat({"noSuchKey=1"}).Concat(lines.Skip(1)))
+            d.SetValues("flSafeSet=777")
+            FileNames.Enqueue(saved)
+            main.FromFileToolStripMenuItem.PerformClick()
+            comm.chkLogRxErrors.Checked = False
+            Assert.Contains("Unknown Command/Key: noSuchKey=1", Questions)
             Assert.Equal("flSafeSet=500", Value(d, "flSafeSet"))
 
             comm.chkRemoveFileEncryption.Checked = False
