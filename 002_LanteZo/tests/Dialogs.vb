@@ -35,7 +35,9 @@ Public Module Dialogs
         AddHandler tick.Tick,
             Sub()
                 Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                If f Is Nothing OrElse New StackTrace().ToString().Contains("WaitTicker") Then Return
+                If f Is Nothing Then Return
+                Dim stack As New StackTrace()
+                If stack.ToString().Contains("WaitTicker") OrElse stack.GetFrames().Any(Function(s) s.GetMethod() IsNot Nothing AndAlso s.GetMethod().DeclaringType Is GetType(T) AndAlso s.GetMethod().Name.EndsWith("_Load")) Then Return
                 tick.Stop()
                 Try
                     Modal.Pump()
