@@ -303,16 +303,16 @@ Partial Public Class frmAVC_SelectSetpointInput
             WaitTicker(10)
 
             'Vertical sash
-            v1 = CDbl(txtMaxVertSashWidth.Text) / 12 'feet
+            v1 = Val(txtMaxVertSashWidth.Text) / 12 'feet
             ' These sash sizes are entered in inches and sent in feet, for example 60 / 12 = 5.
-            ' CDbl raises an exception on blank or non-numeric text. The source mode and cfm bias
-            ' have already been written by then, and no later write in this branch runs.
-            v2 = CDbl(txtMaxVertSashHeight.Text) / 12 'feet
-            v3 = CDbl(txtAirfoilSlotHeight.Text) / 12 'feet
-            v4 = CDbl(txtBypassSlotHeight.Text) / 12 'feet
+            ' Val reads blank or non-numeric text as 0, so the writes below still run after the
+            ' source mode and cfm bias have been written.
+            v2 = Val(txtMaxVertSashHeight.Text) / 12 'feet
+            v3 = Val(txtAirfoilSlotHeight.Text) / 12 'feet
+            v4 = Val(txtBypassSlotHeight.Text) / 12 'feet
             'horizontal sash
-            v5 = CDbl(txtMaxHorzSashWidth.Text) / 12 'feet
-            v6 = CDbl(txtMaxHorzSashHeight.Text) / 12 'feet
+            v5 = Val(txtMaxHorzSashWidth.Text) / 12 'feet
+            v6 = Val(txtMaxHorzSashHeight.Text) / 12 'feet
             v7 = SashModeSelect
             'fvOpenAreaAdjust
             v8 = AVC5_sashDefFvOpenAreaAdjust
@@ -451,7 +451,7 @@ Partial Public Class frmAVC_SelectSetpointInput
             v1 = "sashalrm"
             v2 = txtvav0123_Cfg_sashpositionalarm_indelay.Text
             v3 = txtvav0123_Cfg_sashpositionalarm_outdelay.Text
-            v4 = AVC5_vavCfg0SashPositionAlarmLowerLimit
+            v4 = AVC5_vavCfg1SashPositionAlarmLowerLimit
             v5 = txt_vav1_Cfg_sashpositionalarm_upper_limit.Text
             v6 = txtvav0123_Cfg_sashpositionalarm_enable.Text
             v7 = AVC5_vavCfg1RelayInverted
@@ -575,7 +575,7 @@ Partial Public Class frmAVC_SelectSetpointInput
             v1 = "sashalrm"
             v2 = txtvav0123_Cfg_sashpositionalarm_indelay.Text
             v3 = txtvav0123_Cfg_sashpositionalarm_outdelay.Text
-            v4 = AVC5_vavCfg0SashPositionAlarmLowerLimit
+            v4 = AVC5_vavCfg3SashPositionAlarmLowerLimit
             v5 = txt_vav3_Cfg_sashpositionalarm_upper_limit.Text
             v6 = txtvav0123_Cfg_sashpositionalarm_enable.Text
             v7 = AVC5_vavCfg3RelayInverted

@@ -206,17 +206,21 @@ Public Class DialogTests
                     Assert.Equal({"Restore Controller Memory from Flash?", "Controller Memory Restored from Flash"}, Questions)
                     Assert.Contains(",1300,", Ask("cfmAlrm"))
                 End Sub)
-            ' A fume hood: the setpoint source sends the chosen sash mode and row 2's own
-            ' face-velocity alarm record.
-            d.SetValues("avSet=3,10,300")
+            ' A fume hood: the setpoint source sends the chosen sash mode, a blank sash size as 0,
+            ' row 2's own face-velocity alarm record and rows 1 and 3 their own sash lower limits.
+            d.SetValues("avSet=3,10,300", "vavCfg=1,sashalrm,10,10,7,18,1,0", "vavCfg=3,sashalrm,10,10,9,18,0,0")
             WaitFor(Function() Val(AVC5_avSet1_Mode) = 3)
             Dialog(Of frmAVC_SelectSetpointInput)(Sub() main.cmdAirflowSetpointSource.PerformClick(),
                 Sub(f)
                     Assert.True(f.rbFumehoodMode.Checked)
                     f.rbVertSash.Checked = True
+                    f.txtAirfoilSlotHeight.Text = ""
                     f.UpdateController.PerformClick()
-                    Assert.Equal("1", Ask("sashDef").Split(","c)(6))
+                    Dim sash = Ask("sashDef").Split(","c)
+                    Assert.Equal({"0", "1"}, {sash(2), sash(6)})
                     Assert.StartsWith("vavCfg= 2,60,", Ask("vavCfg", "vavCfg=2"))
+                    Assert.Equal("7", Ask("vavCfg", "vavCfg=1").Split(","c)(26))
+                    Assert.Equal("9", Ask("vavCfg", "vavCfg=3").Split(","c)(26))
                 End Sub)
             ' Sash calibration shows a stored count of more than five vertical sashes as "5+".
             d.SetValues("sashDef=5.0,2.5,0.08,0.10,0,0,1,1.00,1,3900,200,0,0,7")
