@@ -550,9 +550,9 @@ Public Class frmAVC_System
                       "HARDWARE(ASSERT) " & _
                       OptionComPort & _
                       "ERASE(DEVICE, NOPROTECTISP) " & _
-                      "HEXFILE(" & _
+                      "HEXFILE(""" & _
                       FileToSend & _
-                      ", NOCHECKSUMS, NOFILL, NOPROTECTISP) " & _
+                      """, NOCHECKSUMS, NOFILL, NOPROTECTISP) " & _
                       "EXECUTE(0x00007000, THUMB)"
 
         'see Table 37 on Page 136  of UM10360_LPC17x7.pdf
