@@ -1684,9 +1684,7 @@ Partial Module SaveAndLoadFunctions
                                 AVC6_aiScale1_PrimaryCal1y = ReadFactoryString(5)
                                 .tbAVC6_aiScale1_PrimaryCal2x.Text = .tbAVC5_aiScale1_PrimaryCal2x.Text
                                 AVC6_aiScale1_PrimaryCal2x = ReadFactoryString(6)
-                                ' The PrimaryCal2y box shows the factory value, not the user's.
-                                ' The same holds for scales 2 to 4.
-                                .tbAVC6_aiScale1_PrimaryCal2y.Text = ReadFactoryString(7)
+                                .tbAVC6_aiScale1_PrimaryCal2y.Text = .tbAVC5_aiScale1_PrimaryCal2y.Text
                                 AVC6_aiScale1_PrimaryCal2y = ReadFactoryString(7)
                                 .tbAVC6_aiScale1_Type.Text = .tbAVC5_aiScale1_Type.Text
                                 AVC6_aiScale1_Type = ReadFactoryString(8)
@@ -1711,8 +1709,7 @@ Partial Module SaveAndLoadFunctions
                                 .tbAVC6_aiScale1_MaxInput.Text = .tbAVC5_aiScale1_MaxInput.Text
                                 AVC6_aiScale1_MaxInput = ReadFactoryString(18)
 
-                            ' Same layout as scale 1, including the factory value in the
-                            ' PrimaryCal2y box.
+                            ' Same layout as scale 1.
                             Case "2"
                                 .tbAVC6_aiScale2_FullScaleInput.Text = .tbAVC5_aiScale2_FullScaleInput.Text
                                 AVC6_aiScale2_FullScaleInput = ReadFactoryString(2)
@@ -1724,7 +1721,7 @@ Partial Module SaveAndLoadFunctions
                                 AVC6_aiScale2_PrimaryCal1y = ReadFactoryString(5)
                                 .tbAVC6_aiScale2_PrimaryCal2x.Text = .tbAVC5_aiScale2_PrimaryCal2x.Text
                                 AVC6_aiScale2_PrimaryCal2x = ReadFactoryString(6)
-                                .tbAVC6_aiScale2_PrimaryCal2y.Text = ReadFactoryString(7)
+                                .tbAVC6_aiScale2_PrimaryCal2y.Text = .tbAVC5_aiScale2_PrimaryCal2y.Text
                                 AVC6_aiScale2_PrimaryCal2y = ReadFactoryString(7)
                                 .tbAVC6_aiScale2_Type.Text = .tbAVC5_aiScale2_Type.Text
                                 AVC6_aiScale2_Type = ReadFactoryString(8)
@@ -1749,8 +1746,7 @@ Partial Module SaveAndLoadFunctions
                                 .tbAVC6_aiScale2_MaxInput.Text = .tbAVC5_aiScale2_MaxInput.Text
                                 AVC6_aiScale2_MaxInput = ReadFactoryString(18)
 
-                            ' Same layout as scale 1, including the factory value in the
-                            ' PrimaryCal2y box.
+                            ' Same layout as scale 1.
                             Case "3"
                                 .tbAVC6_aiScale3_FullScaleInput.Text = .tbAVC5_aiScale3_FullScaleInput.Text
                                 AVC6_aiScale3_FullScaleInput = ReadFactoryString(2)
@@ -1762,7 +1758,7 @@ Partial Module SaveAndLoadFunctions
                                 AVC6_aiScale3_PrimaryCal1y = ReadFactoryString(5)
                                 .tbAVC6_aiScale3_PrimaryCal2x.Text = .tbAVC5_aiScale3_PrimaryCal2x.Text
                                 AVC6_aiScale3_PrimaryCal2x = ReadFactoryString(6)
-                                .tbAVC6_aiScale3_PrimaryCal2y.Text = ReadFactoryString(7)
+                                .tbAVC6_aiScale3_PrimaryCal2y.Text = .tbAVC5_aiScale3_PrimaryCal2y.Text
                                 AVC6_aiScale3_PrimaryCal2y = ReadFactoryString(7)
                                 .tbAVC6_aiScale3_Type.Text = .tbAVC5_aiScale3_Type.Text
                                 AVC6_aiScale3_Type = ReadFactoryString(8)
@@ -1787,8 +1783,7 @@ Partial Module SaveAndLoadFunctions
                                 .tbAVC6_aiScale3_MaxInput.Text = .tbAVC5_aiScale3_MaxInput.Text
                                 AVC6_aiScale3_MaxInput = ReadFactoryString(18)
 
-                            ' Same layout as scale 1, including the factory value in the
-                            ' PrimaryCal2y box.
+                            ' Same layout as scale 1.
                             Case "4"
                                 .tbAVC6_aiScale4_FullScaleInput.Text = .tbAVC5_aiScale4_FullScaleInput.Text
                                 AVC6_aiScale4_FullScaleInput = ReadFactoryString(2)
@@ -1800,7 +1795,7 @@ Partial Module SaveAndLoadFunctions
                                 AVC6_aiScale4_PrimaryCal1y = ReadFactoryString(5)
                                 .tbAVC6_aiScale4_PrimaryCal2x.Text = .tbAVC5_aiScale4_PrimaryCal2x.Text
                                 AVC6_aiScale4_PrimaryCal2x = ReadFactoryString(6)
-                                .tbAVC6_aiScale4_PrimaryCal2y.Text = ReadFactoryString(7)
+                                .tbAVC6_aiScale4_PrimaryCal2y.Text = .tbAVC5_aiScale4_PrimaryCal2y.Text
                                 AVC6_aiScale4_PrimaryCal2y = ReadFactoryString(7)
                                 .tbAVC6_aiScale4_Type.Text = .tbAVC5_aiScale4_Type.Text
                                 AVC6_aiScale4_Type = ReadFactoryString(8)
@@ -2011,9 +2006,7 @@ Partial Module SaveAndLoadFunctions
                         .tbAVC6_KiCalLowIntegral.Text = .tbAVC5_KiCalLowIntegral.Text
                         AVC6_KiCalLowIntegral = ReadFactoryString(2)
 
-                        ' The KiCal high Dp box shows the factory value. The other four KiCal
-                        ' boxes take the user's values.
-                        .tbAVC6_KiCalHighDp.Text = ReadFactoryString(3)
+                        .tbAVC6_KiCalHighDp.Text = .tbAVC5_KiCalHighDp.Text
                         AVC6_KiCalHighDp = ReadFactoryString(3)
 
                         .tbAVC6_KiCalHighIntegral.Text = .tbAVC5_KiCalHighIntegral.Text
@@ -2030,9 +2023,7 @@ Partial Module SaveAndLoadFunctions
                         .tbAVC6_KpCalLowIntegral.Text = .tbAVC5_KpCalLowIntegral.Text
                         AVC6_KpCalLowIntegral = ReadFactoryString(2)
 
-                        ' The KpCal high Dp box shows the factory value. The other four KpCal
-                        ' boxes take the user's values.
-                        .tbAVC6_KpCalHighDp.Text = ReadFactoryString(3)
+                        .tbAVC6_KpCalHighDp.Text = .tbAVC5_KpCalHighDp.Text
                         AVC6_KpCalHighDp = ReadFactoryString(3)
 
                         .tbAVC6_KpCalHighIntegral.Text = .tbAVC5_KpCalHighIntegral.Text

@@ -27,6 +27,7 @@ Public Class ConvertTests
         "vlvId= 1,Supply" & vbCrLf &
         "cavSet=120,240,360,480" & vbCrLf &
         "doKpCal=11,21,31,41,51" & vbCrLf &
+        "doKiCal=12,22,32,42,52" & vbCrLf &
         "adjCfm=0,1.05" & vbCrLf &
         "cavSetName=0,Occupied" & vbCrLf &
         "flshCnt=12" & vbCrLf &
@@ -116,7 +117,7 @@ Public Class ConvertTests
         Return lines
     End Function
 
-    ' A level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter (aiScale primary 2y and KpCal high Dp are the factory values).
+    ' A level-1 user updates an .avc file into a plain .avc6 file through frmAVCConverter (every aiScale and Ki/Kp calibration field keeps the user's value).
     <Fact>
     Public Sub AvcFileBecomesAvc6File()
         App.MySettings.Default.UserAccessLevel = 1
@@ -137,10 +138,10 @@ Public Class ConvertTests
         For Each expected In {"cpuType=7", "macAddr=55", "tagString=Lab 12", "bacDevId=4321", "actCh=2", "maxCfm=800,900",
                               "fArea=1.5", "bacBaud=76800,Hood 3,Fume hood", "vlvId= 1,Supply", "cavSetName=0,Occupied",
                               "flshCnt=12", "eSn=-1", "modelString=AVC6101-0A-400", "cavSet=120,240,360,480", "adjCfm=0,1.05",
-                              "doKpCal=11,21,0,41,51"}
+                              "doKpCal=11,21,31,41,51", "doKiCal=12,22,32,42,52"}
             Assert.Contains(expected, lines)
         Next
-        Assert.Equal("aiScale=1,10,5,0.1,0.2,9.8,10,1,0,0,0,0,0.7,0.3,9.5,9.6,0,10", lines.First(Function(l) l.StartsWith("aiScale=1")))
+        Assert.Equal("aiScale=1,10,5,0.1,0.2,9.8,9.9,1,0,0,0,0,0.7,0.3,9.5,9.6,0,10", lines.First(Function(l) l.StartsWith("aiScale=1")))
         Assert.Contains(lines, Function(l) l.StartsWith("sashDef=5,6,0.5,0.25,3,2.5,1,0,1,100,10,200,20,"))
         Assert.Contains("EnrgConsAlrm=1,2,3,4,5,6,7", lines)
     End Sub
